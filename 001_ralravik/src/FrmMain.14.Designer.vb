@@ -1,0 +1,55 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuFontStyle As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TxtTmp2 As System.Windows.Forms.TextBox
+    Friend WithEvents TabMain As System.Windows.Forms.TabControl
+    Friend WithEvents MainTab1 As TabPage
+    Friend WithEvents MainTab2 As TabPage
+    Friend WithEvents MainTab3 As TabPage
+    Friend WithEvents LstSMN As System.Windows.Forms.ListView
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents btn_Folder As System.Windows.Forms.Button
+    Friend WithEvents btnFolderDel As Button
+    Friend WithEvents lblF_Name As Label
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents RdoImageL2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RdoImageM2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RdoImageS2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RdoImageN2 As System.Windows.Forms.RadioButton
+    Friend WithEvents ImgView2 As System.Windows.Forms.ImageList
+    Friend WithEvents btnFolderD As System.Windows.Forms.Button
+    Friend WithEvents btnFolderU As System.Windows.Forms.Button
+    Friend WithEvents btnFileDel As System.Windows.Forms.Button
+    Friend WithEvents btnPhotoEdit As System.Windows.Forms.Button
+    Friend WithEvents tabKoukan20_5 As TabControl
+    Friend WithEvents tpK1 As TabPage
+    Friend WithEvents tpK2 As TabPage
+    Friend WithEvents tpK3 As TabPage
+    Friend WithEvents tabDoboku20_5 As TabControl
+    Friend WithEvents tpG1 As TabPage
+    Friend WithEvents tpG2 As TabPage
+    Friend WithEvents tpG3 As TabPage
+    Friend WithEvents TabPage7 As TabPage
+    Friend WithEvents TabPage8 As TabPage
+    Friend WithEvents TabPage9 As TabPage
+    Friend WithEvents gbKoukan As GroupBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents lblKoukantxt As Label
+    Friend WithEvents txtKoujiName As TextBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents txtKoujiNo As TextBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents txtHaNo As TextBox
+    Friend WithEvents txtKouTNo As TextBox
+    Friend WithEvents L_K3 As Label
+    Friend WithEvents L_K1 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents lstKousyu As ListView
+    Friend WithEvents chKousyu As ColumnHeader
+    Friend WithEvents chKata As ColumnHeader
+    Friend WithEvents Label12 As Label
+    Friend WithEvents Label13 As Label
+End Class

@@ -1,0 +1,50 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label61 As Label
+    Friend WithEvents txtS_Sec As TextBox
+    Friend WithEvents txtS_Min As TextBox
+    Friend WithEvents txtS_Do As TextBox
+    Friend WithEvents Label62 As Label
+    Friend WithEvents Label55 As Label
+    Friend WithEvents Label56 As Label
+    Friend WithEvents Label57 As Label
+    Friend WithEvents txtN_Sec As TextBox
+    Friend WithEvents txtN_Min As TextBox
+    Friend WithEvents txtN_Do As TextBox
+    Friend WithEvents Label58 As Label
+    Friend WithEvents Label40 As Label
+    Friend WithEvents Label52 As Label
+    Friend WithEvents Label53 As Label
+    Friend WithEvents txtE_Sec As TextBox
+    Friend WithEvents txtE_Min As TextBox
+    Friend WithEvents txtE_Do As TextBox
+    Friend WithEvents Label54 As Label
+    Friend WithEvents Label39 As Label
+    Friend WithEvents Label38 As Label
+    Friend WithEvents Label37 As Label
+    Friend WithEvents txtW_Sec As TextBox
+    Friend WithEvents txtW_Min As TextBox
+    Friend WithEvents txtW_do As TextBox
+    Friend WithEvents Label36 As Label
+    Friend WithEvents btnKyoriDel As Button
+    Friend WithEvents btnKyoriADD As Button
+    Friend WithEvents gbHatsu As GroupBox
+    Friend WithEvents Label64 As Label
+    Friend WithEvents txtHDai As TextBox
+    Friend WithEvents gbShisetsu As GroupBox
+    Friend WithEvents L_K7 As Label
+    Friend WithEvents txtShisetsu As TextBox
+    Friend WithEvents G_K1 As GroupBox
+    Friend WithEvents L_K5 As Label
+    Friend WithEvents txtUkeC As TextBox
+    Friend WithEvents L_K6 As Label
+    Friend WithEvents txtUkeName As TextBox
+    Friend WithEvents Label67 As Label
+    Friend WithEvents txtHNo As TextBox
+    Friend WithEvents Label66 As Label
+    Friend WithEvents txtHSho As TextBox
+    Friend WithEvents Label65 As Label
+    Friend WithEvents txtHChu As TextBox
+    Friend WithEvents L_Yobi As Label
+End Class

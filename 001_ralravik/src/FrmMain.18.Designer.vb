@@ -1,0 +1,49 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents txtN_Sec1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtN_Min1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtS_Do1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents txtE_Sec1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtE_Min1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtE_Do1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents txtW_Sec1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtW_Min1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtW_Do1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnKyoriDel1 As System.Windows.Forms.Button
+    Friend WithEvents btnKyoriADD1 As System.Windows.Forms.Button
+    Friend WithEvents btnSokuDel1 As System.Windows.Forms.Button
+    Friend WithEvents btnSokuADD1 As System.Windows.Forms.Button
+    Friend WithEvents btnWayCDel1 As System.Windows.Forms.Button
+    Friend WithEvents btnWayCADD1 As System.Windows.Forms.Button
+    Friend WithEvents btnKasenDel1 As System.Windows.Forms.Button
+    Friend WithEvents btnKasenADD1 As System.Windows.Forms.Button
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents lstKyori1 As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader13 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader14 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader15 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lstSoku1 As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader16 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader17 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader18 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lstWayC1 As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader19 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader20 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lstKasen1 As System.Windows.Forms.ListView
+End Class

@@ -1,0 +1,52 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuPhotoDel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tv_Folder As System.Windows.Forms.TreeView
+    Friend WithEvents ToolStripSeparator24 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents lstTmp As System.Windows.Forms.ListView
+    Friend WithEvents btnFAll As System.Windows.Forms.Button
+    Friend WithEvents btnFReName As System.Windows.Forms.Button
+    Friend WithEvents btnFOpen As System.Windows.Forms.Button
+    Friend WithEvents DragList As System.Windows.Forms.ListView
+    Friend WithEvents L_Path As System.Windows.Forms.ColumnHeader
+    Friend WithEvents L_Name As System.Windows.Forms.ColumnHeader
+    Friend WithEvents L_Date As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Mnu_TextC As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Mnu_DenH As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cbDF As System.Windows.Forms.ComboBox
+    Friend WithEvents TolTextLay As System.Windows.Forms.ToolStripButton
+    Friend WithEvents lblPhotoDate3 As System.Windows.Forms.Label
+    Friend WithEvents lblPhotoDate2 As System.Windows.Forms.Label
+    Friend WithEvents lblPhotoDate1 As System.Windows.Forms.Label
+    Friend WithEvents txt_SekouYEN As System.Windows.Forms.TextBox
+    Friend WithEvents BtnKanri As System.Windows.Forms.Button
+    Friend WithEvents Mnu_Komatta As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents stLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lbl_Renkei As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents txtNengo2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtNengo1 As System.Windows.Forms.TextBox
+    Friend WithEvents tpK4 As System.Windows.Forms.TabPage
+    Friend WithEvents btnShisetsuDEL As Button
+    Friend WithEvents btnShisetsuADD As Button
+    Friend WithEvents Label14 As Label
+    Friend WithEvents cmbShisetsuNo As System.Windows.Forms.ComboBox
+    Friend WithEvents Label68 As Label
+    Friend WithEvents cmbShisetsuSoku As System.Windows.Forms.ComboBox
+    Friend WithEvents Label63 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents grbIdoKei As GroupBox
+    Friend WithEvents btnShien2 As Button
+    Friend WithEvents Label141 As Label
+    Friend WithEvents Label142 As Label
+    Friend WithEvents Label143 As Label
+    Friend WithEvents txtK_Sec As TextBox
+    Friend WithEvents txtK_Min As TextBox
+    Friend WithEvents txtK_Do As TextBox
+    Friend WithEvents Label144 As Label
+    Friend WithEvents Label145 As Label
+    Friend WithEvents Label146 As Label
+    Friend WithEvents Label147 As Label
+End Class

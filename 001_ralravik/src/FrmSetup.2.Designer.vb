@@ -1,0 +1,64 @@
+Partial Class FrmSetup
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BtnCxl As System.Windows.Forms.Button
+    Friend WithEvents BtnOK As System.Windows.Forms.Button
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbT_L As System.Windows.Forms.ComboBox
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents rdbT_I As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbT_H As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbT_T As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbT_J As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbP_L As System.Windows.Forms.ComboBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents rdbP_I As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbP_H As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbP_T As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbP_J As System.Windows.Forms.RadioButton
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents txtD_CoName As System.Windows.Forms.TextBox
+    Friend WithEvents btnFolder As System.Windows.Forms.Button
+    Friend WithEvents txtD_path As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents txtGou As System.Windows.Forms.TextBox
+    Friend WithEvents txtDai As System.Windows.Forms.TextBox
+    Friend WithEvents txtKou As System.Windows.Forms.TextBox
+    Friend WithEvents txtNendo As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents btnTitle As System.Windows.Forms.Button
+    Friend WithEvents txtTitle As System.Windows.Forms.TextBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents btnNengou As System.Windows.Forms.Button
+    Friend WithEvents btnSekou As System.Windows.Forms.Button
+    Friend WithEvents btnShun As System.Windows.Forms.Button
+    Friend WithEvents btnChaku As System.Windows.Forms.Button
+    Friend WithEvents btnKouki As System.Windows.Forms.Button
+    Friend WithEvents btnAdd As System.Windows.Forms.Button
+    Friend WithEvents btnKasyo As System.Windows.Forms.Button
+    Friend WithEvents btnName As System.Windows.Forms.Button
+    Friend WithEvents btnNo As System.Windows.Forms.Button
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtNengou As System.Windows.Forms.TextBox
+    Friend WithEvents txtSekou As System.Windows.Forms.TextBox
+    Friend WithEvents txtShun As System.Windows.Forms.TextBox
+    Friend WithEvents txtChaku As System.Windows.Forms.TextBox
+    Friend WithEvents txtKouki As System.Windows.Forms.TextBox
+    Friend WithEvents txtKouAdd As System.Windows.Forms.TextBox
+
+End Class
