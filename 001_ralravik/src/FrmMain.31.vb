@@ -52,7 +52,7 @@ Partial Public Class FrmMain
             Dim TmpPath As String
             TmpPath = ErrMess
             ' The first character of DN_G selects which index writer runs.
-            If Left(DN_G, 1) = "工" Then
+            If Strings.Left(DN_G, 1) = "工" Then
                 INDEX_C(idx, kIdx, TmpPath)
             Else
                 INDEX_D(idx, kIdx, TmpPath)
@@ -184,7 +184,7 @@ Partial Public Class FrmMain
 
             For idx = 1 To kIdx
                 TmpPath = ErrMess & "\" & CStr(idx) & "枚目"
-                If Left(DN_G, 1) = "工" Then
+                If Strings.Left(DN_G, 1) = "工" Then
                     INDEX_C(idx, kIdx, TmpPath)
                 Else
                     INDEX_D(idx, kIdx, TmpPath)

@@ -341,7 +341,7 @@ Partial Public Class FrmMain
             For R = 0 To UBound(KanriWayC, 2)
                 If KanriWayC(SR, R) <> "" Then
                     ' Only the first two characters of each stored code are written.
-                    PrintLine(fileNo, "        <左右岸上下線コード>" & Left(KanriWayC(SR, R), 2) & "</左右岸上下線コード>")
+                    PrintLine(fileNo, "        <左右岸上下線コード>" & Strings.Left(KanriWayC(SR, R), 2) & "</左右岸上下線コード>")
                 End If
             Next
             For R = 0 To UBound(KanriSo_StA, 2)
@@ -492,7 +492,7 @@ Partial Public Class FrmMain
             ' block per facility.
             PrintLine(fileNo, "<施設情報>")
             If DN_G = "工事完成18.3機" Then    '機械
-                PrintLine(fileNo, "    <台帳フォルダ>" & Left(cbDF.Text, 1) & "</台帳フォルダ>")
+                PrintLine(fileNo, "    <台帳フォルダ>" & Strings.Left(cbDF.Text, 1) & "</台帳フォルダ>")
             Else
                 PrintLine(fileNo, "    <施設名称>" & txtShisetsu.Text & "</施設名称>")
             End If
@@ -535,13 +535,13 @@ Partial Public Class FrmMain
         ' gives two elements, A and B. i is Short, so text longer than 32767 characters overflows
         ' the counter.
         For i = 1 To txtYobi.Text.Length
-            If Asc(Left(Mid(txtYobi.Text, i), 1)) = 10 Then
+            If Asc(Strings.Left(Mid(txtYobi.Text, i), 1)) = 10 Then
                 If strDummy <> "" Then
                     PrintLine(fileNo, "<予備>" & strDummy & "</予備>")
                     strDummy = ""
                 End If
             Else
-                strDummy = strDummy & Left(Mid(txtYobi.Text, i), 1)
+                strDummy = strDummy & Strings.Left(Mid(txtYobi.Text, i), 1)
             End If
         Next
         ' Writes the text after the last LF, or the whole text when it has no LF.

@@ -49,9 +49,9 @@ Partial Public Class FrmMain
         ' The last character of DN_G picks the category: 電 gives 電通, 機 gives 機械, anything else
         ' (including an empty DN_G) gives 土木.
         Dim Kubun As String = "土木"
-        If Right(DN_G, 1) = "電" Then
+        If Strings.Right(DN_G, 1) = "電" Then
             Kubun = "電通"
-        ElseIf Right(DN_G, 1) = "機" Then
+        ElseIf Strings.Right(DN_G, 1) = "機" Then
             Kubun = "機械"
         End If
         ' PhotoVersion is reused here for the standard label, e.g. 土木 & "202303-01" gives

@@ -250,8 +250,8 @@ Public Class FrmPageDel
                         ' Renamed unless the name already starts with "drawP" & k & "-" & (i + 1).
                         ' For example, after page 4 is deleted, slot 2 of the old page 6 holds
                         ' drawP6-2.png but now sits on page 5, so it is copied as drawP5-2.png.
-                        If Left(System.IO.Path.GetFileName(DrawPath(i, k)), 5 + k.ToString.Length) <> "drawP" & k _
-                            Or Left(System.IO.Path.GetFileName(DrawPath(i, k)), 7 + k.ToString.Length) <> "drawP" & k & "-" & i + 1 Then
+                        If Strings.Left(System.IO.Path.GetFileName(DrawPath(i, k)), 5 + k.ToString.Length) <> "drawP" & k _
+                            Or Strings.Left(System.IO.Path.GetFileName(DrawPath(i, k)), 7 + k.ToString.Length) <> "drawP" & k & "-" & i + 1 Then
 
                             System.IO.File.Copy(DrawPath(i, k), EnvPath + "\DrawTemp\drawP" & k & "-" & i + 1 & ".png", True)
                             DrawPath(i, k) = EnvPath + "\DrawTemp\drawP" & k & "-" & i + 1 & ".png"
@@ -267,8 +267,8 @@ Public Class FrmPageDel
                         FilePath(i, k) = EnvPath + "\Temp2\" + System.IO.Path.GetFileName(FilePath(i, k))
                         ' A file that does not start with "CutImageP" & k & "-" & (i + 1) is given
                         ' that name.
-                        If Left(System.IO.Path.GetFileName(FilePath(i, k)), 10) <> "CutImageP" & k _
-                          Or Left(System.IO.Path.GetFileName(FilePath(i, k)), 12) <> "CutImageP" & k & "-" & i + 1 Then
+                        If Strings.Left(System.IO.Path.GetFileName(FilePath(i, k)), 10) <> "CutImageP" & k _
+                          Or Strings.Left(System.IO.Path.GetFileName(FilePath(i, k)), 12) <> "CutImageP" & k & "-" & i + 1 Then
 
                             System.IO.File.Copy(FilePath(i, k), EnvPath + "\DrawTemp\CutImageP" & k & "-" & i + 1 & ".jpg", True)
                             FilePath(i, k) = EnvPath + "\DrawTemp\CutImageP" & k & "-" & i + 1 & ".jpg"
@@ -282,8 +282,8 @@ Public Class FrmPageDel
                         MamePath(i, k) = EnvPath + "\Temp2\" + System.IO.Path.GetFileName(MamePath(i, k))
 
                         ' Same renaming rule for the cropped image of the Mamezu slot.
-                        If Left(System.IO.Path.GetFileName(MamePath(i, k)), 9 + k.ToString.Length) <> "CutImageM" & k _
-                          Or Left(System.IO.Path.GetFileName(MamePath(i, k)), 11 + k.ToString.Length) <> "CutImageM" & k & "-" & i + 1 Then
+                        If Strings.Left(System.IO.Path.GetFileName(MamePath(i, k)), 9 + k.ToString.Length) <> "CutImageM" & k _
+                          Or Strings.Left(System.IO.Path.GetFileName(MamePath(i, k)), 11 + k.ToString.Length) <> "CutImageM" & k & "-" & i + 1 Then
 
                             System.IO.File.Copy(MamePath(i, k), EnvPath + "\DrawTemp\CutImageM" & k & "-" & i + 1 & ".jpg", True)
                             MamePath(i, k) = EnvPath + "\DrawTemp\CutImageM" & k & "-" & i + 1 & ".jpg"

@@ -3,7 +3,7 @@ Public Class FrmKanriHC
 
         ' Names starting with 工 and the three 土木設計28.3 values use the 発注 tables; every other DN_G
         ' uses the T tables. This same test recurs in each handler and must stay identical.
-        If Left(DN_G, 1) = "工" Or DN_G = "土木設計28.3" Or DN_G = "土木設計28.3電" Or DN_G = "土木設計28.3機" Then
+        If Strings.Left(DN_G, 1) = "工" Or DN_G = "土木設計28.3" Or DN_G = "土木設計28.3電" Or DN_G = "土木設計28.3機" Then
             Me.発注_大TableAdapter.Fill(Me.Sekisan_H20DS_dta._発注_大)
             Me.dgv_Sai.Columns.Item(2).Visible = False
         Else
@@ -25,7 +25,7 @@ Public Class FrmKanriHC
     'OKボタン押下時
     Private Sub btnADD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnADD.Click
 
-        If Left(DN_G, 1) = "工" Or DN_G = "土木設計28.3" Or DN_G = "土木設計28.3電" Or DN_G = "土木設計28.3機" Then
+        If Strings.Left(DN_G, 1) = "工" Or DN_G = "土木設計28.3" Or DN_G = "土木設計28.3電" Or DN_G = "土木設計28.3機" Then
             ' Column 0 of dgv_Sai is コード and column 1 is 細分類; column 1 of dgv_Chu and dgv_Sho is
             ' the category name.
             KanriTMP(0) = dgv_Sai.Item(0, dgv_Sai.CurrentRow.Index).Value
@@ -77,7 +77,7 @@ Public Class FrmKanriHC
         ' MultiSelect is False with full-row selection, so SelectedRows(0) is the clicked row.
         Dim strDai As String = dgv_Dai.Item(0, dgv_Dai.SelectedRows(0).Index).Value
 
-        If Left(DN_G, 1) = "工" Or DN_G = "土木設計28.3" Or DN_G = "土木設計28.3電" Or DN_G = "土木設計28.3機" Then
+        If Strings.Left(DN_G, 1) = "工" Or DN_G = "土木設計28.3" Or DN_G = "土木設計28.3電" Or DN_G = "土木設計28.3機" Then
             Me.発注_中TableAdapter.H_Chu(Me.Sekisan_H20DS_dta._発注_中, strDai)
             ' 未選択 stands in for keys not yet chosen; since ClearBeforeFill is True, the lower
             ' tables are emptied before each refill, so rows from an earlier choice do not linger.
@@ -108,7 +108,7 @@ Public Class FrmKanriHC
         Dim strDai As String = dgv_Dai.Item(0, dgv_Dai.SelectedRows(0).Index).Value
         Dim strChu As String = dgv_Chu.Item(0, dgv_Chu.SelectedRows(0).Index).Value
 
-        If Left(DN_G, 1) = "工" Or DN_G = "土木設計28.3" Or DN_G = "土木設計28.3電" Or DN_G = "土木設計28.3機" Then
+        If Strings.Left(DN_G, 1) = "工" Or DN_G = "土木設計28.3" Or DN_G = "土木設計28.3電" Or DN_G = "土木設計28.3機" Then
             Me.発注_小TableAdapter.H_Sho(Me.Sekisan_H20DS_dta._発注_小, strDai, strChu)
             Me.発注機関コードTableAdapter.H_sai(Me.Sekisan_H20DS_dta.発注機関コード, "未選択", "未選択", "未選択")
         Else
@@ -134,7 +134,7 @@ Public Class FrmKanriHC
         Dim strChu As String = dgv_Chu.Item(0, dgv_Chu.SelectedRows(0).Index).Value
         Dim strSho As String = dgv_Sho.Item(0, dgv_Sho.SelectedRows(0).Index).Value
 
-        If Left(DN_G, 1) = "工" Or DN_G = "土木設計28.3" Or DN_G = "土木設計28.3電" Or DN_G = "土木設計28.3機" Then
+        If Strings.Left(DN_G, 1) = "工" Or DN_G = "土木設計28.3" Or DN_G = "土木設計28.3電" Or DN_G = "土木設計28.3機" Then
             Me.発注機関コードTableAdapter.H_sai(Me.Sekisan_H20DS_dta.発注機関コード, strDai, strChu, strSho)
         Else
             Me.発注機関コードTTableAdapter.H_Sai(Me.Sekisan_H20DS_dta.発注機関コードT, strDai, strChu, strSho)
