@@ -231,7 +231,7 @@ Public Class FrmDataCheck
         ' Photo data lives beside the image in a "photodata" subfolder, with the same base name
         ' and a .dta extension. Example: ...\A\IMG_01.jpg maps to ...\A\photodata\IMG_01.dta. If
         ' this file is absent, the photo is reported as having no data at all.
-        FName = Path.GetDirectoryName(FNTmp) & "\photodata\" & Path.GetFileNameWithoutExtension(FNTmp) & ".dta"
+        FName = Path.GetDirectoryName(FNTmp) & "\PhotoData\" & Path.GetFileNameWithoutExtension(FNTmp) & ".dta"
         If File.Exists(FName) = False Then
             ' ErrTMP is indexed by list row. The slot is sized and filled at the current
             ' Items.Count before the row is added, so ErrTMP(i) holds the image path for row i.

@@ -1348,7 +1348,7 @@ Public Class FrmFolderADD
         ' The metadata file has the photo's base name with a .dta extension and lives in the
         ' photodata subfolder next to the photo. Windows paths ignore case, so this finds the
         ' PhotoData folder.
-        RefName = IO.Path.GetDirectoryName(PhotoReN) & "\photodata" & "\" & IO.Path.GetFileNameWithoutExtension(PhotoReN) & ".dta"
+        RefName = IO.Path.GetDirectoryName(PhotoReN) & "\PhotoData" & "\" & IO.Path.GetFileNameWithoutExtension(PhotoReN) & ".dta"
 
         ' The Tmp* fields are cleared at the end of every call, so the classification is worked
         ' out again from the path for each file.
@@ -1485,7 +1485,7 @@ Public Class FrmFolderADD
             FileClose(RefData)
             Dim Photo_dta As Short
             Photo_dta = FreeFile()
-            FileOpen(Photo_dta, IO.Path.GetDirectoryName(PhotoReN) & "\photodata" & "\" & IO.Path.GetFileNameWithoutExtension(PhotoReN) & ".dta", OpenMode.Output)
+            FileOpen(Photo_dta, IO.Path.GetDirectoryName(PhotoReN) & "\PhotoData" & "\" & IO.Path.GetFileNameWithoutExtension(PhotoReN) & ".dta", OpenMode.Output)
             PrintLine(Photo_dta, TMPstr(1))
             PrintLine(Photo_dta, TmpBunrui)
             PrintLine(Photo_dta, TmpKubun)
@@ -1501,7 +1501,7 @@ Public Class FrmFolderADD
         Else
             Dim Photo_dta As Short
             Photo_dta = FreeFile()
-            FileOpen(Photo_dta, IO.Path.GetDirectoryName(PhotoReN) & "\photodata" & "\" & IO.Path.GetFileNameWithoutExtension(PhotoReN) & ".dta", OpenMode.Output)
+            FileOpen(Photo_dta, IO.Path.GetDirectoryName(PhotoReN) & "\PhotoData" & "\" & IO.Path.GetFileNameWithoutExtension(PhotoReN) & ".dta", OpenMode.Output)
             ' The photo number comes from characters 2 to 8 of the file name. For example, a name
             ' starting "x0000012" gives 12, and the next line writes "写真0012.JPG".
             PrintLine(Photo_dta, Integer.Parse(Mid(Microsoft.VisualBasic.Strings.Left(IO.Path.GetFileName(PhotoReN), 8), 2)))

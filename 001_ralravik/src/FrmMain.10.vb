@@ -51,26 +51,26 @@ Partial Public Class FrmMain
                 ' it is and is written as blank lines.
                 If DN = " 【工事写真モード】" Then
                     If FilePath(ia, i_page) <> "" Then
-                        Dim tmpImgOriginal As New System.Drawing.Bitmap(FilePath(ia, i_page))
+                        Dim tmpImgOriginal As New System.Drawing.Bitmap(Path.GetFullPath(FilePath(ia, i_page)))
                         ' Width is fixed at 1200 and height keeps the aspect ratio: 4000x3000
                         ' gives 1200x900, and a 600x800 portrait gives 1200x1600. Smaller images
                         ' are enlarged.
                         tmpImg(ia) = New Bitmap(tmpImgOriginal, 1200, 1200 / (tmpImgOriginal.Width / tmpImgOriginal.Height))
                         ' Disposed before the copy is saved, so the source file is not held open.
                         tmpImgOriginal.Dispose()
-                        tmpImg(ia).Save(EnvPath & "\Temp\imageP" & i_page & "-" & ia + 1 & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                        tmpImg(ia).Save(Path.GetFullPath(EnvPath & "\Temp\imageP" & i_page & "-" & ia + 1 & ".jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
                         tmpImg(ia).Dispose()
                         FilePath(ia, i_page) = EnvPath & "\Temp\imageP" & i_page & "-" & ia + 1 & ".jpg"
                     End If
                 End If
                 If MamePath(ia, i_page) <> "" Then
-                    Dim tmpImgOriginal As New System.Drawing.Bitmap(MamePath(ia, i_page))
+                    Dim tmpImgOriginal As New System.Drawing.Bitmap(Path.GetFullPath(MamePath(ia, i_page)))
 
                     ' Sketches are scaled to 960 wide in both modes, e.g. 1920x1080 becomes
                     ' 960x540.
                     tmpImg(ia) = New System.Drawing.Bitmap(tmpImgOriginal, 960, 960 / (tmpImgOriginal.Width / tmpImgOriginal.Height))
                     tmpImgOriginal.Dispose()
-                    tmpImg(ia).Save(EnvPath & "\Temp\imageM" & i_page & "-" & ia + 1 & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                    tmpImg(ia).Save(Path.GetFullPath(EnvPath & "\Temp\imageM" & i_page & "-" & ia + 1 & ".jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
                     tmpImg(ia).Dispose()
                     ' From here on the path points into Temp, so its relative path written later
                     ' is just the file name.

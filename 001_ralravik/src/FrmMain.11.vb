@@ -291,7 +291,7 @@ Partial Public Class FrmMain
                         Case 3
                             RTxtWord.Font = New Font(D_TitleF, 12, FontStyle.Bold)
                         Case 4
-                            RTxtWord.Font = New Font(D_TitleF, 12, FontStyle.Bold + FontStyle.Italic)
+                            RTxtWord.Font = New Font(D_TitleF, 12, FontStyle.Bold Or FontStyle.Italic)
                     End Select
 
                     RTxtWord.SelectAll()
@@ -415,7 +415,7 @@ Partial Public Class FrmMain
                             CInt(pictmp.Height / 2 - tempH / 2), tempW, tempH),
                             GraphicsUnit.Pixel)
 
-                            bmp.Save(DrawPath(Btn_No, Page), System.Drawing.Imaging.ImageFormat.Png)
+                            bmp.Save(Path.GetFullPath(DrawPath(Btn_No, Page)), System.Drawing.Imaging.ImageFormat.Png)
                         End If
                     End If
                 End If

@@ -122,7 +122,7 @@ Partial Public Class FrmMain
 
         If CoverPrint = True Then
             '表紙を構成するオブジェクトを宣言
-            Dim gr As New Graphic
+            Dim gr As New PdfContentByte(writer)
             With gr
                 ' The heavier rules mark the title (644) and contractor (154) lines. The lighter
                 ' 0.4-point rules are the detail rows.
@@ -160,12 +160,12 @@ Partial Public Class FrmMain
                 .Stroke()
             End With
             'ファイルに描く
-            doc.Add(gr)
+            writer.DirectContent.Add(gr)
 
             Dim Content As PdfContentByte = writer.DirectContent
             With Content
                 .BeginText()
-                .SetColorFill(iTextSharp.text.Color.BLACK)
+                .SetColorFill(iTextSharp.text.BaseColor.BLACK)
                 '工事名
                 Dim bfHd As BaseFont
                 If D_PDF_CoverF = 1 Then
@@ -546,7 +546,7 @@ Partial Public Class FrmMain
                 '用紙を追加する（印刷するデータがある場合）
                 doc.NewPage()
                 '印刷オブジェクトを作成
-                Dim gr As New Graphic
+                Dim gr As New PdfContentByte(writer)
                 ' DirectContent draws at absolute page positions on whatever page is current, so
                 ' it is fetched after NewPage.
                 Dim Content As PdfContentByte = writer.DirectContent
@@ -554,7 +554,7 @@ Partial Public Class FrmMain
                 ' One text block per page. Every ShowText on the page must fall between this
                 ' BeginText and the EndText after the page number.
                 Content.BeginText()
-                Content.SetColorFill(iTextSharp.text.Color.BLACK)
+                Content.SetColorFill(iTextSharp.text.BaseColor.BLACK)
                 'レイアウトの種類で分岐
                 Select Case PageLayout(PrtPage)
                     Case 0
@@ -628,7 +628,7 @@ Partial Public Class FrmMain
                                         ' colour carries over to later text until it is set again,
                                         ' which is why the date stamp and page number set it
                                         ' explicitly.
-                                        Content.SetColorFill(New iTextSharp.text.Color(RTxtWord.SelectionColor))
+                                        Content.SetColorFill(New iTextSharp.text.BaseColor(RTxtWord.SelectionColor))
                                         ' The PDF size is one point under the rich-text size. The
                                         ' face is always the Mincho or Gothic chosen by
                                         ' D_PDF_TitleF or D_PDF_TextF, as the notice at the start
@@ -690,7 +690,7 @@ Partial Public Class FrmMain
                                             RTxtWord.SelectionLength = 1
                                             LblText.Text = RTxtWord.SelectedText
                                             LblText.Font = RTxtWord.SelectionFont
-                                            Content.SetColorFill(New iTextSharp.text.Color(RTxtWord.SelectionColor))
+                                            Content.SetColorFill(New iTextSharp.text.BaseColor(RTxtWord.SelectionColor))
                                             Content.SetFontAndSize(bfTx, LblText.Font.Size - 1)
                                             Content.SetTextMatrix(PosX + Offset, LineY + 2)
                                             Content.ShowText(LblText.Text)
@@ -782,7 +782,7 @@ Partial Public Class FrmMain
                                     ' Every image goes through this one temp.jpg under EnvPath.
                                     ' GetInstance reads it back straight after each save, before
                                     ' the next image writes over the same path.
-                                    tmpImg(cnt).Save(EnvPath & "\temp.jpg", ImageFormat.Jpeg)
+                                    tmpImg(cnt).Save(Path.GetFullPath(EnvPath & "\temp.jpg"), ImageFormat.Jpeg)
 
                                     Dim img As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(EnvPath & "\temp.jpg")
                                     ' The printed size in points is set here regardless of pixel
@@ -803,7 +803,7 @@ Partial Public Class FrmMain
                                     If D_DateP = True Then
                                         Dim dDate As Short = 298 + Offset
                                         Dim dTime As Short = BaseY + 14
-                                        Content.SetColorFill(iTextSharp.text.Color.BLACK)
+                                        Content.SetColorFill(iTextSharp.text.BaseColor.BLACK)
                                         Content.SetFontAndSize(bfTx, 12)
                                         Content.SetTextMatrix(dDate - 0.2, dTime - 0.2)
                                         Content.ShowText(PhotoDate(cnt, PrtPage))
@@ -813,7 +813,7 @@ Partial Public Class FrmMain
                                         Content.ShowText(PhotoDate(cnt, PrtPage))
                                         Content.SetTextMatrix(dDate + 0.2, dTime + 0.2)
                                         Content.ShowText(PhotoDate(cnt, PrtPage))
-                                        Content.SetColorFill(iTextSharp.text.Color.WHITE)
+                                        Content.SetColorFill(iTextSharp.text.BaseColor.WHITE)
                                         Content.SetTextMatrix(dDate, dTime)
                                         Content.ShowText(PhotoDate(cnt, PrtPage))
                                     End If
@@ -838,7 +838,7 @@ Partial Public Class FrmMain
                                             IWidth = 245 * dWidth
                                             IHeight = 245
                                         End If
-                                        PicImage.Save(EnvPath & "\temp.jpg", ImageFormat.Png)
+                                        PicImage.Save(Path.GetFullPath(EnvPath & "\temp.jpg"), ImageFormat.Png)
 
                                         img = iTextSharp.text.Image.GetInstance(EnvPath & "\temp.jpg")
                                         img.ScaleAbsolute(IWidth, IHeight)
@@ -854,7 +854,7 @@ Partial Public Class FrmMain
                                     ' empty. The fill colour stays grey until the next
                                     ' SetColorFill.
                                     If D_Blank = True Then
-                                        Content.SetColorFill(iTextSharp.text.Color.GRAY)
+                                        Content.SetColorFill(iTextSharp.text.BaseColor.GRAY)
                                         If D_Yohaku <> "" Then
                                             Content.SetFontAndSize(bfTx, 12)
                                             Content.SetTextMatrix(195 + Offset, BaseY + 115)
@@ -878,7 +878,7 @@ Partial Public Class FrmMain
                                     ' A Bitmap made from a path holds the file open until it is
                                     ' disposed, so it is disposed as soon as the scaled copy
                                     ' exists.
-                                    Dim img As Bitmap = New Bitmap(MamePath(cnt, PrtPage))
+                                    Dim img As Bitmap = New Bitmap(Path.GetFullPath(MamePath(cnt, PrtPage)))
 
                                     ' Insets use half the PrintImgQ width since they print much
                                     ' smaller than the photos.
@@ -907,7 +907,7 @@ Partial Public Class FrmMain
                                         IWidth = 90 * dWidth
                                         IHeight = 90
                                     End If
-                                    tmpImg(cnt).Save(EnvPath & "\temp.jpg", ImageFormat.Jpeg)
+                                    tmpImg(cnt).Save(Path.GetFullPath(EnvPath & "\temp.jpg"), ImageFormat.Jpeg)
 
                                     Dim img2 As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(EnvPath & "\temp.jpg")
                                     img2.ScaleAbsolute(IWidth, IHeight)
@@ -976,7 +976,7 @@ Partial Public Class FrmMain
                                         IWidth = 329 * dWidth
                                         IHeight = 329
                                     End If
-                                    tmpImg(cnt).Save(EnvPath & "\temp.jpg", ImageFormat.Jpeg)
+                                    tmpImg(cnt).Save(Path.GetFullPath(EnvPath & "\temp.jpg"), ImageFormat.Jpeg)
 
                                     Dim img As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(EnvPath & "\temp.jpg")
                                     img.ScaleAbsolute(IWidth, IHeight)
@@ -989,7 +989,7 @@ Partial Public Class FrmMain
                                         ' not 298.
                                         Dim dDate As Short = 258 + Offset
                                         Dim dTime As Short = BaseY + 14
-                                        Content.SetColorFill(iTextSharp.text.Color.BLACK)
+                                        Content.SetColorFill(iTextSharp.text.BaseColor.BLACK)
                                         Content.SetFontAndSize(bfTx, 12)
                                         Content.SetTextMatrix(dDate - 0.2, dTime - 0.2)
                                         Content.ShowText(PhotoDate(cnt, PrtPage))
@@ -999,7 +999,7 @@ Partial Public Class FrmMain
                                         Content.ShowText(PhotoDate(cnt, PrtPage))
                                         Content.SetTextMatrix(dDate + 0.2, dTime + 0.2)
                                         Content.ShowText(PhotoDate(cnt, PrtPage))
-                                        Content.SetColorFill(iTextSharp.text.Color.WHITE)
+                                        Content.SetColorFill(iTextSharp.text.BaseColor.WHITE)
                                         Content.SetTextMatrix(dDate, dTime)
                                         Content.ShowText(PhotoDate(cnt, PrtPage))
                                     End If
@@ -1019,7 +1019,7 @@ Partial Public Class FrmMain
                                             IWidth = 329 * dWidth
                                             IHeight = 329
                                         End If
-                                        PicImage.Save(EnvPath & "\temp.jpg", ImageFormat.Png)
+                                        PicImage.Save(Path.GetFullPath(EnvPath & "\temp.jpg"), ImageFormat.Png)
                                         img = iTextSharp.text.Image.GetInstance(EnvPath & "\temp.jpg")
                                         img.ScaleAbsolute(IWidth, IHeight)
                                         img.SetAbsolutePosition(207 - IWidth / 2 + Offset, BaseY + 167 - IHeight / 2)
@@ -1030,7 +1030,7 @@ Partial Public Class FrmMain
 
                                 Else
                                     If D_Blank = True Then
-                                        Content.SetColorFill(iTextSharp.text.Color.GRAY)
+                                        Content.SetColorFill(iTextSharp.text.BaseColor.GRAY)
                                         If D_Yohaku <> "" Then
                                             Content.SetFontAndSize(bfTx, 12)
                                             Content.SetTextMatrix(195 + Offset, BaseY + 173)
@@ -1039,7 +1039,7 @@ Partial Public Class FrmMain
                                     End If
                                 End If
                                 .SetLineWidth(0.4 * D_PhotoLine)
-                                .SetColorStroke(iTextSharp.text.Color.BLACK)
+                                .SetColorStroke(iTextSharp.text.BaseColor.BLACK)
                                 '罫線の種類
                                 Select Case D_PhotoStyle
                                     Case 1
@@ -1070,7 +1070,7 @@ Partial Public Class FrmMain
                                 End If
 
                                 If MamePath(cnt, PrtPage) <> "" And Mamezu(cnt, PrtPage) = 1 Then
-                                    Dim img As Bitmap = New Bitmap(MamePath(cnt, PrtPage))
+                                    Dim img As Bitmap = New Bitmap(Path.GetFullPath(MamePath(cnt, PrtPage)))
 
                                     tmpImg(cnt) = New Bitmap(img, CInt(PrintImgQ / 2), CInt((PrintImgQ / 2) / (img.Width / img.Height)))
                                     img.Dispose()
@@ -1095,7 +1095,7 @@ Partial Public Class FrmMain
                                         IWidth = 90 * dWidth
                                         IHeight = 90
                                     End If
-                                    tmpImg(cnt).Save(EnvPath & "\temp.jpg", ImageFormat.Jpeg)
+                                    tmpImg(cnt).Save(Path.GetFullPath(EnvPath & "\temp.jpg"), ImageFormat.Jpeg)
 
                                     Dim img2 As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(EnvPath & "\temp.jpg")
                                     img2.ScaleAbsolute(IWidth, IHeight)
@@ -1159,7 +1159,7 @@ Partial Public Class FrmMain
                                         RTxtWord.SelectionLength = 1
                                         LblText.Text = RTxtWord.SelectedText
                                         LblText.Font = RTxtWord.SelectionFont
-                                        Content.SetColorFill(New iTextSharp.text.Color(RTxtWord.SelectionColor))
+                                        Content.SetColorFill(New iTextSharp.text.BaseColor(RTxtWord.SelectionColor))
                                         Content.SetFontAndSize(bfTx, LblText.Font.Size - 1)
                                         Content.SetTextMatrix(PosX + Offset, BaseY + 270)
                                         Content.ShowText(LblText.Text)
@@ -1204,7 +1204,7 @@ Partial Public Class FrmMain
                                             RTxtWord.SelectionLength = 1
                                             LblText.Text = RTxtWord.SelectedText
                                             LblText.Font = RTxtWord.SelectionFont
-                                            Content.SetColorFill(New iTextSharp.text.Color(RTxtWord.SelectionColor))
+                                            Content.SetColorFill(New iTextSharp.text.BaseColor(RTxtWord.SelectionColor))
                                             Content.SetFontAndSize(bfTx, LblText.Font.Size - 1)
                                             Content.SetTextMatrix(PosX + Offset, LineY + 2)
                                             Content.ShowText(LblText.Text)
@@ -1270,7 +1270,7 @@ Partial Public Class FrmMain
                                     IWidth = 245 * dWidth
                                     IHeight = 245
                                 End If
-                                tmpImg(0).Save(EnvPath & "\temp.jpg", ImageFormat.Jpeg)
+                                tmpImg(0).Save(Path.GetFullPath(EnvPath & "\temp.jpg"), ImageFormat.Jpeg)
 
                                 Dim img As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(EnvPath & "\temp.jpg")
                                 img.ScaleAbsolute(IWidth, IHeight)
@@ -1295,7 +1295,7 @@ Partial Public Class FrmMain
                                         IWidth = 245 * dWidth
                                         IHeight = 245
                                     End If
-                                    PicImage.Save(EnvPath & "\temp.jpg", ImageFormat.Png)
+                                    PicImage.Save(Path.GetFullPath(EnvPath & "\temp.jpg"), ImageFormat.Png)
                                     img = iTextSharp.text.Image.GetInstance(EnvPath & "\temp.jpg")
                                     img.ScaleAbsolute(IWidth, IHeight)
                                     img.SetAbsolutePosition(205.5 - IWidth / 2 + Offset, 672 - IHeight / 2)
@@ -1306,7 +1306,7 @@ Partial Public Class FrmMain
 
                             Else
                                 If D_Blank = True Then
-                                    Content.SetColorFill(iTextSharp.text.Color.GRAY)
+                                    Content.SetColorFill(iTextSharp.text.BaseColor.GRAY)
                                     If D_Yohaku <> "" Then
                                         Content.SetFontAndSize(bfTx, 12)
                                         Content.SetTextMatrix(195 + Offset, 662)
@@ -1349,7 +1349,7 @@ Partial Public Class FrmMain
                                     IWidth = 329 * dWidth
                                     IHeight = 329
                                 End If
-                                tmpImg(1).Save(EnvPath & "\temp.jpg", ImageFormat.Jpeg)
+                                tmpImg(1).Save(Path.GetFullPath(EnvPath & "\temp.jpg"), ImageFormat.Jpeg)
 
                                 Dim img As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(EnvPath & "\temp.jpg")
                                 img.ScaleAbsolute(IWidth, IHeight)
@@ -1374,7 +1374,7 @@ Partial Public Class FrmMain
                                         IWidth = 329 * dWidth
                                         IHeight = 329
                                     End If
-                                    PicImage.Save(EnvPath & "\temp.jpg", ImageFormat.Png)
+                                    PicImage.Save(Path.GetFullPath(EnvPath & "\temp.jpg"), ImageFormat.Png)
 
                                     img = iTextSharp.text.Image.GetInstance(EnvPath & "\temp.jpg")
                                     img.ScaleAbsolute(IWidth, IHeight)
@@ -1386,7 +1386,7 @@ Partial Public Class FrmMain
 
                             Else
                                 If D_Blank = True Then
-                                    Content.SetColorFill(iTextSharp.text.Color.GRAY)
+                                    Content.SetColorFill(iTextSharp.text.BaseColor.GRAY)
                                     If D_Yohaku <> "" Then
                                         Content.SetFontAndSize(bfTx, 12)
                                         Content.SetTextMatrix(195 + Offset, 255)
@@ -1395,7 +1395,7 @@ Partial Public Class FrmMain
                                 End If
                             End If
 
-                            .SetColorStroke(iTextSharp.text.Color.BLACK)
+                            .SetColorStroke(iTextSharp.text.BaseColor.BLACK)
                             .SetLineWidth(0.4 * D_PhotoLine)
                             '罫線の種類
                             Select Case D_PhotoStyle
@@ -1427,7 +1427,7 @@ Partial Public Class FrmMain
                                 ' 561 is 14 above the upper frame's bottom at 547, and the lower
                                 ' date's 100 is 14 above 86.
                                 Dim dTime As Short = 561
-                                Content.SetColorFill(iTextSharp.text.Color.BLACK)
+                                Content.SetColorFill(iTextSharp.text.BaseColor.BLACK)
                                 Content.SetFontAndSize(bfTx, 12)
                                 Content.SetTextMatrix(dDate - 0.2, dTime - 0.2)
                                 Content.ShowText(PhotoDate(0, PrtPage))
@@ -1437,13 +1437,13 @@ Partial Public Class FrmMain
                                 Content.ShowText(PhotoDate(0, PrtPage))
                                 Content.SetTextMatrix(dDate + 0.2, dTime + 0.2)
                                 Content.ShowText(PhotoDate(0, PrtPage))
-                                Content.SetColorFill(iTextSharp.text.Color.WHITE)
+                                Content.SetColorFill(iTextSharp.text.BaseColor.WHITE)
                                 Content.SetTextMatrix(dDate, dTime)
                                 Content.ShowText(PhotoDate(0, PrtPage))
 
                                 dDate = 258 + Offset
                                 dTime = 100
-                                Content.SetColorFill(iTextSharp.text.Color.BLACK)
+                                Content.SetColorFill(iTextSharp.text.BaseColor.BLACK)
                                 Content.SetFontAndSize(bfTx, 12)
                                 Content.SetTextMatrix(dDate - 0.2, dTime - 0.2)
                                 Content.ShowText(PhotoDate(1, PrtPage))
@@ -1453,7 +1453,7 @@ Partial Public Class FrmMain
                                 Content.ShowText(PhotoDate(1, PrtPage))
                                 Content.SetTextMatrix(dDate + 0.2, dTime + 0.2)
                                 Content.ShowText(PhotoDate(1, PrtPage))
-                                Content.SetColorFill(iTextSharp.text.Color.WHITE)
+                                Content.SetColorFill(iTextSharp.text.BaseColor.WHITE)
                                 Content.SetTextMatrix(dDate, dTime)
                                 Content.ShowText(PhotoDate(1, PrtPage))
                             End If
@@ -1478,7 +1478,7 @@ Partial Public Class FrmMain
                                 Offset = 0
                                 If PT_Change(cnt, PrtPage) = True Then Offset = -354
                                 If MamePath(cnt, PrtPage) <> "" And Mamezu(cnt, PrtPage) = 1 Then
-                                    Dim img As Bitmap = New Bitmap(MamePath(cnt, PrtPage))
+                                    Dim img As Bitmap = New Bitmap(Path.GetFullPath(MamePath(cnt, PrtPage)))
 
                                     tmpImg(cnt) = New Bitmap(img, CInt(PrintImgQ / 2), CInt((PrintImgQ / 2) / (img.Width / img.Height)))
                                     img.Dispose()
@@ -1503,7 +1503,7 @@ Partial Public Class FrmMain
                                         IWidth = 90 * dWidth
                                         IHeight = 90
                                     End If
-                                    tmpImg(cnt).Save(EnvPath & "\temp.jpg", ImageFormat.Jpeg)
+                                    tmpImg(cnt).Save(Path.GetFullPath(EnvPath & "\temp.jpg"), ImageFormat.Jpeg)
 
                                     Dim img2 As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(EnvPath & "\temp.jpg")
                                     img2.ScaleAbsolute(IWidth, IHeight)
@@ -1574,7 +1574,7 @@ Partial Public Class FrmMain
                                     RTxtWord.SelectionLength = 1
                                     LblText.Text = RTxtWord.SelectedText
                                     LblText.Font = RTxtWord.SelectionFont
-                                    Content.SetColorFill(New iTextSharp.text.Color(RTxtWord.SelectionColor))
+                                    Content.SetColorFill(New iTextSharp.text.BaseColor(RTxtWord.SelectionColor))
                                     Content.SetFontAndSize(bfTx, LblText.Font.Size - 1)
                                     Content.SetTextMatrix(PosX + Offset, 767)
                                     Content.ShowText(LblText.Text)
@@ -1603,7 +1603,7 @@ Partial Public Class FrmMain
                                     RTxtWord.SelectionLength = 1
                                     LblText.Text = RTxtWord.SelectedText
                                     LblText.Font = RTxtWord.SelectionFont
-                                    Content.SetColorFill(New iTextSharp.text.Color(RTxtWord.SelectionColor))
+                                    Content.SetColorFill(New iTextSharp.text.BaseColor(RTxtWord.SelectionColor))
                                     Content.SetFontAndSize(bfTx, LblText.Font.Size - 1)
                                     Content.SetTextMatrix(PosX + Offset, 356)
                                     Content.ShowText(LblText.Text)
@@ -1650,7 +1650,7 @@ Partial Public Class FrmMain
                                         RTxtWord.SelectionLength = 1
                                         LblText.Text = RTxtWord.SelectedText
                                         LblText.Font = RTxtWord.SelectionFont
-                                        Content.SetColorFill(New iTextSharp.text.Color(RTxtWord.SelectionColor))
+                                        Content.SetColorFill(New iTextSharp.text.BaseColor(RTxtWord.SelectionColor))
                                         Content.SetFontAndSize(bfTx, LblText.Font.Size - 1)
                                         Content.SetTextMatrix(PosX + Offset, LineY + 2)
                                         Content.ShowText(LblText.Text)
@@ -1690,7 +1690,7 @@ Partial Public Class FrmMain
                                         RTxtWord.SelectionLength = 1
                                         LblText.Text = RTxtWord.SelectedText
                                         LblText.Font = RTxtWord.SelectionFont
-                                        Content.SetColorFill(New iTextSharp.text.Color(RTxtWord.SelectionColor))
+                                        Content.SetColorFill(New iTextSharp.text.BaseColor(RTxtWord.SelectionColor))
                                         Content.SetFontAndSize(bfTx, LblText.Font.Size - 1)
                                         Content.SetTextMatrix(PosX + Offset, LineY + 2)
                                         Content.ShowText(LblText.Text)
@@ -1753,7 +1753,7 @@ Partial Public Class FrmMain
                                     IWidth = 245 * dWidth
                                     IHeight = 245
                                 End If
-                                tmpImg(1).Save(EnvPath & "\temp.jpg", ImageFormat.Jpeg)
+                                tmpImg(1).Save(Path.GetFullPath(EnvPath & "\temp.jpg"), ImageFormat.Jpeg)
 
                                 Dim img As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(EnvPath & "\temp.jpg")
                                 img.ScaleAbsolute(IWidth, IHeight)
@@ -1778,7 +1778,7 @@ Partial Public Class FrmMain
                                         IWidth = 245 * dWidth
                                         IHeight = 245
                                     End If
-                                    PicImage.Save(EnvPath & "\temp.jpg", ImageFormat.Png)
+                                    PicImage.Save(Path.GetFullPath(EnvPath & "\temp.jpg"), ImageFormat.Png)
                                     img = iTextSharp.text.Image.GetInstance(EnvPath & "\temp.jpg")
                                     img.ScaleAbsolute(IWidth, IHeight)
                                     img.SetAbsolutePosition(205.5 - IWidth / 2 + Offset, 203 - IHeight / 2)
@@ -1789,7 +1789,7 @@ Partial Public Class FrmMain
 
                             Else
                                 If D_Blank = True Then
-                                    Content.SetColorFill(iTextSharp.text.Color.GRAY)
+                                    Content.SetColorFill(iTextSharp.text.BaseColor.GRAY)
                                     If D_Yohaku <> "" Then
                                         Content.SetFontAndSize(bfTx, 12)
                                         Content.SetTextMatrix(195 + Offset, 193)
@@ -1831,7 +1831,7 @@ Partial Public Class FrmMain
                                     IWidth = 329 * dWidth
                                     IHeight = 329
                                 End If
-                                tmpImg(0).Save(EnvPath & "\temp.jpg", ImageFormat.Jpeg)
+                                tmpImg(0).Save(Path.GetFullPath(EnvPath & "\temp.jpg"), ImageFormat.Jpeg)
 
                                 Dim img As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(EnvPath & "\temp.jpg")
                                 img.ScaleAbsolute(IWidth, IHeight)
@@ -1855,7 +1855,7 @@ Partial Public Class FrmMain
                                         IWidth = 329 * dWidth
                                         IHeight = 329
                                     End If
-                                    PicImage.Save(EnvPath & "\temp.jpg", ImageFormat.Png)
+                                    PicImage.Save(Path.GetFullPath(EnvPath & "\temp.jpg"), ImageFormat.Png)
                                     img = iTextSharp.text.Image.GetInstance(EnvPath & "\temp.jpg")
                                     img.ScaleAbsolute(IWidth, IHeight)
                                     img.SetAbsolutePosition(207 - IWidth / 2 + Offset, 616 - IHeight / 2)
@@ -1866,7 +1866,7 @@ Partial Public Class FrmMain
 
                             Else
                                 If D_Blank = True Then
-                                    Content.SetColorFill(iTextSharp.text.Color.GRAY)
+                                    Content.SetColorFill(iTextSharp.text.BaseColor.GRAY)
                                     If D_Yohaku <> "" Then
                                         Content.SetFontAndSize(bfTx, 12)
                                         Content.SetTextMatrix(195 + Offset, 619)
@@ -1875,7 +1875,7 @@ Partial Public Class FrmMain
                                 End If
                             End If
 
-                            .SetColorStroke(iTextSharp.text.Color.BLACK)
+                            .SetColorStroke(iTextSharp.text.BaseColor.BLACK)
                             .SetLineWidth(0.4 * D_PhotoLine)
                             '罫線の種類
                             Select Case D_PhotoStyle
@@ -1907,7 +1907,7 @@ Partial Public Class FrmMain
                                 ' 463 is 14 above the upper frame's bottom at 449, and the lower
                                 ' date's 92 is 14 above 78.
                                 Dim dTime As Short = 463
-                                Content.SetColorFill(iTextSharp.text.Color.BLACK)
+                                Content.SetColorFill(iTextSharp.text.BaseColor.BLACK)
                                 Content.SetFontAndSize(bfTx, 12)
                                 Content.SetTextMatrix(dDate - 0.2, dTime - 0.2)
                                 Content.ShowText(PhotoDate(0, PrtPage))
@@ -1917,13 +1917,13 @@ Partial Public Class FrmMain
                                 Content.ShowText(PhotoDate(0, PrtPage))
                                 Content.SetTextMatrix(dDate + 0.2, dTime + 0.2)
                                 Content.ShowText(PhotoDate(0, PrtPage))
-                                Content.SetColorFill(iTextSharp.text.Color.WHITE)
+                                Content.SetColorFill(iTextSharp.text.BaseColor.WHITE)
                                 Content.SetTextMatrix(dDate, dTime)
                                 Content.ShowText(PhotoDate(0, PrtPage))
 
                                 dDate = 298 + Offset
                                 dTime = 92
-                                Content.SetColorFill(iTextSharp.text.Color.BLACK)
+                                Content.SetColorFill(iTextSharp.text.BaseColor.BLACK)
                                 Content.SetFontAndSize(bfTx, 12)
                                 Content.SetTextMatrix(dDate - 0.2, dTime - 0.2)
                                 Content.ShowText(PhotoDate(1, PrtPage))
@@ -1933,7 +1933,7 @@ Partial Public Class FrmMain
                                 Content.ShowText(PhotoDate(1, PrtPage))
                                 Content.SetTextMatrix(dDate + 0.2, dTime + 0.2)
                                 Content.ShowText(PhotoDate(1, PrtPage))
-                                Content.SetColorFill(iTextSharp.text.Color.WHITE)
+                                Content.SetColorFill(iTextSharp.text.BaseColor.WHITE)
                                 Content.SetTextMatrix(dDate, dTime)
                                 Content.ShowText(PhotoDate(1, PrtPage))
                             End If
@@ -1957,7 +1957,7 @@ Partial Public Class FrmMain
                                 Offset = 0
                                 If PT_Change(cnt, PrtPage) = True Then Offset = -354
                                 If MamePath(cnt, PrtPage) <> "" And Mamezu(cnt, PrtPage) = 1 Then
-                                    Dim img As Bitmap = New Bitmap(MamePath(cnt, PrtPage))
+                                    Dim img As Bitmap = New Bitmap(Path.GetFullPath(MamePath(cnt, PrtPage)))
 
                                     tmpImg(cnt) = New Bitmap(img, CInt(PrintImgQ / 2), CInt((PrintImgQ / 2) / (img.Width / img.Height)))
                                     img.Dispose()
@@ -1982,7 +1982,7 @@ Partial Public Class FrmMain
                                         IWidth = 90 * dWidth
                                         IHeight = 90
                                     End If
-                                    tmpImg(cnt).Save(EnvPath & "\temp.jpg", ImageFormat.Jpeg)
+                                    tmpImg(cnt).Save(Path.GetFullPath(EnvPath & "\temp.jpg"), ImageFormat.Jpeg)
 
                                     Dim img2 As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(EnvPath & "\temp.jpg")
                                     img2.ScaleAbsolute(IWidth, IHeight)
@@ -2054,7 +2054,7 @@ Partial Public Class FrmMain
                                     RTxtWord.SelectionLength = 1
                                     LblText.Text = RTxtWord.SelectedText
                                     LblText.Font = RTxtWord.SelectionFont
-                                    Content.SetColorFill(New iTextSharp.text.Color(RTxtWord.SelectionColor))
+                                    Content.SetColorFill(New iTextSharp.text.BaseColor(RTxtWord.SelectionColor))
                                     Content.SetFontAndSize(bfTx, LblText.Font.Size - 1)
                                     Content.SetTextMatrix(PosX + Offset, 719)
                                     Content.ShowText(LblText.Text)
@@ -2083,7 +2083,7 @@ Partial Public Class FrmMain
                                     RTxtWord.SelectionLength = 1
                                     LblText.Text = RTxtWord.SelectedText
                                     LblText.Font = RTxtWord.SelectionFont
-                                    Content.SetColorFill(New iTextSharp.text.Color(RTxtWord.SelectionColor))
+                                    Content.SetColorFill(New iTextSharp.text.BaseColor(RTxtWord.SelectionColor))
                                     Content.SetFontAndSize(bfTx, LblText.Font.Size - 1)
                                     Content.SetTextMatrix(PosX + Offset, 298)
                                     Content.ShowText(LblText.Text)
@@ -2130,7 +2130,7 @@ Partial Public Class FrmMain
                                         RTxtWord.SelectionLength = 1
                                         LblText.Text = RTxtWord.SelectedText
                                         LblText.Font = RTxtWord.SelectionFont
-                                        Content.SetColorFill(New iTextSharp.text.Color(RTxtWord.SelectionColor))
+                                        Content.SetColorFill(New iTextSharp.text.BaseColor(RTxtWord.SelectionColor))
                                         Content.SetFontAndSize(bfTx, LblText.Font.Size - 1)
                                         Content.SetTextMatrix(PosX + Offset, LineY + 2)
                                         Content.ShowText(LblText.Text)
@@ -2170,7 +2170,7 @@ Partial Public Class FrmMain
                                         RTxtWord.SelectionLength = 1
                                         LblText.Text = RTxtWord.SelectedText
                                         LblText.Font = RTxtWord.SelectionFont
-                                        Content.SetColorFill(New iTextSharp.text.Color(RTxtWord.SelectionColor))
+                                        Content.SetColorFill(New iTextSharp.text.BaseColor(RTxtWord.SelectionColor))
                                         Content.SetFontAndSize(bfTx, LblText.Font.Size - 1)
                                         Content.SetTextMatrix(PosX + Offset, LineY + 2)
                                         Content.ShowText(LblText.Text)
@@ -2196,7 +2196,7 @@ Partial Public Class FrmMain
                     bfTx = BaseFont.CreateFont(FontHome + "msgothic.ttc,0", BaseFont.IDENTITY_H, BaseFont.NOT_EMBEDDED)
                 End If
 
-                Content.SetColorFill(iTextSharp.text.Color.BLACK)
+                Content.SetColorFill(iTextSharp.text.BaseColor.BLACK)
 
                 'ページ番号の印刷ならばここで印刷
                 If D_PagePrint = True Then
@@ -2213,7 +2213,7 @@ Partial Public Class FrmMain
 
                 ' All frames and rules gathered in gr for this page are added in one go, after the
                 ' text block is closed.
-                doc.Add(gr)
+                writer.DirectContent.Add(gr)
 
                 ' DoEvents lets pending input be handled between pages; the status text offers ESC
                 ' for this. Cancel is checked only here, once per page, after the page is fully

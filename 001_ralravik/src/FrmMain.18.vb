@@ -406,6 +406,8 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub PrePrint()
         Dim L As Short, ii As Short, PN As Short
+        ' Mono は表示されていない RichTextBox を折り返さないので、ハンドルを作ってから測る
+        Dim hWord As IntPtr = RTxtWord.Handle
         For PN = 1 To MaxPage
             For L = 0 To 2
                 RTxtWord.Rtf = PhotoTitle(L, PN)
@@ -417,9 +419,11 @@ Partial Public Class FrmMain
                     RTxtWord.SelectionStart = 0
                     RTxtWord.SelectionLength = RTxtWord.TextLength
                 Loop While RTxtWord.GetLineFromCharIndex(RTxtWord.SelectionLength) = 0
-                ' Drops the space that caused the wrap.
-                RTxtWord.SelectionLength = RTxtWord.TextLength - 1
-                TextTmp(8, L, PN) = RTxtWord.SelectedRtf
+                ' Drops the space that caused the wrap. (Mono は折り返した行の選択範囲を取り違えるので、
+                ' 最後の空白を消して全体の RTF を取る)
+                RTxtWord.Select(RTxtWord.TextLength - 1, 1)
+                RTxtWord.SelectedText = ""
+                TextTmp(8, L, PN) = RtfU(RTxtWord.Rtf)
                 For ii = 0 To 7
                     RTxtWord.Rtf = TextTmp(ii, L, PN)
                     Do
@@ -428,11 +432,17 @@ Partial Public Class FrmMain
                         RTxtWord.SelectionStart = 0
                         RTxtWord.SelectionLength = RTxtWord.TextLength
                     Loop While RTxtWord.GetLineFromCharIndex(RTxtWord.SelectionLength) = 0
-                    RTxtWord.SelectionLength = RTxtWord.TextLength - 1
-                    TextTmp(ii, L, PN) = RTxtWord.SelectedRtf
+                    RTxtWord.Select(RTxtWord.TextLength - 1, 1)
+                    RTxtWord.SelectedText = ""
+                    TextTmp(ii, L, PN) = RtfU(RTxtWord.Rtf)
                 Next
             Next
         Next
     End Sub
+
+    ' Mono の RichTextBox は U+1000 以上の文字を \'5199 のように書き出し、読み戻すと化けるので \u20889? の形に直す
+    Private Function RtfU(ByVal rtf As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(rtf, "\\'([0-9A-F]{4})", Function(m) "\u" & CInt("&H" & m.Groups(1).Value) & "?")
+    End Function
 
 End Class

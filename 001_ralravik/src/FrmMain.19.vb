@@ -67,7 +67,7 @@ Partial Public Class FrmMain
 		' characters give a step of 26 (64, 90, 116, 142), and 5 give 19.5, rounded to 20. Empty
 		' text gives a negative step, so nothing is drawn.
 		For i = (64 + BaseOffset) To (144 + BaseOffset) Step (78 / (Len(CvChar) - 1))
-			e.Graphics.DrawString(sChar(TFlag), New Font(CvCaption, 24), Brushes.Black, i, 60)
+			PrtString(e.Graphics, sChar(TFlag), New Font(CvCaption, 24), Brushes.Black, i, 60)
 			TFlag += 1
 		Next i
 
@@ -86,7 +86,7 @@ Partial Public Class FrmMain
 
 		' Same spreading over an 18 mm span. For example, 4 characters step 6 mm: 35, 41, 47, 53.
 		For i = (35 + BaseOffset) To (54 + BaseOffset) Step (18 / (Len(CvChar) - 1))
-			e.Graphics.DrawString(sChar(TFlag), New Font(CvCaption, 14), Brushes.Black, i, 96)
+			PrtString(e.Graphics, sChar(TFlag), New Font(CvCaption, 14), Brushes.Black, i, 96)
 			TFlag += 1
 		Next i
 
@@ -105,7 +105,7 @@ Partial Public Class FrmMain
 		If Len(CvChar) = 1 Then CvChar &= " "
 
 		For i = (35 + BaseOffset) To (54 + BaseOffset) Step (18 / (Len(CvChar) - 1))
-			e.Graphics.DrawString(sChar(TFlag), New Font(CvCaption, 14), Brushes.Black, i, 118)
+			PrtString(e.Graphics, sChar(TFlag), New Font(CvCaption, 14), Brushes.Black, i, 118)
 			TFlag += 1
 		Next i
 
@@ -124,7 +124,7 @@ Partial Public Class FrmMain
 		If Len(CvChar) = 1 Then CvChar &= " "
 
 		For i = (35 + BaseOffset) To (54 + BaseOffset) Step (18 / (Len(CvChar) - 1))
-			e.Graphics.DrawString(sChar(TFlag), New Font(CvCaption, 14), Brushes.Black, i, 140)
+			PrtString(e.Graphics, sChar(TFlag), New Font(CvCaption, 14), Brushes.Black, i, 140)
 			TFlag += 1
 		Next i
 
@@ -143,7 +143,7 @@ Partial Public Class FrmMain
 		If Len(CvChar) = 1 Then CvChar &= " "
 
 		For i = (35 + BaseOffset) To (54 + BaseOffset) Step (18 / (Len(CvChar) - 1))
-			e.Graphics.DrawString(sChar(TFlag), New Font(CvCaption, 14), Brushes.Black, i, 162)
+			PrtString(e.Graphics, sChar(TFlag), New Font(CvCaption, 14), Brushes.Black, i, 162)
 			TFlag += 1
 		Next i
 
@@ -162,7 +162,7 @@ Partial Public Class FrmMain
 		If Len(CvChar) = 1 Then CvChar &= " "
 
 		For i = (35 + BaseOffset) To (54 + BaseOffset) Step (18 / (Len(CvChar) - 1))
-			e.Graphics.DrawString(sChar(TFlag), New Font(CvCaption, 14), Brushes.Black, i, 184)
+			PrtString(e.Graphics, sChar(TFlag), New Font(CvCaption, 14), Brushes.Black, i, 184)
 			TFlag += 1
 		Next i
 
@@ -181,7 +181,7 @@ Partial Public Class FrmMain
 		If Len(CvChar) = 1 Then CvChar &= " "
 
 		For i = (33 + BaseOffset) To (54 + BaseOffset) Step (19 / (Len(CvChar) - 1))
-			e.Graphics.DrawString(sChar(TFlag), New Font(CvCaption, 14), Brushes.Black, i, 237)
+			PrtString(e.Graphics, sChar(TFlag), New Font(CvCaption, 14), Brushes.Black, i, 237)
 			TFlag += 1
 		Next i
 
@@ -200,7 +200,7 @@ Partial Public Class FrmMain
 		If Len(CvChar) = 1 Then CvChar &= " "
 
 		For i = (70 + BaseOffset) To (89 + BaseOffset) Step (16 / (Len(CvChar) - 1))
-			e.Graphics.DrawString(sChar(TFlag), New Font(CvCaption, 12), Brushes.Black, i, 185)
+			PrtString(e.Graphics, sChar(TFlag), New Font(CvCaption, 12), Brushes.Black, i, 185)
 			TFlag += 1
 		Next i
 
@@ -220,22 +220,22 @@ Partial Public Class FrmMain
 		If Len(CvChar) = 1 Then CvChar &= " "
 
 		For i = (70 + BaseOffset) To (89 + BaseOffset) Step (16 / (Len(CvChar) - 1))
-			e.Graphics.DrawString(sChar(TFlag), New Font(CvCaption, 12), Brushes.Black, i, 203)
+			PrtString(e.Graphics, sChar(TFlag), New Font(CvCaption, 12), Brushes.Black, i, 203)
 			TFlag += 1
 		Next i
 
 		' The 年, 月 and 日 labels sit at fixed X positions. The digits drawn further down are
 		' right-aligned so they end just before these labels.
-		e.Graphics.DrawString(txtNengo.Text, New Font(CvCaption, 12), Brushes.Black, 105 + BaseOffset, 185)
-		e.Graphics.DrawString("年", New Font(CvCaption, 12), Brushes.Black, 131 + BaseOffset, 185)
-		e.Graphics.DrawString("月", New Font(CvCaption, 12), Brushes.Black, 153 + BaseOffset, 185)
-		e.Graphics.DrawString("日", New Font(CvCaption, 12), Brushes.Black, 174 + BaseOffset, 185)
-		e.Graphics.DrawString(txtNengo2.Text, New Font(CvCaption, 12), Brushes.Black, 105 + BaseOffset, 203)
-		e.Graphics.DrawString("年", New Font(CvCaption, 12), Brushes.Black, 131 + BaseOffset, 203)
-		e.Graphics.DrawString("月", New Font(CvCaption, 12), Brushes.Black, 153 + BaseOffset, 203)
-		e.Graphics.DrawString("日", New Font(CvCaption, 12), Brushes.Black, 174 + BaseOffset, 203)
-		e.Graphics.DrawString(txtNengo1.Text, New Font(CvCaption, 12), Brushes.Black, 69 + BaseOffset, 96)
-		e.Graphics.DrawString(txtNendo.Text, New Font(CvCaption, 12), Brushes.Black, 96 + BaseOffset, 96)
+		PrtString(e.Graphics, txtNengo.Text, New Font(CvCaption, 12), Brushes.Black, 105 + BaseOffset, 185)
+		PrtString(e.Graphics, "年", New Font(CvCaption, 12), Brushes.Black, 131 + BaseOffset, 185)
+		PrtString(e.Graphics, "月", New Font(CvCaption, 12), Brushes.Black, 153 + BaseOffset, 185)
+		PrtString(e.Graphics, "日", New Font(CvCaption, 12), Brushes.Black, 174 + BaseOffset, 185)
+		PrtString(e.Graphics, txtNengo2.Text, New Font(CvCaption, 12), Brushes.Black, 105 + BaseOffset, 203)
+		PrtString(e.Graphics, "年", New Font(CvCaption, 12), Brushes.Black, 131 + BaseOffset, 203)
+		PrtString(e.Graphics, "月", New Font(CvCaption, 12), Brushes.Black, 153 + BaseOffset, 203)
+		PrtString(e.Graphics, "日", New Font(CvCaption, 12), Brushes.Black, 174 + BaseOffset, 203)
+		PrtString(e.Graphics, txtNengo1.Text, New Font(CvCaption, 12), Brushes.Black, 69 + BaseOffset, 96)
+		PrtString(e.Graphics, txtNendo.Text, New Font(CvCaption, 12), Brushes.Black, 96 + BaseOffset, 96)
 
 		' Free-text fields use the D_CoverText font, while the spaced headings above use D_CoverF.
 		CvCaption = D_CoverText
@@ -253,7 +253,7 @@ Partial Public Class FrmMain
 			LineL = 16 - ((LblText.Width - 330) / 33)
 			If LblText.Width > 450 Then NengoN = 1
 		End If
-		e.Graphics.DrawString(TxtCoName.Text, New Font(CvCaption, LineL), Brushes.Black, 63 + BaseOffset, 236 + NengoN)
+		PrtString(e.Graphics, TxtCoName.Text, New Font(CvCaption, LineL), Brushes.Black, 63 + BaseOffset, 236 + NengoN)
 
 		LblText.Text = TxtTitle.Text
 		NengoN = 0
@@ -263,7 +263,7 @@ Partial Public Class FrmMain
 			LineL = 16 - ((LblText.Width - 330) / 33)
 			If LblText.Width > 450 Then NengoN = 1
 		End If
-		e.Graphics.DrawString(TxtTitle.Text, New Font(CvCaption, LineL), Brushes.Black, 63 + BaseOffset, 117 + NengoN)
+		PrtString(e.Graphics, TxtTitle.Text, New Font(CvCaption, LineL), Brushes.Black, 63 + BaseOffset, 117 + NengoN)
 
 		LblText.Text = TxtPlace.Text
 		NengoN = 0
@@ -273,7 +273,7 @@ Partial Public Class FrmMain
 			LineL = 16 - ((LblText.Width - 330) / 33)
 			If LblText.Width > 450 Then NengoN = 1
 		End If
-		e.Graphics.DrawString(TxtPlace.Text, New Font(CvCaption, LineL), Brushes.Black, 63 + BaseOffset, 139 + NengoN)
+		PrtString(e.Graphics, TxtPlace.Text, New Font(CvCaption, LineL), Brushes.Black, 63 + BaseOffset, 139 + NengoN)
 
 		LblText.Text = TxtAddress.Text
 		NengoN = 0
@@ -283,7 +283,7 @@ Partial Public Class FrmMain
 			LineL = 16 - ((LblText.Width - 330) / 33)
 			If LblText.Width > 450 Then NengoN = 1
 		End If
-		e.Graphics.DrawString(TxtAddress.Text, New Font(CvCaption, LineL), Brushes.Black, 63 + BaseOffset, 161 + NengoN)
+		PrtString(e.Graphics, TxtAddress.Text, New Font(CvCaption, LineL), Brushes.Black, 63 + BaseOffset, 161 + NengoN)
 
 		LblText.Text = TxtKou.Text
 		NengoN = 0
@@ -295,7 +295,7 @@ Partial Public Class FrmMain
 			LineL = 16 - ((LblText.Width - 200) / 20)
 			If LblText.Width > 260 Then NengoN = 1
 		End If
-		e.Graphics.DrawString(TxtKou.Text, New Font(CvCaption, LineL), Brushes.Black, 108 + BaseOffset, 95 + NengoN)
+		PrtString(e.Graphics, TxtKou.Text, New Font(CvCaption, LineL), Brushes.Black, 108 + BaseOffset, 95 + NengoN)
 
 		LblText.Text = ""
 
@@ -311,54 +311,54 @@ Partial Public Class FrmMain
 		For NengoN = 0 To TxtS
 			LineL -= 2.5
 		Next
-		e.Graphics.DrawString(TxtYear1.Text, New Font(CvCaption, 16), Brushes.Black, LineL, 184)
+		PrtString(e.Graphics, TxtYear1.Text, New Font(CvCaption, 16), Brushes.Black, LineL, 184)
 
 		LineL = 127 + BaseOffset
 		TxtS = Len(TxtYear2.Text)
 		For NengoN = 0 To TxtS
 			LineL -= 2.5
 		Next
-		e.Graphics.DrawString(TxtYear2.Text, New Font(CvCaption, 16), Brushes.Black, LineL, 202)
+		PrtString(e.Graphics, TxtYear2.Text, New Font(CvCaption, 16), Brushes.Black, LineL, 202)
 
 		LineL = 148 + BaseOffset
 		TxtS = Len(TxtMonth1.Text)
 		For NengoN = 0 To TxtS
 			LineL -= 2.5
 		Next
-		e.Graphics.DrawString(TxtMonth1.Text, New Font(CvCaption, 16), Brushes.Black, LineL, 184)
+		PrtString(e.Graphics, TxtMonth1.Text, New Font(CvCaption, 16), Brushes.Black, LineL, 184)
 
 		LineL = 148 + BaseOffset
 		TxtS = Len(TxtMonth2.Text)
 		For NengoN = 0 To TxtS
 			LineL -= 2.5
 		Next
-		e.Graphics.DrawString(TxtMonth2.Text, New Font(CvCaption, 16), Brushes.Black, LineL, 202)
+		PrtString(e.Graphics, TxtMonth2.Text, New Font(CvCaption, 16), Brushes.Black, LineL, 202)
 
 		LineL = 170 + BaseOffset
 		TxtS = Len(TxtDate1.Text)
 		For NengoN = 0 To TxtS
 			LineL -= 2.5
 		Next
-		e.Graphics.DrawString(TxtDate1.Text, New Font(CvCaption, 16), Brushes.Black, LineL, 184)
+		PrtString(e.Graphics, TxtDate1.Text, New Font(CvCaption, 16), Brushes.Black, LineL, 184)
 
 		LineL = 170 + BaseOffset
 		TxtS = Len(TxtDate2.Text)
 		For NengoN = 0 To TxtS
 			LineL -= 2.5
 		Next
-		e.Graphics.DrawString(TxtDate2.Text, New Font(CvCaption, 16), Brushes.Black, LineL, 202)
+		PrtString(e.Graphics, TxtDate2.Text, New Font(CvCaption, 16), Brushes.Black, LineL, 202)
 
 		LineL = 92 + BaseOffset
 		TxtS = Len(TxtNoYear.Text)
 		For NengoN = 0 To TxtS
 			LineL -= 2.5
 		Next
-		e.Graphics.DrawString(TxtNoYear.Text, New Font(CvCaption, 16), Brushes.Black, LineL, 95)
+		PrtString(e.Graphics, TxtNoYear.Text, New Font(CvCaption, 16), Brushes.Black, LineL, 95)
 
 		' Guide marks for mode 2: an arrow at mid-height and two small corner ticks at 65 and 224
 		' mm, near the left edge of the offset area.
 		If D_HojoLine = 2 Then
-			e.Graphics.DrawString("◀", New Font("ＭＳ ゴシック", 9), Brushes.Black, 0 + BaseOffset, 142)
+			PrtString(e.Graphics, "◀", New Font("ＭＳ ゴシック", 9), Brushes.Black, 0 + BaseOffset, 142)
 			GPn.Width = 0.05
 			e.Graphics.DrawLine(GPn, 6 + BaseOffset, 65, 7 + BaseOffset, 65)
 			e.Graphics.DrawLine(GPn, 7 + BaseOffset, 65, 7 + BaseOffset, 64)
@@ -369,7 +369,7 @@ Partial Public Class FrmMain
 		' The trial notice goes in gray below the frame, at 277 mm, so it stays outside the cover
 		' content.
 		If DEMO = True Then
-			e.Graphics.DrawString(Reflection.Assembly.GetExecutingAssembly().GetName().Name & " 体験版", New Font("ＭＳ ゴシック", 12), Brushes.Gray, 15 + BaseOffset, 277)
+			PrtString(e.Graphics, Reflection.Assembly.GetExecutingAssembly().GetName().Name & " 体験版", New Font("ＭＳ ゴシック", 12), Brushes.Gray, 15 + BaseOffset, 277)
 		End If
 
 	End Sub

@@ -48,7 +48,7 @@ Partial Public Class FrmMain
                     e.Graphics.DrawLine(Pn1, iLateral - 7, iVertical, iLateral, iVertical)
                     If D_PagePrint Then   'ページ数印刷
                         ' + is evaluated before &, so D_CountStart 1 and PrtPage 5 print "P.5".
-                        e.Graphics.DrawString("P." & D_CountStart + PrtPage - 1, New Font(sFt, 7), Brushes.Black, iLateral - 7, iVertical + 1)
+                        PrtString(e.Graphics, "P." & D_CountStart + PrtPage - 1, New Font(sFt, 7), Brushes.Black, iLateral - 7, iVertical + 1)
                     End If
                     iImgNo = 0
 
@@ -64,7 +64,7 @@ Partial Public Class FrmMain
                         On Error GoTo Cont_Lab
                         If FilePath(iImgNo, PrtPage) <> "" Then
                             Dim ImgLoad As Bitmap
-                            ImgLoad = New Bitmap(FilePath(iImgNo, PrtPage))
+                            ImgLoad = New Bitmap(IO.Path.GetFullPath(FilePath(iImgNo, PrtPage)))
                             ' Resizes to 200 * PrintImgQ pixels wide, keeping the source aspect.
                             ' With PrintImgQ 2, a 4000x3000 photo becomes 400x300.
                             tmpImg(iImgNo) = New Bitmap(ImgLoad, 200 * PrintImgQ, 200 * PrintImgQ / (ImgLoad.Width / ImgLoad.Height))
@@ -101,7 +101,7 @@ Partial Public Class FrmMain
                             ' The drawing is fitted by its own ratio and is not turned by
                             ' PhotoTurn. It is drawn after the photo so that it lies on top.
                             If DrawPath(iImgNo, PrtPage) <> "" Then
-                                ImgLoad = New Bitmap(DrawPath(iImgNo, PrtPage))
+                                ImgLoad = New Bitmap(IO.Path.GetFullPath(DrawPath(iImgNo, PrtPage)))
                                 iImgWidRate = ImgLoad.Width / ImgLoad.Height
 
                                 If iImgWidRate >= (1.33) Then   '横
@@ -118,14 +118,14 @@ Partial Public Class FrmMain
                         Else
                             ' The blank-cell text is drawn only when the slot has no photo path.
                             If D_Blank = True Then 'x空白セルの印刷
-                                e.Graphics.DrawString(D_Yohaku, New Font(sFt, 8), Brushes.DimGray, iLateral + 23, iIdxPosY + 18)
+                                PrtString(e.Graphics, D_Yohaku, New Font(sFt, 8), Brushes.DimGray, iLateral + 23, iIdxPosY + 18)
                             End If
                         End If
                         ' Setting Rtf and reading Text drops the formatting, so the caption prints
                         ' as plain 8 pt text. It is drawn at +39, just above the caption line at
                         ' +42.
                         RTxtWord.Rtf = TextTmp(8, iImgNo, PrtPage)
-                        e.Graphics.DrawString(RTxtWord.Text, New Font(sFt, 8), Brushes.Black, iLateral, iIdxPosY + 39)
+                        PrtString(e.Graphics, RTxtWord.Text, New Font(sFt, 8), Brushes.Black, iLateral, iIdxPosY + 39)
                         iImgNo += 1
                     Next
 
@@ -133,7 +133,7 @@ Partial Public Class FrmMain
                 Case 1
                     e.Graphics.DrawLine(Pn1, iLateral - 7, iVertical, iLateral + 7, iVertical)
                     If D_PagePrint Then
-                        e.Graphics.DrawString("P." & D_CountStart + PrtPage - 1, New Font(sFt, 7), Brushes.Black, iLateral - 7, iVertical + 1)
+                        PrtString(e.Graphics, "P." & D_CountStart + PrtPage - 1, New Font(sFt, 7), Brushes.Black, iLateral - 7, iVertical + 1)
                     End If
                     iImgNo = 0
                     ' Two portrait frames sit 78 mm apart: a 52 mm frame, the caption line at 56,
@@ -146,7 +146,7 @@ Partial Public Class FrmMain
                         On Error GoTo Cont_Lab
                         If FilePath(iImgNo, PrtPage) <> "" Then
                             Dim ImgLoad As Bitmap
-                            ImgLoad = New Bitmap(FilePath(iImgNo, PrtPage))
+                            ImgLoad = New Bitmap(IO.Path.GetFullPath(FilePath(iImgNo, PrtPage)))
                             tmpImg(iImgNo) = New Bitmap(ImgLoad, 200 * PrintImgQ, 200 * PrintImgQ / (ImgLoad.Width / ImgLoad.Height))
                             Select Case PhotoTurn(iImgNo, PrtPage)
                                 Case 0
@@ -175,7 +175,7 @@ Partial Public Class FrmMain
                             ' middle of the 52 mm column.
                             e.Graphics.DrawImage(New Bitmap(tmpImg(iImgNo)), iLateral + 8 + ((18) - iImgWidth / 2), iIdxPosY + 1 + ((25) - iImgHeight / 2), iImgWidth, iImgHeight)
                             If DrawPath(iImgNo, PrtPage) <> "" Then
-                                ImgLoad = New Bitmap(DrawPath(iImgNo, PrtPage))
+                                ImgLoad = New Bitmap(IO.Path.GetFullPath(DrawPath(iImgNo, PrtPage)))
                                 iImgWidRate = ImgLoad.Width / ImgLoad.Height
 
 
@@ -194,12 +194,12 @@ Partial Public Class FrmMain
                             If D_Blank = True Then 'x空白セルの印刷
                                 ' This is 18 mm into the portrait frame, which itself starts at
                                 ' iLateral + 7.
-                                e.Graphics.DrawString(D_Yohaku, New Font(sFt, 8), Brushes.DimGray, iLateral + 25, iIdxPosY + 23)
+                                PrtString(e.Graphics, D_Yohaku, New Font(sFt, 8), Brushes.DimGray, iLateral + 25, iIdxPosY + 23)
                             End If
                         End If
                         RTxtWord.Rtf = TextTmp(8, iImgNo, PrtPage)
                         ' The portrait caption is drawn at +53, just above its line at +56.
-                        e.Graphics.DrawString(RTxtWord.Text, New Font(sFt, 8), Brushes.Black, iLateral, iIdxPosY + 53)
+                        PrtString(e.Graphics, RTxtWord.Text, New Font(sFt, 8), Brushes.Black, iLateral, iIdxPosY + 53)
                         iImgNo += 1
                     Next
 
@@ -207,7 +207,7 @@ Partial Public Class FrmMain
                 Case 2
                     e.Graphics.DrawLine(Pn1, iLateral - 7, iVertical, iLateral + 7, iVertical)
                     If D_PagePrint Then   'ページ数印刷
-                        e.Graphics.DrawString("P." & D_CountStart + PrtPage - 1, New Font(sFt, 7), Brushes.Black, iLateral - 7, iVertical + 1)
+                        PrtString(e.Graphics, "P." & D_CountStart + PrtPage - 1, New Font(sFt, 7), Brushes.Black, iLateral - 7, iVertical + 1)
                     End If
                     iImgNo = 0
                     ' Slot 0 is landscape at the top and slot 1 is portrait 78 mm lower.
@@ -217,7 +217,7 @@ Partial Public Class FrmMain
                     On Error GoTo Cont_Lab
                     If FilePath(iImgNo, PrtPage) <> "" Then
                         Dim ImgLoad As Bitmap
-                        ImgLoad = New Bitmap(FilePath(iImgNo, PrtPage))
+                        ImgLoad = New Bitmap(IO.Path.GetFullPath(FilePath(iImgNo, PrtPage)))
                         tmpImg(iImgNo) = New Bitmap(ImgLoad, 200 * PrintImgQ, 200 * PrintImgQ / (ImgLoad.Width / ImgLoad.Height))
                         Select Case PhotoTurn(iImgNo, PrtPage)
                             Case 0  '             'x回転の取得だぞよ
@@ -240,7 +240,7 @@ Partial Public Class FrmMain
 
                         e.Graphics.DrawImage(New Bitmap(tmpImg(iImgNo)), iLateral + 1 + ((25) - iImgWidth / 2), iIdxPosY + 1 + ((18) - iImgHeight / 2), iImgWidth, iImgHeight)
                         If DrawPath(iImgNo, PrtPage) <> "" Then
-                            ImgLoad = New Bitmap(DrawPath(iImgNo, PrtPage))
+                            ImgLoad = New Bitmap(IO.Path.GetFullPath(DrawPath(iImgNo, PrtPage)))
                             iImgWidRate = ImgLoad.Width / ImgLoad.Height
 
                             If iImgWidRate >= (1.33) Then   '横
@@ -255,12 +255,12 @@ Partial Public Class FrmMain
                         ImgLoad.Dispose()
                     Else
                         If D_Blank = True Then 'x空白セルの印刷
-                            e.Graphics.DrawString(D_Yohaku, New Font(sFt, 8), Brushes.DimGray, iLateral + 23, iIdxPosY + 18)
+                            PrtString(e.Graphics, D_Yohaku, New Font(sFt, 8), Brushes.DimGray, iLateral + 23, iIdxPosY + 18)
                         End If
                     End If
 
                     RTxtWord.Rtf = TextTmp(8, iImgNo, PrtPage)
-                    e.Graphics.DrawString(RTxtWord.Text, New Font(sFt, 8), Brushes.Black, iLateral, iIdxPosY + 39)
+                    PrtString(e.Graphics, RTxtWord.Text, New Font(sFt, 8), Brushes.Black, iLateral, iIdxPosY + 39)
                     iImgNo = 1
                     iIdxPosY += 78
                     e.Graphics.DrawRectangle(Pn1, iLateral + 7, iIdxPosY, 38, 52)
@@ -269,7 +269,7 @@ Partial Public Class FrmMain
                     On Error GoTo Cont_Lab
                     If FilePath(iImgNo, PrtPage) <> "" Then
                         Dim ImgLoad As Bitmap
-                        ImgLoad = New Bitmap(FilePath(iImgNo, PrtPage))
+                        ImgLoad = New Bitmap(IO.Path.GetFullPath(FilePath(iImgNo, PrtPage)))
                         tmpImg(iImgNo) = New Bitmap(ImgLoad, 200 * PrintImgQ, 200 * PrintImgQ / (ImgLoad.Width / ImgLoad.Height))
                         Select Case PhotoTurn(iImgNo, PrtPage)
                             Case 0
@@ -292,7 +292,7 @@ Partial Public Class FrmMain
 
                         e.Graphics.DrawImage(New Bitmap(tmpImg(iImgNo)), iLateral + 8 + ((18) - iImgWidth / 2), iIdxPosY + 1 + ((25) - iImgHeight / 2), iImgWidth, iImgHeight)
                         If DrawPath(iImgNo, PrtPage) <> "" Then
-                            ImgLoad = New Bitmap(DrawPath(iImgNo, PrtPage))
+                            ImgLoad = New Bitmap(IO.Path.GetFullPath(DrawPath(iImgNo, PrtPage)))
                             iImgWidRate = ImgLoad.Width / ImgLoad.Height
 
 
@@ -309,16 +309,16 @@ Partial Public Class FrmMain
                         ImgLoad.Dispose()
                     Else
                         If D_Blank = True Then 'x空白セルの印刷
-                            e.Graphics.DrawString(D_Yohaku, New Font(sFt, 8), Brushes.DimGray, iLateral + 25, iIdxPosY + 23)
+                            PrtString(e.Graphics, D_Yohaku, New Font(sFt, 8), Brushes.DimGray, iLateral + 25, iIdxPosY + 23)
                         End If
                     End If
                     RTxtWord.Rtf = TextTmp(8, iImgNo, PrtPage)
-                    e.Graphics.DrawString(RTxtWord.Text, New Font(sFt, 8), Brushes.Black, iLateral, iIdxPosY + 53)
+                    PrtString(e.Graphics, RTxtWord.Text, New Font(sFt, 8), Brushes.Black, iLateral, iIdxPosY + 53)
 
                 Case 3
                     e.Graphics.DrawLine(Pn1, iLateral - 7, iVertical, iLateral + 7, iVertical)
                     If D_PagePrint Then   'ページ数印刷
-                        e.Graphics.DrawString("P." & D_CountStart + PrtPage - 1, New Font(sFt, 7), Brushes.Black, iLateral - 7, iVertical + 1)
+                        PrtString(e.Graphics, "P." & D_CountStart + PrtPage - 1, New Font(sFt, 7), Brushes.Black, iLateral - 7, iVertical + 1)
                     End If
                     iImgNo = 0
                     ' Slot 0 is portrait at the top. Slot 1 is landscape 92 mm lower, the same
@@ -330,7 +330,7 @@ Partial Public Class FrmMain
                     On Error GoTo Cont_Lab
                     If FilePath(iImgNo, PrtPage) <> "" Then
                         Dim ImgLoad As Bitmap
-                        ImgLoad = New Bitmap(FilePath(iImgNo, PrtPage))
+                        ImgLoad = New Bitmap(IO.Path.GetFullPath(FilePath(iImgNo, PrtPage)))
                         tmpImg(iImgNo) = New Bitmap(ImgLoad, 200 * PrintImgQ, 200 * PrintImgQ / (ImgLoad.Width / ImgLoad.Height))
                         Select Case PhotoTurn(iImgNo, PrtPage)
                             Case 0
@@ -353,7 +353,7 @@ Partial Public Class FrmMain
 
                         e.Graphics.DrawImage(New Bitmap(tmpImg(iImgNo)), iLateral + 8 + ((18) - iImgWidth / 2), iIdxPosY + 1 + ((25) - iImgHeight / 2), iImgWidth, iImgHeight)
                         If DrawPath(iImgNo, PrtPage) <> "" Then
-                            ImgLoad = New Bitmap(DrawPath(iImgNo, PrtPage))
+                            ImgLoad = New Bitmap(IO.Path.GetFullPath(DrawPath(iImgNo, PrtPage)))
                             iImgWidRate = ImgLoad.Width / ImgLoad.Height
 
 
@@ -371,11 +371,11 @@ Partial Public Class FrmMain
                         ImgLoad.Dispose()
                     Else
                         If D_Blank = True Then 'x空白セルの印刷
-                            e.Graphics.DrawString(D_Yohaku, New Font(sFt, 8), Brushes.DimGray, iLateral + 25, iIdxPosY + 23)
+                            PrtString(e.Graphics, D_Yohaku, New Font(sFt, 8), Brushes.DimGray, iLateral + 25, iIdxPosY + 23)
                         End If
                     End If
                     RTxtWord.Rtf = TextTmp(8, iImgNo, PrtPage)
-                    e.Graphics.DrawString(RTxtWord.Text, New Font(sFt, 8), Brushes.Black, iLateral, iIdxPosY + 53)
+                    PrtString(e.Graphics, RTxtWord.Text, New Font(sFt, 8), Brushes.Black, iLateral, iIdxPosY + 53)
                     iImgNo = 1
                     iIdxPosY += 92
                     e.Graphics.DrawRectangle(Pn1, iLateral, iIdxPosY, 52, 38)
@@ -384,7 +384,7 @@ Partial Public Class FrmMain
                     On Error GoTo Cont_Lab
                     If FilePath(iImgNo, PrtPage) <> "" Then
                         Dim ImgLoad As Bitmap
-                        ImgLoad = New Bitmap(FilePath(iImgNo, PrtPage))
+                        ImgLoad = New Bitmap(IO.Path.GetFullPath(FilePath(iImgNo, PrtPage)))
                         tmpImg(iImgNo) = New Bitmap(ImgLoad, 200 * PrintImgQ, 200 * PrintImgQ / (ImgLoad.Width / ImgLoad.Height))
                         Select Case PhotoTurn(iImgNo, PrtPage)
                             Case 0
@@ -407,7 +407,7 @@ Partial Public Class FrmMain
 
                         e.Graphics.DrawImage(New Bitmap(tmpImg(iImgNo)), iLateral + 1 + ((25) - iImgWidth / 2), iIdxPosY + 1 + ((18) - iImgHeight / 2), iImgWidth, iImgHeight)
                         If DrawPath(iImgNo, PrtPage) <> "" Then
-                            ImgLoad = New Bitmap(DrawPath(iImgNo, PrtPage))
+                            ImgLoad = New Bitmap(IO.Path.GetFullPath(DrawPath(iImgNo, PrtPage)))
                             iImgWidRate = ImgLoad.Width / ImgLoad.Height
 
                             If iImgWidRate >= (1.33) Then   '横
@@ -422,11 +422,11 @@ Partial Public Class FrmMain
                         ImgLoad.Dispose()
                     Else
                         If D_Blank = True Then 'x空白セルの印刷
-                            e.Graphics.DrawString(D_Yohaku, New Font(sFt, 8), Brushes.DimGray, iLateral + 23, iIdxPosY + 18)
+                            PrtString(e.Graphics, D_Yohaku, New Font(sFt, 8), Brushes.DimGray, iLateral + 23, iIdxPosY + 18)
                         End If
                     End If
                     RTxtWord.Rtf = TextTmp(8, iImgNo, PrtPage)
-                    e.Graphics.DrawString(RTxtWord.Text, New Font(sFt, 8), Brushes.Black, iLateral, iIdxPosY + 39)
+                    PrtString(e.Graphics, RTxtWord.Text, New Font(sFt, 8), Brushes.Black, iLateral, iIdxPosY + 39)
             End Select
             ' Returning here ends the job without advancing PrtPage past LastPrtPage.
             If PrtPage = LastPrtPage Then Return

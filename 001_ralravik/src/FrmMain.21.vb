@@ -128,7 +128,7 @@ Partial Public Class FrmMain
                             ' drawn 1 pt smaller, so RTF text must be larger than 1 pt; a Font of
                             ' size 0 or less is rejected. The y is raised by the label height
                             ' times 0.254 so the text sits above its line.
-                            e.Graphics.DrawString(LblText.Text, New Font(LblText.Font.Name, LblText.Font.Size - 1, LblText.Font.Style), _
+                            PrtString(e.Graphics, LblText.Text, New Font(LblText.Font.Name, LblText.Font.Size - 1, LblText.Font.Style), _
                             New SolidBrush(RTxtWord.SelectionColor), SS + Hosei - Hoko, PTY - LblText.Height * 0.254)
                             SS = SS + LblText.Width * (59 / WD_S)
                         Next
@@ -211,7 +211,7 @@ Partial Public Class FrmMain
                                 RTxtWord.SelectionLength = 1
                                 LblText.Text = RTxtWord.SelectedText
                                 LblText.Font = RTxtWord.SelectionFont
-                                e.Graphics.DrawString(LblText.Text, New Font(LblText.Font.Name, LblText.Font.Size - 1, LblText.Font.Style), _
+                                PrtString(e.Graphics, LblText.Text, New Font(LblText.Font.Name, LblText.Font.Size - 1, LblText.Font.Style), _
                                 New SolidBrush(RTxtWord.SelectionColor), SS + Hosei - Hoko, i - LblText.Height * 0.254)
                                 SS = SS + LblText.Width * (59 / WD_S)
                             Next
@@ -255,7 +255,7 @@ Partial Public Class FrmMain
                         e.Graphics.DrawRectangle(cPen, 14 + Hosei + Hoko, i * 91 + 5, 122, 88)
 
                         If FilePath(i, PrtPage) <> "" Then
-                            Dim Img As New Bitmap(FilePath(i, PrtPage))     ''イメージオブジェクトを生成
+                            Dim Img As New Bitmap(IO.Path.GetFullPath(FilePath(i, PrtPage)))     ''イメージオブジェクトを生成
                             ' The photo is resampled to 400 × PrintImgQ pixels wide before
                             ' rotating, keeping its aspect ratio. Example: a 4000 × 3000 photo
                             ' with PrintImgQ 2 becomes 800 × 600.
@@ -295,7 +295,7 @@ Partial Public Class FrmMain
                             ' its own ratio and never rotated. It is drawn only when the slot has
                             ' a photo.
                             If DrawPath(i, PrtPage) <> "" Then
-                                Img = New Bitmap(DrawPath(i, PrtPage))     ''イメージオブジェクトを生成
+                                Img = New Bitmap(IO.Path.GetFullPath(DrawPath(i, PrtPage)))     ''イメージオブジェクトを生成
                                 Ksyuk = Img.Width / Img.Height      ' 入力した写真の縦横比
 
                                 If Ksyuk >= 1.33 Then
@@ -310,7 +310,7 @@ Partial Public Class FrmMain
                         Else
                             ' WFont holds D_TextF at this point in this layout.
                             If D_Blank = True Then
-                                e.Graphics.DrawString(D_Yohaku, New Font(WFont, 12), Brushes.DimGray, 68 + Hosei + Hoko, i * 91 + 46)
+                                PrtString(e.Graphics, D_Yohaku, New Font(WFont, 12), Brushes.DimGray, 68 + Hosei + Hoko, i * 91 + 46)
                             End If
                         End If
 
@@ -321,11 +321,11 @@ Partial Public Class FrmMain
 
                             ' Four black copies offset by 0.1 mm under a white copy give white
                             ' text with a black outline, readable on light and dark photos.
-                            e.Graphics.DrawString(PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, i * 91 + PTY - 0.1)
-                            e.Graphics.DrawString(PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, i * 91 + PTY - 0.1)
-                            e.Graphics.DrawString(PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, i * 91 + PTY + 0.1)
-                            e.Graphics.DrawString(PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, i * 91 + PTY + 0.1)
-                            e.Graphics.DrawString(PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.White, PTX + Hosei + Hoko, i * 91 + PTY)
+                            PrtString(e.Graphics, PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, i * 91 + PTY - 0.1)
+                            PrtString(e.Graphics, PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, i * 91 + PTY - 0.1)
+                            PrtString(e.Graphics, PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, i * 91 + PTY + 0.1)
+                            PrtString(e.Graphics, PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, i * 91 + PTY + 0.1)
+                            PrtString(e.Graphics, PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.White, PTX + Hosei + Hoko, i * 91 + PTY)
                         End If
                     Next
 
@@ -344,7 +344,7 @@ Partial Public Class FrmMain
                         ' resampled to 320 × PrintImgQ pixels wide and turned by MameTurn like the
                         ' photos.
                         If MamePath(i, PrtPage) <> "" And Mamezu(i, PrtPage) = 1 Then
-                            Dim Img As New Bitmap(MamePath(i, PrtPage))
+                            Dim Img As New Bitmap(IO.Path.GetFullPath(MamePath(i, PrtPage)))
                             tmpImg(i) = New Bitmap(Img, 320 * PrintImgQ, 320 * PrintImgQ / (Img.Width / Img.Height))
                             Img.Dispose()
 
@@ -409,7 +409,7 @@ Partial Public Class FrmMain
                         End Select
 
                         If FilePath(i, PrtPage) <> "" Then
-                            Dim Img As New Bitmap(FilePath(i, PrtPage))     ''イメージオブジェクトを生成
+                            Dim Img As New Bitmap(IO.Path.GetFullPath(FilePath(i, PrtPage)))     ''イメージオブジェクトを生成
                             tmpImg(i) = New Bitmap(Img, 400 * PrintImgQ, 400 * PrintImgQ / (Img.Width / Img.Height))
                             Select Case PhotoTurn(i, PrtPage)
                                 Case 0
@@ -437,7 +437,7 @@ Partial Public Class FrmMain
                             ' The image is centred on x 74, y 77 + 128·i, before offsets.
                             e.Graphics.DrawImage(New Bitmap(tmpImg(i)), 31 + Hosei + (43 - PicW / 2) + Hoko, i * 128 + 17 + (60 - PicH / 2), PicW, PicH)
                             If DrawPath(i, PrtPage) <> "" Then
-                                Img = New Bitmap(DrawPath(i, PrtPage))     ''イメージオブジェクトを生成
+                                Img = New Bitmap(IO.Path.GetFullPath(DrawPath(i, PrtPage)))     ''イメージオブジェクトを生成
                                 Ksyuk = Img.Width / Img.Height      ' 入力した写真の縦横比
 
                                 If Ksyuk >= 3 / 4 Then
@@ -454,7 +454,7 @@ Partial Public Class FrmMain
                             If D_Blank = True Then
                                 ' WFont holds D_TitleF here, set at the top of this case, unlike
                                 ' the other layouts.
-                                e.Graphics.DrawString(D_Yohaku, New Font(WFont, 12), Brushes.DimGray, 68 + Hosei + Hoko, i * 128 + 73)
+                                PrtString(e.Graphics, D_Yohaku, New Font(WFont, 12), Brushes.DimGray, 68 + Hosei + Hoko, i * 128 + 73)
                             End If
                         End If
                         ' The frame is drawn after the image, so its line lies over the picture
@@ -465,11 +465,11 @@ Partial Public Class FrmMain
                             PTX = 92
                             PTY = 130
 
-                            e.Graphics.DrawString(PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, i * 128 + PTY - 0.1)
-                            e.Graphics.DrawString(PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, i * 128 + PTY - 0.1)
-                            e.Graphics.DrawString(PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, i * 128 + PTY + 0.1)
-                            e.Graphics.DrawString(PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, i * 128 + PTY + 0.1)
-                            e.Graphics.DrawString(PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.White, PTX + Hosei + Hoko, i * 128 + PTY)
+                            PrtString(e.Graphics, PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, i * 128 + PTY - 0.1)
+                            PrtString(e.Graphics, PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, i * 128 + PTY - 0.1)
+                            PrtString(e.Graphics, PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, i * 128 + PTY + 0.1)
+                            PrtString(e.Graphics, PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, i * 128 + PTY + 0.1)
+                            PrtString(e.Graphics, PhotoDate(i, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.White, PTX + Hosei + Hoko, i * 128 + PTY)
                         End If
                     Next
 
@@ -485,7 +485,7 @@ Partial Public Class FrmMain
                         End If
 
                         If MamePath(i, PrtPage) <> "" And Mamezu(i, PrtPage) = 1 Then
-                            Dim Img As New Bitmap(MamePath(i, PrtPage))
+                            Dim Img As New Bitmap(IO.Path.GetFullPath(MamePath(i, PrtPage)))
                             tmpImg(i) = New Bitmap(Img, 320 * PrintImgQ, 320 * PrintImgQ / (Img.Width / Img.Height))
                             Img.Dispose()
 
@@ -534,7 +534,7 @@ Partial Public Class FrmMain
                             RTxtWord.SelectionLength = 1
                             LblText.Text = RTxtWord.SelectedText
                             LblText.Font = RTxtWord.SelectionFont
-                            e.Graphics.DrawString(LblText.Text, New Font(LblText.Font.Name, LblText.Font.Size - 1, LblText.Font.Style), _
+                            PrtString(e.Graphics, LblText.Text, New Font(LblText.Font.Name, LblText.Font.Size - 1, LblText.Font.Style), _
                             New SolidBrush(RTxtWord.SelectionColor), SS + Hosei - Hoko, PTY - LblText.Height * 0.254)
                             SS = SS + LblText.Width * (59 / WD_S)
                         Next
@@ -601,7 +601,7 @@ Partial Public Class FrmMain
                                 RTxtWord.SelectionLength = 1
                                 LblText.Text = RTxtWord.SelectedText
                                 LblText.Font = RTxtWord.SelectionFont
-                                e.Graphics.DrawString(LblText.Text, New Font(LblText.Font.Name, LblText.Font.Size - 1, LblText.Font.Style), _
+                                PrtString(e.Graphics, LblText.Text, New Font(LblText.Font.Name, LblText.Font.Size - 1, LblText.Font.Style), _
                                 New SolidBrush(RTxtWord.SelectionColor), SS + Hosei - Hoko, i - LblText.Height * 0.254)
                                 SS = SS + LblText.Width * (59 / WD_S)
                             Next
@@ -643,7 +643,7 @@ Partial Public Class FrmMain
                     If FilePath(0, PrtPage) <> "" Then
                         Hoko = 0
                         If PT_Change(0, PrtPage) = True Then Hoko = 62
-                        Dim Img As New Bitmap(FilePath(0, PrtPage))     ''イメージオブジェクトを生成
+                        Dim Img As New Bitmap(IO.Path.GetFullPath(FilePath(0, PrtPage)))     ''イメージオブジェクトを生成
                         tmpImg(0) = New Bitmap(Img, 400 * PrintImgQ, 400 * PrintImgQ / (Img.Width / Img.Height))
                         Select Case PhotoTurn(0, PrtPage)
                             Case 0
@@ -668,7 +668,7 @@ Partial Public Class FrmMain
                         ' The top slot uses the wide fit rule, centred on y 59.
                         e.Graphics.DrawImage(New Bitmap(tmpImg(0)), 15 + Hosei + (60 - PicW / 2) + Hoko, 16 + (43 - PicH / 2), PicW, PicH)
                         If DrawPath(0, PrtPage) <> "" Then
-                            Img = New Bitmap(DrawPath(0, PrtPage))     ''イメージオブジェクトを生成
+                            Img = New Bitmap(IO.Path.GetFullPath(DrawPath(0, PrtPage)))     ''イメージオブジェクトを生成
                             Ksyuk = Img.Width / Img.Height      ' 入力した写真の縦横比
 
                             If Ksyuk >= 1.33 Then
@@ -683,13 +683,13 @@ Partial Public Class FrmMain
                         Img.Dispose()
                     Else
                         If D_Blank = True Then
-                            e.Graphics.DrawString(D_Yohaku, New Font(WFont, 12), Brushes.DimGray, 68 + Hosei + Hoko, 56)
+                            PrtString(e.Graphics, D_Yohaku, New Font(WFont, 12), Brushes.DimGray, 68 + Hosei + Hoko, 56)
                         End If
                     End If
                     If FilePath(1, PrtPage) <> "" Then
                         Hoko = 0
                         If PT_Change(1, PrtPage) = True Then Hoko = 62
-                        Dim Img As New Bitmap(FilePath(1, PrtPage))     ''イメージオブジェクトを生成
+                        Dim Img As New Bitmap(IO.Path.GetFullPath(FilePath(1, PrtPage)))     ''イメージオブジェクトを生成
                         tmpImg(1) = New Bitmap(Img, 400 * PrintImgQ, 400 * PrintImgQ / (Img.Width / Img.Height))
                         Img.Dispose()
                         Select Case PhotoTurn(1, PrtPage)
@@ -715,7 +715,7 @@ Partial Public Class FrmMain
                         ' The bottom slot uses the tall fit rule, centred on x 74, y 205.
                         e.Graphics.DrawImage(New Bitmap(tmpImg(1)), 31 + Hosei + (43 - PicW / 2) + Hoko, 145 + (60 - PicH / 2), PicW, PicH)
                         If DrawPath(1, PrtPage) <> "" Then
-                            Img = New Bitmap(DrawPath(1, PrtPage))     ''イメージオブジェクトを生成
+                            Img = New Bitmap(IO.Path.GetFullPath(DrawPath(1, PrtPage)))     ''イメージオブジェクトを生成
                             Ksyuk = Img.Width / Img.Height      ' 入力した写真の縦横比
 
                             If Ksyuk >= 3 / 4 Then
@@ -730,7 +730,7 @@ Partial Public Class FrmMain
                         Img.Dispose()
                     Else
                         If D_Blank = True Then
-                            e.Graphics.DrawString(D_Yohaku, New Font(WFont, 12), Brushes.DimGray, 68 + Hosei + Hoko, 201)
+                            PrtString(e.Graphics, D_Yohaku, New Font(WFont, 12), Brushes.DimGray, 68 + Hosei + Hoko, 201)
                         End If
                     End If
 
@@ -745,11 +745,11 @@ Partial Public Class FrmMain
                         PTX = 109
                         PTY = 95
 
-                        e.Graphics.DrawString(PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, PTY - 0.1)
-                        e.Graphics.DrawString(PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, PTY - 0.1)
-                        e.Graphics.DrawString(PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, PTY + 0.1)
-                        e.Graphics.DrawString(PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, PTY + 0.1)
-                        e.Graphics.DrawString(PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.White, PTX + Hosei + Hoko, PTY)
+                        PrtString(e.Graphics, PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, PTY - 0.1)
+                        PrtString(e.Graphics, PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, PTY - 0.1)
+                        PrtString(e.Graphics, PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, PTY + 0.1)
+                        PrtString(e.Graphics, PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, PTY + 0.1)
+                        PrtString(e.Graphics, PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.White, PTX + Hosei + Hoko, PTY)
                     End If
 
                     '2番写真番号の表示（ヨコ） 
@@ -761,11 +761,11 @@ Partial Public Class FrmMain
                         PTX = 92
                         PTY = 258
 
-                        e.Graphics.DrawString(PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, PTY - 0.1)
-                        e.Graphics.DrawString(PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, PTY - 0.1)
-                        e.Graphics.DrawString(PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, PTY + 0.1)
-                        e.Graphics.DrawString(PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, PTY + 0.1)
-                        e.Graphics.DrawString(PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.White, PTX + Hosei + Hoko, PTY)
+                        PrtString(e.Graphics, PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, PTY - 0.1)
+                        PrtString(e.Graphics, PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, PTY - 0.1)
+                        PrtString(e.Graphics, PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, PTY + 0.1)
+                        PrtString(e.Graphics, PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, PTY + 0.1)
+                        PrtString(e.Graphics, PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.White, PTX + Hosei + Hoko, PTY)
                     End If
 
                     On Error GoTo L1
@@ -778,7 +778,7 @@ Partial Public Class FrmMain
                     End If
 
                     If MamePath(0, PrtPage) <> "" And Mamezu(0, PrtPage) = 1 Then
-                        Dim Img As New Bitmap(MamePath(0, PrtPage))
+                        Dim Img As New Bitmap(IO.Path.GetFullPath(MamePath(0, PrtPage)))
                         tmpImg(0) = New Bitmap(Img, 320 * PrintImgQ, 320 * PrintImgQ / (Img.Width / Img.Height))
                         Img.Dispose()
 
@@ -813,7 +813,7 @@ Partial Public Class FrmMain
                     End If
 
                     If MamePath(1, PrtPage) <> "" And Mamezu(1, PrtPage) = 1 Then
-                        Dim Img As New Bitmap(MamePath(1, PrtPage))
+                        Dim Img As New Bitmap(IO.Path.GetFullPath(MamePath(1, PrtPage)))
                         tmpImg(1) = New Bitmap(Img, 320 * PrintImgQ, 320 * PrintImgQ / (Img.Width / Img.Height))
                         Img.Dispose()
 
@@ -862,7 +862,7 @@ Partial Public Class FrmMain
                             RTxtWord.SelectionLength = 1
                             LblText.Text = RTxtWord.SelectedText
                             LblText.Font = RTxtWord.SelectionFont
-                            e.Graphics.DrawString(LblText.Text, New Font(LblText.Font.Name, LblText.Font.Size - 1, LblText.Font.Style), _
+                            PrtString(e.Graphics, LblText.Text, New Font(LblText.Font.Name, LblText.Font.Size - 1, LblText.Font.Style), _
                             New SolidBrush(RTxtWord.SelectionColor), SS + Hosei - Hoko, PTY - LblText.Height * 0.254)
                             SS = SS + LblText.Width * (59 / WD_S)
                         Next
@@ -925,7 +925,7 @@ Partial Public Class FrmMain
                                 RTxtWord.SelectionLength = 1
                                 LblText.Text = RTxtWord.SelectedText
                                 LblText.Font = RTxtWord.SelectionFont
-                                e.Graphics.DrawString(LblText.Text, New Font(LblText.Font.Name, LblText.Font.Size - 1, LblText.Font.Style), _
+                                PrtString(e.Graphics, LblText.Text, New Font(LblText.Font.Name, LblText.Font.Size - 1, LblText.Font.Style), _
                                 New SolidBrush(RTxtWord.SelectionColor), SS + Hosei - Hoko, i - LblText.Height * 0.254)
                                 SS = SS + LblText.Width * (59 / WD_S)
                             Next
@@ -965,7 +965,7 @@ Partial Public Class FrmMain
                     If FilePath(0, PrtPage) <> "" Then
                         Hoko = 0
                         If PT_Change(0, PrtPage) = True Then Hoko = 62
-                        Dim Img As New Bitmap(FilePath(0, PrtPage))     ''イメージオブジェクトを生成
+                        Dim Img As New Bitmap(IO.Path.GetFullPath(FilePath(0, PrtPage)))     ''イメージオブジェクトを生成
                         tmpImg(0) = New Bitmap(Img, 400 * PrintImgQ, 400 * PrintImgQ / (Img.Width / Img.Height))
 
 
@@ -991,7 +991,7 @@ Partial Public Class FrmMain
                         End If
                         e.Graphics.DrawImage(New Bitmap(tmpImg(0)), 31 + Hosei + (43 - PicW / 2) + Hoko, 17 + (60 - PicH / 2), PicW, PicH)
                         If DrawPath(0, PrtPage) <> "" Then
-                            Img = New Bitmap(DrawPath(0, PrtPage))     ''イメージオブジェクトを生成
+                            Img = New Bitmap(IO.Path.GetFullPath(DrawPath(0, PrtPage)))     ''イメージオブジェクトを生成
                             Ksyuk = Img.Width / Img.Height      ' 入力した写真の縦横比
 
                             If Ksyuk >= 3 / 4 Then
@@ -1006,14 +1006,14 @@ Partial Public Class FrmMain
                         Img.Dispose()
                     Else
                         If D_Blank = True Then
-                            e.Graphics.DrawString(D_Yohaku, New Font(WFont, 12), Brushes.DimGray, 68 + Hosei + Hoko, 73)
+                            PrtString(e.Graphics, D_Yohaku, New Font(WFont, 12), Brushes.DimGray, 68 + Hosei + Hoko, 73)
                         End If
                     End If
 
                     If FilePath(1, PrtPage) <> "" Then
                         Hoko = 0
                         If PT_Change(1, PrtPage) = True Then Hoko = 62
-                        Dim Img As New Bitmap(FilePath(1, PrtPage))     ''イメージオブジェクトを生成
+                        Dim Img As New Bitmap(IO.Path.GetFullPath(FilePath(1, PrtPage)))     ''イメージオブジェクトを生成
                         tmpImg(1) = New Bitmap(Img, 400 * PrintImgQ, 400 * PrintImgQ / (Img.Width / Img.Height))
 
                         Select Case PhotoTurn(1, PrtPage)
@@ -1038,7 +1038,7 @@ Partial Public Class FrmMain
                         End If
                         e.Graphics.DrawImage(New Bitmap(tmpImg(1)), 15 + Hosei + (60 - PicW / 2) + Hoko, 178 + (43 - PicH / 2), PicW, PicH)
                         If DrawPath(1, PrtPage) <> "" Then
-                            Img = New Bitmap(DrawPath(1, PrtPage))     ''イメージオブジェクトを生成
+                            Img = New Bitmap(IO.Path.GetFullPath(DrawPath(1, PrtPage)))     ''イメージオブジェクトを生成
                             Ksyuk = Img.Width / Img.Height      ' 入力した写真の縦横比
 
                             If Ksyuk >= 1.33 Then
@@ -1054,7 +1054,7 @@ Partial Public Class FrmMain
                         Img.Dispose()
                     Else
                         If D_Blank = True Then
-                            e.Graphics.DrawString(D_Yohaku, New Font(WFont, 12), Brushes.DimGray, 68 + Hosei + Hoko, 218)
+                            PrtString(e.Graphics, D_Yohaku, New Font(WFont, 12), Brushes.DimGray, 68 + Hosei + Hoko, 218)
                         End If
                     End If
 
@@ -1070,11 +1070,11 @@ Partial Public Class FrmMain
                         PTX = 92
                         PTY = 130
 
-                        e.Graphics.DrawString(PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, PTY - 0.1)
-                        e.Graphics.DrawString(PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, PTY - 0.1)
-                        e.Graphics.DrawString(PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, PTY + 0.1)
-                        e.Graphics.DrawString(PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, PTY + 0.1)
-                        e.Graphics.DrawString(PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.White, PTX + Hosei + Hoko, PTY)
+                        PrtString(e.Graphics, PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, PTY - 0.1)
+                        PrtString(e.Graphics, PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, PTY - 0.1)
+                        PrtString(e.Graphics, PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, PTY + 0.1)
+                        PrtString(e.Graphics, PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, PTY + 0.1)
+                        PrtString(e.Graphics, PhotoDate(0, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.White, PTX + Hosei + Hoko, PTY)
                     End If
                     '2番写真番号の表示（ヨコ） 
 
@@ -1086,11 +1086,11 @@ Partial Public Class FrmMain
                         PTX = 109
                         PTY = 257
 
-                        e.Graphics.DrawString(PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, PTY - 0.1)
-                        e.Graphics.DrawString(PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, PTY - 0.1)
-                        e.Graphics.DrawString(PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, PTY + 0.1)
-                        e.Graphics.DrawString(PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, PTY + 0.1)
-                        e.Graphics.DrawString(PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.White, PTX + Hosei + Hoko, PTY)
+                        PrtString(e.Graphics, PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, PTY - 0.1)
+                        PrtString(e.Graphics, PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, PTY - 0.1)
+                        PrtString(e.Graphics, PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX - 0.1 + Hosei + Hoko, PTY + 0.1)
+                        PrtString(e.Graphics, PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.Black, PTX + 0.1 + Hosei + Hoko, PTY + 0.1)
+                        PrtString(e.Graphics, PhotoDate(1, PrtPage), New Font("ＭＳ ゴシック", 12), Brushes.White, PTX + Hosei + Hoko, PTY)
                     End If
 
                     On Error GoTo L1
@@ -1103,7 +1103,7 @@ Partial Public Class FrmMain
                     End If
 
                     If MamePath(0, PrtPage) <> "" And Mamezu(0, PrtPage) = 1 Then
-                        Dim Img As New Bitmap(MamePath(0, PrtPage))
+                        Dim Img As New Bitmap(IO.Path.GetFullPath(MamePath(0, PrtPage)))
                         tmpImg(0) = New Bitmap(Img, 320 * PrintImgQ, 320 * PrintImgQ / (Img.Width / Img.Height))
                         Img.Dispose()
 
@@ -1138,7 +1138,7 @@ Partial Public Class FrmMain
                     End If
 
                     If MamePath(1, PrtPage) <> "" And Mamezu(1, PrtPage) = 1 Then
-                        Dim Img As New Bitmap(MamePath(1, PrtPage))
+                        Dim Img As New Bitmap(IO.Path.GetFullPath(MamePath(1, PrtPage)))
                         tmpImg(1) = New Bitmap(Img, 320 * PrintImgQ, 320 * PrintImgQ / (Img.Width / Img.Height))
                         Img.Dispose()
 
@@ -1189,7 +1189,7 @@ Partial Public Class FrmMain
                             RTxtWord.SelectionLength = 1
                             LblText.Text = RTxtWord.SelectedText
                             LblText.Font = RTxtWord.SelectionFont
-                            e.Graphics.DrawString(LblText.Text, New Font(LblText.Font.Name, LblText.Font.Size - 1, LblText.Font.Style), _
+                            PrtString(e.Graphics, LblText.Text, New Font(LblText.Font.Name, LblText.Font.Size - 1, LblText.Font.Style), _
                             New SolidBrush(RTxtWord.SelectionColor), SS + Hosei - Hoko, PTY - LblText.Height * 0.254)
                             SS = SS + LblText.Width * (59 / WD_S)
                         Next
@@ -1253,7 +1253,7 @@ Partial Public Class FrmMain
                                 RTxtWord.SelectionLength = 1
                                 LblText.Text = RTxtWord.SelectedText
                                 LblText.Font = RTxtWord.SelectionFont
-                                e.Graphics.DrawString(LblText.Text, New Font(LblText.Font.Name, LblText.Font.Size - 1, LblText.Font.Style), _
+                                PrtString(e.Graphics, LblText.Text, New Font(LblText.Font.Name, LblText.Font.Size - 1, LblText.Font.Style), _
                                 New SolidBrush(RTxtWord.SelectionColor), SS + Hosei - Hoko, i - LblText.Height * 0.254)
                                 SS = SS + LblText.Width * (59 / WD_S)
                             Next
@@ -1274,7 +1274,7 @@ Partial Public Class FrmMain
 
             If DEMO Then
                 ' The trial mark is drawn at the bottom left of each page, shifted with Hosei.
-                e.Graphics.DrawString(Reflection.Assembly.GetExecutingAssembly().GetName.Name & " 体験版", New Font("ＭＳ ゴシック", 12), Brushes.Gray, 15 + Hosei, 277)
+                PrtString(e.Graphics, Reflection.Assembly.GetExecutingAssembly().GetName.Name & " 体験版", New Font("ＭＳ ゴシック", 12), Brushes.Gray, 15 + Hosei, 277)
             End If
 
             If D_PagePrint Then
@@ -1292,7 +1292,7 @@ Partial Public Class FrmMain
 
                 ' The number shown is D_CountStart + PrtPage − 1, so D_CountStart 5 on page 3
                 ' prints "- 7 -". The x is 186 + PageX and ignores Hosei.
-                e.Graphics.DrawString("- " & CStr(D_CountStart + PrtPage - 1) & " -", New Font(WFont, 10), Brushes.Black, 186 + PageX, 277)
+                PrtString(e.Graphics, "- " & CStr(D_CountStart + PrtPage - 1) & " -", New Font(WFont, 10), Brushes.Black, 186 + PageX, 277)
             End If
 
             ' On even RyoumenH the adjusted offset is dropped so the next pass starts from exactly
@@ -1354,6 +1354,15 @@ L1:
         ' that failed. An unreadable image file therefore does not abort the page; statements that
         ' need the missing bitmap are skipped the same way when they fail.
         Resume Next
+    End Sub
+
+    ' 印刷の文字は輪郭(パス)にして塗る。Mono の libgdiplus は DrawString の位置に PageUnit(ミリ)を
+    ' 掛けず装置単位のまま描くので、線や写真と同じ変換を通るパスで描く
+    Private Sub PrtString(ByVal g As Graphics, ByVal s As String, ByVal f As Font, ByVal b As Brush, ByVal x As Single, ByVal y As Single)
+        Using gp As New Drawing2D.GraphicsPath
+            gp.AddString(s, f.FontFamily, f.Style, f.SizeInPoints * 25.4F / 72, New PointF(x, y), StringFormat.GenericDefault)
+            g.FillPath(b, gp)
+        End Using
     End Sub
 #End Region
 End Class

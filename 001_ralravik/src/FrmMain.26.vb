@@ -1,4 +1,4 @@
-Option Strict Off
+﻿Option Strict Off
 Option Explicit On
 Imports System.Drawing.Imaging
 Imports System.Text
@@ -14,14 +14,14 @@ Partial Public Class FrmMain
     ''' shooting date.
     ''' </summary>
     Private Sub PhotoDataRef()
-        Dim Photodta_Path As String = IO.Path.GetDirectoryName(PreviewPath) & "\" & "photodata\" & IO.Path.GetFileNameWithoutExtension(PreviewPath) & ".dta"
+        Dim Photodta_Path As String = IO.Path.GetDirectoryName(PreviewPath) & "\" & "PhotoData\" & IO.Path.GetFileNameWithoutExtension(PreviewPath) & ".dta"
 
         If TmpBunrui & TmpKubun & TmpKousyu & TmpSyubetu & TmpSaibetu & TmpYobi = "" Then
             ' Eleven slots, indexes 0 to 10.
             Dim Syubetu(10) As String
             Dim i As Short = 0
             Dim Moji As Short = 1
-            Dim Moto As String = IO.Path.GetDirectoryName(PreviewPath)
+            Dim Moto As String = IO.Path.GetDirectoryName(PreviewPath).Replace("/", "\")
             Dim Saki As String = Moto
             ' Walks the folder path backwards one character per pass. Moto shrinks every pass,
             ' Moji counts characters since the last backslash, and Saki is cut only at whole
@@ -144,7 +144,7 @@ Partial Public Class FrmMain
 
             ' Opening for Output truncates the record, so every kept line must already be in
             ' Buf(1) and Buf(2), and the input handle closed, before this point.
-            FileOpen(DataFile, IO.Path.GetDirectoryName(PreviewPath) & "\" & "photodata\" & IO.Path.GetFileNameWithoutExtension(PreviewPath) & ".dta", OpenMode.Output)
+            FileOpen(DataFile, IO.Path.GetDirectoryName(PreviewPath) & "\" & "PhotoData\" & IO.Path.GetFileNameWithoutExtension(PreviewPath) & ".dta", OpenMode.Output)
             PrintLine(DataFile, Buf(1))
             PrintLine(DataFile, TmpBunrui)
             PrintLine(DataFile, TmpKubun)
@@ -162,7 +162,7 @@ Partial Public Class FrmMain
 
             Dim DataFile As Short
             DataFile = FreeFile()
-            FileOpen(DataFile, IO.Path.GetDirectoryName(PreviewPath) & "\" & "photodata\" & IO.Path.GetFileNameWithoutExtension(PreviewPath) & ".dta", OpenMode.Output)
+            FileOpen(DataFile, IO.Path.GetDirectoryName(PreviewPath) & "\" & "PhotoData\" & IO.Path.GetFileNameWithoutExtension(PreviewPath) & ".dta", OpenMode.Output)
 
             ' Characters two to eight of the file name must parse as an integer, or this throws.
             ' For "P0000012.JPG" the first line is 12 and the third is "写真0012.JPG".
@@ -180,7 +180,7 @@ Partial Public Class FrmMain
             PrintLine(DataFile, "")
             'EXIFデータの取り出し（撮影日時）
 
-            Dim image As System.Drawing.Bitmap = New System.Drawing.Bitmap(PreviewPath)
+            Dim image As System.Drawing.Bitmap = New System.Drawing.Bitmap(IO.Path.GetFullPath(PreviewPath))
             Dim d As Date = New Date(2001, 1, 1)
             ' Tag 0x9003 is the EXIF DateTimeOriginal field. Type 2 is ASCII in the form
             ' yyyy:MM:dd HH:mm:ss, ended by a null.
@@ -282,7 +282,7 @@ Partial Public Class FrmMain
 
                 Dim ref As String
                 Dim lstitem As ListViewItem
-                For Each f In di.GetFiles()
+                For Each f In di.GetFiles().OrderBy(Function(g) g.Name, StringComparer.Ordinal)
 
 
                     ref = Microsoft.VisualBasic.Right(f.Name, 4).ToLower
@@ -297,7 +297,7 @@ Partial Public Class FrmMain
                 rot = LstSMN.Items.Count
                 LstSMN.Items.Clear()
 
-                For Each f In di.GetFiles()
+                For Each f In di.GetFiles().OrderBy(Function(g) g.Name, StringComparer.Ordinal)
 
                     ref = Microsoft.VisualBasic.Right(f.Name, 4).ToLower
                     If ref = ".jpg" Or ref = "jpeg" Or ref = ".tif" Or ref = "tiff" Then
@@ -470,6 +470,119 @@ Partial Public Class FrmMain
 
         Next
         LstSMN.DoDragDrop(SMNMove, DragDropEffects.Move)
+    End Sub
+
+    ''' <summary>
+    ''' Files dropped from outside onto the list are registered in the selected folder. A drag that
+    ''' began in the list itself ends in the same folder, so nothing moves.
+    ''' </summary>
+    Private Sub LstSMN_DragDrop(sender As System.Object, e As System.Windows.Forms.DragEventArgs) Handles LstSMN.DragDrop
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+            PhotoDrop(tv_Folder.SelectedNode.Name, CType(e.Data.GetData(DataFormats.FileDrop), String()))
+        End If
+        SMNMove = ""
+    End Sub
+
+    ''' <summary>
+    ''' Only 未分類 and the classification folders (区分/工種/種別/細別/予備) take photos, as on the list.
+    ''' </summary>
+    Private Sub tv_Folder_DragOver(sender As System.Object, e As System.Windows.Forms.DragEventArgs) Handles tv_Folder.DragOver
+        Dim Nd As TreeNode = tv_Folder.GetNodeAt(tv_Folder.PointToClient(New Point(e.X, e.Y)))
+        e.Effect = DragDropEffects.None
+        If Nd Is Nothing Then Exit Sub
+        Select Case Microsoft.VisualBasic.Left(Nd.Text, 2)
+            Case "未分", "区分", "工種", "種別", "細別", "予備"
+                If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+                    e.Effect = DragDropEffects.Copy
+                ElseIf SMNMove <> "" Then
+                    e.Effect = DragDropEffects.Move
+                End If
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Photos dragged from the list (names in lstTmp, source folder in SMNMove) move with their .dta
+    ''' and reference drawings into the folder dropped on; files from outside are registered there.
+    ''' </summary>
+    Private Sub tv_Folder_DragDrop(sender As System.Object, e As System.Windows.Forms.DragEventArgs) Handles tv_Folder.DragDrop
+        Dim Dir As String = tv_Folder.GetNodeAt(tv_Folder.PointToClient(New Point(e.X, e.Y))).Name
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+            PhotoDrop(Dir, CType(e.Data.GetData(DataFormats.FileDrop), String()))
+        ElseIf SMNMove <> "" And SMNMove <> Dir Then
+            For Each Itm As ListViewItem In lstTmp.Items
+                Dim Dta As String = SMNMove & "\PhotoData\" & IO.Path.GetFileNameWithoutExtension(Itm.Text) & ".dta"
+                IO.File.Move(SMNMove & "\" & Itm.Text, Dir & "\" & Itm.Text)
+                If IO.File.Exists(Dta) Then
+                    ' The reference drawings named in the record sit beside it and go with it.
+                    For Each Ln As String In IO.File.ReadAllLines(Dta)
+                        If Ln <> "" AndAlso IO.File.Exists(SMNMove & "\PhotoData\" & Ln) Then
+                            IO.File.Move(SMNMove & "\PhotoData\" & Ln, Dir & "\PhotoData\" & Ln)
+                        End If
+                    Next
+                    IO.File.Move(Dta, Dir & "\PhotoData\" & IO.Path.GetFileName(Dta))
+                End If
+                ' PhotoDataRef rewrites the classification lines from the new folder path.
+                PreviewPath = Dir & "\" & Itm.Text
+                PhotoDataRef()
+                TmpBunrui = "" : TmpKubun = "" : TmpKousyu = "" : TmpSyubetu = "" : TmpSaibetu = "" : TmpYobi = ""
+            Next
+            FolderReload(SMNMove)
+        End If
+        SMNMove = ""
+    End Sub
+
+    ''' <summary>
+    ''' Registers dropped JPEG files in Dir as P{next number}.JPG with a new .dta, as RenkeiAdd does
+    ''' for imported photos, then reloads the tree so the counts are right.
+    ''' </summary>
+    Private Sub PhotoDrop(ByVal Dir As String, ByVal Files() As String)
+        For Each F As String In Files
+            If IO.Path.GetExtension(F).ToLower = ".jpg" Or IO.Path.GetExtension(F).ToLower = ".jpeg" Then
+                PreviewPath = Dir & "\P" & MaxPhotoNo.ToString("0000000") & ".JPG"
+                IO.File.Copy(F, PreviewPath)
+                PhotoDataRef()
+                TmpBunrui = "" : TmpKubun = "" : TmpKousyu = "" : TmpSyubetu = "" : TmpSaibetu = "" : TmpYobi = ""
+                PhotoNo(MaxPhotoNo) = True
+                MaxPhotoNo = MaxPhotoNo + 1
+                ReDim Preserve PhotoNo(MaxPhotoNo)
+            End If
+        Next
+        FolderReload(Dir)
+    End Sub
+
+    ''' <summary>
+    ''' Rebuilds the tree from disk and selects the folder KeepName again, which refreshes the list.
+    ''' </summary>
+    Private Sub FolderReload(ByVal KeepName As String)
+        tv_folderLoad()
+        For Each ItmND As TreeNode In GetAllNodes(tv_Folder.Nodes)
+            If ItmND.Name = KeepName Then
+                tv_Folder.SelectedNode = ItmND
+                Exit For
+            End If
+        Next
+        changeTagC()
+        tv_Folder.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' 削除: deletes the selected classification folder with everything below it, then moves the
+    ''' later siblings down one number so the prefixes stay contiguous, as FrmFolderADD's delete does.
+    ''' </summary>
+    Private Sub btnFolderDel_Click(sender As System.Object, e As System.EventArgs) Handles btnFolderDel.Click
+        If MsgBox("このフォルダを削除するとこのフォルダ以下に登録されているサブフォルダ、写真情報なども消去されます。" & ControlChars.Cr & ControlChars.Cr & "フォルダを削除してもよろしいですか？", MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "フォルダ削除") <> MsgBoxResult.Ok Then Exit Sub
+        Dim Par As String = tv_Folder.SelectedNode.Parent.Name
+        Dim No As Integer = CInt(Microsoft.VisualBasic.Left(IO.Path.GetFileName(tv_Folder.SelectedNode.Name), 3))
+        IO.Directory.Delete(tv_Folder.SelectedNode.Name, True)
+        Dim Dirs() As String = IO.Directory.GetDirectories(Par)
+        Array.Sort(Dirs)
+        For Each D As String In Dirs
+            Dim N As String = IO.Path.GetFileName(D)
+            If N <> "PhotoData" AndAlso CInt(Microsoft.VisualBasic.Left(N, 3)) > No Then
+                IO.Directory.Move(D, Par & "\" & (CInt(Microsoft.VisualBasic.Left(N, 3)) - 1).ToString("000") & Mid(N, 4))
+            End If
+        Next
+        FolderReload(Par)
     End Sub
 
     ''' <summary>

@@ -341,14 +341,14 @@ Partial Public Class FrmMain
             End If
         Next
 
-        RTxtPhotoTitleR1.Font = New Font(D_TitleF, 12)
-        RTxtPhotoTitleR2.Font = New Font(D_TitleF, 12)
-        RTxtPhotoTitleR3.Font = New Font(D_TitleF, 12)
+        RTxtPhotoTitleR1.Font = New System.Drawing.Font(D_TitleF, 12)
+        RTxtPhotoTitleR2.Font = New System.Drawing.Font(D_TitleF, 12)
+        RTxtPhotoTitleR3.Font = New System.Drawing.Font(D_TitleF, 12)
 
 
-        RTxtBoxR1.Font = New Font(D_TextF, 12)
-        RTxtBoxR2.Font = New Font(D_TextF, 12)
-        RTxtBoxR3.Font = New Font(D_TextF, 12)
+        RTxtBoxR1.Font = New System.Drawing.Font(D_TextF, 12)
+        RTxtBoxR2.Font = New System.Drawing.Font(D_TextF, 12)
+        RTxtBoxR3.Font = New System.Drawing.Font(D_TextF, 12)
 
         '文字サイズ読み込み
         For FontItem = 0 To cmbFont.Items.Count - 1

@@ -212,4 +212,11 @@ Partial Public Class FrmMain
         Next
         Return size
     End Function
+    ''' <summary>
+    ''' The XML writers print in the system code page: Shift_JIS on Japanese Windows, but UTF-8
+    ''' under Mono. The files declare shift_jis, so they are saved again in it.
+    ''' </summary>
+    Private Shared Sub SjisSave(ByVal FileName As String)
+        System.IO.File.WriteAllText(FileName, System.IO.File.ReadAllText(FileName, System.Text.Encoding.Default), System.Text.Encoding.GetEncoding("shift_jis"))
+    End Sub
 End Class

@@ -320,8 +320,8 @@ Partial Public Class FrmMain
         If DN_G = "工事完成R5.3" Or DN_G = "工事完成R5.3電" Or DN_G = "工事完成R5.3機" Then
             ' Written as SelectedIndex plus one. Index 0 writes 1, index 1 writes 2, and no
             ' selection (-1) writes 0.
-            PrintLine(fileNo, "    <ICON 対象>" & cmbICON.SelectedIndex + 1 & "</ICON 対象>")
-            PrintLine(fileNo, "    <BIMCIM 対象>" & cmbBIMCIM.SelectedIndex + 1 & "</BIMCIM 対象>")
+            PrintLine(fileNo, "    <ICON対象>" & cmbICON.SelectedIndex + 1 & "</ICON対象>")
+            PrintLine(fileNo, "    <BIMCIM対象>" & cmbBIMCIM.SelectedIndex + 1 & "</BIMCIM対象>")
         End If
         PrintLine(fileNo, "</工事件名等>")
         PrintLine(fileNo, "<場所情報>")
@@ -554,6 +554,9 @@ Partial Public Class FrmMain
         PrintLine(fileNo, "</constdata>")
         ' This is the only close of fileNo, and it runs after every branch has written its part.
         FileClose(fileNo)
+        For Each X As String In Directory.GetFiles(OutDir, "INDEX_*.XML")
+            SjisSave(X)
+        Next
 
     End Sub
 

@@ -390,8 +390,8 @@ Partial Public Class FrmMain
             If DN_G = "土木設計R5.3" Or DN_G = "土木設計R5.3電" Or DN_G = "土木設計R5.3機" Then
                 ' The same offset applies here: the first entry writes 1. Index 0 is also the case
                 ' that adds the ICON and BIMCIM folder names to 基礎情報.
-                PrintLine(FN1, "    <ICON 対象>" & cmbICON_G.SelectedIndex + 1 & "</ICON 対象>")
-                PrintLine(FN1, "    <BIMCIM 対象>" & cmbBIMCIM_G.SelectedIndex + 1 & "</BIMCIM 対象>")
+                PrintLine(FN1, "    <ICON対象>" & cmbICON_G.SelectedIndex + 1 & "</ICON対象>")
+                PrintLine(FN1, "    <BIMCIM対象>" & cmbBIMCIM_G.SelectedIndex + 1 & "</BIMCIM対象>")
             End If
             PrintLine(FN1, "</業務情報>")
 
@@ -422,6 +422,9 @@ Partial Public Class FrmMain
             ' The file is closed only on this path. The Catch block does not close FN1 before
             ' deleting the folder.
             FileClose(FN1)
+            For Each X As String In Directory.GetFiles(OutDir, "INDEX_*.XML")
+                SjisSave(X)
+            Next
         Catch ex As Exception
             MsgBox("DTDファイルが存在しないか壊れているため出力を続行できません。" & vbCr & vbCr & "ソフトウェアを再インストールしてください。", MsgBoxStyle.Critical, "電子納品データ出力エラー")
             ' Any exception inside the Try ends up here, not only a missing or damaged schema

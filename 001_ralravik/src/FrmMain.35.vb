@@ -2,11 +2,85 @@ Imports System.IO
 Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' Builds the print pages from the delivery photos: clears the pages, then hands each folder
+    ''' under XML_Data (parent first, in name order, leaving out PhotoData and 未分類 as the output
+    ''' does) to XMLtoPD, which fills three slots a page from the photos and their records. The
+    ''' texts it leaves are plain, so they are turned into RTF as the pages expect, and page 1 is
+    ''' shown.
+    ''' </summary>
+    Private Sub XMLtoP()
+        For pl As Short = 1 To 300
+            For ro As Short = 0 To 2
+                FilePath(ro, pl) = ""
+                PhotoDate(ro, pl) = ""
+                PhotoTitle(ro, pl) = ""
+                TextData(ro, pl) = ""
+                For k As Short = 0 To 7
+                    TextTmp(k, ro, pl) = ""
+                Next
+            Next
+        Next
+        Page = 1
+        Btn_No = 0
+        MaxPage = 1
+        Cxl = False
+        XMLtoPF(EnvPath & "\XML_Data")
+        ' XMLtoPD opens the next page after every third photo, which stays empty at the end.
+        If Btn_No = 0 And Page > 1 Then MaxPage = Page - 1
+        For pl As Short = 1 To MaxPage
+            For ro As Short = 0 To 2
+                PhotoTitle(ro, pl) = PlainRtf(PhotoTitle(ro, pl))
+                TextData(ro, pl) = PlainRtf(TextData(ro, pl))
+                For k As Short = 0 To 7
+                    TextTmp(k, ro, pl) = PlainRtf(TextTmp(k, ro, pl))
+                Next
+            Next
+        Next
+        Page = 1
+        Cxl = False
+        ChangePage = True
+        ImgCash()
+        LayoutChange()
+        PageReflesh()
+    End Sub
+
+    ''' <summary>
+    ''' Plain text as RTF, every character past ASCII written as \uN? (signed 16-bit), which both
+    ''' RichTextBox implementations read back; Mono's own RTF writer garbles Japanese text.
+    ''' </summary>
+    Private Shared Function PlainRtf(ByVal Txt As String) As String
+        Dim sb As New System.Text.StringBuilder("{\rtf1\ansi ")
+        For Each c As Char In Txt
+            Select Case c
+                Case "\"c, "{"c, "}"c
+                    sb.Append("\" & c)
+                Case vbCr
+                Case vbLf
+                    sb.Append("\par ")
+                Case Else
+                    If AscW(c) > 127 Then sb.Append("\u" & CShort(If(AscW(c) > 32767, AscW(c) - 65536, AscW(c))) & "?") Else sb.Append(c)
+            End Select
+        Next
+        Return sb.Append("}").ToString
+    End Function
+
+    Private Sub XMLtoPF(F_name As String)
+        Dim Dirs() As String = Directory.GetDirectories(F_name)
+        Array.Sort(Dirs)
+        For Each D As String In Dirs
+            If Path.GetFileName(D) <> "PhotoData" And Path.GetFileName(D) <> "未分類" Then
+                XMLtoPD(D)
+                XMLtoPF(D)
+            End If
+        Next
+    End Sub
+
     Private Sub XMLtoPD(F_name As String)
         Dim di As New DirectoryInfo(F_name)
         If System.IO.Directory.GetFiles(F_name).Length = 0 Then Exit Sub
         Dim txtMsg As String
-        For Each fi As System.IO.FileInfo In di.GetFiles
+        For Each fi As System.IO.FileInfo In di.GetFiles.OrderBy(Function(f) f.Name, StringComparer.Ordinal)
             ' Page reaches 301 only after page 300 is complete. Cxl makes the limit message show
             ' once, and later files and calls stop here.
             If Page = 301 Then
@@ -50,7 +124,7 @@ Partial Public Class FrmMain
             filenum = FreeFile()
             ' Each photo needs a same-named .dta file in the photodata subfolder, or FileOpen
             ' throws.
-            FileT = fi.DirectoryName & "\photodata\" & System.IO.Path.GetFileNameWithoutExtension(fi.Name) & ".dta"
+            FileT = fi.DirectoryName & "\PhotoData\" & System.IO.Path.GetFileNameWithoutExtension(fi.Name) & ".dta"
             FileOpen(filenum, FileT, OpenMode.Input)
             Dim buff As String
             buff = LineInput(filenum)

@@ -389,7 +389,7 @@ Partial Public Class FrmMain
 
             Else
                 RTxtTemp.Rtf = RTxtPhotoTitle.SelectedRtf
-                For RCnt = 0 To RTxtTemp.Text.Length
+                For RCnt = 0 To RTxtTemp.Text.TrimEnd(ControlChars.Lf).Length - 1
 
                     RTxtTemp.SelectionStart = RCnt
 
@@ -417,6 +417,7 @@ Partial Public Class FrmMain
         Next
 
         RTxtWord.Clear()
+        RTxtWord.Select(0, 0)   'Mono は Clear で選択位置が戻らず、次の SelectionFont が落ちる
         RTxtTemp.Clear()
 
     End Sub
@@ -461,7 +462,7 @@ Partial Public Class FrmMain
 
                 Else
                     RTxtTemp.Rtf = RTxtWord.SelectedRtf
-                    For TCnt = 0 To RTxtTemp.Text.Length
+                    For TCnt = 0 To RTxtTemp.Text.TrimEnd(ControlChars.Lf).Length - 1
 
                         RTxtTemp.SelectionStart = TCnt
 
@@ -492,6 +493,7 @@ Partial Public Class FrmMain
         Next
 
         RTxtWord.Clear()
+        RTxtWord.Select(0, 0)   'Mono は Clear で選択位置が戻らず、次の SelectionFont が落ちる
         RTxtTemp.Clear()
 
         LblText.Text = ""

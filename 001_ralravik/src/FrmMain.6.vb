@@ -14,6 +14,40 @@ Partial Public Class FrmMain
         PhotoPreview1()
     End Sub
 
+    '***** イメージ１～３へ貼付
+    Private Sub BtnImage1_Click(sender As Object, e As System.EventArgs) Handles BtnImage1.Click, イメージ１へ貼付ToolStripMenuItem.Click
+        Btn_No = 0
+        PhotoOpen()
+    End Sub
+
+    Private Sub BtnImage2_Click(sender As Object, e As System.EventArgs) Handles BtnImage2.Click, イメージ２へ貼付ToolStripMenuItem.Click
+        Btn_No = 1
+        PhotoOpen()
+    End Sub
+
+    Private Sub BtnImage3_Click(sender As Object, e As System.EventArgs) Handles BtnImage3.Click, イメージ３へ貼付ToolStripMenuItem.Click
+        Btn_No = 2
+        PhotoOpen()
+    End Sub
+
+    '***** 一覧からイメージ・豆図へドラッグ
+    Private Sub LstFile_ItemDrag(sender As Object, e As System.Windows.Forms.ItemDragEventArgs) Handles LstFile.ItemDrag
+        Dragpath = TxtFilePath.Text & "\" & e.Item.Text
+        LstFile.DoDragDrop(Dragpath, DragDropEffects.Copy)
+        Dragpath = ""
+    End Sub
+
+    Private Sub PctPhoto1_DragEnter(sender As Object, e As DragEventArgs) Handles PctPhoto1.DragEnter, PctPhoto2.DragEnter, PctPhoto3.DragEnter
+        e.Effect = DragDropEffects.Copy
+    End Sub
+
+    Private Sub PctPhoto1_DragDrop(sender As Object, e As DragEventArgs) Handles PctPhoto1.DragDrop, PctPhoto2.DragDrop, PctPhoto3.DragDrop
+        If Dragpath = "" Then Dragpath = e.Data.GetData(DataFormats.FileDrop)(0)
+        Btn_No = Val(Microsoft.VisualBasic.Right(sender.Name, 1)) - 1
+        PhotoOpen()
+        Dragpath = ""
+    End Sub
+
     '***** 拡大プレビュー起動
     Private Sub PhotoPreview1()
         ' The flag is raised only while the modal preview is open and is cleared after ShowDialog
@@ -28,6 +62,8 @@ Partial Public Class FrmMain
 
     '***** 写真ファイルの読込
     Private Sub PhotoOpen()
+        Dim F_Path As String = Dragpath
+        If F_Path = "" Then F_Path = TxtFilePath.Text & "\" & LstFile.FocusedItem.Text
         '***** マウス右クリック判断
         If btnPhotoB.Checked = True Then
             '***** 描画データ読込
@@ -38,18 +74,18 @@ Partial Public Class FrmMain
             End If
             ' The overlay replaces any earlier one once confirmed. PageReflesh shows it only while
             ' the slot also has a photo.
-            DrawPath(Btn_No, Page) = TxtFilePath.Text & "\" & LstFile.FocusedItem.Text
+            DrawPath(Btn_No, Page) = F_Path
             BoradPic()
         Else
             ' Reloading the file already in the slot overwrites it without asking. Only a
             ' different file triggers the confirmation.
-            If FilePath(Btn_No, Page) <> "" And FilePath(Btn_No, Page) <> TxtFilePath.Text & "\" & LstFile.FocusedItem.Text Then
+            If FilePath(Btn_No, Page) <> "" And FilePath(Btn_No, Page) <> F_Path Then
                 Activate()
                 If MsgBox("読み込み済みのイメージを上書きしてもよろしいですか？", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "イメージ " & (Btn_No + 1) & " 上書き確認") = MsgBoxResult.No Then
                     Exit Sub
                 End If
             End If
-            FilePath(Btn_No, Page) = TxtFilePath.Text & "\" & LstFile.FocusedItem.Text
+            FilePath(Btn_No, Page) = F_Path
             ImgRead()
             PhotoTurn(Btn_No, Page) = 0
         End If
@@ -506,6 +542,44 @@ Partial Public Class FrmMain
                 RTxtLabel3(F).Height = 16
                 RTxtLabel3(F).Top = i - RTxtLabel3(F).Height
             End If
+            F = F + 1
+        Next
+    End Sub
+
+    Private Sub TextLayout2()
+        ' レイアウト２（縦２枚）：各テキスト枠の24 px下から140 px の帯に行を並べる。
+        TextBand(Line1, RTxtLabel1, 0, 86)
+        TextBand(Line2, RTxtLabel2, 1, 378)
+    End Sub
+
+    Private Sub TextLayout3()
+        ' レイアウト３（横１枚、縦１枚）
+        TextBand(Line1, RTxtLabel1, 0, 93)
+        TextBand(Line2, RTxtLabel2, 1, 378)
+    End Sub
+
+    Private Sub TextLayout4()
+        ' レイアウト４（縦１枚、横１枚）
+        TextBand(Line1, RTxtLabel1, 0, 86)
+        TextBand(Line2, RTxtLabel2, 1, 396)
+    End Sub
+
+    ' TextLayout1 と同じ割付けを、帯の先頭 Top（8行のときの1行目）から1イメージ分行う。
+    Private Sub TextBand(Ln() As Label, Lb() As RichTextBox, k As Short, Top As Int16)
+        Dim F As Int16 = 0
+        Dim Step_h As Int16 = (140D - (8.5 - TextLine(k, Page)) * 4D) / (TextLine(k, Page) - 1)
+        For i As Int16 = Top + (8 - TextLine(k, Page)) * 4 To Top + 140 Step Step_h
+            Ln(F).Top = i
+            Ln(F).Visible = True
+            Lb(F).Visible = True
+            If TextTmpF(F, k, Page) > 15 Then
+                Lb(F).Height = 19
+            ElseIf TextTmpF(F, k, Page) > 13 Then
+                Lb(F).Height = 18
+            Else
+                Lb(F).Height = 16
+            End If
+            Lb(F).Top = i - Lb(F).Height
             F = F + 1
         Next
     End Sub

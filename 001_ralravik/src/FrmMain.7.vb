@@ -31,7 +31,7 @@ Partial Public Class FrmMain
             fs.Close()
             ' The file itself is rotated 90 degrees each press, so each turn accumulates on disk.
             bmp.RotateFlip(System.Drawing.RotateFlipType.Rotate90FlipNone)
-            bmp.Save(DrawPath(Btn_No, Page), System.Drawing.Imaging.ImageFormat.Png)
+            bmp.Save(Path.GetFullPath(DrawPath(Btn_No, Page)), System.Drawing.Imaging.ImageFormat.Png)
         End If
 
         ImgRead()
@@ -600,7 +600,7 @@ Partial Public Class FrmMain
                     End If
                 End Using
             Else
-                Dim img As New Bitmap(MamePath(Btn_No, Page))
+                Dim img As New Bitmap(Path.GetFullPath(MamePath(Btn_No, Page)))
                 Dim rate As Single = img.Width / img.Height
 
                 If rate >= 1.33 Then

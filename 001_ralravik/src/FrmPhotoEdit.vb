@@ -59,7 +59,7 @@ Public Class FrmPhotoEdit
         Dim strTop(10) As String
         Dim intTo As Short = 0
         Dim intFrom As Short = 1
-        Dim stHistory As String = Path.GetDirectoryName(PreviewPath)
+        Dim stHistory As String = Path.GetDirectoryName(PreviewPath).Replace("/", "\")
         Dim stSource1 As String = stHistory
         ' Walks the photo's folder path backwards one character per pass. intFrom counts the
         ' characters since the last backslash, so at each backslash Right(stSource1, intFrom - 1)
@@ -124,7 +124,7 @@ Public Class FrmPhotoEdit
         Dim bm As Bitmap
         Dim pi As PropertyItem
         Dim dte As Date = New DateTime(2001, 1, 1)
-        bm = New Bitmap(PreviewPath)
+        bm = New Bitmap(Path.GetFullPath(PreviewPath))
         For Each pi In bm.PropertyItems
             ' Exif tag 0x9003 is DateTimeOriginal, stored as ASCII (type 2) in the form
             ' "yyyy:MM:dd HH:mm:ss".
@@ -155,7 +155,7 @@ Public Class FrmPhotoEdit
 
         ' The record sits in a photodata folder beside the photo, under the photo's base name with
         ' ".dta". Its line order must match what FrmPreview_FormClosing writes.
-        Dim DtaPath As String = Path.GetDirectoryName(PreviewPath) & "\photodata\" & Path.GetFileNameWithoutExtension(PreviewPath) & ".dta"
+        Dim DtaPath As String = Path.GetDirectoryName(PreviewPath) & "\PhotoData\" & Path.GetFileNameWithoutExtension(PreviewPath) & ".dta"
         If File.Exists(DtaPath) Then
             Dim dmy1 As Short
             Dim dmy2 As Short
@@ -189,7 +189,7 @@ Public Class FrmPhotoEdit
             txtKasyo.Text = LineInput(dmy1)
             ' The date is stored without the leading space of the picker's format, e.g.
             ' "2015-04-01". It replaces any Exif date set above.
-            dtpDate.Text = LineInput(dmy1)
+            dtpDate.Text = " " & LineInput(dmy1)
             Do
                 strTmp1 = LineInput(dmy1)
                 If strTmp1 = "施工管理ここまで" Then Exit Do
@@ -255,19 +255,19 @@ Public Class FrmPhotoEdit
             ' Filled slots are contiguous from slot 1, so a filled slot also unlocks the open
             ' button of the next slot. SankoPath(0) to SankoPath(2) belong to tabs 1 to 3.
             If txtSanko1.Text <> "" Then
-                SankoPath(0) = Path.GetDirectoryName(PreviewPath) & "\photodata\" & txtSanko1.Text
+                SankoPath(0) = Path.GetDirectoryName(PreviewPath) & "\PhotoData\" & txtSanko1.Text
                 SankoBox1.Enabled = True
                 btnSankoDel1.Enabled = True
                 btnSanko2.Enabled = True
             End If
             If txtSanko2.Text <> "" Then
-                SankoPath(1) = Path.GetDirectoryName(PreviewPath) & "\photodata\" & txtSanko2.Text
+                SankoPath(1) = Path.GetDirectoryName(PreviewPath) & "\PhotoData\" & txtSanko2.Text
                 SankoBox2.Enabled = True
                 btnSankoDel2.Enabled = True
                 btnSanko3.Enabled = True
             End If
             If txtSanko3.Text <> "" Then
-                SankoPath(2) = Path.GetDirectoryName(PreviewPath) & "\photodata\" & txtSanko3.Text
+                SankoPath(2) = Path.GetDirectoryName(PreviewPath) & "\PhotoData\" & txtSanko3.Text
                 SankoBox3.Enabled = True
                 btnSankoDel3.Enabled = True
             End If
@@ -650,7 +650,7 @@ Public Class FrmPhotoEdit
         Dim pi As PropertyItem
         Dim fig As Short = 0
         Dim dte As Date = New DateTime(2001, 1, 1)
-        bm = New Bitmap(PreviewPath)
+        bm = New Bitmap(Path.GetFullPath(PreviewPath))
         For Each pi In bm.PropertyItems
             If pi.Id = &H9003 And pi.Type = 2 Then
                 Dim data As String = System.Text.Encoding.ASCII.GetString(pi.Value)
@@ -715,8 +715,8 @@ Public Class FrmPhotoEdit
                 ' The chosen file is copied, overwriting any existing copy, into photodata as "D"
                 ' plus a seven-digit number, e.g. 5 gives "D0000005.JPG". From here on SankoPath
                 ' points at the copy, not the chosen file.
-                File.Copy(SankoPath(SankoNum), Path.GetDirectoryName(PreviewPath) & "\photodata\" & "D" & SankoFileNo.ToString("0000000") & ExtNam.ToUpper, True)
-                SankoPath(SankoNum) = Path.GetDirectoryName(PreviewPath) & "\photodata\" & "D" & SankoFileNo.ToString("0000000") & ExtNam.ToUpper
+                File.Copy(SankoPath(SankoNum), Path.GetDirectoryName(PreviewPath) & "\PhotoData\" & "D" & SankoFileNo.ToString("0000000") & ExtNam.ToUpper, True)
+                SankoPath(SankoNum) = Path.GetDirectoryName(PreviewPath) & "\PhotoData\" & "D" & SankoFileNo.ToString("0000000") & ExtNam.ToUpper
 
                 If ExtNam = ".JPG" Or ExtNam = ".TIF" Then
                     Dim fs As New FileStream(SankoPath(SankoNum), FileMode.Open, FileAccess.Read)
@@ -1035,7 +1035,7 @@ Public Class FrmPhotoEdit
     ''' </summary>
     Private Sub FrmPreview_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim fn_index As Short = FreeFile()
-        FileOpen(fn_index, Path.GetDirectoryName(PreviewPath) & "\photodata\" & Path.GetFileNameWithoutExtension(PreviewPath) & ".dta", OpenMode.Output)
+        FileOpen(fn_index, Path.GetDirectoryName(PreviewPath) & "\PhotoData\" & Path.GetFileNameWithoutExtension(PreviewPath) & ".dta", OpenMode.Output)
         PrintLine(fn_index, txtSiri.Text)
         PrintLine(fn_index, txtFileName.Text)
         PrintLine(fn_index, txtFileNameJ.Text)

@@ -118,13 +118,13 @@ Partial Public Class FrmPreview
             ' earlier one. For example, Page 2 and Btn_No 0 give CutImageP2-1.jpg. The P and M
             ' prefixes keep the two sets apart.
             FilePath(Btn_No, Page) = EnvPath & "\DrawTemp\CutImageP" & Page & "-" & Btn_No + 1 & ".jpg"   '設定した切り抜き画像を一時的なフォルダに保存しファイル名を記録
-            cutBmp.Save(FilePath(Btn_No, Page), System.Drawing.Imaging.ImageFormat.Jpeg)
+            cutBmp.Save(Path.GetFullPath(FilePath(Btn_No, Page)), System.Drawing.Imaging.ImageFormat.Jpeg)
             PreviewPath = FilePath(Btn_No, Page)
         Else
             MameCutSave(Btn_No, Page) = MamePath(Btn_No, Page)       '元ファイルのパスを記録しておく
             If Directory.Exists(EnvPath & "\DrawTemp") = False Then Directory.CreateDirectory(EnvPath & "\DrawTemp")
             MamePath(Btn_No, Page) = EnvPath & "\DrawTemp\CutImageM" & Page & "-" & Btn_No + 1 & ".jpg"   '設定した切り抜き画像を一時的なフォルダに保存しファイル名を記録
-            cutBmp.Save(MamePath(Btn_No, Page), System.Drawing.Imaging.ImageFormat.Jpeg)
+            cutBmp.Save(Path.GetFullPath(MamePath(Btn_No, Page)), System.Drawing.Imaging.ImageFormat.Jpeg)
             PreviewPath = MamePath(Btn_No, Page)
         End If
 

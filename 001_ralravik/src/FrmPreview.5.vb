@@ -11,7 +11,7 @@ Partial Public Class FrmPreview
         'スクロールした時にＰｎｔ3にスクロールバーの位置を代入
         Pnt3 = New Point(Panel1.AutoScrollPosition.X, Panel1.AutoScrollPosition.Y)
     End Sub
-    Private Sub FrmPreview_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub FrmPreview_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Nothing is saved or disposed when PreviewBool is True or drawing is off.
         If PreviewBool = False And rdbDrawON.Checked = True Then
             ' Any pending text preview is dropped first, so the PNG holds only the committed
@@ -24,7 +24,7 @@ Partial Public Class FrmPreview
             End If
             ' + binds tighter than &, so the suffix is the number Btn_No + 1. Page 2 and Btn_No 0
             ' give "drawP2-1.png". DrawPath is still indexed by the zero-based Btn_No.
-            ImgDraw.Image.Save(EnvPath & "\DrawTemp\" & "drawP" & Page & "-" & Btn_No + 1 & ".png", System.Drawing.Imaging.ImageFormat.Png)
+            ImgDraw.Image.Save(Path.GetFullPath(EnvPath & "\DrawTemp\" & "drawP" & Page & "-" & Btn_No + 1 & ".png"), System.Drawing.Imaging.ImageFormat.Png)
             DrawPath(Btn_No, Page) = EnvPath & "\DrawTemp\" & "drawP" & Page & "-" & Btn_No + 1 & ".png"
 
             'メイン画像の拡大状況を保存

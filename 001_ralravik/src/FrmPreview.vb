@@ -25,8 +25,8 @@ Partial Public Class FrmPreview
     Friend WithEvents btn6 As System.Windows.Forms.RadioButton
 
     Dim X, Y, X1, Y1 As Short
-    Dim MyPen As Pen
-    Dim MyPen2 As SolidBrush
+    Dim MyPen As New Pen(Color.Black, 2)
+    Dim MyPen2 As New SolidBrush(Color.Black)
     Dim ButtonNo As Short
     Dim bmp As Bitmap
     Dim bmpMain As Bitmap
@@ -39,7 +39,7 @@ Partial Public Class FrmPreview
         Close()
     End Sub
 
-    Private Sub FrmPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' Making ImgDraw a child of ImgPhoto places the drawing layer inside the photo box, so it
         ' is positioned relative to the photo and moves with it.
@@ -324,7 +324,7 @@ Partial Public Class FrmPreview
 
     End Sub
 
-    Private Sub Form1_MouseWheel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Form1_MouseWheel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseWheel
 
         ' A Delta of zero also zooms out.
         If e.Delta > 0 Then

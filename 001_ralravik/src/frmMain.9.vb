@@ -73,13 +73,13 @@ Partial Public Class FrmMain
 
                 For k = 0 To 2
                     If FilePath(k, j) <> "" Then
-                        tmpImg(k) = New System.Drawing.Bitmap(FilePath(k, j))
-                        tmpImg(k).Save(EnvPath & "\TempOPT\" & "imageP" & j & "-" & k + 1 & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                        tmpImg(k) = New System.Drawing.Bitmap(Path.GetFullPath(FilePath(k, j)))
+                        tmpImg(k).Save(Path.GetFullPath(EnvPath & "\TempOPT\" & "imageP" & j & "-" & k + 1 & ".jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
                         tmpImg(k).Dispose()
                     End If
                     If MamePath(k, j) <> "" Then
-                        tmpImg(k) = New System.Drawing.Bitmap(MamePath(k, j))
-                        tmpImg(k).Save(EnvPath & "\TempOPT\" & "imageM" & j & "-" & k + 1 & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                        tmpImg(k) = New System.Drawing.Bitmap(Path.GetFullPath(MamePath(k, j)))
+                        tmpImg(k).Save(Path.GetFullPath(EnvPath & "\TempOPT\" & "imageM" & j & "-" & k + 1 & ".jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
                         tmpImg(k).Dispose()
                     End If
                 Next

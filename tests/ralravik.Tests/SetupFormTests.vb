@@ -1,0 +1,65 @@
+Imports ralravik
+
+' 初期設定画面(FrmSetup)を画面のボタンから動かし、MdlMain の設定と setup.ini を確かめる
+Public Class SetupFormTests
+
+    Private Function OpenSetup() As FrmSetup
+        EnvPath = Path.Combine(Path.GetTempPath(), "setup_" & Guid.NewGuid().ToString("N"))
+        SetupIni_R()
+        Dim f As New FrmSetup
+        f.Show()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub OkSavesAndReloads()
+        Dim f = OpenSetup()
+        f.txtD_CoName.Text = "山田建設"
+        f.ComboBox3.Text = "Test Font"
+        f.txtStartPage.Text = "5"
+        f.cmbSaveType.SelectedIndex = 2
+        f.rdbTojiM3.Checked = True
+        f.BtnOK.PerformClick()
+        Assert.False(f.Visible)
+
+        D_CoName = "" : D_TitleF = "" : D_CountStart = 1 : D_SaveType = 0 : D_TojiSM = 0
+        Cxl = False
+        SetupIni_L()
+        Assert.False(Cxl)
+        Assert.Equal("山田建設", D_CoName)
+        Assert.Equal("Test Font", D_TitleF)
+        Assert.Equal(5S, D_CountStart)
+        Assert.Equal(2S, D_SaveType)
+        Assert.Equal(2S, D_TojiSM)
+
+        Dim g As New FrmSetup
+        g.Show()
+        Assert.Equal("山田建設", g.txtD_CoName.Text)
+        Assert.Equal(2, g.cmbSaveType.SelectedIndex)
+        Assert.True(g.rdbTojiM3.Checked)
+        g.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CancelKeepsSettings()
+        Dim f = OpenSetup()
+        f.txtD_CoName.Text = "変更"
+        f.RdbPrintNo.Checked = True
+        f.BtnCxl.PerformClick()
+        Assert.Equal("", D_CoName)
+        Assert.True(D_PagePrint)
+        SetupIni_L()
+        Assert.Equal("", D_CoName)
+    End Sub
+
+    <Fact>
+    Public Sub ResetButtonRestoresDefault()
+        Dim f = OpenSetup()
+        f.TabControl1.SelectedTab = f.TabPage3
+        f.txtKou.Text = "A" : f.txtDai.Text = "B" : f.txtGou.Text = "C"
+        f.Button1.PerformClick()
+        Assert.Equal("工第号", f.txtKou.Text & f.txtDai.Text & f.txtGou.Text)
+        f.Close()
+    End Sub
+
+End Class
