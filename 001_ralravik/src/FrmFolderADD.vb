@@ -1138,14 +1138,14 @@ Public Class FrmFolderADD
             Dim foldr As New DirectoryInfo(ParentNode.Name & "\")
             Dim subfolder As DirectoryInfo
 
-            For Each subfolder In foldr.GetDirectories
+            For Each subfolder In foldr.GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                 Application.DoEvents()
                 ' PhotoData holds metadata, and 未分類 is added separately by tv_folderLoad, so
                 ' neither becomes a category node.
                 If subfolder.Name <> "PhotoData" And subfolder.Name <> "未分類" Then
                     ' Category folder names lose their 3-digit prefix and get no trailing space.
                     Dim SubText2 As New TreeNode(Mid(subfolder.Name, 4))
-                    SubText2.Name = subfolder.FullName
+                    SubText2.Name = ParentNode.Name & "\" & subfolder.Name
                     If System.IO.Directory.GetFiles(SubText2.Name).Length <> 0 Then
                         SubText2.Text = SubText2.Text & "(" & System.IO.Directory.GetFiles(SubText2.Name).Length & ")"
                         SubText2.NodeFont = New System.Drawing.Font("MS UI Gothic", 9, FontStyle.Bold)  '太字にする
@@ -1156,63 +1156,63 @@ Public Class FrmFolderADD
                     ChildNode(0) = ParentNode.Nodes(ParentNode.Nodes.Count - 1)
                     Dim foldr1 As New DirectoryInfo(ChildNode(0).Name & "\")
                     Dim subfolder1 As DirectoryInfo
-                    For Each subfolder1 In foldr1.GetDirectories
+                    For Each subfolder1 In foldr1.GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                         If subfolder1.Name <> "PhotoData" Then
                             SubText = "区分："
                             Call AddSubNodes2(SubText, subfolder1, ChildNode(0))
                             ChildNode(1) = ChildNode(0).Nodes(ChildNode(0).Nodes.Count - 1)
                             Dim foldr2 As New DirectoryInfo(ChildNode(1).Name & "\")
                             Dim subfolder2 As DirectoryInfo
-                            For Each subfolder2 In foldr2.GetDirectories
+                            For Each subfolder2 In foldr2.GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                 If subfolder2.Name <> "PhotoData" Then
                                     SubText = "工種："
                                     Call AddSubNodes2(SubText, subfolder2, ChildNode(1))
                                     ChildNode(2) = ChildNode(1).Nodes(ChildNode(1).Nodes.Count - 1)
                                     Dim foldr3 As New DirectoryInfo(ChildNode(2).Name & "\")
                                     Dim subfolder3 As DirectoryInfo
-                                    For Each subfolder3 In foldr3.GetDirectories
+                                    For Each subfolder3 In foldr3.GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                         If subfolder3.Name <> "PhotoData" Then
                                             SubText = "種別："
                                             Call AddSubNodes2(SubText, subfolder3, ChildNode(2))
                                             ChildNode(3) = ChildNode(2).Nodes(ChildNode(2).Nodes.Count - 1)
                                             Dim foldr4 As New DirectoryInfo(ChildNode(3).Name & "\")
                                             Dim subfolder4 As DirectoryInfo
-                                            For Each subfolder4 In foldr4.GetDirectories
+                                            For Each subfolder4 In foldr4.GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                 If subfolder4.Name <> "PhotoData" Then
                                                     SubText = "細別："
                                                     Call AddSubNodes2(SubText, subfolder4, ChildNode(3))
                                                     ChildNode(4) = ChildNode(3).Nodes(ChildNode(3).Nodes.Count - 1)
                                                     Dim foldr5 As New DirectoryInfo(ChildNode(4).Name & "\")
                                                     Dim subfolder5 As DirectoryInfo
-                                                    For Each subfolder5 In foldr5.GetDirectories
+                                                    For Each subfolder5 In foldr5.GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                         If subfolder5.Name <> "PhotoData" Then
                                                             SubText = "予備1："
                                                             Call AddSubNodes2(SubText, subfolder5, ChildNode(4))
                                                             ChildNode(5) = ChildNode(4).Nodes(ChildNode(4).Nodes.Count - 1)
                                                             Dim foldr6 As New DirectoryInfo(ChildNode(5).Name & "\")
                                                             Dim subfolder6 As DirectoryInfo
-                                                            For Each subfolder6 In foldr6.GetDirectories
+                                                            For Each subfolder6 In foldr6.GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                                 If subfolder6.Name <> "PhotoData" Then
                                                                     SubText = "予備2："
                                                                     Call AddSubNodes2(SubText, subfolder6, ChildNode(5))
                                                                     ChildNode(6) = ChildNode(5).Nodes(ChildNode(5).Nodes.Count - 1)
                                                                     Dim foldr7 As New DirectoryInfo(ChildNode(6).Name & "\")
                                                                     Dim subfolder7 As DirectoryInfo
-                                                                    For Each subfolder7 In foldr7.GetDirectories
+                                                                    For Each subfolder7 In foldr7.GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                                         If subfolder7.Name <> "PhotoData" Then
                                                                             SubText = "予備3："
                                                                             Call AddSubNodes2(SubText, subfolder7, ChildNode(6))
                                                                             ChildNode(7) = ChildNode(6).Nodes(ChildNode(6).Nodes.Count - 1)
                                                                             Dim foldr8 As New DirectoryInfo(ChildNode(7).Name & "\")
                                                                             Dim subfolder8 As DirectoryInfo
-                                                                            For Each subfolder8 In foldr8.GetDirectories
+                                                                            For Each subfolder8 In foldr8.GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                                                 If subfolder8.Name <> "PhotoData" Then
                                                                                     SubText = "予備4："
                                                                                     Call AddSubNodes2(SubText, subfolder8, ChildNode(7))
                                                                                     ChildNode(8) = ChildNode(7).Nodes(ChildNode(7).Nodes.Count - 1)
                                                                                     Dim foldr9 As New DirectoryInfo(ChildNode(8).Name & "\")
                                                                                     Dim subfolder9 As DirectoryInfo
-                                                                                    For Each subfolder9 In foldr9.GetDirectories
+                                                                                    For Each subfolder9 In foldr9.GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                                                         If subfolder9.Name <> "PhotoData" Then
                                                                                             SubText = "予備5："
                                                                                             Call AddSubNodes2(SubText, subfolder9, ChildNode(8))
@@ -1247,7 +1247,7 @@ Public Class FrmFolderADD
         ' The label is followed by the name without its 3-digit prefix and then a space.
         ' TGV_Change relies on that space to find where the name ends.
         Dim SubText As New TreeNode(KB & Mid(oFolder.Name, 4) & " ")
-        SubText.Name = oFolder.FullName
+        SubText.Name = P_Node.Name & "\" & oFolder.Name
         Dim Dinfo As New DirectoryInfo(SubText.Name)
         Dim FileNo As Short
         If System.IO.Directory.GetFiles(SubText.Name).Length <> 0 Then
@@ -1356,7 +1356,7 @@ Public Class FrmFolderADD
             Dim BunruiArray(10) As String
             Dim ArrayCnt As Short = 0
             Dim PosCnt As Short = 1
-            DirectoryName = IO.Path.GetDirectoryName(PhotoReN)
+            DirectoryName = IO.Path.GetDirectoryName(PhotoReN).Replace("/", "\")
             MovodrName = DirectoryName
             ' Walks the directory path from the end, one character at a time. PosCnt counts the
             ' characters of the current segment. When a backslash is reached, the segment without
@@ -1518,7 +1518,7 @@ Public Class FrmFolderADD
             PrintLine(Photo_dta, "") '施工管理
             '#############################################################################################################################
             ''20180511追加
-            Dim bmp As New Bitmap(PreviewPath)
+            Dim bmp As New Bitmap(IO.Path.GetFullPath(PreviewPath))
             Dim pi As System.Drawing.Imaging.PropertyItem
             ' 2001-01-01 is written as the date when the image has no matching property, or when
             ' the stored year is "0000".

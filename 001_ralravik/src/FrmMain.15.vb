@@ -114,7 +114,7 @@ Partial Public Class FrmMain
             Dim pData As String
 
             ' フォルダ内のすべてのサブフォルダ名を取得
-            For Each diPicInfo0 As DirectoryInfo In diSubFolder.GetDirectories()
+            For Each diPicInfo0 As DirectoryInfo In diSubFolder.GetDirectories().OrderBy(Function(d) d.Name, StringComparer.Ordinal)
 
                 ' This lets the window handle pending messages between first-level folders during
                 ' a long scan.
@@ -125,7 +125,7 @@ Partial Public Class FrmMain
 
                     ' ノードを作成
                     oNode = New TreeNode(Mid(diPicInfo0.Name, 4))
-                    oNode.Name = diPicInfo0.FullName
+                    oNode.Name = ParentNode.Name & "\" & diPicInfo0.Name
 
                     '---ここから写真登録枚数を表示(2011/06/01)---
 
@@ -153,7 +153,7 @@ Partial Public Class FrmMain
                         IO.Directory.CreateDirectory(diSubFolder1.FullName & "PhotoData")
                     End If
                     ' フォルダ内のすべてのサブフォルダ名を取得
-                    For Each diPicInfo1 As DirectoryInfo In diSubFolder1.GetDirectories()
+                    For Each diPicInfo1 As DirectoryInfo In diSubFolder1.GetDirectories().OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                         ' PhotoDataフォルダでない場合
                         If Not diPicInfo1.Name = "PhotoData" Then
                             pData = "区分："
@@ -169,7 +169,7 @@ Partial Public Class FrmMain
                                 IO.Directory.CreateDirectory(diSubFolder2.FullName & "PhotoData")
                             End If
                             ' フォルダ内のすべてのサブフォルダ名を取得
-                            For Each diPicInfo2 As DirectoryInfo In diSubFolder2.GetDirectories()
+                            For Each diPicInfo2 As DirectoryInfo In diSubFolder2.GetDirectories().OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                 ' PhotoDataフォルダでない場合
                                 If Not diPicInfo2.Name = "PhotoData" Then
                                     pData = "工種："
@@ -181,7 +181,7 @@ Partial Public Class FrmMain
                                         IO.Directory.CreateDirectory(diSubFolder3.FullName & "PhotoData")
                                     End If
                                     ' フォルダ内のすべてのサブフォルダ名を取得
-                                    For Each diPicInfo3 As DirectoryInfo In diSubFolder3.GetDirectories()
+                                    For Each diPicInfo3 As DirectoryInfo In diSubFolder3.GetDirectories().OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                         ' PhotoDataフォルダでない場合
                                         If Not diPicInfo3.Name = "PhotoData" Then
                                             pData = "種別："
@@ -193,7 +193,7 @@ Partial Public Class FrmMain
                                                 IO.Directory.CreateDirectory(diSubFolder4.FullName & "PhotoData")
                                             End If
                                             ' フォルダ内のすべてのサブフォルダ名を取得
-                                            For Each diPicInfo4 As DirectoryInfo In diSubFolder4.GetDirectories()
+                                            For Each diPicInfo4 As DirectoryInfo In diSubFolder4.GetDirectories().OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                 ' PhotoDataフォルダでない場合
                                                 If Not diPicInfo4.Name = "PhotoData" Then
                                                     pData = "細別："
@@ -205,7 +205,7 @@ Partial Public Class FrmMain
                                                         IO.Directory.CreateDirectory(diSubFolder5.FullName & "PhotoData")
                                                     End If
                                                     ' フォルダ内のすべてのサブフォルダ名を取得
-                                                    For Each diPicInfo5 As DirectoryInfo In diSubFolder5.GetDirectories()
+                                                    For Each diPicInfo5 As DirectoryInfo In diSubFolder5.GetDirectories().OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                         ' PhotoDataフォルダでない場合
                                                         If Not diPicInfo5.Name = "PhotoData" Then
                                                             pData = "予備1："
@@ -217,7 +217,7 @@ Partial Public Class FrmMain
                                                                 IO.Directory.CreateDirectory(diSubFolder6.FullName & "PhotoData")
                                                             End If
                                                             ' フォルダ内のすべてのサブフォルダ名を取得
-                                                            For Each diPicInfo6 As DirectoryInfo In diSubFolder6.GetDirectories()
+                                                            For Each diPicInfo6 As DirectoryInfo In diSubFolder6.GetDirectories().OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                                 ' PhotoDataフォルダでない場合
                                                                 If Not diPicInfo6.Name = "PhotoData" Then
                                                                     pData = "予備2："
@@ -229,7 +229,7 @@ Partial Public Class FrmMain
                                                                         IO.Directory.CreateDirectory(diSubFolder7.FullName & "PhotoData")
                                                                     End If
                                                                     ' フォルダ内のすべてのサブフォルダ名を取得
-                                                                    For Each diPicInfo7 As DirectoryInfo In diSubFolder7.GetDirectories()
+                                                                    For Each diPicInfo7 As DirectoryInfo In diSubFolder7.GetDirectories().OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                                         ' PhotoDataフォルダでない場合
                                                                         If Not diPicInfo7.Name = "PhotoData" Then
                                                                             pData = "予備3："
@@ -241,7 +241,7 @@ Partial Public Class FrmMain
                                                                                 IO.Directory.CreateDirectory(diSubFolder8.FullName & "PhotoData")
                                                                             End If
                                                                             ' フォルダ内のすべてのサブフォルダ名を取得
-                                                                            For Each diPicInfo8 As DirectoryInfo In diSubFolder8.GetDirectories()
+                                                                            For Each diPicInfo8 As DirectoryInfo In diSubFolder8.GetDirectories().OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                                                 ' PhotoDataフォルダでない場合
                                                                                 If Not diPicInfo8.Name = "PhotoData" Then
                                                                                     pData = "予備4："
@@ -253,7 +253,7 @@ Partial Public Class FrmMain
                                                                                         IO.Directory.CreateDirectory(diSubFolder9.FullName & "PhotoData")
                                                                                     End If
                                                                                     ' フォルダ内のすべてのサブフォルダ名を取得
-                                                                                    For Each diPicInfo9 As DirectoryInfo In diSubFolder9.GetDirectories()
+                                                                                    For Each diPicInfo9 As DirectoryInfo In diSubFolder9.GetDirectories().OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                                                         ' PhotoDataフォルダでない場合
                                                                                         If Not diPicInfo9.Name = "PhotoData" Then
                                                                                             pData = "予備5："
@@ -298,7 +298,7 @@ Partial Public Class FrmMain
 
         ' ノードを作成
         Dim oNode2 As TreeNode = New TreeNode(KB & Mid(oFolder.Name, 4) & " ")
-        oNode2.Name = oFolder.FullName
+        oNode2.Name = P_Node.Name & "\" & oFolder.Name
 
 
         Dim diPicInfo2 As New DirectoryInfo(oNode2.Name)

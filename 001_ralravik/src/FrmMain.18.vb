@@ -72,6 +72,10 @@ Partial Public Class FrmMain
         ' Forces the status text to paint before the blocking print calls.
         Refresh()
         PrePrint()
+        ' Mono のプレビューは文書の PrintController をプレビュー用のまま残すので、プリンター行きに戻す
+        PrtCoverPage.PrintController = New System.Drawing.Printing.StandardPrintController
+        PrtDocPage.PrintController = New System.Drawing.Printing.StandardPrintController
+        PrtIndexPage.PrintController = New System.Drawing.Printing.StandardPrintController
         PrtCoverPage.PrinterSettings.PrinterName = PrinterN
         PrtDocPage.PrinterSettings.PrinterName = PrinterN
         PrtDocPage.DefaultPageSettings.Color = PageColor
@@ -94,8 +98,9 @@ Partial Public Class FrmMain
                 If D_PrintSizeC = "A4" Then
                     ' If several entries match, the last one is used. If the printer lists no A4
                     ' size, the previous size stays and only the orientation changes.
+                    ' (Mono は CUPS の用紙を Kind = Custom で返すので、用紙名でも合わせる)
                     For Each pSize As System.Drawing.Printing.PaperSize In PrtCoverPage.PrinterSettings.PaperSizes
-                        If pSize.Kind = ThisPrintKind Then
+                        If pSize.Kind = ThisPrintKind Or pSize.PaperName = ThisPrintKind.ToString() Then
                             PrtCoverPage.DefaultPageSettings.PaperSize = pSize
                         End If
                     Next
@@ -103,7 +108,7 @@ Partial Public Class FrmMain
                 Else
                     ThisPrintKind = System.Drawing.Printing.PaperKind.A3
                     For Each pSize As System.Drawing.Printing.PaperSize In PrtCoverPage.PrinterSettings.PaperSizes
-                        If pSize.Kind = ThisPrintKind Then
+                        If pSize.Kind = ThisPrintKind Or pSize.PaperName = ThisPrintKind.ToString() Then
                             PrtCoverPage.DefaultPageSettings.PaperSize = pSize
                         End If
                     Next
@@ -124,7 +129,7 @@ Partial Public Class FrmMain
                 Dim ThisPrintKind As System.Drawing.Printing.PaperKind
                 ThisPrintKind = System.Drawing.Printing.PaperKind.A4
                 For Each pSize As System.Drawing.Printing.PaperSize In PrtIndexPage.PrinterSettings.PaperSizes
-                    If pSize.Kind = ThisPrintKind Then
+                    If pSize.Kind = ThisPrintKind Or pSize.PaperName = ThisPrintKind.ToString() Then
                         PrtIndexPage.DefaultPageSettings.PaperSize = pSize
                     End If
                 Next
@@ -138,7 +143,7 @@ Partial Public Class FrmMain
                     Dim ThisPrintKind As System.Drawing.Printing.PaperKind
                     ThisPrintKind = System.Drawing.Printing.PaperKind.A4
                     For Each pSize As System.Drawing.Printing.PaperSize In PrtDocPage.PrinterSettings.PaperSizes
-                        If pSize.Kind = ThisPrintKind Then
+                        If pSize.Kind = ThisPrintKind Or pSize.PaperName = ThisPrintKind.ToString() Then
                             PrtDocPage.DefaultPageSettings.PaperSize = pSize
                         End If
                     Next
@@ -147,7 +152,7 @@ Partial Public Class FrmMain
                     Dim ThisPrintKind As System.Drawing.Printing.PaperKind
                     ThisPrintKind = System.Drawing.Printing.PaperKind.A3
                     For Each pSize As System.Drawing.Printing.PaperSize In PrtDocPage.PrinterSettings.PaperSizes
-                        If pSize.Kind = ThisPrintKind Then
+                        If pSize.Kind = ThisPrintKind Or pSize.PaperName = ThisPrintKind.ToString() Then
                             PrtDocPage.DefaultPageSettings.PaperSize = pSize
                         End If
                     Next
@@ -195,7 +200,7 @@ Partial Public Class FrmMain
                 Dim ThisPrintKind As System.Drawing.Printing.PaperKind
                 ThisPrintKind = System.Drawing.Printing.PaperKind.A4
                 For Each ps As System.Drawing.Printing.PaperSize In PrtCoverPage.PrinterSettings.PaperSizes
-                    If ps.Kind = ThisPrintKind Then
+                    If ps.Kind = ThisPrintKind Or ps.PaperName = ThisPrintKind.ToString() Then
                         PrtCoverPage.DefaultPageSettings.PaperSize = ps
                     End If
                 Next
@@ -204,7 +209,7 @@ Partial Public Class FrmMain
                 Dim ThisPrintKind As System.Drawing.Printing.PaperKind
                 ThisPrintKind = System.Drawing.Printing.PaperKind.A3
                 For Each ps As System.Drawing.Printing.PaperSize In PrtCoverPage.PrinterSettings.PaperSizes
-                    If ps.Kind = ThisPrintKind Then
+                    If ps.Kind = ThisPrintKind Or ps.PaperName = ThisPrintKind.ToString() Then
                         PrtCoverPage.DefaultPageSettings.PaperSize = ps
                     End If
                 Next
@@ -290,7 +295,7 @@ Partial Public Class FrmMain
         Dim ThisPrintKind As System.Drawing.Printing.PaperKind
         ThisPrintKind = System.Drawing.Printing.PaperKind.A4
         For Each ps As System.Drawing.Printing.PaperSize In PrtDocPage.PrinterSettings.PaperSizes
-            If ps.Kind = ThisPrintKind Then
+            If ps.Kind = ThisPrintKind Or ps.PaperName = ThisPrintKind.ToString() Then
                 PrtDocPage.DefaultPageSettings.PaperSize = ps
             End If
         Next
@@ -364,7 +369,7 @@ Partial Public Class FrmMain
             Dim ThisPrintKind As System.Drawing.Printing.PaperKind
             ThisPrintKind = System.Drawing.Printing.PaperKind.A4
             For Each ps As System.Drawing.Printing.PaperSize In PrtDocPage.PrinterSettings.PaperSizes
-                If ps.Kind = ThisPrintKind Then
+                If ps.Kind = ThisPrintKind Or ps.PaperName = ThisPrintKind.ToString() Then
                     PrtDocPage.DefaultPageSettings.PaperSize = ps
                 End If
             Next
@@ -372,7 +377,7 @@ Partial Public Class FrmMain
             Dim ThisPrintKind As System.Drawing.Printing.PaperKind
             ThisPrintKind = System.Drawing.Printing.PaperKind.A3
             For Each ps As System.Drawing.Printing.PaperSize In PrtDocPage.PrinterSettings.PaperSizes
-                If ps.Kind = ThisPrintKind Then
+                If ps.Kind = ThisPrintKind Or ps.PaperName = ThisPrintKind.ToString() Then
                     PrtDocPage.DefaultPageSettings.PaperSize = ps
                 End If
             Next

@@ -328,6 +328,7 @@ Partial Public Class FrmMain
 
                 For K = 0 To 8
                     TextTmpF(K, I, J) = 12
+                    TextTmp(K, I, J) = ""
                 Next K
             Next I
         Next J

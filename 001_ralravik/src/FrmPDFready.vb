@@ -136,7 +136,7 @@ Public Class FrmPDFready
     End Sub
 
     Private Sub FrmPDFready_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-
+        Cxl = True
         If D_PagePrint = False Then
             RdbPrintNo.Checked = True
         Else

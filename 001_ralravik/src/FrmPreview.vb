@@ -32,7 +32,7 @@ Partial Public Class FrmPreview
     Dim bmpMain As Bitmap
     Dim PlusX As Short
     Dim PlusY As Short
-    Dim DrawFit As Single
+    Dim DrawFit As Single = 1
     Dim BtnHint As String
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click

@@ -11,6 +11,9 @@ Public Class FrmTextEdit
         RTxtText.Font = New Font(D_TextF, 12)
         RTxtTitle.Rtf = PhotoTitle(Btn_No, Page)
         RTxtText.Rtf = TextData(Btn_No, Page)
+        ' 空の RTF は Mono では改行1つとして読まれるので、空欄から始める
+        If RTxtTitle.Text.Trim = "" Then RTxtTitle.Clear()
+        If RTxtText.Text.Trim = "" Then RTxtText.Clear()
         TitleRtf = RTxtTitle.Rtf
         TextRtf = RTxtText.Rtf
         cmbLine.Text = TextLine(Btn_No, Page)

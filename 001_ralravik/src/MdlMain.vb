@@ -9,7 +9,7 @@ Public Module MdlMain
 
 #Region "パス・ファイル"
     ' 作業フォルダー(ユーザー毎、末尾の\なし)。setup.ini・Temp・DataBackUp などを置く。
-    Public EnvPath As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\WorkPhotoMaker"
+    Public EnvPath As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "WorkPhotoMaker")
     Public PathName, OldPathName, PreviewPath, T_Path, TreeFocus As String
     Public PathNameB As String = ""
     Public Dragpath As String = ""

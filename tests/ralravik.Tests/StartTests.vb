@@ -10,21 +10,17 @@ Public Class StartTests
         Return s.Trim()
     End Function
 
-    ' xdotool の名前検索は日本語の正規表現に合わないので、名前を読んで比べる
+    ' xdotool の名前検索は日本語の正規表現に合わないので、ralravik の窓の名前を読んで比べる
     Private Shared Function WaitWindow(name As String) As String
         Dim limit = Date.Now.AddSeconds(90)
         Do
-            For Each id In Xdo("search --onlyvisible --name .").Split(ChrW(10))
+            For Each id In Xdo("search --onlyvisible --name ralravik").Split(ChrW(10))
                 If id <> "" AndAlso Xdo("getwindowname " & id) Like name Then Return id
             Next
             If Date.Now > limit Then Return ""
             Threading.Thread.Sleep(500)
         Loop
     End Function
-
-    Private Shared Sub Click(name As String)
-        Xdo("mousemove --window " & WaitWindow(name) & " 5 5 click 1")
-    End Sub
 
     ' 実際に ralravik.exe を起動し、モードメニューで選んだモードの主画面が開くまでを確かめる
     Private Shared Function StartAndChoose(elec As Boolean, ByRef env As String) As String
@@ -39,9 +35,10 @@ Public Class StartTests
         psi.EnvironmentVariables.Remove("XDG_DATA_HOME")
         Dim p = Process.Start(psi)
         Try
-            Assert.NotEqual("", WaitWindow("*編集モードメニュー"))
-            If elec Then Click("電子納品モードで*")
-            Click("実行")
+            Dim menu = WaitWindow("*編集モードメニュー")
+            Assert.NotEqual("", menu)
+            If elec Then Xdo("mousemove --window " & menu & " 40 62 click 1")   ' rbElec
+            Xdo("mousemove --window " & menu & " 414 280 click 1")              ' 実行
             Return WaitWindow("*" & If(elec, "電子納品モード", "工事写真モード") & "】 - （無題）")
         Finally
             p.Kill()

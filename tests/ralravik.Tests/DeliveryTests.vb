@@ -1,0 +1,164 @@
+Imports System.Drawing
+Imports System.Linq
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports System.Xml
+
+' 電子納品モード: 分類フォルダへのドロップ・移動・削除、写真情報、印刷ページ、データチェック、出力
+Public Class DeliveryTests
+    Implements IDisposable
+
+    Private ReadOnly f As FrmMain
+    Private ReadOnly Kubun As String
+    Private ReadOnly Answer As New Timer With {.Interval = 200}
+
+    Public Sub New()
+        EnvPath = Path.Combine(Path.GetTempPath(), "ralravik_den_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(EnvPath & "\pics")
+        For i = 1 To 2
+            Using b As New Bitmap(400, 300)
+                Graphics.FromImage(b).Clear(Color.FromArgb(80 * i, 90, 120))
+                b.Save(Path.Combine(EnvPath, "pics", "p" & i & ".jpg"), Imaging.ImageFormat.Jpeg)
+            End Using
+        Next
+        SetupIni_R() : SetupIni_L()
+        DN = " 【電子納品モード】" : DN_G = "工事完成R5.3" : DN_P = "デジタルR5.3"
+        MaxPhotoNo = 1 : ReDim PhotoNo(1)
+        f = New FrmMain
+        For Each fi In GetType(FrmMain).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+            ' FrmMain_Load が作る罫線・行ラベル・タイトル欄（Load は起動メニューを開くので通さない）
+            If fi.FieldType Is GetType(RichTextBox) AndAlso fi.GetValue(f) Is Nothing Then fi.SetValue(f, New RichTextBox)
+            Dim a = TryCast(fi.GetValue(f), Control())
+            If a Is Nothing Then Continue For
+            For i = 0 To a.Length - 1
+                a(i) = Activator.CreateInstance(fi.FieldType.GetElementType()) : f.MainTab1.Controls.Add(a(i))
+            Next
+        Next
+        Run("ConstReady")
+        ' 区分：施工状況写真 の下に工種フォルダ 000護岸工・001道路土工・002擁壁工
+        Kubun = EnvPath & "\XML_Data\000工事\001施工状況写真"
+        For Each n In {"000護岸工", "001道路土工", "002擁壁工"}
+            Directory.CreateDirectory(Kubun & "\" & n & "\PhotoData")
+        Next
+        Run("tv_folderLoad")
+        ' 確認メッセージには OK で答える
+        AddHandler Answer.Tick, Sub()
+                                    For Each fm In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList
+                                        If fm.AcceptButton IsNot Nothing Then fm.AcceptButton.PerformClick() Else fm.Close()
+                                    Next
+                                End Sub
+        Answer.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Answer.Dispose()
+        f.Dispose()
+        ChangeTag = ""
+        Directory.Delete(EnvPath, True)
+    End Sub
+
+    Private Sub Run(name As String, ParamArray args() As Object)
+        GetType(FrmMain).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, args)
+    End Sub
+
+    Private Shared Function Flat(ns As TreeNodeCollection) As IEnumerable(Of TreeNode)
+        Return ns.Cast(Of TreeNode).SelectMany(Function(n) {n}.Concat(Flat(n.Nodes)))
+    End Function
+
+    Private Function Node(dirName As String) As TreeNode
+        Return Flat(f.tv_Folder.Nodes).Single(Function(n) n.Name.EndsWith(dirName))
+    End Function
+
+    Private Shared Sub Raise(c As Control, name As String, e As EventArgs)
+        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    ' 写真2枚を護岸工の一覧へドロップし、1枚目の写真情報を書いて道路土工へ移すまで
+    Private Sub DropTwoPhotos()
+        f.tv_Folder.SelectedNode = Node("000護岸工")
+        Dim d As New DataObject(DataFormats.FileDrop, {EnvPath & "\pics\p1.jpg", EnvPath & "\pics\p2.jpg"})
+        Raise(f.LstSMN, "OnDragDrop", New DragEventArgs(d, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+    End Sub
+
+    Private Function Dta(dirName As String, photo As String) As String()
+        Return File.ReadAllLines(Kubun & "\" & dirName & "\PhotoData\" & photo & ".dta", System.Text.Encoding.Default)
+    End Function
+
+    <Fact>
+    Public Sub DroppedPhotosAreRegisteredAndMoveWithRecord()
+        DropTwoPhotos()
+        Assert.Equal({"P0000001.JPG", "P0000002.JPG"}, Directory.GetFiles(Kubun & "\000護岸工").Select(Function(x) Path.GetFileName(x)).OrderBy(Function(x) x))
+        Assert.Equal("護岸工", Dta("000護岸工", "P0000001")(5))
+        ' 一覧から 道路土工 の節へドラッグ
+        GetType(FrmMain).GetField("SMNMove", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, Node("000護岸工").Name)
+        Dim target = Node("001道路土工")
+        f.CreateControl()
+        Dim pt = f.tv_Folder.PointToScreen(New Point(target.Bounds.X + 2, target.Bounds.Y + 2))
+        f.lstTmp.Items.Add("P0000002.JPG")
+        Raise(f.tv_Folder, "OnDragDrop", New DragEventArgs(New DataObject("x"), 0, pt.X, pt.Y, DragDropEffects.Move, DragDropEffects.Move))
+        Assert.True(File.Exists(Kubun & "\001道路土工\P0000002.JPG"))
+        Assert.Equal("道路土工", Dta("001道路土工", "P0000002")(5))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesFolderAndRenumbersLaterOnes()
+        f.tv_Folder.SelectedNode = Node("001道路土工")
+        Raise(f.btnFolderDel, "OnClick", EventArgs.Empty)
+        Assert.Equal({"000護岸工", "001擁壁工", "PhotoData"}, Directory.GetDirectories(Kubun).Select(Function(x) Path.GetFileName(x)).OrderBy(Function(x) x, StringComparer.Ordinal))
+    End Sub
+
+    ' 写真情報編集で書いた記録から、印刷ページ・データチェック・出力までを通す
+    <Fact>
+    Public Sub RecordsFeedPrintPagesCheckAndValidOutput()
+        DropTwoPhotos()
+        Dim check As New FrmDataCheck
+        check.Show()
+        Assert.Equal(2, check.lstErrList.Items.Cast(Of ListViewItem).Count(Function(r) r.Text = "写真タイトルを入力してください。"))
+        check.Close()
+        File.Copy(EnvPath & "\pics\p2.jpg", Kubun & "\000護岸工\PhotoData\D0000001.JPG")
+        For Each p In {"P0000001", "P0000002"}
+            PreviewPath = Kubun & "\000護岸工\" & p & ".JPG"
+            Using e As New FrmPhotoEdit
+                e.Show()
+                e.txtTitle.Text = "題" & p
+                If p = "P0000001" Then e.txtSanko1.Text = "D0000001.JPG" : e.txtSankoTitle1.Text = "図"
+                e.Close()
+            End Using
+        Next
+        check = New FrmDataCheck
+        check.Show()
+        Assert.DoesNotContain(check.lstErrList.Items.Cast(Of ListViewItem), Function(r) r.SubItems(1).Text = "写真情報項目")
+        check.Close()
+
+        Run("XMLtoP")
+        Assert.Equal(1S, MaxPage)
+        Assert.Equal("P0000001.JPG", Path.GetFileName(FilePath(0, 1)))
+        f.RTxtWord.Rtf = PhotoTitle(0, 1)
+        Assert.Equal("題P0000001", f.RTxtWord.Text)
+
+        ErrMess = EnvPath & "\out"
+        Directory.CreateDirectory(ErrMess & "\PHOTO\PIC") : Directory.CreateDirectory(ErrMess & "\PHOTO\DRA")
+        ' 出力は DTD の雛形を実行ファイルの横から写す。テストではテストホストの横に一時的に置く
+        Dim tpl = Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.DT_").Select(Function(x) Path.Combine(Application.StartupPath, Path.GetFileName(x))).Where(Function(x) Not File.Exists(x)).ToList
+        tpl.ForEach(Sub(x) File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Path.GetFileName(x)), x))
+        Try
+            Run("PHOTO05")
+            Run("INDEX_C", 1S, 1S, ErrMess)
+        Finally
+            tpl.ForEach(Sub(x) File.Delete(x))
+        End Try
+        Assert.True(File.Exists(ErrMess & "\PHOTO\DRA\D0000001.JPG"))
+        Assert.Equal(2, Directory.GetFiles(ErrMess & "\PHOTO\PIC").Length)
+        Dim s As New XmlReaderSettings With {.DtdProcessing = DtdProcessing.Parse, .ValidationType = ValidationType.DTD, .XmlResolver = New XmlUrlResolver}
+        Dim photos = 0
+        For Each x In {ErrMess & "\PHOTO\PHOTO.XML", ErrMess & "\INDEX_C.XML"}
+            Using r = XmlReader.Create(Path.GetFullPath(x), s)
+                While r.Read()
+                    If r.NodeType = XmlNodeType.Element AndAlso r.Name = "写真情報" Then photos += 1
+                End While
+            End Using
+        Next
+        Assert.Equal(2, photos)
+    End Sub
+
+End Class
