@@ -54,30 +54,30 @@ Public Class FrmAutoNum
                         ' The temporary box takes the font at the caret so the inserted text
                         ' matches the caption it goes into.
                         RTxtTemp.Font = New Font(RTxtPhotoTitle.SelectionFont.FontFamily, RTxtPhotoTitle.SelectionFont.Size, RTxtPhotoTitle.SelectionFont.Style)
-                        RTxtPhotoTitle.SelectedRtf = RTxtTemp.SelectedRtf
+                        RTxtPhotoTitle.SelectedRtf = RtfU(RTxtTemp.SelectedRtf)
                     ElseIf rdbZen.Checked = False And rdbSou.Checked = False Then
                         RTxtPhotoTitle.Text = txtMae.Text & NNN & txtAto.Text
                     ElseIf rdbZen.Checked = False And rdbSou.Checked = True Then
                         RTxtTemp.Text = txtMae.Text & NNN & txtAto.Text
                         RTxtTemp.SelectAll()
                         RTxtTemp.Font = New Font(RTxtPhotoTitle.SelectionFont.FontFamily, RTxtPhotoTitle.SelectionFont.Size, RTxtPhotoTitle.SelectionFont.Style)
-                        RTxtPhotoTitle.SelectedRtf = RTxtTemp.SelectedRtf
+                        RTxtPhotoTitle.SelectedRtf = RtfU(RTxtTemp.SelectedRtf)
                     ElseIf rdbZen.Checked = True And rdbSou.Checked = False Then
                         RTxtPhotoTitle.Text = txtMae.Text & StrConv(NNN.ToString, VbStrConv.Wide, 0) & txtAto.Text
                     ElseIf rdbZen.Checked = True And rdbSou.Checked = True Then
                         RTxtTemp.Text = txtMae.Text & StrConv(NNN.ToString, VbStrConv.Wide, 0) & txtAto.Text
                         RTxtTemp.SelectAll()
                         RTxtTemp.Font = New Font(RTxtPhotoTitle.SelectionFont.FontFamily, RTxtPhotoTitle.SelectionFont.Size, RTxtPhotoTitle.SelectionFont.Style)
-                        RTxtPhotoTitle.SelectedRtf = RTxtTemp.SelectedRtf
+                        RTxtPhotoTitle.SelectedRtf = RtfU(RTxtTemp.SelectedRtf)
                     End If
                     ' Each character's own colour is applied again one at a time after the text is
                     ' written. The range runs to Length inclusive.
-                    For kk = 0 To RTxtPhotoTitle.Text.Length
+                    For kk = 0 To RTxtPhotoTitle.Text.Length - 1
                         RTxtPhotoTitle.SelectionStart = kk
                         RTxtPhotoTitle.SelectionLength = 1
                         RTxtPhotoTitle.SelectionColor = RTxtPhotoTitle.SelectionColor
                     Next kk
-                    PhotoTitle(II, pp) = RTxtPhotoTitle.Rtf
+                    PhotoTitle(II, pp) = RtfU(RTxtPhotoTitle.Rtf)
                     ' The number advances once per photo slot and carries across pages. For
                     ' example, start number 5 from page 2, slot 2, with 3-slot pages gives page 2
                     ' the numbers 5 and 6, and page 3 the numbers 7, 8 and 9.

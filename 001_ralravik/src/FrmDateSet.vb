@@ -17,7 +17,7 @@ Public Class FrmDateSet
     Private Sub btnExif_Click(sender As Object, e As EventArgs) Handles btnExif.Click
 
         'イメージオブジェクトを生成 
-        Dim bmp As New Bitmap(FilePath(Btn_No, Page))
+        Dim bmp As New Bitmap(System.IO.Path.GetFullPath(FilePath(Btn_No, Page)))
 
         ' Exif情報を保持するためのオブジェクト
         Dim pi As PropertyItem

@@ -278,7 +278,7 @@ Partial Public Class FrmMain
                     RTxtWord.Text = TextData(Btn_B, Page_B)
                     RTxtWord.Font = New Font(D_TextF, 12)
                     RTxtWord.ForeColor = Color.Black
-                    TextData(Btn_B, Page_B) = RTxtWord.Rtf
+                    TextData(Btn_B, Page_B) = RtfU(RTxtWord.Rtf)
 
                     RTxtWord.Clear()
                     RTxtWord.Text = PhotoTitle(Btn_B, Page_B)
@@ -296,7 +296,7 @@ Partial Public Class FrmMain
 
                     RTxtWord.SelectAll()
                     RTxtWord.SelectionColor = Color.Black
-                    PhotoTitle(Btn_B, Page_B) = RTxtWord.Rtf
+                    PhotoTitle(Btn_B, Page_B) = RtfU(RTxtWord.Rtf)
                     RTxtWord.Clear()
 
                     ' Each photo has eight text slots, numbered 0 to 7.
@@ -305,7 +305,7 @@ Partial Public Class FrmMain
                         RTxtWord.Font = New Font(D_TextF, 12)
                         RTxtWord.SelectAll()
                         RTxtWord.SelectionColor = Color.Black
-                        TextTmp(T_No, Btn_B, Page_B) = RTxtWord.Rtf
+                        TextTmp(T_No, Btn_B, Page_B) = RtfU(RTxtWord.Rtf)
                         RTxtWord.Clear()
                     Next
                 Next

@@ -341,8 +341,8 @@ Partial Public Class FrmMain
         For ctr = 0 To 2
             RTxtBoxR1.Clear()
             RTxtPhotoTitleR1.Clear()
-            TextData(ctr, 1) = RTxtBoxR1.Rtf
-            PhotoTitle(ctr, 1) = RTxtPhotoTitleR1.Rtf
+            TextData(ctr, 1) = RtfU(RTxtBoxR1.Rtf)
+            PhotoTitle(ctr, 1) = RtfU(RTxtPhotoTitleR1.Rtf)
         Next
 
         Dim ifc As System.Drawing.Text.InstalledFontCollection = New System.Drawing.Text.InstalledFontCollection()
@@ -378,8 +378,8 @@ Partial Public Class FrmMain
         ' Repeated after the fonts are set so the stored RTF carries the new default font. The
         ' earlier copy carries the old one.
         For ctr = 0 To 2
-            TextData(ctr, 1) = RTxtBoxR1.Rtf
-            PhotoTitle(ctr, 1) = RTxtPhotoTitleR1.Rtf
+            TextData(ctr, 1) = RtfU(RTxtBoxR1.Rtf)
+            PhotoTitle(ctr, 1) = RtfU(RTxtPhotoTitleR1.Rtf)
         Next
 
 

@@ -445,9 +445,4 @@ Partial Public Class FrmMain
         Next
     End Sub
 
-    ' Mono の RichTextBox は U+1000 以上の文字を \'5199 のように書き出し、読み戻すと化けるので \u20889? の形に直す
-    Private Function RtfU(ByVal rtf As String) As String
-        Return System.Text.RegularExpressions.Regex.Replace(rtf, "\\'([0-9A-F]{4})", Function(m) "\u" & CInt("&H" & m.Groups(1).Value) & "?")
-    End Function
-
 End Class

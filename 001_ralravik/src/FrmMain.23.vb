@@ -7,32 +7,32 @@ Partial Public Class FrmMain
         ' Each visible box overwrites RTxtWord in turn, so if several were visible the last one
         ' checked would win. The handler relies on one visible box.
         If RTxtPhotoTitleR1.Visible = True Then
-            RTxtWord.Rtf = RTxtPhotoTitleR1.Rtf
+            RTxtWord.Rtf = RtfU(RTxtPhotoTitleR1.Rtf)
             RTxtWord.SelectionStart = RTxtPhotoTitleR1.SelectionStart
             RTxtWord.SelectionLength = RTxtPhotoTitleR1.SelectionLength
         End If
         If RTxtPhotoTitleR2.Visible = True Then
-            RTxtWord.Rtf = RTxtPhotoTitleR2.Rtf
+            RTxtWord.Rtf = RtfU(RTxtPhotoTitleR2.Rtf)
             RTxtWord.SelectionStart = RTxtPhotoTitleR2.SelectionStart
             RTxtWord.SelectionLength = RTxtPhotoTitleR2.SelectionLength
         End If
         If RTxtPhotoTitleR3.Visible = True Then
-            RTxtWord.Rtf = RTxtPhotoTitleR3.Rtf
+            RTxtWord.Rtf = RtfU(RTxtPhotoTitleR3.Rtf)
             RTxtWord.SelectionStart = RTxtPhotoTitleR3.SelectionStart
             RTxtWord.SelectionLength = RTxtPhotoTitleR3.SelectionLength
         End If
         If RTxtBoxR1.Visible = True Then
-            RTxtWord.Rtf = RTxtBoxR1.Rtf
+            RTxtWord.Rtf = RtfU(RTxtBoxR1.Rtf)
             RTxtWord.SelectionStart = RTxtBoxR1.SelectionStart
             RTxtWord.SelectionLength = RTxtBoxR1.SelectionLength
         End If
         If RTxtBoxR2.Visible = True Then
-            RTxtWord.Rtf = RTxtBoxR2.Rtf
+            RTxtWord.Rtf = RtfU(RTxtBoxR2.Rtf)
             RTxtWord.SelectionStart = RTxtBoxR2.SelectionStart
             RTxtWord.SelectionLength = RTxtBoxR2.SelectionLength
         End If
         If RTxtBoxR3.Visible = True Then
-            RTxtWord.Rtf = RTxtBoxR3.Rtf
+            RTxtWord.Rtf = RtfU(RTxtBoxR3.Rtf)
             RTxtWord.SelectionStart = RTxtBoxR3.SelectionStart
             RTxtWord.SelectionLength = RTxtBoxR3.SelectionLength
         End If
@@ -84,37 +84,37 @@ Partial Public Class FrmMain
             ' Assigning Rtf replaces the whole content of the visible box. The selection is then
             ' restored so the user keeps the same highlighted range.
             If RTxtPhotoTitleR1.Visible = True Then
-                RTxtPhotoTitleR1.Rtf = RTxtWord.Rtf
+                RTxtPhotoTitleR1.Rtf = RtfU(RTxtWord.Rtf)
                 RTxtPhotoTitleR1.SelectionStart = StLine
                 RTxtPhotoTitleR1.SelectionLength = ItemLine
                 RTxtPhotoTitleR1.Focus()
             End If
             If RTxtPhotoTitleR2.Visible = True Then
-                RTxtPhotoTitleR2.Rtf = RTxtWord.Rtf
+                RTxtPhotoTitleR2.Rtf = RtfU(RTxtWord.Rtf)
                 RTxtPhotoTitleR2.SelectionStart = StLine
                 RTxtPhotoTitleR2.SelectionLength = ItemLine
                 RTxtPhotoTitleR2.Focus()
             End If
             If RTxtPhotoTitleR3.Visible = True Then
-                RTxtPhotoTitleR3.Rtf = RTxtWord.Rtf
+                RTxtPhotoTitleR3.Rtf = RtfU(RTxtWord.Rtf)
                 RTxtPhotoTitleR3.SelectionStart = StLine
                 RTxtPhotoTitleR3.SelectionLength = ItemLine
                 RTxtPhotoTitleR3.Focus()
             End If
             If RTxtBoxR1.Visible = True Then
-                RTxtBoxR1.Rtf = RTxtWord.Rtf
+                RTxtBoxR1.Rtf = RtfU(RTxtWord.Rtf)
                 RTxtBoxR1.SelectionStart = StLine
                 RTxtBoxR1.SelectionLength = ItemLine
                 RTxtBoxR1.Focus()
             End If
             If RTxtBoxR2.Visible = True Then
-                RTxtBoxR2.Rtf = RTxtWord.Rtf
+                RTxtBoxR2.Rtf = RtfU(RTxtWord.Rtf)
                 RTxtBoxR2.SelectionStart = StLine
                 RTxtBoxR2.SelectionLength = ItemLine
                 RTxtBoxR2.Focus()
             End If
             If RTxtBoxR3.Visible = True Then
-                RTxtBoxR3.Rtf = RTxtWord.Rtf
+                RTxtBoxR3.Rtf = RtfU(RTxtWord.Rtf)
                 RTxtBoxR3.SelectionStart = StLine
                 RTxtBoxR3.SelectionLength = ItemLine
                 RTxtBoxR3.Focus()
@@ -134,32 +134,32 @@ Partial Public Class FrmMain
 
         TxtFont = True
         If RTxtPhotoTitleR1.Visible = True Then
-            RTxtWord.Rtf = RTxtPhotoTitleR1.Rtf
+            RTxtWord.Rtf = RtfU(RTxtPhotoTitleR1.Rtf)
             RTxtWord.SelectionStart = RTxtPhotoTitleR1.SelectionStart
             RTxtWord.SelectionLength = RTxtPhotoTitleR1.SelectionLength
         End If
         If RTxtPhotoTitleR2.Visible = True Then
-            RTxtWord.Rtf = RTxtPhotoTitleR2.Rtf
+            RTxtWord.Rtf = RtfU(RTxtPhotoTitleR2.Rtf)
             RTxtWord.SelectionStart = RTxtPhotoTitleR2.SelectionStart
             RTxtWord.SelectionLength = RTxtPhotoTitleR2.SelectionLength
         End If
         If RTxtPhotoTitleR3.Visible = True Then
-            RTxtWord.Rtf = RTxtPhotoTitleR3.Rtf
+            RTxtWord.Rtf = RtfU(RTxtPhotoTitleR3.Rtf)
             RTxtWord.SelectionStart = RTxtPhotoTitleR3.SelectionStart
             RTxtWord.SelectionLength = RTxtPhotoTitleR3.SelectionLength
         End If
         If RTxtBoxR1.Visible = True Then
-            RTxtWord.Rtf = RTxtBoxR1.Rtf
+            RTxtWord.Rtf = RtfU(RTxtBoxR1.Rtf)
             RTxtWord.SelectionStart = RTxtBoxR1.SelectionStart
             RTxtWord.SelectionLength = RTxtBoxR1.SelectionLength
         End If
         If RTxtBoxR2.Visible = True Then
-            RTxtWord.Rtf = RTxtBoxR2.Rtf
+            RTxtWord.Rtf = RtfU(RTxtBoxR2.Rtf)
             RTxtWord.SelectionStart = RTxtBoxR2.SelectionStart
             RTxtWord.SelectionLength = RTxtBoxR2.SelectionLength
         End If
         If RTxtBoxR3.Visible = True Then
-            RTxtWord.Rtf = RTxtBoxR3.Rtf
+            RTxtWord.Rtf = RtfU(RTxtBoxR3.Rtf)
             RTxtWord.SelectionStart = RTxtBoxR3.SelectionStart
             RTxtWord.SelectionLength = RTxtBoxR3.SelectionLength
         End If
@@ -205,37 +205,37 @@ Partial Public Class FrmMain
             Next
 
             If RTxtPhotoTitleR1.Visible = True Then
-                RTxtPhotoTitleR1.Rtf = RTxtWord.Rtf
+                RTxtPhotoTitleR1.Rtf = RtfU(RTxtWord.Rtf)
                 RTxtPhotoTitleR1.SelectionStart = StLine
                 RTxtPhotoTitleR1.SelectionLength = ItemLine
                 RTxtPhotoTitleR1.Focus()
             End If
             If RTxtPhotoTitleR2.Visible = True Then
-                RTxtPhotoTitleR2.Rtf = RTxtWord.Rtf
+                RTxtPhotoTitleR2.Rtf = RtfU(RTxtWord.Rtf)
                 RTxtPhotoTitleR2.SelectionStart = StLine
                 RTxtPhotoTitleR2.SelectionLength = ItemLine
                 RTxtPhotoTitleR2.Focus()
             End If
             If RTxtPhotoTitleR3.Visible = True Then
-                RTxtPhotoTitleR3.Rtf = RTxtWord.Rtf
+                RTxtPhotoTitleR3.Rtf = RtfU(RTxtWord.Rtf)
                 RTxtPhotoTitleR3.SelectionStart = StLine
                 RTxtPhotoTitleR3.SelectionLength = ItemLine
                 RTxtPhotoTitleR3.Focus()
             End If
             If RTxtBoxR1.Visible = True Then
-                RTxtBoxR1.Rtf = RTxtWord.Rtf
+                RTxtBoxR1.Rtf = RtfU(RTxtWord.Rtf)
                 RTxtBoxR1.SelectionStart = StLine
                 RTxtBoxR1.SelectionLength = ItemLine
                 RTxtBoxR1.Focus()
             End If
             If RTxtBoxR2.Visible = True Then
-                RTxtBoxR2.Rtf = RTxtWord.Rtf
+                RTxtBoxR2.Rtf = RtfU(RTxtWord.Rtf)
                 RTxtBoxR2.SelectionStart = StLine
                 RTxtBoxR2.SelectionLength = ItemLine
                 RTxtBoxR2.Focus()
             End If
             If RTxtBoxR3.Visible = True Then
-                RTxtBoxR3.Rtf = RTxtWord.Rtf
+                RTxtBoxR3.Rtf = RtfU(RTxtWord.Rtf)
                 RTxtBoxR3.SelectionStart = StLine
                 RTxtBoxR3.SelectionLength = ItemLine
                 RTxtBoxR3.Focus()
@@ -252,32 +252,32 @@ Partial Public Class FrmMain
 
         TxtFont = True
         If RTxtPhotoTitleR1.Visible = True Then
-            RTxtWord.Rtf = RTxtPhotoTitleR1.Rtf
+            RTxtWord.Rtf = RtfU(RTxtPhotoTitleR1.Rtf)
             RTxtWord.SelectionStart = RTxtPhotoTitleR1.SelectionStart
             RTxtWord.SelectionLength = RTxtPhotoTitleR1.SelectionLength
         End If
         If RTxtPhotoTitleR2.Visible = True Then
-            RTxtWord.Rtf = RTxtPhotoTitleR2.Rtf
+            RTxtWord.Rtf = RtfU(RTxtPhotoTitleR2.Rtf)
             RTxtWord.SelectionStart = RTxtPhotoTitleR2.SelectionStart
             RTxtWord.SelectionLength = RTxtPhotoTitleR2.SelectionLength
         End If
         If RTxtPhotoTitleR3.Visible = True Then
-            RTxtWord.Rtf = RTxtPhotoTitleR3.Rtf
+            RTxtWord.Rtf = RtfU(RTxtPhotoTitleR3.Rtf)
             RTxtWord.SelectionStart = RTxtPhotoTitleR3.SelectionStart
             RTxtWord.SelectionLength = RTxtPhotoTitleR3.SelectionLength
         End If
         If RTxtBoxR1.Visible = True Then
-            RTxtWord.Rtf = RTxtBoxR1.Rtf
+            RTxtWord.Rtf = RtfU(RTxtBoxR1.Rtf)
             RTxtWord.SelectionStart = RTxtBoxR1.SelectionStart
             RTxtWord.SelectionLength = RTxtBoxR1.SelectionLength
         End If
         If RTxtBoxR2.Visible = True Then
-            RTxtWord.Rtf = RTxtBoxR2.Rtf
+            RTxtWord.Rtf = RtfU(RTxtBoxR2.Rtf)
             RTxtWord.SelectionStart = RTxtBoxR2.SelectionStart
             RTxtWord.SelectionLength = RTxtBoxR2.SelectionLength
         End If
         If RTxtBoxR3.Visible = True Then
-            RTxtWord.Rtf = RTxtBoxR3.Rtf
+            RTxtWord.Rtf = RtfU(RTxtBoxR3.Rtf)
             RTxtWord.SelectionStart = RTxtBoxR3.SelectionStart
             RTxtWord.SelectionLength = RTxtBoxR3.SelectionLength
         End If
@@ -346,37 +346,37 @@ Partial Public Class FrmMain
             Next
 
             If RTxtPhotoTitleR1.Visible = True Then
-                RTxtPhotoTitleR1.Rtf = RTxtWord.Rtf
+                RTxtPhotoTitleR1.Rtf = RtfU(RTxtWord.Rtf)
                 RTxtPhotoTitleR1.SelectionStart = StLine
                 RTxtPhotoTitleR1.SelectionLength = ItemLine
                 RTxtPhotoTitleR1.Focus()
             End If
             If RTxtPhotoTitleR2.Visible = True Then
-                RTxtPhotoTitleR2.Rtf = RTxtWord.Rtf
+                RTxtPhotoTitleR2.Rtf = RtfU(RTxtWord.Rtf)
                 RTxtPhotoTitleR2.SelectionStart = StLine
                 RTxtPhotoTitleR2.SelectionLength = ItemLine
                 RTxtPhotoTitleR2.Focus()
             End If
             If RTxtPhotoTitleR3.Visible = True Then
-                RTxtPhotoTitleR3.Rtf = RTxtWord.Rtf
+                RTxtPhotoTitleR3.Rtf = RtfU(RTxtWord.Rtf)
                 RTxtPhotoTitleR3.SelectionStart = StLine
                 RTxtPhotoTitleR3.SelectionLength = ItemLine
                 RTxtPhotoTitleR3.Focus()
             End If
             If RTxtBoxR1.Visible = True Then
-                RTxtBoxR1.Rtf = RTxtWord.Rtf
+                RTxtBoxR1.Rtf = RtfU(RTxtWord.Rtf)
                 RTxtBoxR1.SelectionStart = StLine
                 RTxtBoxR1.SelectionLength = ItemLine
                 RTxtBoxR1.Focus()
             End If
             If RTxtBoxR2.Visible = True Then
-                RTxtBoxR2.Rtf = RTxtWord.Rtf
+                RTxtBoxR2.Rtf = RtfU(RTxtWord.Rtf)
                 RTxtBoxR2.SelectionStart = StLine
                 RTxtBoxR2.SelectionLength = ItemLine
                 RTxtBoxR2.Focus()
             End If
             If RTxtBoxR3.Visible = True Then
-                RTxtBoxR3.Rtf = RTxtWord.Rtf
+                RTxtBoxR3.Rtf = RtfU(RTxtWord.Rtf)
                 RTxtBoxR3.SelectionStart = StLine
                 RTxtBoxR3.SelectionLength = ItemLine
                 RTxtBoxR3.Focus()
@@ -401,33 +401,33 @@ Partial Public Class FrmMain
         ' it finishes.
         If TxtFont = True Then Exit Sub
         If RTxtPhotoTitleR1.Visible = True Then
-            RTxtWord.Rtf = RTxtPhotoTitleR1.Rtf
+            RTxtWord.Rtf = RtfU(RTxtPhotoTitleR1.Rtf)
             RTxtWord.SelectionStart = RTxtPhotoTitleR1.SelectionStart
             RTxtWord.SelectionLength = RTxtPhotoTitleR1.SelectionLength
         End If
         If RTxtPhotoTitleR2.Visible = True Then
-            RTxtWord.Rtf = RTxtPhotoTitleR2.Rtf
+            RTxtWord.Rtf = RtfU(RTxtPhotoTitleR2.Rtf)
             RTxtWord.SelectionStart = RTxtPhotoTitleR2.SelectionStart
             RTxtWord.SelectionLength = RTxtPhotoTitleR2.SelectionLength
         End If
         If RTxtPhotoTitleR3.Visible = True Then
-            RTxtWord.Rtf = RTxtPhotoTitleR3.Rtf
+            RTxtWord.Rtf = RtfU(RTxtPhotoTitleR3.Rtf)
             RTxtWord.SelectionStart = RTxtPhotoTitleR3.SelectionStart
             RTxtWord.SelectionLength = RTxtPhotoTitleR3.SelectionLength
         End If
 
         If RTxtBoxR1.Visible = True Then
-            RTxtWord.Rtf = RTxtBoxR1.Rtf
+            RTxtWord.Rtf = RtfU(RTxtBoxR1.Rtf)
             RTxtWord.SelectionStart = RTxtBoxR1.SelectionStart
             RTxtWord.SelectionLength = RTxtBoxR1.SelectionLength
         End If
         If RTxtBoxR2.Visible = True Then
-            RTxtWord.Rtf = RTxtBoxR2.Rtf
+            RTxtWord.Rtf = RtfU(RTxtBoxR2.Rtf)
             RTxtWord.SelectionStart = RTxtBoxR2.SelectionStart
             RTxtWord.SelectionLength = RTxtBoxR2.SelectionLength
         End If
         If RTxtBoxR3.Visible = True Then
-            RTxtWord.Rtf = RTxtBoxR3.Rtf
+            RTxtWord.Rtf = RtfU(RTxtBoxR3.Rtf)
             RTxtWord.SelectionStart = RTxtBoxR3.SelectionStart
             RTxtWord.SelectionLength = RTxtBoxR3.SelectionLength
         End If

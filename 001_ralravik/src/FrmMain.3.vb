@@ -365,8 +365,8 @@ Partial Public Class FrmMain
         ' Seeds page 1 of all three blocks with the empty RTF of the first edit boxes. It must
         ' follow the font assignments above so new text starts in the configured fonts.
         For J = 0 To 2
-            TextData(J, 1) = RTxtBoxR1.Rtf
-            PhotoTitle(J, 1) = RTxtPhotoTitleR1.Rtf
+            TextData(J, 1) = RtfU(RTxtBoxR1.Rtf)
+            PhotoTitle(J, 1) = RtfU(RTxtPhotoTitleR1.Rtf)
         Next J
 
         Screen.Visible = False
@@ -647,7 +647,7 @@ Partial Public Class FrmMain
             RTxtPhotoTitleR1.Rtf = PhotoTitle(0, Page)
             ' Stores back the RTF as the control produces it, so later comparisons use the same
             ' form.
-            PhotoTitle(0, Page) = RTxtPhotoTitleR1.Rtf
+            PhotoTitle(0, Page) = RtfU(RTxtPhotoTitleR1.Rtf)
 
             cmbFont.Enabled = True
             cmbSize.Enabled = True
@@ -673,7 +673,7 @@ Partial Public Class FrmMain
 
             RTxtPhotoTitleR2.Focus()
             RTxtPhotoTitleR2.Rtf = PhotoTitle(1, Page)
-            PhotoTitle(1, Page) = RTxtPhotoTitleR2.Rtf
+            PhotoTitle(1, Page) = RtfU(RTxtPhotoTitleR2.Rtf)
 
             cmbFont.Enabled = True
             cmbSize.Enabled = True

@@ -15,7 +15,7 @@ Partial Public Class FrmMain
             ' Load the stored RTF and read it straight back. This stores the control's own RTF
             ' form, so the LostFocus comparison treats an unedited title as unchanged.
             RTxtPhotoTitleR3.Rtf = PhotoTitle(2, Page)
-            PhotoTitle(2, Page) = RTxtPhotoTitleR3.Rtf
+            PhotoTitle(2, Page) = RtfU(RTxtPhotoTitleR3.Rtf)
 
             cmbFont.Enabled = True
             cmbSize.Enabled = True
@@ -133,7 +133,7 @@ Partial Public Class FrmMain
             RTxtBoxR1.Focus()
 
             RTxtBoxR1.Rtf = TextData(0, Page)
-            TextData(0, Page) = RTxtBoxR1.Rtf
+            TextData(0, Page) = RtfU(RTxtBoxR1.Rtf)
 
             cmbFont.Enabled = True
             cmbSize.Enabled = True
@@ -164,7 +164,7 @@ Partial Public Class FrmMain
             RTxtBoxR2.Focus()
 
             RTxtBoxR2.Rtf = TextData(1, Page)
-            TextData(1, Page) = RTxtBoxR2.Rtf
+            TextData(1, Page) = RtfU(RTxtBoxR2.Rtf)
 
             cmbFont.Enabled = True
             cmbSize.Enabled = True
@@ -191,7 +191,7 @@ Partial Public Class FrmMain
             RTxtBoxR3.Focus()
 
             RTxtBoxR3.Rtf = TextData(2, Page)
-            TextData(2, Page) = RTxtBoxR3.Rtf
+            TextData(2, Page) = RtfU(RTxtBoxR3.Rtf)
 
             cmbFont.Enabled = True
             cmbSize.Enabled = True
@@ -221,11 +221,11 @@ Partial Public Class FrmMain
 
         ' Compare before overwriting. After the assignment below, the change could no longer be
         ' detected.
-        If PhotoTitle(0, Page) <> RTxtPhotoTitleR1.Rtf Then
+        If PhotoTitle(0, Page) <> RtfU(RTxtPhotoTitleR1.Rtf) Then
             changeTagC()
         End If
 
-        PhotoTitle(0, Page) = RTxtPhotoTitleR1.Rtf
+        PhotoTitle(0, Page) = RtfU(RTxtPhotoTitleR1.Rtf)
 
 
         cmbFont.Enabled = False
@@ -272,11 +272,11 @@ Partial Public Class FrmMain
 
         RTxtPhotoTitleR2.Visible = False
 
-        If PhotoTitle(1, Page) <> RTxtPhotoTitleR2.Rtf Then
+        If PhotoTitle(1, Page) <> RtfU(RTxtPhotoTitleR2.Rtf) Then
             changeTagC()
         End If
 
-        PhotoTitle(1, Page) = RTxtPhotoTitleR2.Rtf
+        PhotoTitle(1, Page) = RtfU(RTxtPhotoTitleR2.Rtf)
 
         RTxtPhotoTitle2.Rtf = PhotoTitle(1, Page)
 
@@ -318,11 +318,11 @@ Partial Public Class FrmMain
 
         RTxtPhotoTitleR3.Visible = False
 
-        If PhotoTitle(2, Page) <> RTxtPhotoTitleR3.Rtf Then
+        If PhotoTitle(2, Page) <> RtfU(RTxtPhotoTitleR3.Rtf) Then
             changeTagC()
         End If
 
-        PhotoTitle(2, Page) = RTxtPhotoTitleR3.Rtf
+        PhotoTitle(2, Page) = RtfU(RTxtPhotoTitleR3.Rtf)
 
         RTxtPhotoTitle3.Rtf = PhotoTitle(2, Page)
 
@@ -388,7 +388,7 @@ Partial Public Class FrmMain
             If CL = 0 Then
 
             Else
-                RTxtTemp.Rtf = RTxtPhotoTitle.SelectedRtf
+                RTxtTemp.Rtf = RtfU(RTxtPhotoTitle.SelectedRtf)
                 For RCnt = 0 To RTxtTemp.Text.TrimEnd(ControlChars.Lf).Length - 1
 
                     RTxtTemp.SelectionStart = RCnt
@@ -407,7 +407,7 @@ Partial Public Class FrmMain
                     End If
 
                 Next
-                PhotoTitle(Btn_No, Page) = RTxtTemp.Rtf
+                PhotoTitle(Btn_No, Page) = RtfU(RTxtTemp.Rtf)
 
                 RTxtPhotoTitle.SelectedText = ""
 
@@ -461,7 +461,7 @@ Partial Public Class FrmMain
                 If CL = 0 Then
 
                 Else
-                    RTxtTemp.Rtf = RTxtWord.SelectedRtf
+                    RTxtTemp.Rtf = RtfU(RTxtWord.SelectedRtf)
                     For TCnt = 0 To RTxtTemp.Text.TrimEnd(ControlChars.Lf).Length - 1
 
                         RTxtTemp.SelectionStart = TCnt
@@ -482,7 +482,7 @@ Partial Public Class FrmMain
                         End If
 
                     Next
-                    TextTmp(Cnt, Btn_No, Page) = RTxtTemp.Rtf
+                    TextTmp(Cnt, Btn_No, Page) = RtfU(RTxtTemp.Rtf)
 
                     RTxtWord.SelectedText = ""
 
@@ -508,11 +508,11 @@ Partial Public Class FrmMain
 
         RTxtBoxR1.Visible = False
 
-        If TextData(0, Page) <> RTxtBoxR1.Rtf Then
+        If TextData(0, Page) <> RtfU(RTxtBoxR1.Rtf) Then
             changeTagC()
         End If
 
-        TextData(0, Page) = RTxtBoxR1.Rtf
+        TextData(0, Page) = RtfU(RTxtBoxR1.Rtf)
 
         lblStatus.Text = ""
         RTxtBoxR1.Text = ""
@@ -551,11 +551,11 @@ Partial Public Class FrmMain
 
         RTxtBoxR2.Visible = False
 
-        If TextData(1, Page) <> RTxtBoxR2.Rtf Then
+        If TextData(1, Page) <> RtfU(RTxtBoxR2.Rtf) Then
             changeTagC()
         End If
 
-        TextData(1, Page) = RTxtBoxR2.Rtf
+        TextData(1, Page) = RtfU(RTxtBoxR2.Rtf)
 
         lblStatus.Text = ""
         RTxtBoxR2.Text = ""
@@ -594,11 +594,11 @@ Partial Public Class FrmMain
 
         RTxtBoxR3.Visible = False
 
-        If TextData(2, Page) <> RTxtBoxR3.Rtf Then
+        If TextData(2, Page) <> RtfU(RTxtBoxR3.Rtf) Then
             changeTagC()
         End If
 
-        TextData(2, Page) = RTxtBoxR3.Rtf
+        TextData(2, Page) = RtfU(RTxtBoxR3.Rtf)
 
         lblStatus.Text = ""
         RTxtBoxR3.Text = ""

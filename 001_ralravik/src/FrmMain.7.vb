@@ -443,9 +443,9 @@ Partial Public Class FrmMain
                 RTxtBoxR1.Clear()
                 RTxtPhotoTitleR1.Clear()
 
-                TextData(i, Page) = RTxtBoxR1.Rtf
+                TextData(i, Page) = RtfU(RTxtBoxR1.Rtf)
 
-                PhotoTitle(i, Page) = RTxtPhotoTitleR1.Rtf
+                PhotoTitle(i, Page) = RtfU(RTxtPhotoTitleR1.Rtf)
             Next i
             ' New odd pages take their PT_Change default from PT_K and new even pages from PT_G.
             If Page Mod 2 = 1 Then

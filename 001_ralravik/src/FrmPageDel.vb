@@ -303,6 +303,7 @@ Public Class FrmPageDel
         ' Only confirmed operations reach this point. Every No or Cancel answer exits earlier
         ' without setting ChangeTag.
         ChangeTag = "変更"
+        Me.Enabled = True
         Me.Close()
 
     End Sub

@@ -14,8 +14,8 @@ Public Class FrmTextEdit
         ' 空の RTF は Mono では改行1つとして読まれるので、空欄から始める
         If RTxtTitle.Text.Trim = "" Then RTxtTitle.Clear()
         If RTxtText.Text.Trim = "" Then RTxtText.Clear()
-        TitleRtf = RTxtTitle.Rtf
-        TextRtf = RTxtText.Rtf
+        TitleRtf = RtfU(RTxtTitle.Rtf)
+        TextRtf = RtfU(RTxtText.Rtf)
         cmbLine.Text = TextLine(Btn_No, Page)
         cbMame.Checked = (Mamezu(Btn_No, Page) = 1)
 
@@ -27,12 +27,12 @@ Public Class FrmTextEdit
     End Sub
 
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
-        If TitleRtf <> RTxtTitle.Rtf Or TextRtf <> RTxtText.Rtf Or TextLine(Btn_No, Page) <> Val(cmbLine.Text) Or cbMame.Checked <> (Mamezu(Btn_No, Page) = 1) Then
+        If TitleRtf <> RtfU(RTxtTitle.Rtf) Or TextRtf <> RtfU(RTxtText.Rtf) Or TextLine(Btn_No, Page) <> Val(cmbLine.Text) Or cbMame.Checked <> (Mamezu(Btn_No, Page) = 1) Then
             ChangeTag = "変更"
         End If
 
-        PhotoTitle(Btn_No, Page) = RTxtTitle.Rtf
-        TextData(Btn_No, Page) = RTxtText.Rtf
+        PhotoTitle(Btn_No, Page) = RtfU(RTxtTitle.Rtf)
+        TextData(Btn_No, Page) = RtfU(RTxtText.Rtf)
         TextLine(Btn_No, Page) = Val(cmbLine.Text)
 
         ' 豆図なしにすると、MenuMameNo と同じく豆図の情報を消去する。
@@ -71,7 +71,7 @@ Public Class FrmTextEdit
             RTxtPhotoTitle.SelectionLength = Cnt
             CL = RTxtPhotoTitle.GetLineFromCharIndex(RTxtPhotoTitle.SelectionLength)
             If CL <> 0 Then
-                RTxtTemp.Rtf = RTxtPhotoTitle.SelectedRtf
+                RTxtTemp.Rtf = RtfU(RTxtPhotoTitle.SelectedRtf)
                 For RCnt = 0 To RTxtTemp.Text.TrimEnd(ControlChars.Lf).Length - 1
                     RTxtTemp.SelectionStart = RCnt
                     RTxtTemp.SelectionLength = 1
@@ -81,7 +81,7 @@ Public Class FrmTextEdit
                         TextTmpF(8, Btn_No, Page) = RTxtTemp.SelectionFont.Size
                     End If
                 Next
-                PhotoTitle(Btn_No, Page) = RTxtTemp.Rtf
+                PhotoTitle(Btn_No, Page) = RtfU(RTxtTemp.Rtf)
                 RTxtPhotoTitle.SelectedText = ""
                 Exit For
             End If
@@ -115,7 +115,7 @@ Public Class FrmTextEdit
                 RTxtWord.SelectionLength = RCnt
                 CL = RTxtWord.GetLineFromCharIndex(RTxtWord.SelectionLength)
                 If CL <> 0 Then
-                    RTxtTemp.Rtf = RTxtWord.SelectedRtf
+                    RTxtTemp.Rtf = RtfU(RTxtWord.SelectedRtf)
                     For TCnt = 0 To RTxtTemp.Text.TrimEnd(ControlChars.Lf).Length - 1
                         RTxtTemp.SelectionStart = TCnt
                         RTxtTemp.SelectionLength = 1
@@ -125,7 +125,7 @@ Public Class FrmTextEdit
                             TextTmpF(Cnt, Btn_No, Page) = RTxtTemp.SelectionFont.Size
                         End If
                     Next
-                    TextTmp(Cnt, Btn_No, Page) = RTxtTemp.Rtf
+                    TextTmp(Cnt, Btn_No, Page) = RtfU(RTxtTemp.Rtf)
                     RTxtWord.SelectedText = ""
                     Exit For
                 End If

@@ -260,4 +260,9 @@ Public Module MdlMain
         End Try
     End Sub
 
+    ' Mono の RichTextBox は U+1000 以上の文字を \'5199 のように書き出し、読み戻すと化けるので \u20889? の形に直す
+    Public Function RtfU(ByVal rtf As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(rtf, "\\'([0-9A-F]{4})", Function(m) "\u" & CInt("&H" & m.Groups(1).Value) & "?")
+    End Function
+
 End Module

@@ -76,17 +76,17 @@ Partial Public Class FrmMain
                             Next J
                         End If
                         'フォント後データ格納
-                        MdlMain.PhotoTitle(TitleCountS, PageNo) = RTxtWord.Rtf
+                        MdlMain.PhotoTitle(TitleCountS, PageNo) = RtfU(RTxtWord.Rtf)
                     Next TitleCountS
                 Next PageNo
 
                 '再設定
-                If RTxtPhotoTitleR1.Visible = True Then RTxtWord.Rtf = RTxtPhotoTitleR1.Rtf
+                If RTxtPhotoTitleR1.Visible = True Then RTxtWord.Rtf = RtfU(RTxtPhotoTitleR1.Rtf)
                 ' When several title boxes are visible, the last visible one in the order R1, R2,
                 ' R3 supplies the text. The result below is written to every visible box and to
                 ' its PhotoTitle slot for the current Page.
-                If RTxtPhotoTitleR2.Visible = True Then RTxtWord.Rtf = RTxtPhotoTitleR2.Rtf
-                If RTxtPhotoTitleR3.Visible = True Then RTxtWord.Rtf = RTxtPhotoTitleR3.Rtf
+                If RTxtPhotoTitleR2.Visible = True Then RTxtWord.Rtf = RtfU(RTxtPhotoTitleR2.Rtf)
+                If RTxtPhotoTitleR3.Visible = True Then RTxtWord.Rtf = RtfU(RTxtPhotoTitleR3.Rtf)
                 RTxtWord.SelectAll()
                 'フォント色変更
                 RTxtWord.SelectionColor = ColorBox.ForeColor
@@ -105,19 +105,19 @@ Partial Public Class FrmMain
                     Next J
 
                     If RTxtPhotoTitleR1.Visible = True Then
-                        RTxtPhotoTitleR1.Rtf = RTxtWord.Rtf
+                        RTxtPhotoTitleR1.Rtf = RtfU(RTxtWord.Rtf)
                         '修正取り消し用配列へ代入
-                        MdlMain.PhotoTitle(0, Page) = RTxtWord.Rtf
+                        MdlMain.PhotoTitle(0, Page) = RtfU(RTxtWord.Rtf)
                         RTxtPhotoTitleR1.Focus()
                     End If
                     If RTxtPhotoTitleR2.Visible = True Then
-                        RTxtPhotoTitleR2.Rtf = RTxtWord.Rtf
-                        MdlMain.PhotoTitle(1, Page) = RTxtWord.Rtf
+                        RTxtPhotoTitleR2.Rtf = RtfU(RTxtWord.Rtf)
+                        MdlMain.PhotoTitle(1, Page) = RtfU(RTxtWord.Rtf)
                         RTxtPhotoTitleR2.Focus()
                     End If
                     If RTxtPhotoTitleR3.Visible = True Then
-                        RTxtPhotoTitleR3.Rtf = RTxtWord.Rtf
-                        MdlMain.PhotoTitle(2, Page) = RTxtWord.Rtf
+                        RTxtPhotoTitleR3.Rtf = RtfU(RTxtWord.Rtf)
+                        MdlMain.PhotoTitle(2, Page) = RtfU(RTxtWord.Rtf)
                         RTxtPhotoTitleR3.Focus()
                     End If
                 End If
@@ -160,7 +160,7 @@ Partial Public Class FrmMain
                             Next J
                         End If
                         'フォント後
-                        MdlMain.TextData(TextCountS, PageNo) = RTxtWord.Rtf
+                        MdlMain.TextData(TextCountS, PageNo) = RtfU(RTxtWord.Rtf)
                         'レイアウト調整用変数クリア
                         For I = 0 To 7
                             ' Only slots 0 to 7 are reset here. Slot 8 of TextTmpF holds the
@@ -181,7 +181,7 @@ Partial Public Class FrmMain
                                 RTxtWord.SelectionStart = 0
                                 RTxtWord.SelectionLength = J
                                 If RTxtWord.GetLineFromCharIndex(RTxtWord.SelectionLength) <> 0 Then
-                                    RTxtTemp.Rtf = RTxtWord.SelectedRtf    '改行があれば一時保存A
+                                    RTxtTemp.Rtf = RtfU(RTxtWord.SelectedRtf)    '改行があれば一時保存A
                                     For I = 0 To RTxtTemp.Text.Length
                                         RTxtTemp.SelectionStart = I
                                         RTxtTemp.SelectionLength = 1
@@ -193,7 +193,7 @@ Partial Public Class FrmMain
                                         End If
                                     Next I
                                     'レイアウトフォント設定
-                                    MdlMain.TextTmp(I2, TextCountS, PageNo) = RTxtTemp.Rtf
+                                    MdlMain.TextTmp(I2, TextCountS, PageNo) = RtfU(RTxtTemp.Rtf)
                                     '選択されている部分を削除し上にずらす
                                     RTxtWord.SelectedText = ""
                                     Exit For
@@ -206,11 +206,11 @@ Partial Public Class FrmMain
 
 
                 '再設定
-                If RTxtBoxR1.Visible = True Then RTxtWord.Rtf = RTxtBoxR1.Rtf
+                If RTxtBoxR1.Visible = True Then RTxtWord.Rtf = RtfU(RTxtBoxR1.Rtf)
                 ' As with titles, the last visible box of R1, R2, R3 supplies the text that is
                 ' written back to every visible box.
-                If RTxtBoxR2.Visible = True Then RTxtWord.Rtf = RTxtBoxR2.Rtf
-                If RTxtBoxR3.Visible = True Then RTxtWord.Rtf = RTxtBoxR3.Rtf
+                If RTxtBoxR2.Visible = True Then RTxtWord.Rtf = RtfU(RTxtBoxR2.Rtf)
+                If RTxtBoxR3.Visible = True Then RTxtWord.Rtf = RtfU(RTxtBoxR3.Rtf)
 
                 RTxtWord.SelectAll()
                 'フォント色変更
@@ -228,19 +228,19 @@ Partial Public Class FrmMain
 
 
                     If RTxtBoxR1.Visible = True Then
-                        RTxtBoxR1.Rtf = RTxtWord.Rtf
+                        RTxtBoxR1.Rtf = RtfU(RTxtWord.Rtf)
                         '修正取り消し用配列へ代入
-                        MdlMain.TextData(0, Page) = RTxtWord.Rtf
+                        MdlMain.TextData(0, Page) = RtfU(RTxtWord.Rtf)
                         RTxtBoxR1.Focus()
                     End If
                     If RTxtBoxR2.Visible = True Then
-                        RTxtBoxR2.Rtf = RTxtWord.Rtf
-                        MdlMain.TextData(1, Page) = RTxtWord.Rtf
+                        RTxtBoxR2.Rtf = RtfU(RTxtWord.Rtf)
+                        MdlMain.TextData(1, Page) = RtfU(RTxtWord.Rtf)
                         RTxtBoxR2.Focus()
                     End If
                     If RTxtBoxR3.Visible = True Then
-                        RTxtBoxR3.Rtf = RTxtWord.Rtf
-                        MdlMain.TextData(2, Page) = RTxtWord.Rtf
+                        RTxtBoxR3.Rtf = RtfU(RTxtWord.Rtf)
+                        MdlMain.TextData(2, Page) = RtfU(RTxtWord.Rtf)
                         RTxtBoxR3.Focus()
                     End If
                 End If

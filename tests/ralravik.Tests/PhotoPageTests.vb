@@ -1,0 +1,174 @@
+Imports System.Drawing
+Imports System.Linq
+Imports System.Reflection
+Imports System.Windows.Forms
+
+' 工事写真モードの写真ページ: 貼付(ボタン・メニュー・ドロップ)、FrmPreview、FrmTextEdit、レイアウト２、
+' .wpf / .wpb の保存と読込
+Public Class PhotoPageTests
+    Implements IDisposable
+
+    Private ReadOnly f As FrmMain
+    Private ReadOnly Pics As String
+    Private ReadOnly Answer As New Timer With {.Interval = 200}
+
+    Public Sub New()
+        EnvPath = Path.Combine(Path.GetTempPath(), "ralravik_pho_" & Guid.NewGuid().ToString("N"))
+        Pics = Path.Combine(EnvPath, "pics")
+        Directory.CreateDirectory(Pics)
+        For i = 1 To 3
+            Using b As New Bitmap(400, 300)
+                Graphics.FromImage(b).Clear(Color.FromArgb(60 * i, 90, 120))
+                b.Save(Path.Combine(Pics, "p" & i & ".jpg"), Imaging.ImageFormat.Jpeg)
+            End Using
+        Next
+        SetupIni_R() : SetupIni_L()
+        DN = " 【工事写真モード】" : PLUS = True : ChangeTag = "" : BuOpen = False
+        f = New FrmMain
+        ' FrmMain_Load が作る罫線・行ラベル・タイトル・枠（Load は起動メニューを開くので通さない）
+        For Each fi In GetType(FrmMain).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+            If fi.FieldType Is GetType(RichTextBox) AndAlso fi.GetValue(f) Is Nothing Then fi.SetValue(f, New RichTextBox) : f.MainTab1.Controls.Add(fi.GetValue(f))
+            Dim a = TryCast(fi.GetValue(f), Control())
+            If a Is Nothing Then Continue For
+            For i = 0 To a.Length - 1
+                a(i) = Activator.CreateInstance(fi.FieldType.GetElementType()) : f.MainTab1.Controls.Add(a(i))
+            Next
+        Next
+        ChangeTag = "" : Run("NewFile")
+        f.btnPhoto.Checked = True : f.TxtFilePath.Text = Pics
+        ' 保存・読込中のメッセージには OK で答える
+        AddHandler Answer.Tick, Sub()
+                                    For Each fm In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList
+                                        If fm.AcceptButton IsNot Nothing Then fm.AcceptButton.PerformClick() Else fm.Close()
+                                    Next
+                                End Sub
+        Answer.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Answer.Dispose()
+        f.Dispose()
+        Directory.Delete(EnvPath, True)
+    End Sub
+
+    Private Sub Run(name As String)
+        GetType(FrmMain).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+    End Sub
+
+    Private Shared Sub Raise(c As Control, name As String, e As EventArgs)
+        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    Private Shared Function Plain(rtf As String) As String
+        Using r As New RichTextBox With {.Rtf = rtf}
+            Return r.Text
+        End Using
+    End Function
+
+    ' 一覧の写真が、ボタン・右クリックメニュー・外からのドロップで各イメージに入る
+    <Fact>
+    Public Sub ButtonMenuAndDropPutPhotosInSlots()
+        f.LstFile.Items.Add("p1.jpg") : f.LstFile.Items.Add("p2.jpg") : f.LstFile.Handle.ToString()
+        f.LstFile.FocusedItem = f.LstFile.Items(0)
+        Raise(f.BtnImage1, "OnClick", EventArgs.Empty)
+        f.LstFile.FocusedItem = f.LstFile.Items(1) : f.LstFile.Items(1).Selected = True
+        f.イメージ２へ貼付ToolStripMenuItem.PerformClick()
+        Dim d As New DataObject(DataFormats.FileDrop, New String() {Pics & "\p3.jpg"})
+        Raise(f.PctPhoto3, "OnDragDrop", New DragEventArgs(d, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+        Assert.Equal({Pics & "\p1.jpg", Pics & "\p2.jpg", Pics & "\p3.jpg"}, {FilePath(0, 1), FilePath(1, 1), FilePath(2, 1)})
+        Assert.NotNull(f.PctPhoto3.BackgroundImage)
+        Assert.Equal("", Dragpath)
+    End Sub
+
+    ' FrmPreview は開くと写真を読み、ドラッグした範囲をトリミングし、描画 ON で閉じると描画を DrawTemp に保存する
+    <Fact>
+    Public Sub PreviewTrimsAndSavesDrawingOnClose()
+        Btn_No = 0 : Page = 1 : PreviewBool = False : MamePreview = False
+        FilePath(0, 1) = Pics & "\p1.jpg" : PreviewPath = FilePath(0, 1)
+        Using p As New FrmPreview
+            p.Show()
+            p.btnCut.PerformClick()
+            For Each m In {"OnMouseDown", "OnMouseMove", "OnMouseUp"}
+                Raise(p.ImgDraw, m, New MouseEventArgs(MouseButtons.Left, 1, If(m = "OnMouseDown", 50, 250), If(m = "OnMouseDown", 50, 200), 0))
+            Next
+        End Using
+        Assert.Equal(EnvPath & "\DrawTemp\CutImageP1-1.jpg", FilePath(0, 1))
+        Assert.True(File.Exists(FilePath(0, 1)))
+        Using p As New FrmPreview
+            p.Show()
+            Assert.True(p.ImgPhoto.Image.Width < 400)
+            p.rdbDrawON.Checked = True
+            p.Close()
+        End Using
+        Assert.Equal(EnvPath & "\DrawTemp\drawP1-1.png", DrawPath(0, 1))
+        Assert.True(File.Exists(DrawPath(0, 1)))
+    End Sub
+
+    ' FrmTextEdit の OK がタイトル・テキスト・行数・豆図と行ごとのデータを書き、キャンセルは何も変えない
+    <Fact>
+    Public Sub TextEditWritesSlotAndLineData()
+        Btn_No = 1 : Page = 1
+        Using t As New FrmTextEdit
+            t.Show()
+            t.RTxtTitle.Text = "P-1" : t.RTxtText.Text = "line1" & vbLf & "line2"
+            t.cmbLine.Text = "6" : t.cbMame.Checked = True
+            t.btnOK.PerformClick()
+        End Using
+        Assert.Equal("変更", ChangeTag)
+        Assert.Equal({6S, 1S}, {TextLine(1, 1), Mamezu(1, 1)})
+        Assert.Equal({"P-1", "line1", "line2"}, {Plain(PhotoTitle(1, 1)), Plain(TextTmp(0, 1, 1)), Plain(TextTmp(1, 1, 1))}.Select(Function(x) x.Trim()))
+        Assert.Equal(12S, TextTmpF(1, 1, 1))
+        ChangeTag = ""
+        Using t As New FrmTextEdit
+            t.Show()
+            t.RTxtText.Text = "other" : t.btnCxl.PerformClick()
+        End Using
+        Assert.Equal({"", "line1"}, {ChangeTag, Plain(TextTmp(0, 1, 1)).Trim()})
+    End Sub
+
+    ' レイアウト２では、上下２枚の写真の横に各テキストの行が140 px の帯で並ぶ
+    <Fact>
+    Public Sub Layout2SpreadsTextLinesBesidePhotos()
+        PageLayout(1) = 1 : TextLine(0, 1) = 5 : TextLine(1, 1) = 6
+        Run("LayoutChange") : Run("PageReflesh")
+        Dim L1 = CType(GetType(FrmMain).GetField("Line1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Label())
+        Dim L2 = CType(GetType(FrmMain).GetField("Line2", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Label())
+        Assert.Equal({98, 226, 386, 516}, {L1(0).Top, L1(4).Top, L2(0).Top, L2(5).Top})
+    End Sub
+
+    ' 写真・描画・テキスト入りのアルバムを .wpf / .wpb で保存し、閉じて開き直すと同じ内容が戻る
+    <Theory, InlineData(".wpf"), InlineData(".wpb")>
+    Public Sub SavedAlbumReopens(ext As String)
+        Run("NextPage")
+        For p As Short = 1 To 2
+            FilePath(0, p) = Pics & "\p" & p & ".jpg"
+            Using r As New RichTextBox With {.Text = "text" & p}
+                TextData(0, p) = r.Rtf
+            End Using
+            Btn_No = 0 : Page = p : Run("TxtReflesh")
+        Next
+        PhotoTurn(0, 2) = 1
+        Directory.CreateDirectory(EnvPath & "\DrawTemp")
+        DrawPath(0, 1) = EnvPath & "\DrawTemp\drawP1-1.png"
+        Using b As New Bitmap(400, 300)
+            b.Save(Path.GetFullPath(DrawPath(0, 1)), Imaging.ImageFormat.Png)
+        End Using
+        Directory.CreateDirectory(EnvPath & "\out")
+        PathName = EnvPath & "\out\album" & ext : PathNameB = If(ext = Bfile, PathName, "")
+        Run("FileUpdate")
+        Dim fn = If(ext = Bfile, PathNameB, PathName)
+        Assert.True(File.Exists(fn))
+        If ext = Nfile Then Assert.True(File.Exists(EnvPath & "\out\album\描画データ\drawP1-1.png"))
+
+        ChangeTag = "" : Run("NewFile")
+        Assert.Equal("", FilePath(0, 2))
+        BuOpen = True : PathName = fn
+        Run("FileOpen_Sub")
+        Assert.Equal(2S, MaxPage)
+        Assert.True(File.Exists(FilePath(0, 1)) And File.Exists(FilePath(0, 2)))
+        Assert.Equal(1S, PhotoTurn(0, 2))
+        Assert.True(File.Exists(DrawPath(0, 1)))
+        Assert.Equal({"text1", "text2"}, {Plain(TextTmp(0, 0, 1)).Trim(), Plain(TextTmp(0, 0, 2)).Trim()})
+    End Sub
+
+End Class
