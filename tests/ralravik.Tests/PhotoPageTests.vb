@@ -110,13 +110,13 @@ Public Class PhotoPageTests
         Btn_No = 1 : Page = 1
         Using t As New FrmTextEdit
             t.Show()
-            t.RTxtTitle.Text = "P-1" : t.RTxtText.Text = "line1" & vbLf & "line2"
+            t.RTxtTitle.Text = "工事写真１" : t.RTxtText.Text = "line1" & vbLf & "line2"
             t.cmbLine.Text = "6" : t.cbMame.Checked = True
             t.btnOK.PerformClick()
         End Using
         Assert.Equal("変更", ChangeTag)
         Assert.Equal({6S, 1S}, {TextLine(1, 1), Mamezu(1, 1)})
-        Assert.Equal({"P-1", "line1", "line2"}, {Plain(PhotoTitle(1, 1)), Plain(TextTmp(0, 1, 1)), Plain(TextTmp(1, 1, 1))}.Select(Function(x) x.Trim()))
+        Assert.Equal({"工事写真１", "line1", "line2"}, {Plain(PhotoTitle(1, 1)), Plain(TextTmp(0, 1, 1)), Plain(TextTmp(1, 1, 1))}.Select(Function(x) x.Trim()))
         Assert.Equal(12S, TextTmpF(1, 1, 1))
         ChangeTag = ""
         Using t As New FrmTextEdit
