@@ -360,7 +360,7 @@ Partial Public Class FrmMain
     ''' Reduces the title for slot Btn_No to its first line and records that line's largest font
     ''' size. Btn_No and Page must be set before the call.
     ''' </summary>
-    Private Sub TtxtReflesh() 'タイトルテキストの挿入だけ
+    Friend Sub TtxtReflesh() 'タイトルテキストの挿入だけ
 
         Dim Cnt As Short
         Dim RCnt As Short
@@ -427,7 +427,7 @@ Partial Public Class FrmMain
     ''' Splits caption Btn_No into at most 8 lines. Each line's RTF goes to TextTmp(0..7) and its
     ''' largest font size to TextTmpF(0..7). Text past the 8th line is not stored.
     ''' </summary>
-    Private Sub TxtReflesh()
+    Friend Sub TxtReflesh()
 
         Dim Cnt As Integer
         Dim RCnt As Integer

@@ -31,9 +31,6 @@ Partial Class FrmTextEdit
         Me.cbMame = New System.Windows.Forms.CheckBox()
         Me.btnOK = New System.Windows.Forms.Button()
         Me.btnCxl = New System.Windows.Forms.Button()
-        Me.RTxtPhotoTitle = New System.Windows.Forms.RichTextBox()
-        Me.RTxtWord = New System.Windows.Forms.RichTextBox()
-        Me.RTxtTemp = New System.Windows.Forms.RichTextBox()
         Me.SuspendLayout()
         '
         'Label1
@@ -125,49 +122,12 @@ Partial Class FrmTextEdit
         Me.btnCxl.Text = "キャンセル"
         Me.btnCxl.UseVisualStyleBackColor = True
         '
-        'RTxtPhotoTitle
-        '
-        Me.RTxtPhotoTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.RTxtPhotoTitle.Location = New System.Drawing.Point(300, 12)
-        Me.RTxtPhotoTitle.Name = "RTxtPhotoTitle"
-        Me.RTxtPhotoTitle.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.None
-        Me.RTxtPhotoTitle.Size = New System.Drawing.Size(274, 27)
-        Me.RTxtPhotoTitle.TabIndex = 9
-        Me.RTxtPhotoTitle.Text = ""
-        Me.RTxtPhotoTitle.Visible = False
-        Me.RTxtPhotoTitle.WordWrap = False
-        '
-        'RTxtWord
-        '
-        Me.RTxtWord.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.RTxtWord.Location = New System.Drawing.Point(300, 45)
-        Me.RTxtWord.Name = "RTxtWord"
-        Me.RTxtWord.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.ForcedVertical
-        Me.RTxtWord.Size = New System.Drawing.Size(283, 202)
-        Me.RTxtWord.TabIndex = 10
-        Me.RTxtWord.Text = ""
-        Me.RTxtWord.Visible = False
-        '
-        'RTxtTemp
-        '
-        Me.RTxtTemp.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.RTxtTemp.Location = New System.Drawing.Point(300, 253)
-        Me.RTxtTemp.Name = "RTxtTemp"
-        Me.RTxtTemp.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.ForcedVertical
-        Me.RTxtTemp.Size = New System.Drawing.Size(283, 31)
-        Me.RTxtTemp.TabIndex = 11
-        Me.RTxtTemp.Text = ""
-        Me.RTxtTemp.Visible = False
-        '
         'FrmTextEdit
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.CancelButton = Me.btnCxl
         Me.ClientSize = New System.Drawing.Size(289, 326)
-        Me.Controls.Add(Me.RTxtTemp)
-        Me.Controls.Add(Me.RTxtWord)
-        Me.Controls.Add(Me.RTxtPhotoTitle)
         Me.Controls.Add(Me.btnCxl)
         Me.Controls.Add(Me.btnOK)
         Me.Controls.Add(Me.cbMame)
@@ -198,7 +158,4 @@ Partial Class FrmTextEdit
     Friend WithEvents cbMame As System.Windows.Forms.CheckBox
     Friend WithEvents btnOK As System.Windows.Forms.Button
     Friend WithEvents btnCxl As System.Windows.Forms.Button
-    Friend WithEvents RTxtPhotoTitle As System.Windows.Forms.RichTextBox
-    Friend WithEvents RTxtWord As System.Windows.Forms.RichTextBox
-    Friend WithEvents RTxtTemp As System.Windows.Forms.RichTextBox
 End Class

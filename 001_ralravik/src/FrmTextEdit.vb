@@ -46,93 +46,9 @@ Public Class FrmTextEdit
             MameCutSave(Btn_No, Page) = ""
         End If
 
-        TtxtReflesh()
-        TxtReflesh()
+        FrmMain.TtxtReflesh()
+        FrmMain.TxtReflesh()
 
         Me.Close()
-    End Sub
-
-    ''' <summary>
-    ''' FrmMain.TtxtReflesh と同じ：タイトルを1行目だけにし、その最大の文字サイズを TextTmpF(8) に記録する。
-    ''' </summary>
-    Private Sub TtxtReflesh()
-        Dim Cnt As Short
-        Dim RCnt As Short
-        Dim CL As Integer
-
-        RTxtPhotoTitle.Rtf = PhotoTitle(Btn_No, Page)
-        RTxtPhotoTitle.Select(RTxtPhotoTitle.TextLength, 0)
-        RTxtPhotoTitle.SelectedText = vbCrLf
-
-        TextTmpF(8, Btn_No, Page) = 8
-
-        For Cnt = 1 To RTxtPhotoTitle.Text.Length
-            RTxtPhotoTitle.SelectionStart = 0
-            RTxtPhotoTitle.SelectionLength = Cnt
-            CL = RTxtPhotoTitle.GetLineFromCharIndex(RTxtPhotoTitle.SelectionLength)
-            If CL <> 0 Then
-                RTxtTemp.Rtf = RtfU(RTxtPhotoTitle.SelectedRtf)
-                For RCnt = 0 To RTxtTemp.Text.TrimEnd(ControlChars.Lf).Length - 1
-                    RTxtTemp.SelectionStart = RCnt
-                    RTxtTemp.SelectionLength = 1
-                    RTxtTemp.SelectionFont = New Font(RTxtTemp.SelectionFont.FontFamily, RTxtTemp.SelectionFont.Size, RTxtTemp.SelectionFont.Style)
-                    RTxtTemp.SelectionColor = RTxtTemp.SelectionColor
-                    If RTxtTemp.SelectionFont.Size > TextTmpF(8, Btn_No, Page) Then
-                        TextTmpF(8, Btn_No, Page) = RTxtTemp.SelectionFont.Size
-                    End If
-                Next
-                PhotoTitle(Btn_No, Page) = RtfU(RTxtTemp.Rtf)
-                RTxtPhotoTitle.SelectedText = ""
-                Exit For
-            End If
-        Next
-
-        RTxtWord.Clear()
-        RTxtTemp.Clear()
-    End Sub
-
-    ''' <summary>
-    ''' FrmMain.TxtReflesh と同じ：テキストを最大8行に分け、各行の RTF を TextTmp(0..7)、最大の文字サイズを TextTmpF(0..7) に記録する。
-    ''' </summary>
-    Private Sub TxtReflesh()
-        Dim Cnt As Integer
-        Dim RCnt As Integer
-        Dim TCnt As Integer
-        Dim CL As Integer
-
-        For Cnt = 0 To 7
-            TextTmp(Cnt, Btn_No, Page) = ""
-            TextTmpF(Cnt, Btn_No, Page) = 8
-        Next
-
-        RTxtWord.Rtf = TextData(Btn_No, Page)
-        RTxtWord.Select(RTxtWord.TextLength, 0)
-        RTxtWord.SelectedText = vbCrLf
-
-        For Cnt = 0 To 7
-            For RCnt = 1 To RTxtWord.Text.Length
-                RTxtWord.SelectionStart = 0
-                RTxtWord.SelectionLength = RCnt
-                CL = RTxtWord.GetLineFromCharIndex(RTxtWord.SelectionLength)
-                If CL <> 0 Then
-                    RTxtTemp.Rtf = RtfU(RTxtWord.SelectedRtf)
-                    For TCnt = 0 To RTxtTemp.Text.TrimEnd(ControlChars.Lf).Length - 1
-                        RTxtTemp.SelectionStart = TCnt
-                        RTxtTemp.SelectionLength = 1
-                        RTxtTemp.SelectionFont = New Font(RTxtTemp.SelectionFont.FontFamily, RTxtTemp.SelectionFont.Size, RTxtTemp.SelectionFont.Style)
-                        RTxtTemp.SelectionColor = RTxtTemp.SelectionColor
-                        If RTxtTemp.SelectionFont.Size > TextTmpF(Cnt, Btn_No, Page) Then
-                            TextTmpF(Cnt, Btn_No, Page) = RTxtTemp.SelectionFont.Size
-                        End If
-                    Next
-                    TextTmp(Cnt, Btn_No, Page) = RtfU(RTxtTemp.Rtf)
-                    RTxtWord.SelectedText = ""
-                    Exit For
-                End If
-            Next
-        Next
-
-        RTxtWord.Clear()
-        RTxtTemp.Clear()
     End Sub
 End Class
