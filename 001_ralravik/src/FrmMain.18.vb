@@ -208,12 +208,13 @@ Partial Public Class FrmMain
             Else
                 Dim ThisPrintKind As System.Drawing.Printing.PaperKind
                 ThisPrintKind = System.Drawing.Printing.PaperKind.A3
+                ' Mono のプレビューは Landscape を見ずに用紙の縦横で描くので、横長の A3 を縦向きで使う
                 For Each ps As System.Drawing.Printing.PaperSize In PrtCoverPage.PrinterSettings.PaperSizes
                     If ps.Kind = ThisPrintKind Or ps.PaperName = ThisPrintKind.ToString() Then
-                        PrtCoverPage.DefaultPageSettings.PaperSize = ps
+                        PrtCoverPage.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize(ps.PaperName, ps.Height, ps.Width)
                     End If
                 Next
-                PrtCoverPage.DefaultPageSettings.Landscape = True
+                PrtCoverPage.DefaultPageSettings.Landscape = False
             End If
 
             ' The print button is found by its internal control name. If that name is not found,
@@ -376,12 +377,13 @@ Partial Public Class FrmMain
         Else
             Dim ThisPrintKind As System.Drawing.Printing.PaperKind
             ThisPrintKind = System.Drawing.Printing.PaperKind.A3
+            ' 表紙と同じく、Mono のプレビューのために横長の A3 を縦向きで使う
             For Each ps As System.Drawing.Printing.PaperSize In PrtDocPage.PrinterSettings.PaperSizes
                 If ps.Kind = ThisPrintKind Or ps.PaperName = ThisPrintKind.ToString() Then
-                    PrtDocPage.DefaultPageSettings.PaperSize = ps
+                    PrtDocPage.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize(ps.PaperName, ps.Height, ps.Width)
                 End If
             Next
-            PrtDocPage.DefaultPageSettings.Landscape = True
+            PrtDocPage.DefaultPageSettings.Landscape = False
         End If
 
         Dim toolStrip As ToolStrip = TryCast(Me.PrtPreviewDoc.Controls("toolStrip1"), ToolStrip)
@@ -415,7 +417,7 @@ Partial Public Class FrmMain
         Dim hWord As IntPtr = RTxtWord.Handle
         For PN = 1 To MaxPage
             For L = 0 To 2
-                RTxtWord.Rtf = PhotoTitle(L, PN)
+                RTxtWord.Rtf = RtfU(PhotoTitle(L, PN))
                 ' The loop runs at least once. Text that already spans several lines gets one
                 ' space added and then removed, so it is stored unchanged.
                 Do
@@ -430,7 +432,7 @@ Partial Public Class FrmMain
                 RTxtWord.SelectedText = ""
                 TextTmp(8, L, PN) = RtfU(RTxtWord.Rtf)
                 For ii = 0 To 7
-                    RTxtWord.Rtf = TextTmp(ii, L, PN)
+                    RTxtWord.Rtf = RtfU(TextTmp(ii, L, PN))
                     Do
                         RTxtWord.Select(RTxtWord.TextLength, 0)
                         RTxtWord.SelectedText = "　"

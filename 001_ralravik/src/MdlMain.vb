@@ -260,8 +260,10 @@ Public Module MdlMain
         End Try
     End Sub
 
-    ' Mono の RichTextBox は U+1000 以上の文字を \'5199 のように書き出し、読み戻すと化けるので \u20889? の形に直す
+    ' Mono の RichTextBox は U+1000 以上の文字を \'5199 のように書き出し、読み戻すと化けるので \u20889? の形に直す。
+    ' また末尾の \par を改行として読む(読み書きのたびに 1 つ増え、その後ろを選ぶと SelectionFont が Nothing になる)ので除く
     Public Function RtfU(ByVal rtf As String) As String
+        rtf = System.Text.RegularExpressions.Regex.Replace(rtf & "", "(\\par\s*)+\}\s*$", "}")
         Return System.Text.RegularExpressions.Regex.Replace(rtf, "\\'([0-9A-F]{4})", Function(m) "\u" & CInt("&H" & m.Groups(1).Value) & "?")
     End Function
 

@@ -39,8 +39,9 @@ Public Class OutputTests
         Next
     End Sub
 
+    ' RichTextBox が書くとおり末尾に \par を付ける(Mono はこれを改行として読む)
     Private Shared Function Rtf(s As String) As String
-        Return "{\rtf1\ansi{\fonttbl{\f0\fnil MS Gothic;}}\f0\fs24 " & String.Concat(s.Select(Function(c) If(AscW(c) < 128, c.ToString(), "\u" & AscW(c) & "?"))) & "}"
+        Return "{\rtf1\ansi{\fonttbl{\f0\fnil MS Gothic;}}\f0\fs24 " & String.Concat(s.Select(Function(c) If(AscW(c) < 128, c.ToString(), "\u" & AscW(c) & "?"))) & "\par" & vbCrLf & "}"
     End Function
 
     ' job の間に開くダイアログに act で答え、メッセージなどほかのダイアログは閉じる
