@@ -479,6 +479,8 @@ Partial Public Class FrmMain
     Private Sub LstSMN_DragDrop(sender As System.Object, e As System.Windows.Forms.DragEventArgs) Handles LstSMN.DragDrop
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             PhotoDrop(tv_Folder.SelectedNode.Name, CType(e.Data.GetData(DataFormats.FileDrop), String()))
+        ElseIf Dragpath <> "" Then
+            PhotoDrop(tv_Folder.SelectedNode.Name, {Dragpath})
         End If
         SMNMove = ""
     End Sub
@@ -492,7 +494,7 @@ Partial Public Class FrmMain
         If Nd Is Nothing Then Exit Sub
         Select Case Microsoft.VisualBasic.Left(Nd.Text, 2)
             Case "未分", "区分", "工種", "種別", "細別", "予備"
-                If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+                If e.Data.GetDataPresent(DataFormats.FileDrop) Or Dragpath <> "" Then
                     e.Effect = DragDropEffects.Copy
                 ElseIf SMNMove <> "" Then
                     e.Effect = DragDropEffects.Move
@@ -508,6 +510,8 @@ Partial Public Class FrmMain
         Dim Dir As String = tv_Folder.GetNodeAt(tv_Folder.PointToClient(New Point(e.X, e.Y))).Name
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             PhotoDrop(Dir, CType(e.Data.GetData(DataFormats.FileDrop), String()))
+        ElseIf Dragpath <> "" Then
+            PhotoDrop(Dir, {Dragpath})
         ElseIf SMNMove <> "" And SMNMove <> Dir Then
             For Each Itm As ListViewItem In lstTmp.Items
                 Dim Dta As String = SMNMove & "\PhotoData\" & IO.Path.GetFileNameWithoutExtension(Itm.Text) & ".dta"

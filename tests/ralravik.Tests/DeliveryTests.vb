@@ -100,6 +100,16 @@ Public Class DeliveryTests
         Assert.Equal("道路土工", Dta("001道路土工", "P0000002")(5))
     End Sub
 
+    ' イメージ表示の一覧からのドラッグは FileDrop でなくパス文字列（Dragpath）を運ぶ
+    <Fact>
+    Public Sub PhotoDraggedFromImageListIsRegistered()
+        f.tv_Folder.SelectedNode = Node("002擁壁工")
+        Dragpath = EnvPath & "\pics\p1.jpg"
+        Raise(f.LstSMN, "OnDragDrop", New DragEventArgs(New DataObject(Dragpath), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+        Dragpath = ""
+        Assert.True(File.Exists(Kubun & "\002擁壁工\P0000001.JPG"))
+    End Sub
+
     <Fact>
     Public Sub DeleteRemovesFolderAndRenumbersLaterOnes()
         f.tv_Folder.SelectedNode = Node("001道路土工")
