@@ -325,6 +325,7 @@ Partial Public Class FrmMain
         For J = 0 To 300
             For I = 0 To 2
                 TextLine(I, J) = 8
+                TextData(I, J) = "" : PhotoTitle(I, J) = ""   'Mono の Rtf は Nothing を受け付けない（未使用ページを "" に）
 
                 For K = 0 To 8
                     TextTmpF(K, I, J) = 12
@@ -637,6 +638,7 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub RTxtPhotoTitle1_Click(sender As Object, e As EventArgs)
         If DN = " 【工事写真モード】" Then
+            TabCon.Focus()   'Mono は新しい欄の Enter が前の欄の LostFocus より先に来るので、先に前の欄を確定させる
 
             ' Keeps the selection visible while the font and colour controls take focus.
             RTxtPhotoTitleR1.HideSelection = False
@@ -666,6 +668,7 @@ Partial Public Class FrmMain
     Private Sub RTxtPhotoTitle2_Click(sender As Object, e As EventArgs)
 
         If DN = " 【工事写真モード】" Then
+            TabCon.Focus()   'Mono は新しい欄の Enter が前の欄の LostFocus より先に来るので、先に前の欄を確定させる
 
             RTxtPhotoTitleR2.HideSelection = False
             Me.Refresh()

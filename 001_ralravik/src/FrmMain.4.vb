@@ -6,6 +6,7 @@ Partial Public Class FrmMain
     Private Sub RTxtPhotoTitle3_Click(sender As Object, e As EventArgs)
 
         If DN = " 【工事写真モード】" Then
+            TabCon.Focus()   'Mono は新しい欄の Enter が前の欄の LostFocus より先に来るので、先に前の欄を確定させる
             RTxtPhotoTitleR3.HideSelection = False
 
             Refresh()
@@ -124,6 +125,7 @@ Partial Public Class FrmMain
     Private Sub Text1_Click(sender As Object, e As EventArgs)
 
         If DN = " 【工事写真モード】" Then
+            TabCon.Focus()   'Mono は新しい欄の Enter が前の欄の LostFocus より先に来るので、先に前の欄を確定させる
 
             RTxtBoxR1.HideSelection = False
 
@@ -155,6 +157,7 @@ Partial Public Class FrmMain
     Private Sub Text2_Click(sender As Object, e As EventArgs)
 
         If DN = " 【工事写真モード】" Then
+            TabCon.Focus()   'Mono は新しい欄の Enter が前の欄の LostFocus より先に来るので、先に前の欄を確定させる
 
             RTxtBoxR2.HideSelection = False
 
@@ -184,6 +187,7 @@ Partial Public Class FrmMain
     Private Sub Text3_Click(sender As Object, e As EventArgs)
 
         If DN = " 【工事写真モード】" Then
+            TabCon.Focus()   'Mono は新しい欄の Enter が前の欄の LostFocus より先に来るので、先に前の欄を確定させる
             RTxtBoxR3.HideSelection = False
 
             Refresh()
