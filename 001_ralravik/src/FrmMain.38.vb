@@ -302,7 +302,7 @@ Partial Public Class FrmMain
             Exit Sub
         End If
         Dim myFile_Temp As String() =
-               Directory.GetFiles(EnvPath & "\DataBackUp", "*", System.IO.SearchOption.AllDirectories)
+               Directory.GetFiles(EnvPath & "\DataBackUp", "*", System.IO.SearchOption.AllDirectories).OrderBy(Function(f) f, StringComparer.Ordinal).ToArray()
         ' A slot takes the name of the n-th file found, including subfolders. A count above five
         ' matches no case and leaves the menu unchanged.
         Select Case myFile_Temp.Length

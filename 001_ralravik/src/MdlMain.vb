@@ -22,7 +22,8 @@ Public Module MdlMain
 #End Region
 
 #Region "ページ・写真"
-    Public Page, MaxPage, Btn_No, NowLayout As Short
+    Public Page, Btn_No, NowLayout As Short
+    Public MaxPage As Short = 1   ' 画面を作る間の TrackBar の表示(Page 1/ 1)にも使われる
     Public ChangePage As Boolean
     ' (スロット0～2, ページ0～301)
     Public FilePath(2, 301), MamePath(2, 301), DrawPath(2, 301), PhotoCutSave(2, 301), MameCutSave(2, 301) As String
