@@ -1346,8 +1346,8 @@ Public Class FrmFolderADD
         Dim MovodrName As String
 
         ' The metadata file has the photo's base name with a .dta extension and lives in the
-        ' photodata subfolder next to the photo. Windows paths ignore case, so this finds the
-        ' PhotoData folder.
+        ' PhotoData subfolder next to the photo. Spelt as FolderADD creates it, since Mono's paths
+        ' are case-sensitive.
         RefName = IO.Path.GetDirectoryName(PhotoReN) & "\PhotoData" & "\" & IO.Path.GetFileNameWithoutExtension(PhotoReN) & ".dta"
 
         ' The Tmp* fields are cleared at the end of every call, so the classification is worked
