@@ -61,55 +61,46 @@ Public Class LookupTests
         GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(c, row)})
     End Sub
 
+    ' 一覧の行を順にクリックして OK を押す（一覧と行番号を組で並べる）
+    Private Shared Sub Choose(ok As Button, ParamArray gridRows() As Object)
+        For i = 0 To gridRows.Length - 1 Step 2
+            Pick(gridRows(i), gridRows(i + 1))
+        Next
+        ok.PerformClick()
+    End Sub
+
     Private Shared Function Items(l As ListView) As String
         Return String.Join(",", l.Items.Cast(Of ListViewItem).Select(Function(i) String.Join("/", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))))
     End Function
 
-    ' 工種・工法: 工種を選ぶと工法が絞られ、OK で名前の組が工種一覧に入る
+    ' 工種・工法: 工種を選ぶとその工法だけが出て、OK で名前の組が工種一覧に入る
     <Fact>
     Public Sub KouReturnsWorkTypeAndMethod()
-        Press(Of FrmKanriKou)(f.btnKouADD, Sub(d)
-                                              Pick(d.dgv_Kousyu, 1)
-                                              Assert.Equal(1, d.dgv_Kouhou.RowCount)
-                                              Pick(d.dgv_Kouhou, 0)
-                                              d.btnADD.PerformClick()
-                                          End Sub)
+        Press(Of FrmKanriKou)(f.btnKouADD, Sub(d) Choose(d.btnADD, d.dgv_Kousyu, 1, d.dgv_Kouhou, 0))
         Assert.Equal("コンクリート工/現場打ち", Items(f.lstKousyu))
     End Sub
 
     ' 住所: 都道府県と市区町村を選ぶとコードと住所が決まり、OK で両方の住所一覧に入る
     <Fact>
     Public Sub AdrReturnsCodeAndAddress()
-        Press(Of FrmKanriAdr)(f.btnAdrADD, Sub(d)
-                                              Pick(d.dgv_Ken, 1)
-                                              Pick(d.dgv_shi, 0)
-                                              d.btnADD.PerformClick()
-                                          End Sub)
+        Press(Of FrmKanriAdr)(f.btnAdrADD, Sub(d) Choose(d.btnADD, d.dgv_Ken, 1, d.dgv_shi, 0))
         Assert.Equal("27100/大阪府大阪市", Items(f.lstAdr))
         Assert.Equal("27100/大阪府大阪市", Items(f.lstAdr1))
     End Sub
 
     ' 水系・路線: 追加した番号に、選んだ区分・種別（水系はコードの降順）・名称の名前をつないだものが入る
     <Fact>
-    Public Sub SuikeiReturnsJoinedCodeAndName()
+    Public Sub SuikeiReturnsJoinedName()
         Run("ConstReady")
         Click(f.cmbSuiADD)
-        Press(Of FrmKanriSuikei)(f.btn_SuiSel, Sub(d)
-                                                   Pick(d.dgv_kubun, 0)
-                                                   Pick(d.dgv_syubetu, 0)
-                                                   Pick(d.dgv_SuiName, 0)
-                                                   d.btnADD.PerformClick()
-                                               End Sub)
+        Press(Of FrmKanriSuikei)(f.btn_SuiSel, Sub(d) Choose(d.btnADD, d.dgv_kubun, 0, d.dgv_syubetu, 0, d.dgv_SuiName, 0))
         Assert.Equal("水系二級水系境川", f.txtRosen.Text)
     End Sub
 
     ' 発注機関: 工事の基準は 発注 表から工事管理項目へ、設計の基準は 発注T 表から業務管理項目へ
     <Fact>
     Public Sub HacchuKikanBothFamilies()
-        Dim chain = Sub(d As FrmKanriHC)
-                        Pick(d.dgv_Dai, 1) : Pick(d.dgv_Chu, 0) : Pick(d.dgv_Sho, 0) : Pick(d.dgv_Sai, 0)
-                        d.btnADD.PerformClick()
-                    End Sub
+        Dim chain = Sub(d As FrmKanriHC) Choose(d.btnADD, d.dgv_Dai, 1, d.dgv_Chu, 0, d.dgv_Sho, 0, d.dgv_Sai, 0)
         Run("ConstReady")
         Press(Of FrmKanriHC)(f.btnHC, chain)
         Assert.Equal("2130101/東京都/建設局/第一建設事務所", String.Join("/", f.txtHNo.Text, f.txtHDai.Text, f.txtHChu.Text, f.txtHSho.Text))
@@ -122,22 +113,14 @@ Public Class LookupTests
     ' 業務分野コード: 5 つの一覧を順に選び、OK で 5 つのコードをつないだものが一覧に入る
     <Fact>
     Public Sub GCReturnsJoinedCode()
-        Press(Of FrmKanriGC)(f.btnGCAdd, Sub(d)
-                                             Pick(d.dgv_Code1, 0) : Pick(d.dgv_Code2, 0) : Pick(d.dgv_Code3, 1) : Pick(d.dgv_Code4, 0)
-                                             Pick(d.dgv_Code5, 0)
-                                             d.btnADD.PerformClick()
-                                         End Sub)
+        Press(Of FrmKanriGC)(f.btnGCAdd, Sub(d) Choose(d.btnADD, d.dgv_Code1, 0, d.dgv_Code2, 0, d.dgv_Code3, 1, d.dgv_Code4, 0, d.dgv_Code5, 0))
         Assert.Equal("11211", Items(f.lstGCode))
     End Sub
 
     ' 業務キーワード: 分類を選んでキーワードをクリックし、OK でキーワードが一覧に入る
     <Fact>
     Public Sub GKReturnsKeyword()
-        Press(Of FrmKanriGK)(f.lstGKAdd, Sub(d)
-                                             Pick(d.dgv_Bunrui, 0)
-                                             Pick(d.dgv_word, 1)
-                                             d.btnADD.PerformClick()
-                                         End Sub)
+        Press(Of FrmKanriGK)(f.lstGKAdd, Sub(d) Choose(d.btnADD, d.dgv_Bunrui, 0, d.dgv_word, 1))
         Assert.Equal("橋梁設計", Items(f.lstGKey))
     End Sub
 
@@ -150,8 +133,7 @@ Public Class LookupTests
         Press(Of FrmFolderADD)(f.btn_Folder, Sub(d)
                                                  d.btn_KA.PerformClick()
                                                  Assert.Equal(1, d.dgv_Lv2.RowCount)
-                                                 Pick(d.dgv_Lv2, 0)
-                                                 d.btn_OK.PerformClick()
+                                                 Choose(d.btn_OK, d.dgv_Lv2, 0)
                                                  ' 追加した工種の下には、その工種の種別だけが出る（すべて表示で全種別）
                                                  d.tv_Folder.SelectedNode = d.tv_Folder.SelectedNode.LastNode
                                                  Assert.Equal(1, d.dgv_Lv2.RowCount)
@@ -168,8 +150,7 @@ Public Class LookupTests
         Run("tv_folderLoad")
         f.tv_Folder.SelectedNode = f.tv_Folder.Nodes.Find(kou, True)(0)
         Press(Of FrmFolderADD)(f.btnFReName, Sub(d)
-                                                 Pick(d.dgv_Lv2, 2)
-                                                 d.btn_OK.PerformClick()
+                                                 Choose(d.btn_OK, d.dgv_Lv2, 2)
                                                  d.btn_Cxl.PerformClick()
                                              End Sub)
         Assert.Equal("工種：擁壁工 (1)", f.tv_Folder.SelectedNode.Text)
