@@ -61,6 +61,8 @@ Partial Public Class FrmMain
 
         Dim objFrm = New FrmPDFready()
         Call objFrm.ShowDialog()
+        ' PrintImgQ は印刷と共通の画質 1～3。PDF では画像の幅(画素)に読み替える
+        Dim PrintImgQ As Short = Choose(MdlMain.PrintImgQ, 320, 800, 1600)
 
 
         '出力データ確認

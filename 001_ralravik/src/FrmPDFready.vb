@@ -41,12 +41,13 @@ Public Class FrmPDFready
             PrtPage = Convert.ToInt16(numSPage.Value)
             LastPrtPage = Convert.ToInt16(numLpage.Value)
         End If
+        ' 印刷と共通の 1～3 を入れる(PDF の画素数には PDF_Save が直す)
         If RdbImgL.Checked Then
-            PrintImgQ = 320
+            PrintImgQ = 1
         ElseIf RdbImgM.Checked Then
-            PrintImgQ = 800
+            PrintImgQ = 2
         Else
-            PrintImgQ = 1600
+            PrintImgQ = 3
         End If
 
         '---印刷するページに印刷データがあるかどうか、わかりやすいメッセージ(2022/8/16)
@@ -64,9 +65,9 @@ Public Class FrmPDFready
             Next k
         Next i
 
-        ' An empty result means nothing to print. Exit Sub leaves the dialog open with the user's
-        ' choices intact.
-        If TextDataP = "" Then
+        ' An empty result means nothing to print, unless the cover is printed. Exit Sub leaves the
+        ' dialog open with the user's choices intact.
+        If TextDataP = "" And CoverPrint = False Then
             MsgBox("選択したページ範囲に印刷データがありません。", MsgBoxStyle.Information, "印刷データ確認")
             Exit Sub
         Else
@@ -147,7 +148,7 @@ Public Class FrmPDFready
 
         numLpage.Maximum = MaxPage
         numSPage.Maximum = MaxPage
-        ' Both the codes 1 to 3 and the values written by BtnOK are read. Any other value keeps
+        ' Both the codes 1 to 3 and the pixel widths 320/800/1600 are read. Any other value keeps
         ' the designer default, standard.
         Select Case PrintImgQ
             Case 1, 320
