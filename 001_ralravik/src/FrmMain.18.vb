@@ -107,12 +107,13 @@ Partial Public Class FrmMain
                     PrtCoverPage.DefaultPageSettings.Landscape = False
                 Else
                     ThisPrintKind = System.Drawing.Printing.PaperKind.A3
+                    ' Mono は Landscape では 2 枚目から向きを戻すので、プレビューと同じく横長の A3 を縦向きで使う
                     For Each pSize As System.Drawing.Printing.PaperSize In PrtCoverPage.PrinterSettings.PaperSizes
                         If pSize.Kind = ThisPrintKind Or pSize.PaperName = ThisPrintKind.ToString() Then
-                            PrtCoverPage.DefaultPageSettings.PaperSize = pSize
+                            PrtCoverPage.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize(pSize.PaperName, pSize.Height, pSize.Width)
                         End If
                     Next
-                    PrtCoverPage.DefaultPageSettings.Landscape = True
+                    PrtCoverPage.DefaultPageSettings.Landscape = False
                 End If
                 PrtCoverPage.Print()
             End If
@@ -125,7 +126,8 @@ Partial Public Class FrmMain
             ' from startPrtPage on every copy.
             PrtPage = startPrtPage
             ' IndexPrint 0 prints no index. IndexPrint 2 prints the index without the photo pages.
-            If IndexPrint <> 0 Then
+            ' 表紙のみ(LastPrtPage 0)ではインデックスも印刷しない
+            If IndexPrint <> 0 And LastPrtPage <> 0 Then
                 Dim ThisPrintKind As System.Drawing.Printing.PaperKind
                 ThisPrintKind = System.Drawing.Printing.PaperKind.A4
                 For Each pSize As System.Drawing.Printing.PaperSize In PrtIndexPage.PrinterSettings.PaperSizes
@@ -151,12 +153,13 @@ Partial Public Class FrmMain
                 Else
                     Dim ThisPrintKind As System.Drawing.Printing.PaperKind
                     ThisPrintKind = System.Drawing.Printing.PaperKind.A3
+                    ' 表紙と同じく、横長の A3 を縦向きで使う
                     For Each pSize As System.Drawing.Printing.PaperSize In PrtDocPage.PrinterSettings.PaperSizes
                         If pSize.Kind = ThisPrintKind Or pSize.PaperName = ThisPrintKind.ToString() Then
-                            PrtDocPage.DefaultPageSettings.PaperSize = pSize
+                            PrtDocPage.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize(pSize.PaperName, pSize.Height, pSize.Width)
                         End If
                     Next
-                    PrtDocPage.DefaultPageSettings.Landscape = True
+                    PrtDocPage.DefaultPageSettings.Landscape = False
                 End If
                 PrtDocPage.Print()
             End If
