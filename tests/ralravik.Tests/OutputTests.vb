@@ -5,11 +5,12 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports iTextSharp.text.pdf
 
-' 印刷(FrmPrint → PrintPage)と PDF 出力(FrmPDFready → PDF_Save)を 2 ページのアルバムで動かす
+' 印刷(PrintReady → FrmPrint → FilePrint)・プレビュー・PDF 出力(PDF_Save → FrmPDFready)を 2 ページのアルバムで動かす
 Public Class OutputTests
 
     Private ReadOnly f As FrmMain
-    Private ReadOnly ctl As PreviewPrintController() = {New PreviewPrintController, New PreviewPrintController, New PreviewPrintController}
+    Private ReadOnly docs As PrintDocument()
+    Private ReadOnly sheets As Integer() = {0, 0, 0} ' 表紙・インデックス・写真ページの印刷枚数
 
     Public Sub New()
         Environment.SetEnvironmentVariable("windir", Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "windir")))
@@ -17,17 +18,26 @@ Public Class OutputTests
         Directory.CreateDirectory(EnvPath)
         SetupIni_R()
         f = New FrmMain
+        ' FrmMain_Load が作る欄と枠(Load は Command() でテストホストの引数を開こうとして閉じるので通さない)
+        For Each fi In GetType(FrmMain).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+            If fi.FieldType Is GetType(RichTextBox) AndAlso fi.GetValue(f) Is Nothing Then fi.SetValue(f, New RichTextBox)
+            Dim a = TryCast(fi.GetValue(f), Control())
+            For i = 0 To If(a, {}).Length - 1 : a(i) = Activator.CreateInstance(a.GetType().GetElementType()) : Next
+        Next
         f.txtTitle2.Text = "テスト工事" : f.TxtCoName.Text = "テスト建設"
-        f.PrtCoverPage.PrintController = ctl(0) : f.PrtDocPage.PrintController = ctl(1) : f.PrtIndexPage.PrintController = ctl(2)
+        docs = {f.PrtCoverPage, f.PrtIndexPage, f.PrtDocPage}
+        For Each d In docs
+            AddHandler d.PrintPage, Sub(s, e) sheets(Array.IndexOf(docs, s)) += 1
+        Next
         PathName = Path.Combine(EnvPath, "album.wpf")
         MaxPage = 2 : Page = 1
-        For p As Short = 1 To 2
+        For p As Short = 0 To 2 ' 0 は Load と同じく空に
             PageLayout(p) = 0
             For k As Short = 0 To 2
                 FilePath(k, p) = "" : PhotoTitle(k, p) = "" : TextData(k, p) = ""
                 For n = 0 To 8 : TextTmp(n, k, p) = "" : TextTmpF(n, k, p) = 12 : Next
                 TextLine(k, p) = 5
-                If p = 2 And k > 0 Then Continue For
+                If p = 0 Or (p = 2 And k > 0) Then Continue For
                 Using b As New Bitmap(400, 300)
                     Graphics.FromImage(b).Clear(Color.SteelBlue)
                     FilePath(k, p) = Path.Combine(EnvPath, "p" & p & k & ".jpg")
@@ -49,7 +59,7 @@ Public Class OutputTests
         Using t As New Timer With {.Interval = 200}
             AddHandler t.Tick, Sub()
                                    For Each fm In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot f).ToList
-                                       If TypeOf fm Is FrmPrint Or TypeOf fm Is FrmPDFready Or fm.GetType().Name = "DialogForm" Then act(fm) Else fm.Close()
+                                       If TypeOf fm Is FrmPrint Or TypeOf fm Is FrmPDFready Or TypeOf fm Is PrintPreviewDialog Or fm.GetType().Name = "DialogForm" Then act(fm) Else fm.Close()
                                    Next
                                End Sub
             t.Start()
@@ -61,36 +71,38 @@ Public Class OutputTests
         GetType(FrmMain).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
     End Sub
 
-    <Fact>
-    Public Sub PrintDialogSetsJobAndHandlersRenderPages()
-        Cxl = True
-        Answering(Sub(fm)
-                      Dim p = CType(fm, FrmPrint)
-                      p.numCopies.Value = 2 : p.RdbIndexYes.Checked = True : p.RdbImgH.Checked = True
-                      p.BtnOK.PerformClick()
-                  End Sub, Sub() Call New FrmPrint().ShowDialog())
-        Assert.False(Cxl)
-        Assert.Equal({2S, 1S, 2S, 3S}, {PrtPage_bu, IndexPrint, LastPrtPage, PrintImgQ})
-        Assert.Equal(New PrinterSettings().PrinterName, PrinterN)
-        ' FilePrint と同じ順に、表紙・インデックス・写真ページをプレビュー用コントローラーに描かせる
-        Invoke("PrePrint")
-        For Each d In {f.PrtCoverPage, f.PrtIndexPage, f.PrtDocPage}
-            PrtPage = startPrtPage
-            d.Print()
-        Next
-        Assert.Equal({1, 2, 1}, ctl.Select(Function(c) c.GetPreviewPageInfo().Length).ToArray)
-    End Sub
-
-    <Fact>
-    Public Sub PdfOutputWritesCoverAndPagesWithImagesAndText()
+    ' PDF 出力のダイアログに choose で答え、保存ダイアログ(Mono)には album.pdf を入れて保存する
+    Private Sub ExportPdf(choose As Action(Of FrmPDFready))
         Answering(Sub(fm)
                       If TypeOf fm Is FrmPDFready Then
-                          CType(fm, FrmPDFready).BtnOK.PerformClick()
-                      Else ' 保存ダイアログ(Mono)にファイル名を入れて保存
+                          choose(CType(fm, FrmPDFready))
+                      Else
                           fm.Controls.OfType(Of ComboBox).First(Function(c) c.Text = "album").Text = Path.Combine(EnvPath, "album.pdf")
                           fm.Controls.OfType(Of Button).First(Function(c) c.Text = "Save").PerformClick()
                       End If
                   End Sub, Sub() Invoke("PDF_Save"))
+    End Sub
+
+    <Fact>
+    Public Sub PrintPrintsCoverIndexAndPagesForEachCopy()
+        Answering(Sub(fm)
+                      Dim p = CType(fm, FrmPrint)
+                      p.numCopies.Value = 2 : p.RdbIndexYes.Checked = True
+                      p.BtnOK.PerformClick()
+                  End Sub, Sub() Invoke("PrintReady"))
+        Assert.Equal({2, 2, 4}, sheets)
+        ' 表紙のみは、インデックスを「写真ページと一緒に」のままでも表紙だけ
+        Array.Clear(sheets, 0, 3)
+        Answering(Sub(fm)
+                      CType(fm, FrmPrint).RdbCover.Checked = True
+                      CType(fm, FrmPrint).BtnOK.PerformClick()
+                  End Sub, Sub() Invoke("PrintReady"))
+        Assert.Equal({2, 0, 0}, sheets)
+    End Sub
+
+    <Fact>
+    Public Sub PdfOutputWritesCoverAndPagesAndPreviewStillDrawsPhotos()
+        ExportPdf(Sub(p) p.BtnOK.PerformClick())
         Dim rd As New PdfReader(Path.Combine(EnvPath, "album.pdf"))
         Assert.Equal(3, rd.NumberOfPages)
         For n = 2 To 3
@@ -98,16 +110,41 @@ Public Class OutputTests
             Assert.Contains(" Do", page)                                      ' 写真
             Assert.True(page.Split({"Tj"}, StringSplitOptions.None).Length > 20) ' 見出しと説明を1字ずつ
         Next
+        ' PDF 出力の後の写真ページプレビューにも写真(青)が見える
+        Dim blue = False
+        Answering(Sub(fm)
+                      Dim c = CType(fm, PrintPreviewDialog).PrintPreviewControl
+                      Using b As New Bitmap(c.Width, c.Height)
+                          c.DrawToBitmap(b, c.ClientRectangle)
+                          For x = 0 To b.Width - 1 Step 4
+                              For y = 0 To b.Height - 1 Step 4
+                                  If b.GetPixel(x, y).B > b.GetPixel(x, y).R + 60 Then blue = True
+                              Next
+                          Next
+                      End Using
+                      fm.Close()
+                  End Sub, Sub() Invoke("Printpreview"))
+        Assert.True(blue)
+    End Sub
+
+    <Fact>
+    Public Sub PdfCoverOnlyWritesOnePage()
+        ' 断られて開いたままなら閉じる。メッセージが出てもタイマー(入れ子では動かない)が閉じられるよう、OK は後で押す
+        ExportPdf(Sub(p)
+                      If p.RdbCover.Checked Then p.Close() : Return
+                      p.RdbCover.Checked = True
+                      p.BeginInvoke(New Action(AddressOf p.BtnOK.PerformClick))
+                  End Sub)
+        Assert.Equal(1, New PdfReader(Path.Combine(EnvPath, "album.pdf")).NumberOfPages)
     End Sub
 
     <Fact>
     Public Sub CancelledDialogsPrintAndWriteNothing()
-        Cxl = False
+        ' 前に印刷した設定(表紙とすべてのページ)が残っていても、× では何も印刷しない
+        Cxl = False : CoverPrint = True : startPrtPage = 1 : LastPrtPage = MaxPage
         Answering(Sub(fm) fm.Close(), Sub() Invoke("PrintReady")) ' × ボタン
-        Assert.True(Cxl)
-        Answering(Sub(fm) CType(fm, FrmPDFready).BtnCxl.PerformClick(), Sub() Invoke("PDF_Save"))
-        Assert.True(Cxl)
-        Assert.All(ctl, Sub(c) Assert.Empty(c.GetPreviewPageInfo()))
+        ExportPdf(Sub(p) p.BtnCxl.PerformClick())
+        Assert.Equal({0, 0, 0}, sheets)
         Assert.False(File.Exists(Path.Combine(EnvPath, "album.pdf")))
     End Sub
 
