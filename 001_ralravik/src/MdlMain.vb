@@ -142,6 +142,7 @@ Public Module MdlMain
             Next i
             W_Locate = New Point(CInt(LineInput(fn)), CInt(LineInput(fn)))
             W_SizeW = CInt(LineInput(fn)) : W_SizeH = CInt(LineInput(fn)) : W_Max = CBool(LineInput(fn))
+            D_SaveOPT = Not EOF(fn) AndAlso CBool(LineInput(fn))    ' 以前の setup.ini には無い行
         Catch ex As Exception
             Cxl = True
         Finally
@@ -204,6 +205,7 @@ Public Module MdlMain
             Next i
             PrintLine(fn, CStr(W_Locate.X)) : PrintLine(fn, CStr(W_Locate.Y))
             PrintLine(fn, CStr(W_SizeW)) : PrintLine(fn, CStr(W_SizeH)) : PrintLine(fn, CStr(W_Max))
+            PrintLine(fn, CStr(D_SaveOPT))
         Catch ex As Exception
         Finally
             FileClose(fn)
@@ -216,7 +218,7 @@ Public Module MdlMain
     Public Sub SetupIni_R()
         D_Path = "" : D_CoName = ""
         D_PhotoStyle = 1 : D_PhotoLine = 1 : D_TextStyle = 1 : D_TextLine = 1
-        D_SaveType = 0 : D_FileName = True
+        D_SaveType = 0 : D_SaveOPT = False : D_FileName = True
         D_Title = "工事写真報告書" : D_KouNo = "工事番号" : D_Nendo = "年度"
         D_Kou = "工" : D_Dai = "第" : D_Gou = "号"
         D_KouName = "工事名" : D_KouKasyo = "工事箇所" : D_KouAdd = "工事住所" : D_Kouki = "工期"

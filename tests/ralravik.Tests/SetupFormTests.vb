@@ -17,25 +17,28 @@ Public Class SetupFormTests
         f.txtD_CoName.Text = "山田建設"
         f.ComboBox3.Text = "Test Font"
         f.txtStartPage.Text = "5"
-        f.cmbSaveType.SelectedIndex = 2
+        f.cmbSaveType.SelectedIndex = 1    ' 画像データの複製を出力して保存する
         f.rdbTojiM3.Checked = True
+        f.txtWord1.Text = "一行目" & vbCrLf & "二行目"
         f.BtnOK.PerformClick()
         Assert.False(f.Visible)
 
-        D_CoName = "" : D_TitleF = "" : D_CountStart = 1 : D_SaveType = 0 : D_TojiSM = 0
+        D_CoName = "" : D_TitleF = "" : D_CountStart = 1 : D_SaveType = 0 : D_SaveOPT = False : D_TojiSM = 0 : D_Text1 = ""
         Cxl = False
         SetupIni_L()
         Assert.False(Cxl)
         Assert.Equal("山田建設", D_CoName)
         Assert.Equal("Test Font", D_TitleF)
         Assert.Equal(5S, D_CountStart)
-        Assert.Equal(2S, D_SaveType)
+        Assert.Equal(1S, D_SaveType)
+        Assert.True(D_SaveOPT)
         Assert.Equal(2S, D_TojiSM)
+        Assert.Equal("一行目" & vbCrLf & "二行目", D_Text1)
 
         Dim g As New FrmSetup
         g.Show()
         Assert.Equal("山田建設", g.txtD_CoName.Text)
-        Assert.Equal(2, g.cmbSaveType.SelectedIndex)
+        Assert.Equal(1, g.cmbSaveType.SelectedIndex)
         Assert.True(g.rdbTojiM3.Checked)
         g.Close()
     End Sub

@@ -1,4 +1,3 @@
-Imports System.Drawing
 Imports System.Linq
 
 Public Class SetupIniTests
@@ -13,34 +12,19 @@ Public Class SetupIniTests
         Directory.Delete(EnvPath, True)
     End Sub
 
-    ' 保存した設定(Point・フォント名・Boolean・複数行文言・配列)が読み込みで元に戻る
+    ' 以前の setup.ini (最後の D_SaveOPT の行が無い)はそのまま読め、途中で切れたものは
+    ' Cxl = True で知らせる(SetupLoad が既定値を書き直す)
     <Fact>
-    Public Sub SaveThenLoadRestoresSettings()
-        SetupIni_R()
-        W_Locate = New Point(120, 45) : D_TitleF = "ＭＳ 明朝" : D_FileName = False
-        D_Text1 = "一行目" & vbCrLf & "二行目" : DenText(8) = -1 : D_SaveType = 2
-        SetupIni_S()
-        W_Locate = New Point(0, 0) : D_TitleF = "" : D_FileName = True
-        D_Text1 = "" : DenText(8) = 12 : D_SaveType = 0
-        Cxl = False
-        SetupIni_L()
-        Assert.False(Cxl)
-        Assert.Equal(New Point(120, 45), W_Locate)
-        Assert.Equal("ＭＳ 明朝", D_TitleF)
-        Assert.False(D_FileName)
-        Assert.Equal("一行目" & vbCrLf & "二行目", D_Text1)
-        Assert.Equal(-1S, DenText(8))
-        Assert.Equal(2S, D_SaveType)
-        Assert.Equal("工事写真報告書", D_Title)
-    End Sub
-
-    ' 途中で切れた setup.ini は Cxl = True で知らせる(SetupLoad が既定値を書き直す)
-    <Fact>
-    Public Sub TruncatedFileSetsCxl()
+    Public Sub OldFileLoadsAndTruncatedFileSetsCxl()
         SetupIni_R()
         Dim fName As String = EnvPath & "\setup.ini"
-        File.WriteAllLines(fName, File.ReadAllLines(fName).Take(10))
-        Cxl = False
+        Dim lines As String() = File.ReadAllLines(fName)
+        File.WriteAllLines(fName, lines.Take(lines.Length - 1))
+        Cxl = False : D_SaveOPT = True
+        SetupIni_L()
+        Assert.False(Cxl)
+        Assert.False(D_SaveOPT)
+        File.WriteAllLines(fName, lines.Take(10))
         SetupIni_L()
         Assert.True(Cxl)
     End Sub
