@@ -381,7 +381,7 @@ Partial Public Class FrmMain
                 FileUpdate()
             End If
         End If
-        Dim myFile_Temp As String() = Directory.GetFiles(EnvPath & "\DataBackUp", "*", System.IO.SearchOption.AllDirectories)
+        Dim myFile_Temp As String() = Directory.GetFiles(EnvPath & "\DataBackUp", "*", System.IO.SearchOption.AllDirectories).OrderBy(Function(f) f, StringComparer.Ordinal).ToArray()
         Dim num As Short = 0
         Dim tempName As String
         If sender Is Bu_Name1 Then
@@ -395,9 +395,7 @@ Partial Public Class FrmMain
         Else
             num = 4
         End If
-        ' The slot index picks from a fresh directory listing. This only matches the menu text if
-        ' the folder still lists the same files in the same order as when MnuBU_Set filled the
-        ' menu.
+        ' The slot index picks from the listing in the same order as MnuBU_Set's menu labels.
         tempName = Path.GetFileNameWithoutExtension(myFile_Temp(num))
 
         With SaveFileDialog1
