@@ -30,8 +30,8 @@ Public Class Form1
                     wpfvalue = "spf_file"
             End Select
             ' The path is quoted so folders with spaces still work, and %1 passes the opened file.
-            ' The executable must be named exactly appname plus .exe.
-            Dim command As String = """" & Application.StartupPath & "\" & appname & ".exe"" %1"
+            ' The command names the album program the build makes beside this helper (bin\ralravik.exe).
+            Dim command As String = """" & Application.StartupPath & "\ralravik.exe"" %1"
             Dim wpbintroduction As String = appname & "バイナリファイル"
             Dim wpfintroduction As String = appname & "ファイル"
             Dim verb As String = "open"

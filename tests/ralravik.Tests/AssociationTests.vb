@@ -21,8 +21,11 @@ Public Class AssociationTests
         End Try
         Assert.Equal("wpb_file", Registry.ClassesRoot.OpenSubKey(".wpb").GetValue(""))
         Assert.Equal("wpf_file", Registry.ClassesRoot.OpenSubKey(".wpf").GetValue(""))
+        ' 開くコマンドはビルドしたアルバム本体 bin/ralravik.exe を指す
+        Dim album = Path.Combine(Path.GetDirectoryName(Path.GetFullPath(exe)), "ralravik.exe")
+        Assert.True(File.Exists(album))
         For Each v In {"wpb_file", "wpf_file"}
-            Assert.EndsWith(".exe"" %1", Registry.ClassesRoot.OpenSubKey(v & "\shell\open\command").GetValue(""))
+            Assert.Equal("""" & album & """ %1", Registry.ClassesRoot.OpenSubKey(v & "\shell\open\command").GetValue("").Replace("\", "/"))
             Assert.EndsWith("fileicon.ico,0", Registry.ClassesRoot.OpenSubKey(v & "\DefaultIcon").GetValue(""))
         Next
     End Sub
