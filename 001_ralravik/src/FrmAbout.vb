@@ -23,7 +23,8 @@ Public Class FrmAbout
         Else
             fs = New IO.FileStream(Application.StartupPath & "\Title8.pn_", IO.FileMode.Open, IO.FileAccess.Read)
         End If
-        Me.BackgroundImage = Image.FromStream(fs)
+        ' 24bit の画像のままでは Mono が透明ラベルを描かないので、Bitmap に写してから閉じる
+        Me.BackgroundImage = New Bitmap(Image.FromStream(fs))
         fs.Close()
         Me.Text = Reflection.Assembly.GetExecutingAssembly().GetName().Name & "のﾊﾞｰｼﾞｮﾝ情報"
         ' Fills the designer's " {0}.{1}.{2}" text, so 8.2.15 shows as " 8.2.15". This works only
