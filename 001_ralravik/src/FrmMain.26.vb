@@ -542,6 +542,11 @@ Partial Public Class FrmMain
     Private Sub PhotoDrop(ByVal Dir As String, ByVal Files() As String)
         For Each F As String In Files
             If IO.Path.GetExtension(F).ToLower = ".jpg" Or IO.Path.GetExtension(F).ToLower = ".jpeg" Then
+                ' 体験版は RenkeiAdd と同じく15枚まで
+                If DEMO = True AndAlso MaxPhotoNo >= 16 Then
+                    MsgBox("体験版で取り込める写真は15枚までです。")
+                    Exit For
+                End If
                 PreviewPath = Dir & "\P" & MaxPhotoNo.ToString("0000000") & ".JPG"
                 IO.File.Copy(F, PreviewPath)
                 PhotoDataRef()
