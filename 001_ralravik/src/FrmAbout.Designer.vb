@@ -133,7 +133,7 @@ Partial Class FrmAbout
         Me.LinkLabel3.TabIndex = 34
         Me.LinkLabel3.TabStop = True
         Me.LinkLabel3.Text = "https://itextpdf.com/ja"
-        Me.LinkLabel3.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.LinkLabel3.TextAlign = System.Drawing.ContentAlignment.TopLeft
         '
         'Label5
         '
@@ -141,7 +141,7 @@ Partial Class FrmAbout
         Me.Label5.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label5.Location = New System.Drawing.Point(2, 288)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(546, 13)
+        Me.Label5.Size = New System.Drawing.Size(546, 15)
         Me.Label5.TabIndex = 31
         Me.Label5.Text = "iText Library - Copyright (C) 1999-2006 by Bruno Lowagie and Paulo Soares. All Rig" & _
             "hts Reserved. "

@@ -13,8 +13,9 @@ Public Class FrmAbout
             LinkLabel1.Visible = False
             If DEMO Then lblDemo.Visible = True
             Label5.ForeColor = Color.White
-            Label5.Location = New Point(2, 321)
-            LinkLabel3.Location = New Point(2, 332)
+            ' Mono は枠なしの窓を 544x344 にし、中央揃えの LinkLabel は描かない(デザイナーで左揃え)ので、下の2行はその内に収める
+            Label5.Location = New Point(2, 314)
+            LinkLabel3.Location = New Point(2, 329)
         End If
 
         Dim fs As IO.FileStream

@@ -6,7 +6,7 @@ Public Class FrmAbout2
     Private Sub FrmAbout2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Dim fs As New IO.FileStream(Application.StartupPath & "\Title8.pn_", IO.FileMode.Open, IO.FileAccess.Read)
-            Me.BackgroundImage = New Bitmap(Image.FromStream(fs))    ' FrmAbout と同じく透明ラベルを描かせる
+            Me.BackgroundImage = Image.FromStream(fs)
             fs.Close()
         Catch ex As Exception
         End Try
