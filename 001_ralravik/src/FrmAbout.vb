@@ -13,8 +13,9 @@ Public Class FrmAbout
             LinkLabel1.Visible = False
             If DEMO Then lblDemo.Visible = True
             Label5.ForeColor = Color.White
-            Label5.Location = New Point(2, 321)
-            LinkLabel3.Location = New Point(2, 332)
+            ' Mono は枠なしの窓を 544x344 にし、中央揃えの LinkLabel は描かない(デザイナーで左揃え)ので、下の2行はその内に収める
+            Label5.Location = New Point(2, 314)
+            LinkLabel3.Location = New Point(2, 329)
         End If
 
         Dim fs As IO.FileStream
@@ -23,7 +24,8 @@ Public Class FrmAbout
         Else
             fs = New IO.FileStream(Application.StartupPath & "\Title8.pn_", IO.FileMode.Open, IO.FileAccess.Read)
         End If
-        Me.BackgroundImage = Image.FromStream(fs)
+        ' 24bit の画像のままでは Mono が透明ラベルを描かないので、Bitmap に写してから閉じる
+        Me.BackgroundImage = New Bitmap(Image.FromStream(fs))
         fs.Close()
         Me.Text = Reflection.Assembly.GetExecutingAssembly().GetName().Name & "のﾊﾞｰｼﾞｮﾝ情報"
         ' Fills the designer's " {0}.{1}.{2}" text, so 8.2.15 shows as " 8.2.15". This works only
