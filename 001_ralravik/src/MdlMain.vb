@@ -261,11 +261,14 @@ Public Module MdlMain
         End Try
     End Sub
 
-    ' Mono の RichTextBox は U+1000 以上の文字を \'5199 のように書き出し、読み戻すと化けるので \u20889? の形に直す。
+    ' Mono の RichTextBox は U+0080 以上の文字を \'D7 \'3A6 \'5199 のように桁を揃えない 16 進で書き出し、2 桁(U+00FF まで)は
+    ' 読み戻せるが 3・4 桁は 2 桁で切って読むので化ける。後ろに数字や A～F が続くと桁数が決まらないので、日本語の文字・記号
+    ' (U+2000～U+33FF, U+4E00～U+9FFF, U+F900～U+FAFF, U+FF00～U+FFEF)は 4 桁、ラテン・ギリシャ・キリル文字(U+0100～U+04FF)
+    ' は 3 桁として \u20889? の形に直し、それ以外(× ° など 2 桁)はそのまま残す。
     ' また末尾の \par を改行として読む(読み書きのたびに 1 つ増え、その後ろを選ぶと SelectionFont が Nothing になる)ので除く
     Public Function RtfU(ByVal rtf As String) As String
         rtf = System.Text.RegularExpressions.Regex.Replace(rtf & "", "(\\par\s*)+\}\s*$", "}")
-        Return System.Text.RegularExpressions.Regex.Replace(rtf, "\\'([0-9A-F]{4})", Function(m) "\u" & CInt("&H" & m.Groups(1).Value) & "?")
+        Return System.Text.RegularExpressions.Regex.Replace(rtf, "\\'(2[0-9A-F]{3}|3[0-3][0-9A-F]{2}|4[EF][0-9A-F]{2}|[5-9][0-9A-F]{3}|F[9A][0-9A-F]{2}|FF[0-E][0-9A-F]|[1-4][0-9A-F]{2})", Function(m) "\u" & CInt("&H" & m.Groups(1).Value) & "?")
     End Function
 
 End Module
