@@ -571,8 +571,8 @@ Partial Public Class FrmMain
     End Sub
 
     ''' <summary>
-    ''' Copies through the clipboard by cutting and pasting straight back, then reselecting the
-    ''' original range. The text ends up on the clipboard while the field looks unchanged.
+    ''' Copies the selection to the clipboard, leaving the field and its selection unchanged.
+    ''' (Mono では Cut と Paste で貼り戻すと Mono の RTF を読み戻して日本語が化けるので Copy にする)
     ''' </summary>
     Private Sub M_Copy()
         Dim i As Int16
@@ -584,10 +584,7 @@ Partial Public Class FrmMain
             ' An empty title selection returns here. The body boxes below are then not copied
             ' either.
             If i = 0 Then Exit Sub
-            RTxtPhotoTitleR1.Cut()
-            RTxtPhotoTitleR1.Paste()
-            ' Paste leaves the caret after the inserted text, so the start and length saved above
-            ' restore the selection.
+            RTxtPhotoTitleR1.Copy()
             RTxtPhotoTitleR1.SelectionStart = j
             RTxtPhotoTitleR1.SelectionLength = i
 
@@ -595,8 +592,7 @@ Partial Public Class FrmMain
             i = RTxtPhotoTitleR2.SelectionLength
             j = RTxtPhotoTitleR2.SelectionStart
             If i = 0 Then Exit Sub
-            RTxtPhotoTitleR2.Cut()
-            RTxtPhotoTitleR2.Paste()
+            RTxtPhotoTitleR2.Copy()
             RTxtPhotoTitleR2.SelectionStart = j
             RTxtPhotoTitleR2.SelectionLength = i
 
@@ -604,8 +600,7 @@ Partial Public Class FrmMain
             i = RTxtPhotoTitleR3.SelectionLength
             j = RTxtPhotoTitleR3.SelectionStart
             If i = 0 Then Exit Sub
-            RTxtPhotoTitleR3.Cut()
-            RTxtPhotoTitleR3.Paste()
+            RTxtPhotoTitleR3.Copy()
             RTxtPhotoTitleR3.SelectionStart = j
             RTxtPhotoTitleR3.SelectionLength = i
 
@@ -615,8 +610,7 @@ Partial Public Class FrmMain
             i = RTxtBoxR1.SelectionLength
             j = RTxtBoxR1.SelectionStart
             If i <> 0 Then
-                RTxtBoxR1.Cut()
-                RTxtBoxR1.Paste()
+                RTxtBoxR1.Copy()
                 RTxtBoxR1.SelectionStart = j
                 RTxtBoxR1.SelectionLength = i
             End If
@@ -625,8 +619,7 @@ Partial Public Class FrmMain
             i = RTxtBoxR2.SelectionLength
             j = RTxtBoxR2.SelectionStart
             If i <> 0 Then
-                RTxtBoxR2.Cut()
-                RTxtBoxR2.Paste()
+                RTxtBoxR2.Copy()
                 RTxtBoxR2.SelectionStart = j
                 RTxtBoxR2.SelectionLength = i
             End If
@@ -634,8 +627,7 @@ Partial Public Class FrmMain
             i = RTxtBoxR3.SelectionLength
             j = RTxtBoxR3.SelectionStart
             If i <> 0 Then
-                RTxtBoxR3.Cut()
-                RTxtBoxR3.Paste()
+                RTxtBoxR3.Copy()
                 RTxtBoxR3.SelectionStart = j
                 RTxtBoxR3.SelectionLength = i
             End If
@@ -645,21 +637,32 @@ Partial Public Class FrmMain
 
     Private Sub MenuPaste_Click(sender As Object, e As EventArgs) Handles MenuPaste.Click
         If RTxtPhotoTitleR1.Visible = True Then
-            RTxtPhotoTitleR1.Paste()
+            PasteU(RTxtPhotoTitleR1)
         ElseIf RTxtPhotoTitleR2.Visible = True Then
-            RTxtPhotoTitleR2.Paste()
+            PasteU(RTxtPhotoTitleR2)
         ElseIf RTxtPhotoTitleR3.Visible = True Then
-            RTxtPhotoTitleR3.Paste()
+            PasteU(RTxtPhotoTitleR3)
         End If
 
         ' RTxtBoxR3 gets the paste whenever R1 and R2 are hidden.
         If RTxtBoxR1.Visible = True Then
-            RTxtBoxR1.Paste()
+            PasteU(RTxtBoxR1)
         ElseIf RTxtBoxR2.Visible = True Then
-            RTxtBoxR2.Paste()
+            PasteU(RTxtBoxR2)
         Else
-            RTxtBoxR3.Paste()
+            PasteU(RTxtBoxR3)
         End If
+    End Sub
+
+    ' Mono の Copy・Cut がクリップボードに置く RTF は \'6BB5 の形で、Paste がそのまま読むと日本語などが化けるので、
+    ' RtfU で直して TextInU で入れる。Ctrl+V も同じく
+    Private Sub PasteU(ByVal Box As RichTextBox)
+        If Clipboard.ContainsData(DataFormats.Rtf) Then TextInU(Box, Clipboard.GetData(DataFormats.Rtf)) Else Box.Paste()
+    End Sub
+
+    Private Sub RTxtBoxR1_KeyDown(sender As Object, e As KeyEventArgs) Handles RTxtBoxR1.KeyDown, RTxtBoxR2.KeyDown, RTxtBoxR3.KeyDown _
+    , RTxtPhotoTitleR1.KeyDown, RTxtPhotoTitleR2.KeyDown, RTxtPhotoTitleR3.KeyDown
+        If e.KeyData = (Keys.Control Or Keys.V) Then e.Handled = True : PasteU(sender)
     End Sub
 
     Private Sub MenuDel_Click(sender As Object, e As EventArgs) Handles MenuDel.Click

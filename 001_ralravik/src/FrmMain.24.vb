@@ -185,27 +185,35 @@ Partial Public Class FrmMain
             ' Nothing when the target selection spans more than one font, so the selection must
             ' use a single font.
             RTxtTemp.Font = New System.Drawing.Font(RTxtPhotoTitleR1.SelectionFont.FontFamily, RTxtPhotoTitleR1.SelectionFont.Size, RTxtPhotoTitleR1.SelectionFont.Style)
-            RTxtPhotoTitleR1.SelectedRtf = RtfU(RTxtTemp.SelectedRtf)
+            TextInU(RTxtPhotoTitleR1, RTxtTemp.SelectedRtf)
         ElseIf RTxtPhotoTitleR2.Visible = True Then
             RTxtTemp.Font = New System.Drawing.Font(RTxtPhotoTitleR2.SelectionFont.FontFamily, RTxtPhotoTitleR2.SelectionFont.Size, RTxtPhotoTitleR2.SelectionFont.Style)
-            RTxtPhotoTitleR2.SelectedRtf = RtfU(RTxtTemp.SelectedRtf)
+            TextInU(RTxtPhotoTitleR2, RTxtTemp.SelectedRtf)
         ElseIf RTxtPhotoTitleR3.Visible = True Then
             RTxtTemp.Font = New System.Drawing.Font(RTxtPhotoTitleR3.SelectionFont.FontFamily, RTxtPhotoTitleR3.SelectionFont.Size, RTxtPhotoTitleR3.SelectionFont.Style)
-            RTxtPhotoTitleR3.SelectedRtf = RtfU(RTxtTemp.SelectedRtf)
+            TextInU(RTxtPhotoTitleR3, RTxtTemp.SelectedRtf)
         End If
         If RTxtBoxR1.Visible = True Then
             RTxtTemp.Font = New System.Drawing.Font(RTxtBoxR1.SelectionFont.FontFamily, RTxtBoxR1.SelectionFont.Size, RTxtBoxR1.SelectionFont.Style)
-            RTxtBoxR1.SelectedRtf = RtfU(RTxtTemp.SelectedRtf)
+            TextInU(RTxtBoxR1, RTxtTemp.SelectedRtf)
         ElseIf RTxtBoxR2.Visible = True Then
             RTxtTemp.Font = New System.Drawing.Font(RTxtBoxR2.SelectionFont.FontFamily, RTxtBoxR2.SelectionFont.Size, RTxtBoxR2.SelectionFont.Style)
-            RTxtBoxR2.SelectedRtf = RtfU(RTxtTemp.SelectedRtf)
+            TextInU(RTxtBoxR2, RTxtTemp.SelectedRtf)
         Else
             RTxtTemp.Font = New System.Drawing.Font(RTxtBoxR3.SelectionFont.FontFamily, RTxtBoxR3.SelectionFont.Size, RTxtBoxR3.SelectionFont.Style)
-            RTxtBoxR3.SelectedRtf = RtfU(RTxtTemp.SelectedRtf)
+            TextInU(RTxtBoxR3, RTxtTemp.SelectedRtf)
         End If
         ' Cleared so the next insert starts from an empty buffer and carries no leftover text or
         ' font.
         RTxtTemp.Clear()
+    End Sub
+
+    ' Mono の SelectedRtf は欄の末尾に入れるとキャレットを 1 文字手前に残し、次の語がその前に入るので、入れた文字の後ろに置き直す
+    Private Sub TextInU(ByVal Box As RichTextBox, ByVal Rtf As String)
+        Dim n As Integer = Box.TextLength - Box.SelectionLength
+        Dim s As Integer = Box.SelectionStart
+        Box.SelectedRtf = RtfU(Rtf)
+        Box.SelectionStart = s + Box.TextLength - n
     End Sub
 
     ''' <summary>

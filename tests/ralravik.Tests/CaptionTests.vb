@@ -1,0 +1,82 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+
+' 工事写真モードのタイトル欄: 入力・確定・保存・読込と、欄の間のコピー・貼り付け
+Public Class CaptionTests
+    Implements IDisposable
+
+    Private ReadOnly f As FrmMain
+
+    Public Sub New()
+        EnvPath = Path.Combine(Path.GetTempPath(), "ralravik_cap_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(EnvPath)
+        SetupIni_R() : SetupIni_L()
+        DN = " 【工事写真モード】" : PLUS = True : ChangeTag = "" : BuOpen = False
+        f = New FrmMain
+        ' FrmMain_Load が作る表示用の欄（Load は起動メニューを開くので通さない）
+        For Each fi In GetType(FrmMain).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+            If fi.FieldType Is GetType(RichTextBox) AndAlso fi.GetValue(f) Is Nothing Then fi.SetValue(f, New RichTextBox) : f.MainTab1.Controls.Add(fi.GetValue(f))
+            Dim a = TryCast(fi.GetValue(f), Control())
+            If a Is Nothing Then Continue For
+            For i = 0 To a.Length - 1
+                a(i) = Activator.CreateInstance(fi.FieldType.GetElementType()) : f.MainTab1.Controls.Add(a(i))
+            Next
+        Next
+        ChangeTag = "" : Run("NewFile")
+        ' 欄の Visible が効くよう画面を出す（Load は起動メニューを開くので外す）
+        RemoveHandler f.Load, CType([Delegate].CreateDelegate(GetType(EventHandler), f, "FrmMain_Load"), EventHandler)
+        f.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        f.Dispose()
+        Directory.Delete(EnvPath, True)
+    End Sub
+
+    Private Sub Run(name As String, ParamArray args() As Object)
+        GetType(FrmMain).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, If(args.Length = 0, Nothing, args))
+    End Sub
+
+    ' タイトル欄を開き、入力した文字のまま欄を離れる
+    Private Sub Edit(n As Integer, text As String)
+        Run("RTxtPhotoTitle" & n & "_Click", Nothing, EventArgs.Empty)
+        CType(If(n = 1, f.RTxtPhotoTitleR1, f.RTxtPhotoTitleR2), RichTextBox).Text = text
+        f.TabCon.Focus() : Application.DoEvents()
+    End Sub
+
+    Private Function Shown(n As Integer) As String
+        Return CType(GetType(FrmMain).GetField("RTxtPhotoTitle" & n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), RichTextBox).Text.TrimEnd()
+    End Function
+
+    ' 日本語・×・°・Φ の入ったタイトルが、欄を離れても、保存して開き直しても同じ文字で戻る
+    <Fact>
+    Public Sub CaptionSurvivesEditorAndSaveOpen()
+        Const T = "段差解消工 100×200 45°C1 Φ300"
+        Edit(1, T)
+        Assert.Equal(T, Shown(1))
+        PathName = EnvPath & "\album.wpf" : PathNameB = ""
+        Run("FileUpdate")
+        ChangeTag = "" : Run("NewFile")
+        BuOpen = True
+        Run("FileOpen_Sub")
+        Run("RTxtPhotoTitle1_Click", Nothing, EventArgs.Empty)
+        Assert.Equal(T, f.RTxtPhotoTitleR1.Text)
+    End Sub
+
+    ' 1 つ目のタイトルの日本語をメニューのコピーで取り、2 つ目のタイトルに貼り付ける
+    <Fact>
+    Public Sub CopyPasteJapaneseBetweenCaptions()
+        Edit(2, "")
+        Edit(1, "段差解消工")
+        Run("RTxtPhotoTitle1_Click", Nothing, EventArgs.Empty)
+        f.RTxtPhotoTitleR1.SelectAll()
+        f.MenuCopy.PerformClick()
+        Assert.Equal("段差解消工", f.RTxtPhotoTitleR1.Text)
+        f.TabCon.Focus() : Application.DoEvents()
+        Run("RTxtPhotoTitle2_Click", Nothing, EventArgs.Empty)
+        f.MenuPaste.PerformClick()
+        f.TabCon.Focus() : Application.DoEvents()
+        Assert.Equal({"段差解消工", "段差解消工"}, {Shown(1), Shown(2)})
+    End Sub
+
+End Class
