@@ -485,6 +485,7 @@ limMiss3:
 
         End If
         TxtFont = False
+        cmbFont_Leave(sender, e)   'Mono では色の画面を閉じてもフォーカスが欄に戻らず、欄が確定されないまま残るので戻す
     End Sub
 
 End Class

@@ -202,6 +202,12 @@ Partial Public Class FrmMain
         AddHandler TTxtBox(0).Click, AddressOf RTxtPhotoTitle1_Click
         AddHandler TTxtBox(1).Click, AddressOf RTxtPhotoTitle2_Click
         AddHandler TTxtBox(2).Click, AddressOf RTxtPhotoTitle3_Click
+        ' Mono では使用不可の表示用ボックス(タイトル・各行)へのクリックが下の枠に届かず親の MainTab1 に来るので、
+        ' その位置の表示用ボックスの Click として渡す
+        AddHandler MainTab1.MouseClick, Sub(o, m)
+                                            Dim c = TryCast(MainTab1.GetChildAtPoint(m.Location, GetChildAtPointSkip.Invisible), RichTextBox)
+                                            If c IsNot Nothing Then InvokeOnClick(c, m)
+                                        End Sub
 
         RTxtBoxR1.SendToBack()
         RTxtPhotoTitleR1.BringToFront()
@@ -644,6 +650,7 @@ Partial Public Class FrmMain
             RTxtPhotoTitleR1.HideSelection = False
             Me.Refresh()
             RTxtPhotoTitleR1.Visible = True
+            RTxtPhotoTitleR1.Select(0, 0)   'Mono が残す前の選択を外す（Text1_Click 参照）
 
             RTxtPhotoTitleR1.Focus()
             RTxtPhotoTitleR1.Rtf = PhotoTitle(0, Page)
@@ -673,6 +680,7 @@ Partial Public Class FrmMain
             RTxtPhotoTitleR2.HideSelection = False
             Me.Refresh()
             RTxtPhotoTitleR2.Visible = True
+            RTxtPhotoTitleR2.Select(0, 0)
 
             RTxtPhotoTitleR2.Focus()
             RTxtPhotoTitleR2.Rtf = PhotoTitle(1, Page)

@@ -11,6 +11,7 @@ Partial Public Class FrmMain
 
             Refresh()
             RTxtPhotoTitleR3.Visible = True
+            RTxtPhotoTitleR3.Select(0, 0)
             RTxtPhotoTitleR3.Focus()
 
             ' Load the stored RTF and read it straight back. This stores the control's own RTF
@@ -132,6 +133,8 @@ Partial Public Class FrmMain
             Refresh()
 
             RTxtBoxR1.Visible = True
+            ' Mono は前に開いたときの選択を Text = "" の後も残し、Enter で SelectionColor が NullReferenceException になるので外す
+            RTxtBoxR1.Select(0, 0)
             RTxtBoxR1.Focus()
 
             RTxtBoxR1.Rtf = TextData(0, Page)
@@ -164,6 +167,7 @@ Partial Public Class FrmMain
             Refresh()
 
             RTxtBoxR2.Visible = True
+            RTxtBoxR2.Select(0, 0)
             RTxtBoxR2.Focus()
 
             RTxtBoxR2.Rtf = TextData(1, Page)
@@ -192,6 +196,7 @@ Partial Public Class FrmMain
 
             Refresh()
             RTxtBoxR3.Visible = True
+            RTxtBoxR3.Select(0, 0)
             RTxtBoxR3.Focus()
 
             RTxtBoxR3.Rtf = TextData(2, Page)
@@ -213,11 +218,17 @@ Partial Public Class FrmMain
 
     End Sub
 
+    ' Mono ではツールバーのフォント・サイズ・スタイル・色を押したとき、この LostFocus の時点ではまだそちらにフォーカスが
+    ' 移っていない(Focused が False)ので、マウスがそれらの上にあるかで見る
+    Private Function PickerClick() As Boolean
+        Return Rectangle.Union(cmbFont.Bounds, ColorBox.Bounds).Contains(ToolStrip1.PointToClient(MousePosition))
+    End Function
+
     Private Sub RTxtPhotoTitle1_LostFocus(sender As Object, e As EventArgs) Handles RTxtPhotoTitleR1.LostFocus
 
         ' While the font, size or style box has focus, or TxtFont is set, the editor stays open.
         ' The edit continues and nothing is committed yet.
-        If cmbStyle.Focused Or cmbSize.Focused Or cmbFont.Focused Or TxtFont Then
+        If cmbStyle.Focused Or cmbSize.Focused Or cmbFont.Focused Or TxtFont Or PickerClick() Then
             Exit Sub
         End If
 
@@ -270,7 +281,7 @@ Partial Public Class FrmMain
 
     Private Sub RTxtPhotoTitle2_LostFocus(sender As Object, e As EventArgs) Handles RTxtPhotoTitleR2.LostFocus
 
-        If cmbStyle.Focused Or cmbSize.Focused Or cmbFont.Focused Or TxtFont Then
+        If cmbStyle.Focused Or cmbSize.Focused Or cmbFont.Focused Or TxtFont Or PickerClick() Then
             Exit Sub
         End If
 
@@ -316,7 +327,7 @@ Partial Public Class FrmMain
 
     Private Sub RTxtPhotoTitle3_LostFocus(sender As Object, e As EventArgs) Handles RTxtPhotoTitleR3.LostFocus
 
-        If cmbStyle.Focused Or cmbSize.Focused Or cmbFont.Focused Or TxtFont Then
+        If cmbStyle.Focused Or cmbSize.Focused Or cmbFont.Focused Or TxtFont Or PickerClick() Then
             Exit Sub
         End If
 
@@ -506,7 +517,7 @@ Partial Public Class FrmMain
 
     Private Sub RTxtboxR1_LostFocus(sender As Object, e As EventArgs) Handles RTxtBoxR1.LostFocus
 
-        If cmbStyle.Focused Or cmbSize.Focused Or cmbFont.Focused Or TxtFont Then
+        If cmbStyle.Focused Or cmbSize.Focused Or cmbFont.Focused Or TxtFont Or PickerClick() Then
             Exit Sub
         End If
 
@@ -549,7 +560,7 @@ Partial Public Class FrmMain
 
     Private Sub RTxtboxR2_LostFocus(sender As Object, e As EventArgs) Handles RTxtBoxR2.LostFocus
 
-        If cmbStyle.Focused Or cmbSize.Focused Or cmbFont.Focused Or TxtFont Then
+        If cmbStyle.Focused Or cmbSize.Focused Or cmbFont.Focused Or TxtFont Or PickerClick() Then
             Exit Sub
         End If
 
@@ -592,7 +603,7 @@ Partial Public Class FrmMain
 
     Private Sub RTxtboxR3_LostFocus(sender As Object, e As EventArgs) Handles RTxtBoxR3.LostFocus
 
-        If cmbStyle.Focused Or cmbSize.Focused Or cmbFont.Focused Or TxtFont Then
+        If cmbStyle.Focused Or cmbSize.Focused Or cmbFont.Focused Or TxtFont Or PickerClick() Then
             Exit Sub
         End If
 
