@@ -6,8 +6,8 @@ Partial Public Class FrmMain
     ''' Builds the print pages from the delivery photos: clears the pages, then hands each folder
     ''' under XML_Data (parent first, in name order, leaving out PhotoData and 未分類 as the output
     ''' does) to XMLtoPD, which fills three slots a page from the photos and their records. The
-    ''' texts it leaves are plain, so they are turned into RTF as the pages expect, and page 1 is
-    ''' shown.
+    ''' texts it leaves are plain, so they are turned into RTF through RTxtWord as the pages
+    ''' expect, and page 1 is shown.
     ''' </summary>
     Private Sub XMLtoP()
         For pl As Short = 1 To 300
@@ -30,10 +30,13 @@ Partial Public Class FrmMain
         If Btn_No = 0 And Page > 1 Then MaxPage = Page - 1
         For pl As Short = 1 To MaxPage
             For ro As Short = 0 To 2
-                PhotoTitle(ro, pl) = PlainRtf(PhotoTitle(ro, pl))
-                TextData(ro, pl) = PlainRtf(TextData(ro, pl))
+                RTxtWord.Text = PhotoTitle(ro, pl)
+                PhotoTitle(ro, pl) = RtfU(RTxtWord.Rtf)
+                RTxtWord.Text = TextData(ro, pl)
+                TextData(ro, pl) = RtfU(RTxtWord.Rtf)
                 For k As Short = 0 To 7
-                    TextTmp(k, ro, pl) = PlainRtf(TextTmp(k, ro, pl))
+                    RTxtWord.Text = TextTmp(k, ro, pl)
+                    TextTmp(k, ro, pl) = RtfU(RTxtWord.Rtf)
                 Next
             Next
         Next
@@ -44,26 +47,6 @@ Partial Public Class FrmMain
         LayoutChange()
         PageReflesh()
     End Sub
-
-    ''' <summary>
-    ''' Plain text as RTF, every character past ASCII written as \uN? (signed 16-bit), which both
-    ''' RichTextBox implementations read back; Mono's own RTF writer garbles Japanese text.
-    ''' </summary>
-    Private Shared Function PlainRtf(ByVal Txt As String) As String
-        Dim sb As New System.Text.StringBuilder("{\rtf1\ansi ")
-        For Each c As Char In Txt
-            Select Case c
-                Case "\"c, "{"c, "}"c
-                    sb.Append("\" & c)
-                Case vbCr
-                Case vbLf
-                    sb.Append("\par ")
-                Case Else
-                    If AscW(c) > 127 Then sb.Append("\u" & CShort(If(AscW(c) > 32767, AscW(c) - 65536, AscW(c))) & "?") Else sb.Append(c)
-            End Select
-        Next
-        Return sb.Append("}").ToString
-    End Function
 
     Private Sub XMLtoPF(F_name As String)
         Dim Dirs() As String = Directory.GetDirectories(F_name)
