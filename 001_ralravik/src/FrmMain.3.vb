@@ -55,6 +55,10 @@ Partial Public Class FrmMain
         Screen.Visible = True
 
         Me.Text = System.Reflection.Assembly.GetExecutingAssembly.GetName.Name
+        ' Mono の RichTextBox は一度も表示されないと末尾の文字を 1 文字で選べず(SelectionLength が 2 になり SelectionFont が
+        ' NullReferenceException)、フォント・サイズ・スタイルの変更と書式の統一が落ちるので、作業用の RTxtWord を一度表示して隠す
+        RTxtWord.Visible = True
+        RTxtWord.Visible = False
         '枠
         For I = 0 To 7
             ' Each one-pixel label is a ruled line. Its click goes to its block's handler so a
