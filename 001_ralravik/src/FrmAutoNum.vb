@@ -71,7 +71,8 @@ Public Class FrmAutoNum
                         RTxtPhotoTitle.SelectedRtf = RtfU(RTxtTemp.SelectedRtf)
                     End If
                     ' Each character's own colour is applied again one at a time after the text is
-                    ' written. The range runs to Length inclusive.
+                    ' written. The range stops at Length - 1: Mono throws for a selection starting at
+                    ' Length, which Windows accepted.
                     For kk = 0 To RTxtPhotoTitle.Text.Length - 1
                         RTxtPhotoTitle.SelectionStart = kk
                         RTxtPhotoTitle.SelectionLength = 1

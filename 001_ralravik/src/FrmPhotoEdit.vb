@@ -188,7 +188,8 @@ Public Class FrmPhotoEdit
             txtTitle.Text = LineInput(dmy1)
             txtKasyo.Text = LineInput(dmy1)
             ' The date is stored without the leading space of the picker's format, e.g.
-            ' "2015-04-01". It replaces any Exif date set above.
+            ' "2015-04-01". Mono parses Text exactly by that format, so the space is put back.
+            ' It replaces any Exif date set above.
             dtpDate.Text = " " & LineInput(dmy1)
             Do
                 strTmp1 = LineInput(dmy1)

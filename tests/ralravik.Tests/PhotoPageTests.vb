@@ -11,6 +11,8 @@ Public Class PhotoPageTests
     Private ReadOnly f As FrmMain
     Private ReadOnly Pics As String
     Private ReadOnly Answer As New Timer With {.Interval = 200}
+    Private Pick As Action(Of Form)
+    Private Failure As Exception
 
     Public Sub New()
         EnvPath = Path.Combine(Path.GetTempPath(), "ralravik_pho_" & Guid.NewGuid().ToString("N"))
@@ -25,7 +27,8 @@ Public Class PhotoPageTests
         SetupIni_R() : SetupIni_L()
         DN = " 【工事写真モード】" : PLUS = True : ChangeTag = "" : BuOpen = False
         f = New FrmMain
-        ' FrmMain_Load が作る罫線・行ラベル・タイトル・枠（Load は起動メニューを開くので通さない）
+        ' FrmMain_Load が作る罫線・行ラベル・タイトル・枠をここで作る。Load は Command() でテストホストの
+        ' 引数（--port …）を開くファイル名として読み、「ファイル形式が異なる」で閉じるので、起動メニューまで進まない
         For Each fi In GetType(FrmMain).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
             If fi.FieldType Is GetType(RichTextBox) AndAlso fi.GetValue(f) Is Nothing Then fi.SetValue(f, New RichTextBox) : f.MainTab1.Controls.Add(fi.GetValue(f))
             Dim a = TryCast(fi.GetValue(f), Control())
@@ -36,11 +39,10 @@ Public Class PhotoPageTests
         Next
         ChangeTag = "" : Run("NewFile")
         f.btnPhoto.Checked = True : f.TxtFilePath.Text = Pics
-        ' 保存・読込中のメッセージには OK で答える
+        ' 一番上の画面に答える。Tick の外（BeginInvoke）で押すので、押して開いた確認にも次の Tick が答える
         AddHandler Answer.Tick, Sub()
-                                    For Each fm In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList
-                                        If fm.AcceptButton IsNot Nothing Then fm.AcceptButton.PerformClick() Else fm.Close()
-                                    Next
+                                    Dim fm = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal)
+                                    If fm IsNot Nothing Then fm.BeginInvoke(Sub() Reply(fm))
                                 End Sub
         Answer.Start()
     End Sub
@@ -49,6 +51,19 @@ Public Class PhotoPageTests
         Answer.Dispose()
         f.Dispose()
         Directory.Delete(EnvPath, True)
+        If Failure IsNot Nothing Then Throw Failure
+    End Sub
+
+    ' Pick が選んで押すか、既定のボタン（OK・はい）で答え、無ければ閉じる。押した先の例外は画面を閉じてテストに返す
+    Private Sub Reply(fm As Form)
+        If Not fm.Visible OrElse Not fm.Enabled Then Return
+        Try
+            Pick?.Invoke(fm)
+            If Not fm.Visible Then Return
+            If fm.AcceptButton IsNot Nothing Then fm.AcceptButton.PerformClick() Else fm.Close()
+        Catch ex As Exception
+            Failure = ex : fm.Close()
+        End Try
     End Sub
 
     Private Sub Run(name As String)
@@ -169,6 +184,83 @@ Public Class PhotoPageTests
         Assert.Equal(1S, PhotoTurn(0, 2))
         Assert.True(File.Exists(DrawPath(0, 1)))
         Assert.Equal({"text1", "text2"}, {Plain(TextTmp(0, 0, 1)).Trim(), Plain(TextTmp(0, 0, 2)).Trim()})
+    End Sub
+
+    ' ページの削除・挿入（BtnPageDel → FrmPageDel）で後ろのページが詰まり・ずれ、ページ表示が変わる
+    <Fact>
+    Public Sub PageDeleteAndInsertShiftPages()
+        Run("NextPage") : Run("NextPage")
+        For p = 1 To 3
+            FilePath(0, p) = Pics & "\p" & p & ".jpg"
+        Next
+        Page = 2
+        Dim seen As New List(Of String)
+        For Each choice In {"RdbDel", "RdbIns"}
+            Pick = Sub(x)
+                       Dim d = TryCast(x, FrmPageDel)
+                       If d Is Nothing Then Return
+                       CType(d.Controls.Find(choice, True)(0), RadioButton).Checked = True
+                       d.BtnOK.PerformClick()
+                   End Sub
+            Raise(f.BtnPageDel, "OnClick", EventArgs.Empty)
+            seen.Add(f.LblPage.Text & " " & f.lblPhotoName1.Text)
+        Next
+        Assert.Equal({"Page 2/ 2 p3.jpg", "Page 2/ 3 "}, seen)
+        Assert.Equal(Pics & "\p3.jpg", FilePath(0, 3))
+    End Sub
+
+    ' イメージの消去・削除・挿入（BtnDel1 → FrmImgDel）: 写真が詰まり・ずれ、描画ファイルは新しい位置の名前になる
+    <Fact>
+    Public Sub ImageClearDeleteInsertMoveSlotsAndDrawings()
+        Directory.CreateDirectory(EnvPath & "\DrawTemp")
+        For i = 0 To 2
+            FilePath(i, 1) = Pics & "\p" & i + 1 & ".jpg"
+        Next
+        For i = 0 To 1
+            DrawPath(i, 1) = EnvPath & "\DrawTemp\drawP1-" & i + 1 & ".png"
+            Using b As New Bitmap(10 + i, 10)
+                b.Save(Path.GetFullPath(DrawPath(i, 1)), Imaging.ImageFormat.Png)
+            End Using
+        Next
+        Dim seen As New List(Of String)
+        For Each choice In {"RdbClear", "RdbDel", "RdbIns"}
+            Pick = Sub(x) If TypeOf x Is FrmImgDel Then CType(x.Controls.Find(choice, True)(0), RadioButton).Checked = True
+            Raise(f.BtnDel1, "OnClick", EventArgs.Empty)
+            seen.Add(String.Join(",", {f.lblPhotoName1.Text, f.lblPhotoName2.Text, f.lblPhotoName3.Text}.Concat(
+                Directory.GetFiles(EnvPath & "\DrawTemp").Select(Function(x) Path.GetFileName(x) & "=" & Image.FromFile(Path.GetFullPath(x)).Width))))
+        Next
+        Assert.Equal({",p2.jpg,p3.jpg,drawP1-2.png=11", "p2.jpg,p3.jpg,,drawP1-1.png=11", ",p2.jpg,p3.jpg,drawP1-2.png=11"}, seen)
+    End Sub
+
+    ' オートナンバー（FrmAutoNum）は全ページの写真タイトルの頭に連番を挿入する
+    <Fact>
+    Public Sub AutoNumberInsertsNumbersIntoTitles()
+        Run("NextPage")
+        Using r As New RichTextBox With {.Text = "題"}
+            PhotoTitle(1, 1) = RtfU(r.Rtf)
+        End Using
+        Pick = Sub(x) If TypeOf x Is FrmAutoNum Then CType(x, FrmAutoNum).txtMae.Text = "No."
+        f.TolAutoNo.PerformClick()
+        Assert.Equal({"No.１", "No.２題", "No.６"}, {PhotoTitle(0, 1), PhotoTitle(1, 1), PhotoTitle(2, 2)}.Select(Function(x) Plain(x).Trim()))
+        Assert.EndsWith("*", f.Text)
+    End Sub
+
+    ' 撮影日（FrmDateSet）の Exif ボタンは写真の DateTimeOriginal を読み、OK で写真の日付になる
+    <Fact>
+    Public Sub ShootingDateIsTakenFromExif()
+        Dim jpg = File.ReadAllBytes(Pics & "\p1.jpg")
+        ' APP1 Exif: IFD0 → Exif IFD → 0x9003 DateTimeOriginal (ASCII 20 バイト)
+        Dim app1 = {&HFF, &HE1, 0, 72, 69, 120, 105, 102, 0, 0, 73, 73, 42, 0, 8, 0, 0, 0, 1, 0, &H69, &H87, 4, 0, 1, 0, 0, 0, 26, 0, 0, 0, 0, 0, 0, 0,
+                    1, 0, 3, &H90, 2, 0, 20, 0, 0, 0, 44, 0, 0, 0, 0, 0, 0, 0}.Select(Function(b) CByte(b))
+        File.WriteAllBytes(Pics & "\exif.jpg", jpg.Take(2).Concat(app1).Concat(System.Text.Encoding.ASCII.GetBytes("2019:05:03 14:22:10" & ChrW(0))).Concat(jpg.Skip(2)).ToArray())
+        FilePath(0, 1) = Pics & "\exif.jpg" : Run("ImgCash")
+        Pick = Sub(x)
+                   Dim d = TryCast(x, FrmDateSet)
+                   If d Is Nothing Then Return
+                   d.btnExif.PerformClick() : d.btnOK.PerformClick()
+               End Sub
+        Raise(f.lblPhotoDate1, "OnClick", EventArgs.Empty)
+        Assert.Equal({"2019/05/03", "2019/05/03"}, {PhotoDate(0, 1), f.lblPhotoDate1.Text})
     End Sub
 
 End Class
