@@ -10,7 +10,7 @@ Public Class DeliveryTests
 
     Private ReadOnly f As FrmMain
     Private ReadOnly Kubun As String
-    Private ReadOnly Answer As New Timer With {.Interval = 200}
+    Private ReadOnly Answer As New Answerer     ' 確認メッセージに答える
 
     Public Sub New()
         EnvPath = Path.Combine(Path.GetTempPath(), "ralravik_den_" & Guid.NewGuid().ToString("N"))
@@ -24,9 +24,11 @@ Public Class DeliveryTests
         SetupIni_R() : SetupIni_L()
         DN = " 【電子納品モード】" : DN_G = "工事完成R5.3" : DN_P = "デジタルR5.3"
         MaxPhotoNo = 1 : ReDim PhotoNo(1)
-        f = New FrmMain
+        ' データチェックは既定のインスタンスの FrmMain を読むので、プログラムと同じくそれを主画面にする
+        f = Global.ralravik.My.MyProject.Forms.FrmMain
         For Each fi In GetType(FrmMain).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
-            ' FrmMain_Load が作る罫線・行ラベル・タイトル欄（Load は起動メニューを開くので通さない）
+            ' FrmMain_Load が作る罫線・行ラベル・タイトル欄をここで作る。Load は Command() でテストホストの
+            ' 引数（--port …）を開くファイル名として読み、「ファイル形式が異なる」で閉じるので、起動メニューまで進まない
             If fi.FieldType Is GetType(RichTextBox) AndAlso fi.GetValue(f) Is Nothing Then fi.SetValue(f, New RichTextBox)
             Dim a = TryCast(fi.GetValue(f), Control())
             If a Is Nothing Then Continue For
@@ -41,20 +43,13 @@ Public Class DeliveryTests
             Directory.CreateDirectory(Kubun & "\" & n & "\PhotoData")
         Next
         Run("tv_folderLoad")
-        ' 確認メッセージには OK で答える
-        AddHandler Answer.Tick, Sub()
-                                    For Each fm In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList
-                                        If fm.AcceptButton IsNot Nothing Then fm.AcceptButton.PerformClick() Else fm.Close()
-                                    Next
-                                End Sub
-        Answer.Start()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Answer.Dispose()
         f.Dispose()
         ChangeTag = ""
         Directory.Delete(EnvPath, True)
+        Answer.Dispose()
     End Sub
 
     Private Sub Run(name As String, ParamArray args() As Object)
@@ -117,7 +112,8 @@ Public Class DeliveryTests
         Assert.Equal({"000護岸工", "001擁壁工", "PhotoData"}, Directory.GetDirectories(Kubun).Select(Function(x) Path.GetFileName(x)).OrderBy(Function(x) x, StringComparer.Ordinal))
     End Sub
 
-    ' 写真情報編集で書いた記録から、印刷ページ・データチェック・出力までを通す
+    ' 写真情報編集で書いた記録から、印刷ページ・データチェックを通し、出力（TolE → FrmE_Data）は空でないフォルダを
+    ' 一度断ってから空のフォルダへ書く
     <Fact>
     Public Sub RecordsFeedPrintPagesCheckAndValidOutput()
         DropTwoPhotos()
@@ -146,17 +142,31 @@ Public Class DeliveryTests
         f.RTxtWord.Rtf = PhotoTitle(0, 1)
         Assert.Equal("題P0000001", f.RTxtWord.Text)
 
-        ErrMess = EnvPath & "\out"
-        Directory.CreateDirectory(ErrMess & "\PHOTO\PIC") : Directory.CreateDirectory(ErrMess & "\PHOTO\DRA")
-        ' 出力は DTD の雛形を実行ファイルの横から写す。テストではテストホストの横に一時的に置く
-        Dim tpl = Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.DT_").Select(Function(x) Path.Combine(Application.StartupPath, Path.GetFileName(x))).Where(Function(x) Not File.Exists(x)).ToList
-        tpl.ForEach(Sub(x) File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Path.GetFileName(x)), x))
+        ' 出力前のチェックを通る工事件名等・場所・発注者・受注者（施設情報の要らない 工事完成R2.3 で）
+        DN_G = "工事完成R2.3"
+        For Each c In {"HaNo", "KoujiNo", "KoujiName", "KouTNo", "Kounai", "HNo", "HDai", "HChu", "UkeName", "W_do", "W_Min", "W_Sec", "E_Do", "E_Min", "E_Sec", "N_Do", "N_Min", "N_Sec", "S_Do", "S_Min", "S_Sec"}
+            f.Controls.Find("txt" & c, True)(0).Text = "1"
+        Next
+        f.cmbBunya.SelectedIndex = 1 : f.cmbGyosyu.SelectedIndex = 1
+        f.lstKousyu.Items.Add(New ListViewItem({"護岸工", "型式"})) : f.lstAdr.Items.Add(New ListViewItem({"13101", "千代田"}))
+        Dim busy = EnvPath & "\pics", tries = 0
+        Answer.Pick = Sub(x)
+                          If TypeOf x Is FrmE_Data Then CType(x, FrmE_Data).txtFolderPath.Text = If(tries = 0, busy, EnvPath & "\out") : tries += 1
+                          If TryCast(x.CancelButton, Button)?.Text = "No" Then x.CancelButton.PerformClick()   ' 出力先を開くか: いいえ
+                      End Sub
+        ' 出力は DTD の雛形を Application.StartupPath から写す。Mono ではそれが argv[0] の場所で、テストホストでは
+        ' vstest が起動する SDK の TestHostNetFramework になり、変える設定もない。ビルドが ralravik.exe の横に置いた
+        ' 雛形を、テストの間だけそこへ置く
+        Dim bin = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "bin"))
+        Dim tpl = Directory.GetFiles(bin, "*.DT_").Select(Function(x) Path.Combine(Application.StartupPath, Path.GetFileName(x))).Where(Function(x) Not File.Exists(x)).ToList
+        tpl.ForEach(Sub(x) File.Copy(Path.Combine(bin, Path.GetFileName(x)), x))
         Try
-            Run("PHOTO05")
-            Run("INDEX_C", 1S, 1S, ErrMess)
+            f.TolE.PerformClick()
         Finally
             tpl.ForEach(Sub(x) File.Delete(x))
         End Try
+        Assert.Equal({2, 2}, {tries, Directory.GetFileSystemEntries(busy).Length})
+        ErrMess = EnvPath & "\out"
         Assert.True(File.Exists(ErrMess & "\PHOTO\DRA\D0000001.JPG"))
         Assert.Equal(2, Directory.GetFiles(ErrMess & "\PHOTO\PIC").Length)
         Dim s As New XmlReaderSettings With {.DtdProcessing = DtdProcessing.Parse, .ValidationType = ValidationType.DTD, .XmlResolver = New XmlUrlResolver}

@@ -10,9 +10,7 @@ Public Class PhotoPageTests
 
     Private ReadOnly f As FrmMain
     Private ReadOnly Pics As String
-    Private ReadOnly Answer As New Timer With {.Interval = 200}
-    Private Pick As Action(Of Form)
-    Private Failure As Exception
+    Private ReadOnly Answer As New Answerer     ' 保存・読込中のメッセージや確認に答える
 
     Public Sub New()
         EnvPath = Path.Combine(Path.GetTempPath(), "ralravik_pho_" & Guid.NewGuid().ToString("N"))
@@ -39,31 +37,12 @@ Public Class PhotoPageTests
         Next
         ChangeTag = "" : Run("NewFile")
         f.btnPhoto.Checked = True : f.TxtFilePath.Text = Pics
-        ' 一番上の画面に答える。Tick の外（BeginInvoke）で押すので、押して開いた確認にも次の Tick が答える
-        AddHandler Answer.Tick, Sub()
-                                    Dim fm = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal)
-                                    If fm IsNot Nothing Then fm.BeginInvoke(Sub() Reply(fm))
-                                End Sub
-        Answer.Start()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Answer.Dispose()
         f.Dispose()
         Directory.Delete(EnvPath, True)
-        If Failure IsNot Nothing Then Throw Failure
-    End Sub
-
-    ' Pick が選んで押すか、既定のボタン（OK・はい）で答え、無ければ閉じる。押した先の例外は画面を閉じてテストに返す
-    Private Sub Reply(fm As Form)
-        If Not fm.Visible OrElse Not fm.Enabled Then Return
-        Try
-            Pick?.Invoke(fm)
-            If Not fm.Visible Then Return
-            If fm.AcceptButton IsNot Nothing Then fm.AcceptButton.PerformClick() Else fm.Close()
-        Catch ex As Exception
-            Failure = ex : fm.Close()
-        End Try
+        Answer.Dispose()
     End Sub
 
     Private Sub Run(name As String)
@@ -196,12 +175,7 @@ Public Class PhotoPageTests
         Page = 2
         Dim seen As New List(Of String)
         For Each choice In {"RdbDel", "RdbIns"}
-            Pick = Sub(x)
-                       Dim d = TryCast(x, FrmPageDel)
-                       If d Is Nothing Then Return
-                       CType(d.Controls.Find(choice, True)(0), RadioButton).Checked = True
-                       d.BtnOK.PerformClick()
-                   End Sub
+            Answer.Pick = Sub(x) If TypeOf x Is FrmPageDel Then CType(x.Controls.Find(choice, True)(0), RadioButton).Checked = True : CType(x, FrmPageDel).BtnOK.PerformClick()
             Raise(f.BtnPageDel, "OnClick", EventArgs.Empty)
             seen.Add(f.LblPage.Text & " " & f.lblPhotoName1.Text)
         Next
@@ -224,7 +198,7 @@ Public Class PhotoPageTests
         Next
         Dim seen As New List(Of String)
         For Each choice In {"RdbClear", "RdbDel", "RdbIns"}
-            Pick = Sub(x) If TypeOf x Is FrmImgDel Then CType(x.Controls.Find(choice, True)(0), RadioButton).Checked = True
+            Answer.Pick = Sub(x) If TypeOf x Is FrmImgDel Then CType(x.Controls.Find(choice, True)(0), RadioButton).Checked = True
             Raise(f.BtnDel1, "OnClick", EventArgs.Empty)
             seen.Add(String.Join(",", {f.lblPhotoName1.Text, f.lblPhotoName2.Text, f.lblPhotoName3.Text}.Concat(
                 Directory.GetFiles(EnvPath & "\DrawTemp").Select(Function(x) Path.GetFileName(x) & "=" & Image.FromFile(Path.GetFullPath(x)).Width))))
@@ -239,7 +213,7 @@ Public Class PhotoPageTests
         Using r As New RichTextBox With {.Text = "題"}
             PhotoTitle(1, 1) = RtfU(r.Rtf)
         End Using
-        Pick = Sub(x) If TypeOf x Is FrmAutoNum Then CType(x, FrmAutoNum).txtMae.Text = "No."
+        Answer.Pick = Sub(x) If TypeOf x Is FrmAutoNum Then CType(x, FrmAutoNum).txtMae.Text = "No."
         f.TolAutoNo.PerformClick()
         Assert.Equal({"No.１", "No.２題", "No.６"}, {PhotoTitle(0, 1), PhotoTitle(1, 1), PhotoTitle(2, 2)}.Select(Function(x) Plain(x).Trim()))
         Assert.EndsWith("*", f.Text)
@@ -254,11 +228,7 @@ Public Class PhotoPageTests
                     1, 0, 3, &H90, 2, 0, 20, 0, 0, 0, 44, 0, 0, 0, 0, 0, 0, 0}.Select(Function(b) CByte(b))
         File.WriteAllBytes(Pics & "\exif.jpg", jpg.Take(2).Concat(app1).Concat(System.Text.Encoding.ASCII.GetBytes("2019:05:03 14:22:10" & ChrW(0))).Concat(jpg.Skip(2)).ToArray())
         FilePath(0, 1) = Pics & "\exif.jpg" : Run("ImgCash")
-        Pick = Sub(x)
-                   Dim d = TryCast(x, FrmDateSet)
-                   If d Is Nothing Then Return
-                   d.btnExif.PerformClick() : d.btnOK.PerformClick()
-               End Sub
+        Answer.Pick = Sub(x) If TypeOf x Is FrmDateSet Then CType(x, FrmDateSet).btnExif.PerformClick() : CType(x, FrmDateSet).btnOK.PerformClick()
         Raise(f.lblPhotoDate1, "OnClick", EventArgs.Empty)
         Assert.Equal({"2019/05/03", "2019/05/03"}, {PhotoDate(0, 1), f.lblPhotoDate1.Text})
     End Sub
