@@ -13,17 +13,9 @@ Public Class CaptionTests
         SetupIni_R() : SetupIni_L()
         DN = " 【工事写真モード】" : PLUS = True : ChangeTag = "" : BuOpen = False
         f = New FrmMain
-        ' FrmMain_Load が作る表示用の欄（Load は起動メニューを開くので通さない）
-        For Each fi In GetType(FrmMain).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
-            If fi.FieldType Is GetType(RichTextBox) AndAlso fi.GetValue(f) Is Nothing Then fi.SetValue(f, New RichTextBox) : f.MainTab1.Controls.Add(fi.GetValue(f))
-            Dim a = TryCast(fi.GetValue(f), Control())
-            If a Is Nothing Then Continue For
-            For i = 0 To a.Length - 1
-                a(i) = Activator.CreateInstance(fi.FieldType.GetElementType()) : f.MainTab1.Controls.Add(a(i))
-            Next
-        Next
+        BuildLoadParts(f)
         ChangeTag = "" : Run("NewFile")
-        ' 欄の Visible が効くよう画面を出す（Load は起動メニューを開くので外す）
+        ' 欄の Visible が効くよう画面を出す（Load は BuildLoadParts の理由で外す）
         RemoveHandler f.Load, CType([Delegate].CreateDelegate(GetType(EventHandler), f, "FrmMain_Load"), EventHandler)
         f.Show()
     End Sub

@@ -26,16 +26,7 @@ Public Class DeliveryTests
         MaxPhotoNo = 1 : ReDim PhotoNo(1)
         ' データチェックは既定のインスタンスの FrmMain を読むので、プログラムと同じくそれを主画面にする
         f = Global.ralravik.My.MyProject.Forms.FrmMain
-        For Each fi In GetType(FrmMain).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
-            ' FrmMain_Load が作る罫線・行ラベル・タイトル欄をここで作る。Load は Command() でテストホストの
-            ' 引数（--port …）を開くファイル名として読み、「ファイル形式が異なる」で閉じるので、起動メニューまで進まない
-            If fi.FieldType Is GetType(RichTextBox) AndAlso fi.GetValue(f) Is Nothing Then fi.SetValue(f, New RichTextBox)
-            Dim a = TryCast(fi.GetValue(f), Control())
-            If a Is Nothing Then Continue For
-            For i = 0 To a.Length - 1
-                a(i) = Activator.CreateInstance(fi.FieldType.GetElementType()) : f.MainTab1.Controls.Add(a(i))
-            Next
-        Next
+        BuildLoadParts(f)
         Run("ConstReady")
         ' 区分：施工状況写真 の下に工種フォルダ 000護岸工・001道路土工・002擁壁工
         Kubun = EnvPath & "\XML_Data\000工事\001施工状況写真"

@@ -18,12 +18,7 @@ Public Class OutputTests
         Directory.CreateDirectory(EnvPath)
         SetupIni_R()
         f = New FrmMain
-        ' FrmMain_Load が作る欄と枠(Load は Command() でテストホストの引数を開こうとして閉じるので通さない)
-        For Each fi In GetType(FrmMain).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
-            If fi.FieldType Is GetType(RichTextBox) AndAlso fi.GetValue(f) Is Nothing Then fi.SetValue(f, New RichTextBox)
-            Dim a = TryCast(fi.GetValue(f), Control())
-            For i = 0 To If(a, {}).Length - 1 : a(i) = Activator.CreateInstance(a.GetType().GetElementType()) : Next
-        Next
+        BuildLoadParts(f)
         f.txtTitle2.Text = "テスト工事" : f.TxtCoName.Text = "テスト建設"
         docs = {f.PrtCoverPage, f.PrtIndexPage, f.PrtDocPage}
         For Each d In docs

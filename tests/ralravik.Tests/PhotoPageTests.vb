@@ -25,16 +25,7 @@ Public Class PhotoPageTests
         SetupIni_R() : SetupIni_L()
         DN = " 【工事写真モード】" : PLUS = True : ChangeTag = "" : BuOpen = False
         f = New FrmMain
-        ' FrmMain_Load が作る罫線・行ラベル・タイトル・枠をここで作る。Load は Command() でテストホストの
-        ' 引数（--port …）を開くファイル名として読み、「ファイル形式が異なる」で閉じるので、起動メニューまで進まない
-        For Each fi In GetType(FrmMain).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
-            If fi.FieldType Is GetType(RichTextBox) AndAlso fi.GetValue(f) Is Nothing Then fi.SetValue(f, New RichTextBox) : f.MainTab1.Controls.Add(fi.GetValue(f))
-            Dim a = TryCast(fi.GetValue(f), Control())
-            If a Is Nothing Then Continue For
-            For i = 0 To a.Length - 1
-                a(i) = Activator.CreateInstance(fi.FieldType.GetElementType()) : f.MainTab1.Controls.Add(a(i))
-            Next
-        Next
+        BuildLoadParts(f)
         ChangeTag = "" : Run("NewFile")
         f.btnPhoto.Checked = True : f.TxtFilePath.Text = Pics
     End Sub
