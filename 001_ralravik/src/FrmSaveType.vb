@@ -14,10 +14,13 @@ Public Class FrmSaveType
             D_SaveType2 = 1
             D_SaveOPT = True
         End If
-        ' Only when checked does the choice become the stored default D_SaveType.
+        ' Only when checked does the choice become the stored default D_SaveType. SetupIni_L also
+        ' reads D_SaveOPT, so the choice just made is kept over it.
         If Check.Checked = True Then
+            Dim SaveOPT As Boolean = D_SaveOPT
             SetupIni_L()
             D_SaveType = D_SaveType2
+            D_SaveOPT = SaveOPT
             SetupIni_S()
             MsgBox("保存形式を変更は「初期設定」から行うことができます。")
         End If

@@ -40,7 +40,20 @@ Public Class SetupFormTests
         Assert.Equal("山田建設", g.txtD_CoName.Text)
         Assert.Equal(1, g.cmbSaveType.SelectedIndex)
         Assert.True(g.rdbTojiM3.Checked)
-        g.Close()
+        g.cmbSaveType.SelectedIndex = 3    ' 保存するときに選択する(setup.ini は 0 / True)
+        g.BtnOK.PerformClick()
+
+        ' 保存形式の画面で「含めずに保存」を選び、次回から表示しないを付けると、その形式で保存し、それを控える
+        DN = " 【工事写真モード】" : Renkei = False : PathName = "（無題）"
+        Dim t As New FrmSaveType
+        t.Show()
+        t.rdbSave1.Checked = True : t.Check.Checked = True
+        Using New Answerer
+            t.OK.PerformClick()
+        End Using
+        Assert.Equal({1S, 0S}, {D_SaveType2, CShort(D_SaveOPT)})
+        SetupIni_L()
+        Assert.Equal({1S, 0S}, {D_SaveType, CShort(D_SaveOPT)})
     End Sub
 
     <Fact>
