@@ -86,6 +86,7 @@ Partial Public Class FrmMain
         End If
 
         BackupADD()
+        MnuBU_Set()   ' 控えの番号が繰り下がるので、メニューの名前を付け直す
 
         ' A binary save is a zip archive. It is extracted to Temp, and loading continues from the
         ' extracted b_file, while PathNameB keeps the path of the archive.

@@ -506,6 +506,7 @@ Partial Public Class FrmMain
 
         If PathName <> "" Then
             BackupADD()
+            MnuBU_Set()   ' 控えの番号が繰り下がるので、メニューの名前を付け直す
 
             ' Path.GetExtension keeps the case and "=" compares exactly, so ".HKPF" does not match
             ' ".hkpf" and falls through to the format error.

@@ -156,6 +156,30 @@ Public Class PhotoPageTests
         Assert.Equal({"text1", "text2"}, {Plain(TextTmp(0, 0, 1)).Trim(), Plain(TextTmp(0, 0, 2)).Trim()})
     End Sub
 
+    ' 開くたびに控えが DataBackUp に増えて番号が繰り下がっても、バックアップメニューの各項目は名前のとおりの控えを復元する
+    <Fact>
+    Public Sub BackupMenuRestoresTheFileItNames()
+        Directory.CreateDirectory(EnvPath & "\out")
+        For Each n In {"a", "b", "c"}
+            PathName = EnvPath & "\out\" & n & Nfile : PathNameB = ""
+            Run("FileUpdate")
+            BuOpen = True : Run("FileOpen_Sub") : BuOpen = False
+            If n = "a" Then Run("MnuBU_Set")    ' 起動時(FrmMain_Load)のメニュー
+        Next
+        ' 保存ダイアログ(Mono)は勧める名前のまま EnvPath に保存する
+        Answer.Pick = Sub(x)
+                          If x.GetType().Name <> "DialogForm" Then Return
+                          Dim c = x.Controls.OfType(Of ComboBox).First(Function(b) b.DropDownStyle = ComboBoxStyle.DropDown)
+                          c.Text = Path.Combine(EnvPath, c.Text)
+                          x.Controls.OfType(Of Button).First(Function(b) b.Text = "Save").PerformClick()
+                      End Sub
+        For Each item In {f.Bu_Name1, f.Bu_Name2, f.Bu_Name3}
+            Dim label = item.Text
+            ChangeTag = "" : item.PerformClick()
+            Assert.Equal(Mid(label, 3, Len(label) - 26), Path.GetFileNameWithoutExtension(PathName))
+        Next
+    End Sub
+
     ' ページの削除・挿入（BtnPageDel → FrmPageDel）で後ろのページが詰まり・ずれ、ページ表示が変わる
     <Fact>
     Public Sub PageDeleteAndInsertShiftPages()
