@@ -385,6 +385,9 @@ Partial Public Class FrmMain
 
         RTxtPhotoTitle.Select(RTxtPhotoTitle.TextLength, 0)
         RTxtPhotoTitle.SelectedText = vbCrLf
+        ' 作業用の RTxtTemp も FrmMain_Load の RTxtWord と同じく、一度表示しないと Mono では末尾の文字を 1 文字で選べず、その色が落ちる
+        RTxtTemp.Visible = True
+        RTxtTemp.Visible = False
 
         ' Slot 8 of TextTmpF holds the photo title's largest font size. Slots 0 to 7 belong to the
         ' caption lines, and TxtReflesh only resets those, so slot 8 survives a caption refresh.
@@ -462,6 +465,9 @@ Partial Public Class FrmMain
 
         RTxtWord.Select(RTxtWord.TextLength, 0)
         RTxtWord.SelectedText = vbCrLf
+        ' 作業用の RTxtTemp も FrmMain_Load の RTxtWord と同じく、一度表示しないと Mono では末尾の文字を 1 文字で選べず、その色が落ちる
+        RTxtTemp.Visible = True
+        RTxtTemp.Visible = False
 
         For Cnt = 0 To 7
 

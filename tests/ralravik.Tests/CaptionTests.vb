@@ -71,4 +71,14 @@ Public Class CaptionTests
         Assert.Equal({"段差解消工", "段差解消工"}, {Shown(1), Shown(2)})
     End Sub
 
+    ' 本文 3 を行ごと青にして欄を離れると、ページに描く行の写しも最後の文字まで青だけになる
+    <Fact>
+    Public Sub WholeLineColourReachesEveryCharacter()
+        Run("Text3_Click", Nothing, EventArgs.Empty)
+        f.RTxtBoxR3.Text = "掘削埋戻し"
+        f.RTxtBoxR3.SelectAll() : f.RTxtBoxR3.SelectionColor = Drawing.Color.Blue
+        f.TabCon.Focus() : Application.DoEvents()
+        Assert.Contains("{\colortbl \red0\green0\blue255;}", TextTmp(0, 2, Page))
+    End Sub
+
 End Class
