@@ -268,8 +268,20 @@ Public Module MdlMain
     ' (U+2000～U+33FF, U+4E00～U+9FFF, U+F900～U+FAFF, U+FF00～U+FFEF)は 4 桁、ラテン・ギリシャ・キリル文字(U+0100～U+04FF)
     ' は 3 桁として \u20889? の形に直し、それ以外(× ° など 2 桁)はそのまま残す。
     ' また末尾の \par を改行として読む(読み書きのたびに 1 つ増え、その後ろを選ぶと SelectionFont が Nothing になる)ので除く
+    ' 1 文字ずつ書式を付けた欄は文字の間に \b 1\b0 \b 0\b0 \b 0 のような付け外しを書き出し、読み戻すと文字のない区切りのたびに
+    ' その前の 1 文字の書式を落とすので、文字の間に続く制御語のうち \b \i \fN は、同じ語の最後のものが前の文字と違うときだけ残す
     Public Function RtfU(ByVal rtf As String) As String
         rtf = System.Text.RegularExpressions.Regex.Replace(rtf & "", "(\\par\s*)+\}\s*$", "}")
+        Dim was As New Dictionary(Of String, String)
+        rtf = System.Text.RegularExpressions.Regex.Replace(rtf, "(\\[a-z]+-?\d* ?)+", Function(m)
+                  If m.Value.StartsWith("\pard") Then was.Clear()
+                  Dim ws = System.Text.RegularExpressions.Regex.Matches(m.Value, "\\([a-z]+)(-?\d*) ?").Cast(Of System.Text.RegularExpressions.Match).ToList()
+                  Dim s = String.Concat(From w In ws Let n = w.Groups(1).Value
+                                        Where Not {"b", "i", "f"}.Contains(n) OrElse (w Is ws.Last(Function(v) v.Groups(1).Value = n) AndAlso Not (was.ContainsKey(n) AndAlso was(n) = w.Groups(2).Value))
+                                        Select w.Value)
+                  For Each w In ws : was(w.Groups(1).Value) = w.Groups(2).Value : Next
+                  Return s & If(s <> "" AndAlso m.Value.EndsWith(" ") AndAlso Not s.EndsWith(" "), " ", "")
+              End Function)
         Return System.Text.RegularExpressions.Regex.Replace(rtf, "\\'(2[0-9A-F]{3}|3[0-3][0-9A-F]{2}|4[EF][0-9A-F]{2}|[5-9][0-9A-F]{3}|F[9A][0-9A-F]{2}|FF[0-E][0-9A-F]|[1-4][0-9A-F]{2})", Function(m) "\u" & CInt("&H" & m.Groups(1).Value) & "?")
     End Function
 

@@ -18,6 +18,7 @@ Public Class CaptionTests
         ' 欄の Visible が効くよう画面を出す（Load は BuildLoadParts の理由で外す）
         RemoveHandler f.Load, CType([Delegate].CreateDelegate(GetType(EventHandler), f, "FrmMain_Load"), EventHandler)
         f.Show()
+        f.RTxtWord.Visible = True : f.RTxtWord.Visible = False   ' Load と同じく作業用の欄を一度出す
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -79,6 +80,17 @@ Public Class CaptionTests
         f.RTxtBoxR3.SelectAll() : f.RTxtBoxR3.SelectionColor = Drawing.Color.Blue
         f.TabCon.Focus() : Application.DoEvents()
         Assert.Contains("{\colortbl \red0\green0\blue255;}", TextTmp(0, 2, Page))
+    End Sub
+
+    ' 本文 3 の日本語の後ろの「100」だけを太字にすると、欄にもページに描く行の写しにもその 3 文字だけ太字で残る
+    <Fact>
+    Public Sub PartLineBoldStaysOnItsCharacters()
+        Run("Text3_Click", Nothing, EventArgs.Empty)
+        f.RTxtBoxR3.Text = "段差解消工 100"
+        f.RTxtBoxR3.Select(6, 3) : f.cmbStyle.SelectedIndex = 2
+        Assert.Contains("\u24037? \b 100", RtfU(f.RTxtBoxR3.Rtf))
+        f.TabCon.Focus() : Application.DoEvents()
+        Assert.Contains("\u24037? \b 100", TextTmp(0, 2, Page))
     End Sub
 
 End Class
