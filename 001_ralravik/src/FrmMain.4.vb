@@ -383,8 +383,7 @@ Partial Public Class FrmMain
 
         RTxtPhotoTitle.Rtf = PhotoTitle(Btn_No, Page)
 
-        RTxtPhotoTitle.Select(RTxtPhotoTitle.TextLength, 0)
-        RTxtPhotoTitle.SelectedText = vbCrLf
+        RTxtPhotoTitle.AppendText(vbCrLf)   'Mono は末尾を選んでから足すと最後の文字の書式が改行へ移るので、選ばずに足す
         ' 作業用の RTxtTemp も FrmMain_Load の RTxtWord と同じく、一度表示しないと Mono では末尾の文字を 1 文字で選べず、その色が落ちる
         RTxtTemp.Visible = True
         RTxtTemp.Visible = False
@@ -407,6 +406,7 @@ Partial Public Class FrmMain
 
             Else
                 RTxtTemp.Rtf = RtfU(RTxtPhotoTitle.SelectedRtf)
+                RTxtTemp.AppendText(vbLf)   'RtfU が行末の \par を除くので改行を戻す(Mono は文書末の 1 文字を選ぶとその前の文字の書式を返す)
                 For RCnt = 0 To RTxtTemp.Text.TrimEnd(ControlChars.Lf).Length - 1
 
                     RTxtTemp.SelectionStart = RCnt
@@ -463,8 +463,7 @@ Partial Public Class FrmMain
 
         RTxtWord.Rtf = TextData(Btn_No, Page)
 
-        RTxtWord.Select(RTxtWord.TextLength, 0)
-        RTxtWord.SelectedText = vbCrLf
+        RTxtWord.AppendText(vbCrLf)   'Mono は末尾を選んでから足すと最後の文字の書式が改行へ移るので、選ばずに足す
         ' 作業用の RTxtTemp も FrmMain_Load の RTxtWord と同じく、一度表示しないと Mono では末尾の文字を 1 文字で選べず、その色が落ちる
         RTxtTemp.Visible = True
         RTxtTemp.Visible = False
@@ -483,6 +482,7 @@ Partial Public Class FrmMain
 
                 Else
                     RTxtTemp.Rtf = RtfU(RTxtWord.SelectedRtf)
+                    RTxtTemp.AppendText(vbLf)   'RtfU が行末の \par を除くので改行を戻す(Mono は文書末の 1 文字を選ぶとその前の文字の書式を返す)
                     For TCnt = 0 To RTxtTemp.Text.TrimEnd(ControlChars.Lf).Length - 1
 
                         RTxtTemp.SelectionStart = TCnt

@@ -93,4 +93,14 @@ Public Class CaptionTests
         Assert.Contains("\u24037? \b 100", TextTmp(0, 2, Page))
     End Sub
 
+    ' 行末の 1 文字だけを太字にして欄を離れると、ページに描く行の写しでもその文字が太字のまま
+    <Fact>
+    Public Sub LastCharacterKeepsItsOwnStyle()
+        Run("Text3_Click", Nothing, EventArgs.Empty)
+        f.RTxtBoxR3.Text = "vwxyz"
+        f.RTxtBoxR3.Select(4, 1) : f.cmbStyle.SelectedIndex = 2
+        f.TabCon.Focus() : Application.DoEvents()
+        Assert.Contains("vwxy\b z", TextTmp(0, 2, Page))
+    End Sub
+
 End Class
