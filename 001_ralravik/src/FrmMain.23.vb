@@ -3,6 +3,7 @@ Partial Public Class FrmMain
 
     Private Sub cmbFont_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbFont.SelectedIndexChanged
 
+        If TxtFont = True Then Exit Sub
         TxtFont = True
         ' Each visible box overwrites RTxtWord in turn, so if several were visible the last one
         ' checked would win. The handler relies on one visible box.
@@ -132,6 +133,7 @@ Partial Public Class FrmMain
     Private Sub cmbSize_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSize.SelectedIndexChanged
 
 
+        If TxtFont = True Then Exit Sub
         TxtFont = True
         If RTxtPhotoTitleR1.Visible = True Then
             RTxtWord.Rtf = RtfU(RTxtPhotoTitleR1.Rtf)
@@ -250,6 +252,7 @@ Partial Public Class FrmMain
 
     Private Sub cmbStyle_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbStyle.SelectedIndexChanged
 
+        If TxtFont = True Then Exit Sub
         TxtFont = True
         If RTxtPhotoTitleR1.Visible = True Then
             RTxtWord.Rtf = RtfU(RTxtPhotoTitleR1.Rtf)
@@ -448,7 +451,8 @@ Partial Public Class FrmMain
             Dim MyFont1 As New System.Drawing.Font(RTxtWord.SelectionFont.FontFamily, RTxtWord.SelectionFont.Size, RTxtWord.SelectionFont.Style)
 
             ' Setting SelectedIndex raises the combo's SelectedIndexChanged when the index
-            ' changes. That handler runs with the caret's own font, so the text is unchanged.
+            ' changes. TxtFont makes that handler return at once, so the box is not restyled.
+            TxtFont = True
             For i = 0 To cmbFont.Items.Count - 1
                 ' Items are Object, so this is a late-bound comparison with the family name. A
                 ' font missing from the list leaves the previous selection.
@@ -478,6 +482,7 @@ Partial Public Class FrmMain
                 Case FontStyle.Bold Or FontStyle.Italic
                     cmbStyle.SelectedIndex = 3
             End Select
+            TxtFont = False
 
             ' Starts from RTxtWord's colour, then uses the visible box's own SelectionColor in its
             ' place.

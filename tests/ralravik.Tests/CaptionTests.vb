@@ -103,4 +103,15 @@ Public Class CaptionTests
         Assert.Contains("vwxy\b z", TextTmp(0, 2, Page))
     End Sub
 
+    ' 行末の 1 文字を太字にしてから行末へ移っても、ピッカーの追従は欄の書式を変えず、その文字を消しても欄が描ける
+    <Fact>
+    Public Sub CaretFollowAtLineEndLeavesBoxDrawable()
+        Run("Text3_Click", Nothing, EventArgs.Empty)
+        Dim b = f.RTxtBoxR3
+        b.Text = "vwxyz"
+        b.Select(4, 1) : f.cmbStyle.SelectedIndex = 2
+        b.Select(5, 0) : b.Select(4, 1) : b.SelectedText = ""
+        b.DrawToBitmap(New Drawing.Bitmap(b.Width, b.Height), b.ClientRectangle)
+    End Sub
+
 End Class
