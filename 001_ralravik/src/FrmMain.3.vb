@@ -56,9 +56,12 @@ Partial Public Class FrmMain
 
         Me.Text = System.Reflection.Assembly.GetExecutingAssembly.GetName.Name
         ' Mono の RichTextBox は一度も表示されないと末尾の文字を 1 文字で選べず(SelectionLength が 2 になり SelectionFont が
-        ' NullReferenceException)、フォント・サイズ・スタイルの変更と書式の統一が落ちるので、作業用の RTxtWord を一度表示して隠す
+        ' NullReferenceException)、フォント・サイズ・スタイルの変更と書式の統一が落ちるので、作業用の RTxtWord を一度表示して隠す。
+        ' ページに描く行の写しを作る RTxtTemp も同じで、そのままでは末尾の文字の色が落ちる
         RTxtWord.Visible = True
         RTxtWord.Visible = False
+        RTxtTemp.Visible = True
+        RTxtTemp.Visible = False
         '枠
         For I = 0 To 7
             ' Each one-pixel label is a ruled line. Its click goes to its block's handler so a

@@ -384,9 +384,6 @@ Partial Public Class FrmMain
         RTxtPhotoTitle.Rtf = PhotoTitle(Btn_No, Page)
 
         RTxtPhotoTitle.AppendText(vbCrLf)   'Mono は末尾を選んでから足すと最後の文字の書式が改行へ移るので、選ばずに足す
-        ' 作業用の RTxtTemp も FrmMain_Load の RTxtWord と同じく、一度表示しないと Mono では末尾の文字を 1 文字で選べず、その色が落ちる
-        RTxtTemp.Visible = True
-        RTxtTemp.Visible = False
 
         ' Slot 8 of TextTmpF holds the photo title's largest font size. Slots 0 to 7 belong to the
         ' caption lines, and TxtReflesh only resets those, so slot 8 survives a caption refresh.
@@ -464,9 +461,6 @@ Partial Public Class FrmMain
         RTxtWord.Rtf = TextData(Btn_No, Page)
 
         RTxtWord.AppendText(vbCrLf)   'Mono は末尾を選んでから足すと最後の文字の書式が改行へ移るので、選ばずに足す
-        ' 作業用の RTxtTemp も FrmMain_Load の RTxtWord と同じく、一度表示しないと Mono では末尾の文字を 1 文字で選べず、その色が落ちる
-        RTxtTemp.Visible = True
-        RTxtTemp.Visible = False
 
         For Cnt = 0 To 7
 

@@ -19,6 +19,7 @@ Public Class CaptionTests
         RemoveHandler f.Load, CType([Delegate].CreateDelegate(GetType(EventHandler), f, "FrmMain_Load"), EventHandler)
         f.Show()
         f.RTxtWord.Visible = True : f.RTxtWord.Visible = False   ' Load と同じく作業用の欄を一度出す
+        f.RTxtTemp.Visible = True : f.RTxtTemp.Visible = False
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
