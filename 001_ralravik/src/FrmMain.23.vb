@@ -403,6 +403,10 @@ Partial Public Class FrmMain
         ' A restyle in progress owns RTxtWord and the pickers, so this handler does nothing until
         ' it finishes.
         If TxtFont = True Then Exit Sub
+        ' Mono's SelectionColor, SelectionFont and SelectionStart setter keep using the length last
+        ' given to SelectionLength (a pick, コピー or すべて選択 sets one) after the caret moves, so a bare
+        ' caret gets its 0 back before they are used.
+        If sender.SelectionLength = 0 Then sender.SelectionLength = 0
         If RTxtPhotoTitleR1.Visible = True Then
             RTxtWord.Rtf = RtfU(RTxtPhotoTitleR1.Rtf)
             RTxtWord.SelectionStart = RTxtPhotoTitleR1.SelectionStart

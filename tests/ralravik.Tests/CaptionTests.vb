@@ -115,4 +115,16 @@ Public Class CaptionTests
         b.DrawToBitmap(New Drawing.Bitmap(b.Width, b.Height), b.ClientRectangle)
     End Sub
 
+    ' 「wx」に書式を選んだ後の単語の挿入は、語の後ろに何も選ばないキャレットを置き、次の文字で「yz」が消えない
+    <Fact>
+    Public Sub StockWordAfterPickLeavesBareCaret()
+        Run("Text3_Click", Nothing, EventArgs.Empty)
+        Dim b = f.RTxtBoxR3
+        b.Text = "vwxyz"
+        b.Select(1, 2) : f.cmbStyle.SelectedIndex = 2
+        f.MenuTan1.Text = "AB" : Run("MenuTan1_Click", Nothing, EventArgs.Empty)
+        b.SelectedText = "q"
+        Assert.Equal("vABqyz", b.Text)
+    End Sub
+
 End Class
