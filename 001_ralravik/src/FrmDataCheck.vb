@@ -248,6 +248,7 @@ Public Class FrmDataCheck
             ' open VB file channels.
             p_short = FreeFile()
             FileOpen(p_short, FName, OpenMode.Input)
+            Try
             ' The .dta file is read strictly by position. Eight header lines are skipped, and then
             ' each block is consumed up to its end marker. Every read below must stay in step with
             ' the order the file was written in; adding or dropping one LineInput shifts every
@@ -269,7 +270,7 @@ Public Class FrmDataCheck
                 If LN = "予備ここまで" Then Exit Do
                 PH_TMP = PH_TMP & LN & vbCrLf
             Loop While LN <> "予備ここまで"
-            PH_TMP = Strings.Left(PH_TMP, Len(PH_TMP) - 2)
+            If PH_TMP <> "" Then PH_TMP = Strings.Left(PH_TMP, Len(PH_TMP) - 2)
             PH_TMP = ""
             ' This is the first line after the 予備 block. An empty value is reported as a missing
             ' photo title.
@@ -288,7 +289,7 @@ Public Class FrmDataCheck
                 If LN = "施工管理ここまで" Then Exit Do
                 PH_TMP = PH_TMP & LN & vbCrLf
             Loop While LN <> "施工管理ここまで"
-            PH_TMP = Strings.Left(PH_TMP, Len(PH_TMP) - 2)
+            If PH_TMP <> "" Then PH_TMP = Strings.Left(PH_TMP, Len(PH_TMP) - 2)
             LN = PH_TMP
             PH_TMP = ""
             Do
@@ -296,7 +297,7 @@ Public Class FrmDataCheck
                 If LN = "請負ここまで" Then Exit Do
                 PH_TMP = PH_TMP & LN & vbCrLf
             Loop While LN <> "請負ここまで"
-            PH_TMP = Strings.Left(PH_TMP, Len(PH_TMP) - 2)
+            If PH_TMP <> "" Then PH_TMP = Strings.Left(PH_TMP, Len(PH_TMP) - 2)
             LN = PH_TMP
             PH_TMP = ""
 
@@ -326,7 +327,7 @@ Public Class FrmDataCheck
                 If LN = "施工予備1ここまで" Then Exit Do
                 PH_TMP = PH_TMP & LN & vbCrLf
             Loop While LN <> "施工予備1ここまで"
-            PH_TMP = Strings.Left(PH_TMP, Len(PH_TMP) - 2)
+            If PH_TMP <> "" Then PH_TMP = Strings.Left(PH_TMP, Len(PH_TMP) - 2)
             LN = PH_TMP
             PH_TMP = ""
 
@@ -350,7 +351,7 @@ Public Class FrmDataCheck
                 If LN = "施工予備2ここまで" Then Exit Do
                 PH_TMP = PH_TMP & LN & vbCrLf
             Loop While LN <> "施工予備2ここまで"
-            PH_TMP = Strings.Left(PH_TMP, Len(PH_TMP) - 2)
+            If PH_TMP <> "" Then PH_TMP = Strings.Left(PH_TMP, Len(PH_TMP) - 2)
             LN = PH_TMP
             PH_TMP = ""
 
@@ -372,10 +373,12 @@ Public Class FrmDataCheck
                 If LN = "施工予備3ここまで" Then Exit Do
                 PH_TMP = PH_TMP & LN & vbCrLf
             Loop While LN <> "施工予備3ここまで"
-            PH_TMP = Strings.Left(PH_TMP, Len(PH_TMP) - 2)
+            If PH_TMP <> "" Then PH_TMP = Strings.Left(PH_TMP, Len(PH_TMP) - 2)
             LN = PH_TMP
             PH_TMP = ""
-            FileClose(p_short)
+            Finally
+                FileClose(p_short)
+            End Try
         End If
 
     End Sub
@@ -772,7 +775,11 @@ Public Class FrmDataCheck
                 Case "施工金額"
                     FrmMain.TabMain.SelectedIndex = 2
                     FrmMain.tabKoukan20_5.SelectedIndex = 0
-                    FrmMain.txtKouTNo.Focus()
+                    If DN_G = "工事完成18.3機" Then
+                        FrmMain.txtKouTNo.Focus()
+                    Else
+                        FrmMain.txt_SekouYEN.Focus()
+                    End If
 
                 Case "工事分野"
                     FrmMain.TabMain.SelectedIndex = 2
@@ -1007,6 +1014,8 @@ Public Class FrmDataCheck
                 End If
             End If
 
+        End If
+
             If Strings.Left(SelectTxt2, 6) = "住所コード " Or Strings.Left(SelectTxt2, 6) = "詳細住所 (" Then
                 Me.TopLevel = False
 
@@ -1048,7 +1057,7 @@ Public Class FrmDataCheck
                 End If
             End If
 
-        Else
+        If Strings.Left(DN_G, 1) <> "工" Then
 
 
             Select Case SelectTxt2
@@ -1106,7 +1115,7 @@ Public Class FrmDataCheck
                     FrmMain.TabMain.SelectedIndex = 2
                     FrmMain.tabDoboku20_5.SelectedIndex = FrmMain.tabDoboku20_5.TabPages.Count - 2
                     Dim IHaN As Int16 = 0
-                    For IHaN = 0 To FrmMain.cmbShisetsuNo.Items.Count - 1
+                    For IHaN = 0 To FrmMain.cmbShisetsuNo1.Items.Count - 1
                         If ShisetsuCode(IHaN) = 0 Then
                             FrmMain.cmbShisetsuNo1.SelectedIndex = IHaN
                             Exit For
