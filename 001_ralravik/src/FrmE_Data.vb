@@ -13,7 +13,7 @@ Public Class FrmE_Data
                 PathTmp = FolderB.SelectedPath
                 ' PathNameB's file name takes precedence over PathName's, e.g. D:\Out plus
                 ' site.abc gives D:\Out\site.
-                If PathNameB = "" Then
+                If PathNameB = "" And PathName <> "" Then
                     txtFolderPath.Text = PathTmp & "\" & Path.GetFileNameWithoutExtension(PathName)
                 ElseIf PathNameB <> "" Then
                     txtFolderPath.Text = PathTmp & "\" & Path.GetFileNameWithoutExtension(PathNameB)
