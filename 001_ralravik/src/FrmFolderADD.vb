@@ -211,8 +211,8 @@ Public Class FrmFolderADD
             If rbF_ADD.Checked = True Then
                 SubText = tv_Folder.SelectedNode.Text
                 ' Labelled nodes are at least four characters long: a 3-character label plus the
-                ' trailing space. Bare category names such as その他 are shorter.
-                If SubText.Length >= 4 Then
+                ' trailing space. Bare category names such as その他 have no space.
+                If SubText.Length >= 4 AndAlso SubText.Contains(" ") Then
                     dgv_Lv2.Visible = True
                     dgv_LV1.Visible = False
                     SubText = Mid(tv_Folder.SelectedNode.Text, 4)
@@ -270,7 +270,7 @@ Public Class FrmFolderADD
                             Call LV0Change()
                     End Select
                 Else
-                    Select Case SubText
+                    Select Case SubText.Split("("c)(0)
                         Case "工事", "測量", "調査", "地質", "広報", "設計", "その他"
                             Me.Text = "区分フォルダの追加"
                             Call LV1Change()
@@ -300,7 +300,7 @@ Public Class FrmFolderADD
                         End If
                     Next
 
-                    If ParentName.Length >= 4 Then
+                    If ParentName.Length >= 4 AndAlso ParentName.Contains(" ") Then
                         ParentName = Mid(tv_Folder.SelectedNode.Parent.Text, 4)
                         For DirectryLen = CShort(ParentName.Length) To 0 Step -1
                             If Strings.Right(ParentName, 1) <> " " Then
@@ -355,7 +355,7 @@ Public Class FrmFolderADD
                 End If
             End If
         Catch ex As Exception
-
+            Me.Text = "フォルダの編集"
         End Try
 
     End Sub
@@ -1089,9 +1089,8 @@ Public Class FrmFolderADD
             Dim FileNo As Short
             For Each fi In fis
                 ' The number starts at the second character of the file name. For example, "x0012"
-                ' gives 12, and MaxPhotoNo becomes at least 13. Values above 32767 overflow the
-                ' Short.
-                FileNo = Integer.Parse(Mid(IO.Path.GetFileNameWithoutExtension(fi.Name), 2))
+                ' gives 12, and MaxPhotoNo becomes at least 13. Any other name gives no number.
+                If Not Short.TryParse(Mid(IO.Path.GetFileNameWithoutExtension(fi.Name), 2), FileNo) Then Continue For
                 If MaxPhotoNo <= FileNo Then
                     MaxPhotoNo = CShort(FileNo + 1)
                     ReDim Preserve PhotoNo(MaxPhotoNo)
@@ -1106,7 +1105,7 @@ Public Class FrmFolderADD
             For Each pfi In pfis
                 ' Only PhotoData files whose names start with "D" are counted in SankoNo.
                 If Microsoft.VisualBasic.Strings.Left(pfi.Name, 1) = "D" Then
-                    DataNo = Integer.Parse(Mid(IO.Path.GetFileNameWithoutExtension(pfi.Name), 2))
+                    If Not Short.TryParse(Mid(IO.Path.GetFileNameWithoutExtension(pfi.Name), 2), DataNo) Then Continue For
                     If MaxSankoNo <= DataNo Then
                         MaxSankoNo = CShort(DataNo + 1)
                         ReDim Preserve SankoNo(MaxSankoNo)
@@ -1254,7 +1253,7 @@ Public Class FrmFolderADD
             Dim fis As IO.FileInfo() = Dinfo.GetFiles()
             Dim fi As IO.FileInfo
             For Each fi In fis
-                FileNo = Integer.Parse(Mid(IO.Path.GetFileNameWithoutExtension(fi.Name), 2))
+                If Not Short.TryParse(Mid(IO.Path.GetFileNameWithoutExtension(fi.Name), 2), FileNo) Then Continue For
                 If MaxPhotoNo <= FileNo Then
                     MaxPhotoNo = CShort(FileNo + 1)
                     ReDim Preserve PhotoNo(MaxPhotoNo)
@@ -1267,7 +1266,7 @@ Public Class FrmFolderADD
             Dim DataNo As Short
             For Each pfi In pfis
                 If Microsoft.VisualBasic.Strings.Left(pfi.Name, 1) = "D" Then
-                    DataNo = Integer.Parse(Mid(IO.Path.GetFileNameWithoutExtension(pfi.Name), 2))
+                    If Not Short.TryParse(Mid(IO.Path.GetFileNameWithoutExtension(pfi.Name), 2), DataNo) Then Continue For
                     If MaxSankoNo <= DataNo Then
                         MaxSankoNo = CShort(DataNo + 1)
                         ReDim Preserve SankoNo(MaxSankoNo)
@@ -1371,6 +1370,7 @@ Public Class FrmFolderADD
                     ElseIf Strings.Right(MovodrName, PosCnt - 1) = "未分類" Then  '2020/10/21 Add
                         ' 未分類 has no order prefix, so it is stored whole and ends the walk.
                         BunruiArray(ArrayCnt) = "未分類"
+                        ArrayCnt += 1
                         Exit For
                     Else
                         ' Right(..., PosCnt - 4) drops the backslash and the 3 prefix digits. For
@@ -1531,7 +1531,10 @@ Public Class FrmFolderADD
                     Dim strDate As String = System.Text.Encoding.ASCII.GetString(pi.Value)
                     strDate = strDate.Trim(ControlChars.NullChar) '[\0]を取り除く
                     If Microsoft.VisualBasic.Strings.Left(strDate.ToString, 4) <> "0000" Then
-                        DT = DateTime.ParseExact(strDate, "yyyy:MM:dd HH:mm:ss", Nothing)
+                        Dim ParsedDT As DateTime
+                        If DateTime.TryParseExact(strDate, "yyyy:MM:dd HH:mm:ss", Nothing, Globalization.DateTimeStyles.None, ParsedDT) Then
+                            DT = ParsedDT
+                        End If
                     End If
                 End If
             Next
