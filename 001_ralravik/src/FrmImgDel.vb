@@ -55,7 +55,7 @@ Public Class FrmImgDel
         End If
 
         'もしデータがなにもなかったら全消去は選択できなく全削除を選択
-        If FilePath(Btn_No, Page) = "" And rtbTMP.Text = "" And rtbTMP2.Text = "" Then
+        If FilePath(Btn_No, Page) = "" And rtbTMP.Text = "" And rtbTMP2.Text = "" And DrawPath(Btn_No, Page) = "" And MamePath(Btn_No, Page) = "" Then
             RdbClear.Enabled = False
             ' RdbClear starts checked, so when it is disabled another option must be checked, or a
             ' disabled choice would stay selected.
@@ -359,9 +359,9 @@ Public Class FrmImgDel
             End Select
 
             '挿入によってページを増やす場合
-            If FilePath(0, MaxPage + 1) <> "" Or TextData(0, MaxPage + 1) <> "" Or PhotoTitle(0, MaxPage + 1) <> "" Then
+            If FilePath(0, MaxPage + 1) <> "" Or TextData(0, MaxPage + 1) <> "" Or PhotoTitle(0, MaxPage + 1) <> "" Or DrawPath(0, MaxPage + 1) <> "" Or MamePath(0, MaxPage + 1) <> "" Then
                 ' The insert shifts data into slot 0 of MaxPage + 1. If that slot now holds an
-                ' image path, text or title, the page count grows by one.
+                ' image path, text, title, drawing or sketch, the page count grows by one.
                 MaxPage = MaxPage + 1
             End If
 
