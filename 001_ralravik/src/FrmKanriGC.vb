@@ -31,6 +31,7 @@ Public Class FrmKanriGC
     End Sub
 
     Private Sub dgv_Code1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgv_Code1.CellClick
+        If e.RowIndex = -1 Then Exit Sub
         Dim dg1 As String = dgv_Code1.Item(0, dgv_Code1.CurrentRow.Index).Value
         Me.業務コード2_詳細部門TableAdapter.Gyoumu2(Me.Sekisan_H20DS_dta._業務コード2_詳細部門, dg1)
         ' Lower lists are refilled with 未選択 in place of codes so rows from an earlier chain are
