@@ -31,6 +31,7 @@ Public Class FrmKanriKou
             '現在のデータを初期値に設定
             For I As Int16 = 0 To dgv_Kousyu.RowCount - 1
                 If dgv_Kousyu.Rows(I).Cells(1).Value = KanriTMP(0) Then
+                    dgv_Kousyu.CurrentCell = dgv_Kousyu.Rows(I).Cells(1)
                     dgv_Kousyu.Rows(I).Selected = True
                     Dim keycode As String = dgv_Kousyu.Item(0, dgv_Kousyu.SelectedRows(0).Index).Value
                     ' The methods are loaded here from the matched row's code so the second list
@@ -38,6 +39,7 @@ Public Class FrmKanriKou
                     Me.工法TableAdapter.Kouhou(Me.Sekisan_H20DS_dta.工法, keycode)
                     For Y As Int16 = 0 To dgv_Kouhou.RowCount - 1
                         If dgv_Kouhou.Rows(Y).Cells(1).Value = KanriTMP(1) Then
+                            dgv_Kouhou.CurrentCell = dgv_Kouhou.Rows(Y).Cells(1)
                             dgv_Kouhou.Rows(Y).Selected = True
                         End If
                     Next
@@ -56,7 +58,10 @@ Public Class FrmKanriKou
             Me.工法TableAdapter.Kouhou(Me.Sekisan_H20DS_dta.工法, keycode)
             btnADD.Enabled = True
         Catch ex As Exception
-
+            If dgv_Kousyu.CurrentRow IsNot Nothing Then
+                Me.Sekisan_H20DS_dta.工法.Clear()
+                btnADD.Enabled = False
+            End If
         End Try
 
     End Sub
