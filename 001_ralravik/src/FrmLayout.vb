@@ -4,6 +4,16 @@
 ''' </summary>
 Public Class FrmLayout
 
+    Private KeepLayout As Boolean
+
+    Private Sub FrmLayout_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+
+        ' Any close other than OK undoes the live writes.
+        If Not KeepLayout Then PageLayout(Page) = NowLayout
+        KeepLayout = False
+
+    End Sub
+
     Private Sub BtnCxl_Click(sender As Object, e As EventArgs) Handles BtnCxl.Click
 
         ' Undoes the live writes made by the radio handlers; OK keeps them.
@@ -39,6 +49,7 @@ Public Class FrmLayout
 
     Private Sub BtnOK_Click(sender As Object, e As EventArgs) Handles BtnOK.Click
 
+        KeepLayout = True
         Me.Close()
 
     End Sub
