@@ -31,6 +31,7 @@ Partial Public Class FrmMain
         Me.Enabled = False
         Me.Refresh()
         Dim i_page, ia As Short
+        Dim SizeNewSave As Boolean
         For i_page = 1 To MaxPage
             Application.DoEvents()
             For ia = 0 To 2
@@ -124,20 +125,11 @@ Partial Public Class FrmMain
             Dim SSc As New FrmSaveSizeC
             SSc.ShowDialog()
             Me.Refresh()
-            ' Only D_SaveType2 = 1 hands over to FileNewSave and leaves. Any other value continues
-            ' with this save.
+            ' Only D_SaveType2 = 1 hands over to FileNewSave, once the working copies are
+            ' restored below. Any other value continues with this save.
             If D_SaveType2 = 1 Then
-                FileNewSave()
-                If Cxl = False Then
-                    Exit Sub
-                End If
-                Me.Cursor = Cursors.Default
-                Me.Enabled = True
-                ImgCash()
-                Me.TopMost = True
-                Me.Refresh()
-                Me.TopMost = False
-                Exit Sub
+                SizeNewSave = True
+                GoTo RestorePaths
             Else
                 tF.P_Bar.Value = 60
                 tF.Refresh()
@@ -539,14 +531,20 @@ Partial Public Class FrmMain
         changeTagR()
         tF.Close()
         Try
-            ' CreateFromDirectory fails if the target already exists, so an older archive is
-            ' deleted first.
-            If File.Exists(tmpPathName) Then
-                File.Delete(tmpPathName)
+            ' CreateFromDirectory fails if the target already exists, so the archive is built
+            ' under a temporary name and then put in place of any older one.
+            Dim tmpZipName As String = tmpPathName & ".tmp"
+            If File.Exists(tmpZipName) Then
+                File.Delete(tmpZipName)
             End If
             ' Entries are stored uncompressed. With includeBaseDirectory False, Temp's contents
             ' sit at the archive root, matching the paths written relative to Temp.
-            ZipFile.CreateFromDirectory(EnvPath & "\Temp", tmpPathName, CompressionLevel.NoCompression, False)
+            ZipFile.CreateFromDirectory(EnvPath & "\Temp", tmpZipName, CompressionLevel.NoCompression, False)
+            If File.Exists(tmpPathName) Then
+                File.Replace(tmpZipName, tmpPathName, Nothing)
+            Else
+                File.Move(tmpZipName, tmpPathName)
+            End If
         Catch ex As Exception
             Dim ErMessage = ex.Message
             ' An error here is only reported. The method carries on and still restores the working
@@ -563,6 +561,7 @@ Partial Public Class FrmMain
                 End If
             Next
         End Try
+RestorePaths:
         ' Temp is emptied at the next save, so the working copies move to ImgTemp and DrawTemp.
         ' The "image" prefix covers both imageP and imageM files.
         Directory.CreateDirectory(EnvPath & "\ImgTemp")
@@ -624,5 +623,6 @@ Partial Public Class FrmMain
         Me.TopMost = True
         Me.Refresh()
         Me.TopMost = False
+        If SizeNewSave Then FileNewSave()
     End Sub
 End Class
