@@ -131,6 +131,10 @@ Partial Public Class FrmMain
                 ' The count is lowered here at once, so MaxPage means the same thing after either
                 ' layout.
                 MaxPage = CShort(str) - 1
+                TxtNoYear.Text = ""
+                TxtKou.Text = ""
+                TxtCoName.Text = D_CoName
+                commento = ""
 
                 str = LineInput(fn)
                 TxtTitle.Text = CStr(str)
@@ -371,7 +375,7 @@ Partial Public Class FrmMain
                         ' example, base C:\a\p.wpf and "img/1.jpg" resolve to C:\a\img\1.jpg.
                         _uri_load = New Uri(_uri, str)
                         FilePath(n, i) = _uri_load.LocalPath
-                        FilePath(n, i) = Web.HttpUtility.UrlDecode(FilePath(n, i))
+                        FilePath(n, i) = Uri.UnescapeDataString(FilePath(n, i))
                         FilePath(n, i) = FilePath(n, i).Replace("/", "\")
                     Else
                         FilePath(n, i) = ""
@@ -493,7 +497,7 @@ Partial Public Class FrmMain
                         If str <> "" Then
                             _uri_load = New Uri(_uri, str)
                             MamePath(n, i) = _uri_load.LocalPath
-                            MamePath(n, i) = Web.HttpUtility.UrlDecode(MamePath(n, i))
+                            MamePath(n, i) = Uri.UnescapeDataString(MamePath(n, i))
                             MamePath(n, i) = MamePath(n, i).Replace("/", "\")
                         Else
                             MamePath(n, i) = ""
