@@ -42,6 +42,7 @@ Partial Public Class FrmMain
         FileNum1 = FreeFile()
 
         FileOpen(FileNum1, PathName, OpenMode.Input)
+        Try
 
         tempVer = LineInput(FileNum1)
 
@@ -119,7 +120,7 @@ Partial Public Class FrmMain
                     Dim Uri2 As System.Uri = New System.Uri(Uri1, GEncode)
                     FilePath(j, i) = Uri2.LocalPath
                     'Ver6.3.4
-                    FilePath(j, i) = System.Web.HttpUtility.UrlDecode(FilePath(j, i))
+                    FilePath(j, i) = Uri.UnescapeDataString(FilePath(j, i))
                     FilePath(j, i) = FilePath(j, i).Replace("/", "\")
                 Else
                     FilePath(j, i) = ""
@@ -288,7 +289,7 @@ Partial Public Class FrmMain
                         Dim Uri2 As System.Uri = New System.Uri(Uri1, GEncode)
                         MamePath(j, i) = Uri2.LocalPath
                         'Ver6.3.4
-                        MamePath(j, i) = System.Web.HttpUtility.UrlDecode(MamePath(j, i))
+                        MamePath(j, i) = Uri.UnescapeDataString(MamePath(j, i))
                         MamePath(j, i) = MamePath(j, i).Replace("/", "\")
                     End If
                 Else
@@ -334,7 +335,7 @@ Partial Public Class FrmMain
                         Dim Uri2 As System.Uri = New System.Uri(Uri1, GEncode)
                         DrawPath(j, i) = Uri2.LocalPath
                         'Ver6.3.4
-                        DrawPath(j, i) = System.Web.HttpUtility.UrlDecode(DrawPath(j, i))
+                        DrawPath(j, i) = Uri.UnescapeDataString(DrawPath(j, i))
                         DrawPath(j, i) = DrawPath(j, i).Replace("/", "\")
                     End If
                 Else
@@ -376,7 +377,7 @@ Partial Public Class FrmMain
                         Dim Uri2 As System.Uri = New System.Uri(Uri1, GEncode)
                         PhotoCutSave(j, i) = Uri2.LocalPath
                         'Ver6.3.4
-                        PhotoCutSave(j, i) = System.Web.HttpUtility.UrlDecode(PhotoCutSave(j, i))
+                        PhotoCutSave(j, i) = Uri.UnescapeDataString(PhotoCutSave(j, i))
                         PhotoCutSave(j, i) = PhotoCutSave(j, i).Replace("/", "\")
                     End If
                 Else
@@ -399,7 +400,7 @@ Partial Public Class FrmMain
                         Dim Uri2 As System.Uri = New System.Uri(Uri1, GEncode)
                         MameCutSave(j, i) = Uri2.LocalPath
                         'Ver6.3.4
-                        MameCutSave(j, i) = System.Web.HttpUtility.UrlDecode(MameCutSave(j, i))
+                        MameCutSave(j, i) = Uri.UnescapeDataString(MameCutSave(j, i))
                         MameCutSave(j, i) = MameCutSave(j, i).Replace("/", "\")
                     End If
                 Else
@@ -842,7 +843,9 @@ Partial Public Class FrmMain
 
         End Try
 
-        FileClose(FileNum1)
+        Finally
+            FileClose(FileNum1)
+        End Try
 
         If cmbSuiNo.Items.Count <> 0 Then
             If Microsoft.VisualBasic.Left(DN_G, 1) = "工" Then
