@@ -44,10 +44,9 @@ Partial Public Class FrmMain
 
                 ' Everything after the first character of the file name must parse as an integer
                 ' that fits in a Short. For example, a name with "12" after its first letter gives
-                ' photo number 12. A non-numeric name raises FormatException, and a value above
-                ' 32767 raises OverflowException. This method has no Try, so either error reaches
-                ' the caller.
-                nCount = Integer.Parse(tmpStr)
+                ' photo number 12. A non-numeric name or a value above 32767 is skipped and gives
+                ' no photo number.
+                If Not Short.TryParse(tmpStr, nCount) Then Continue For
                 If MdlMain.MaxPhotoNo <= nCount Then
                     MdlMain.MaxPhotoNo = nCount + 1
                     ' With number 12, MaxPhotoNo becomes 13 and PhotoNo is resized to 0..13, so
@@ -68,7 +67,8 @@ Partial Public Class FrmMain
                 ' Only PhotoData files starting with "D" count as reference numbers. They must
                 ' have a number after the "D", on the same terms as photo numbers.
                 If Microsoft.VisualBasic.Left(oFI0.Name, 1) = "D" Then
-                    Dim nCount0 As Short = Integer.Parse(Mid(Path.GetFileNameWithoutExtension(oFI0.Name), 2))
+                    Dim nCount0 As Short
+                    If Not Short.TryParse(Mid(Path.GetFileNameWithoutExtension(oFI0.Name), 2), nCount0) Then Continue For
                     If MdlMain.MaxSankoNo <= nCount0 Then
                         MdlMain.MaxSankoNo = nCount0 + 1
                         ReDim Preserve MdlMain.SankoNo(0 To MdlMain.MaxSankoNo)
@@ -120,6 +120,7 @@ Partial Public Class FrmMain
                 ' a long scan.
                 Application.DoEvents()
 
+                Try
                 ' PhotoDataフォルダでない場合
                 If Not diPicInfo0.Name = "PhotoData" And Not diPicInfo0.Name = "未分類" Then
 
@@ -279,12 +280,16 @@ Partial Public Class FrmMain
                         End If
                     Next
                 End If
+                Catch ex1 As Exception
+                    ' A first-level folder that cannot be read is skipped, and the scan goes on.
+                End Try
 
 
             Next
         Catch ex As Exception
-            ' Any failure stops the scan here without a message. The tree keeps the nodes added so
-            ' far, and PhotoNo and SankoNo keep the numbers already recorded.
+            ' A failure outside a single first-level folder stops the scan here without a message.
+            ' The tree keeps the nodes added so far, and PhotoNo and SankoNo keep the numbers
+            ' already recorded.
             Exit Sub
         End Try
     End Sub
@@ -317,7 +322,7 @@ Partial Public Class FrmMain
                 Dim Res As Boolean = True
                 ' Any name whose part after the first character has a non-digit is deleted from
                 ' disk on every tree load. A one-character name leaves FileNo empty, so Res stays
-                ' True and Integer.Parse("") throws.
+                ' True and the file is kept but gives no photo number.
                 For j = 0 To FileNo.Length - 1
                     If Char.IsDigit(FileNo, j) = False Then
                         Res = False
@@ -327,7 +332,8 @@ Partial Public Class FrmMain
                 If Res = True Then
                     'ファイル名通りの場合は処理に反映
 
-                    Dim nCount As Short = Integer.Parse(Mid(Path.GetFileNameWithoutExtension(oFI.Name), 2))
+                    Dim nCount As Short
+                    If Not Short.TryParse(FileNo, nCount) Then Continue For
                     If MdlMain.MaxPhotoNo <= nCount Then
                         MdlMain.MaxPhotoNo = nCount + 1
                         ReDim Preserve MdlMain.PhotoNo(0 To MdlMain.MaxPhotoNo)
@@ -350,7 +356,8 @@ Partial Public Class FrmMain
             Dim oFI0 As FileInfo
             For Each oFI0 In aryFI0
                 If Microsoft.VisualBasic.Left(oFI0.Name, 1) = "D" Then
-                    Dim nCount0 As Short = Integer.Parse(Mid(Path.GetFileNameWithoutExtension(oFI0.Name), 2))
+                    Dim nCount0 As Short
+                    If Not Short.TryParse(Mid(Path.GetFileNameWithoutExtension(oFI0.Name), 2), nCount0) Then Continue For
                     If MdlMain.MaxSankoNo <= nCount0 Then
                         MdlMain.MaxSankoNo = nCount0 + 1
                         ReDim Preserve MdlMain.SankoNo(0 To MdlMain.MaxSankoNo)
@@ -381,8 +388,9 @@ Partial Public Class FrmMain
         Dim FN As Short
         Dim Indata As String
         FN = FreeFile()
-        ' No Try or Finally is used, so if any read fails before FileClose, FN stays open.
+        ' FN is closed in Finally, even if a read fails.
         FileOpen(FN, PathName, OpenMode.Input)
+        Try
         Indata = LineInput(FN)
 
         Dim i As Short
@@ -426,14 +434,16 @@ Partial Public Class FrmMain
             Dim absoluteUri As New Uri(baseUri, Indata)
             FindPath = absoluteUri.LocalPath
 
-            FindPath = System.Web.HttpUtility.UrlDecode(FindPath)
+            FindPath = Uri.UnescapeDataString(FindPath)
             FindPath = FindPath.Replace("/", "\")
             ' The trailing backslash lets ImgExist add a bare file name directly to FindPath.
             FindPath = System.IO.Path.GetDirectoryName(FindPath) & "\"
 
         End If
 
-        FileClose(FN)
+        Finally
+            FileClose(FN)
+        End Try
 
     End Sub
 
