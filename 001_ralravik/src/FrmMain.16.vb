@@ -140,7 +140,9 @@ Partial Public Class FrmMain
             Case "かん"
                 System.Diagnostics.Process.Start("https://www.publisher-a.example/manual/koji_photo6/")
             Case "はじ"
-                System.Diagnostics.Process.Start("http://publisher-b.example/manual/hajimete_koji4/")
+                If Assembly.GetExecutingAssembly.GetName().Name <> "はじめての工事写真作成5" AndAlso Assembly.GetExecutingAssembly.GetName().Name <> "はじめての工事写真作成5 Lite" Then
+                    System.Diagnostics.Process.Start("http://publisher-b.example/manual/hajimete_koji4/")
+                End If
         End Select
 
         Select Case Assembly.GetExecutingAssembly.GetName().Name
@@ -159,7 +161,9 @@ Partial Public Class FrmMain
             Case "かん"
                 System.Diagnostics.Process.Start("https://www.publisher-a.example/faq/faq.php?product_id=PA-431")
             Case "はじ"
-                System.Diagnostics.Process.Start("http://faq.publisher-b.example/faq.htm?pro_id=PB0502")
+                If Assembly.GetExecutingAssembly.GetName().Name <> "はじめての工事写真作成5" AndAlso Assembly.GetExecutingAssembly.GetName().Name <> "はじめての工事写真作成5 Lite" Then
+                    System.Diagnostics.Process.Start("http://faq.publisher-b.example/faq.htm?pro_id=PB0502")
+                End If
         End Select
 
         Select Case Assembly.GetExecutingAssembly.GetName().Name
@@ -243,6 +247,7 @@ Partial Public Class FrmMain
             End If
             If sMsg = vbYes Then
                 FileUpdate()
+                If Cxl Then Exit Sub
             End If
         End If
 
@@ -347,6 +352,7 @@ Partial Public Class FrmMain
 
         Dim ifc As System.Drawing.Text.InstalledFontCollection = New System.Drawing.Text.InstalledFontCollection()
         Dim loadfs As System.Drawing.FontFamily() = ifc.Families
+        cmbFont.Items.Clear()
         For Each loadF In loadfs
             ' Families without a Regular style are skipped, because creating a Regular font from
             ' them throws ArgumentException.
