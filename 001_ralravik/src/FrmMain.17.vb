@@ -828,6 +828,7 @@ Partial Public Class FrmMain
                                         ' The drawing is neither resized nor rotated. It is fitted
                                         ' with the same rules and centre as the photo, and is
                                         ' added after it so it lies over the photo.
+                                        PicImage.Dispose()
                                         fs = New FileStream(DrawPath(cnt, PrtPage), FileMode.Open, FileAccess.Read)
                                         PicImage = CType(Bitmap.FromStream(fs), Bitmap)
                                         fs.Close()
@@ -849,7 +850,6 @@ Partial Public Class FrmMain
                                     End If
 
                                     PicImage.Dispose()
-                                    doc.Add(img)
                                 Else
                                     ' Frame without a photo. The D_Yohaku text is drawn in grey
                                     ' near the middle only when D_Blank is on and the text is not
@@ -1009,6 +1009,7 @@ Partial Public Class FrmMain
                                     '図面
 
                                     If DrawPath(cnt, PrtPage) <> "" Then
+                                        PicImage.Dispose()
                                         fs = New FileStream(DrawPath(cnt, PrtPage), FileMode.Open, FileAccess.Read)
                                         PicImage = CType(Bitmap.FromStream(fs), Bitmap)
                                         fs.Close()
@@ -1286,6 +1287,7 @@ Partial Public Class FrmMain
                                 '図面
 
                                 If DrawPath(0, PrtPage) <> "" Then
+                                    PicImage.Dispose()
                                     fs = New FileStream(DrawPath(0, PrtPage), FileMode.Open, FileAccess.Read)
                                     PicImage = CType(Bitmap.FromStream(fs), Bitmap)
                                     fs.Close()
@@ -1365,6 +1367,7 @@ Partial Public Class FrmMain
 
                                 '図面
                                 If DrawPath(1, PrtPage) <> "" Then
+                                    PicImage.Dispose()
                                     fs = New FileStream(DrawPath(1, PrtPage), FileMode.Open, FileAccess.Read)
                                     PicImage = CType(Bitmap.FromStream(fs), Bitmap)
                                     fs.Close()
@@ -1425,6 +1428,8 @@ Partial Public Class FrmMain
                             If D_PhotoLine <> 0 Then .Rectangle(82 + Offset, 86, 250, 333)
 
                             If D_DateP = True Then
+                                Offset = 0
+                                If PT_Change(0, PrtPage) = True Then Offset = 189
                                 Dim dDate As Short = 298 + Offset
                                 ' 561 is 14 above the upper frame's bottom at 547, and the lower
                                 ' date's 100 is 14 above 86.
@@ -1443,6 +1448,8 @@ Partial Public Class FrmMain
                                 Content.SetTextMatrix(dDate, dTime)
                                 Content.ShowText(PhotoDate(0, PrtPage))
 
+                                Offset = 0
+                                If PT_Change(1, PrtPage) = True Then Offset = 189
                                 dDate = 258 + Offset
                                 dTime = 100
                                 Content.SetColorFill(iTextSharp.text.BaseColor.BLACK)
@@ -1769,6 +1776,7 @@ Partial Public Class FrmMain
                                 '図面
 
                                 If DrawPath(1, PrtPage) <> "" Then
+                                    PicImage.Dispose()
                                     fs = New FileStream(DrawPath(1, PrtPage), FileMode.Open, FileAccess.Read)
                                     PicImage = CType(Bitmap.FromStream(fs), Bitmap)
                                     fs.Close()
@@ -1846,6 +1854,7 @@ Partial Public Class FrmMain
 
                                 '図面
                                 If DrawPath(0, PrtPage) <> "" Then
+                                    PicImage.Dispose()
                                     fs = New FileStream(DrawPath(0, PrtPage), FileMode.Open, FileAccess.Read)
                                     PicImage = CType(Bitmap.FromStream(fs), Bitmap)
                                     fs.Close()
@@ -1905,6 +1914,8 @@ Partial Public Class FrmMain
                             If D_PhotoLine <> 0 Then .Rectangle(39 + Offset, 78, 333, 250)
 
                             If D_DateP = True Then
+                                Offset = 0
+                                If PT_Change(0, PrtPage) = True Then Offset = 189
                                 Dim dDate As Short = 258 + Offset
                                 ' 463 is 14 above the upper frame's bottom at 449, and the lower
                                 ' date's 92 is 14 above 78.
@@ -1923,6 +1934,8 @@ Partial Public Class FrmMain
                                 Content.SetTextMatrix(dDate, dTime)
                                 Content.ShowText(PhotoDate(0, PrtPage))
 
+                                Offset = 0
+                                If PT_Change(1, PrtPage) = True Then Offset = 189
                                 dDate = 298 + Offset
                                 dTime = 92
                                 Content.SetColorFill(iTextSharp.text.BaseColor.BLACK)
