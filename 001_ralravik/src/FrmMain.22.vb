@@ -186,9 +186,11 @@ limMiss3:
         TextLine(Btn2, P2) = sTmp2
 
 
-        sTmp = MamePath(Btn1, P1)
-        MamePath(Btn1, P1) = MamePath(Btn2, P2)
-        MamePath(Btn2, P2) = sTmp
+        If MameCutSave(Btn1, P1) = "" And MameCutSave(Btn2, P2) = "" Then
+            sTmp = MamePath(Btn1, P1)
+            MamePath(Btn1, P1) = MamePath(Btn2, P2)
+            MamePath(Btn2, P2) = sTmp
+        End If
 
         sTmp2 = MameTurn(Btn1, P1)
         MameTurn(Btn1, P1) = MameTurn(Btn2, P2)
