@@ -442,7 +442,7 @@ Partial Public Class FrmMain
         MenuM180.Checked = False
         ' Rotation codes are 0 for 0 degrees, 1 for 90 right, 2 for 180 and 3 for 90 left. Only
         ' one rotation item ends up checked.
-        Select Case MameTurn(0, Page)
+        Select Case MameTurn(If(RTxtBoxR1.Visible, 0, If(RTxtBoxR2.Visible, 1, 2)), Page)
             Case 0
                 MenuM0.Checked = True
             Case 1
@@ -506,7 +506,7 @@ Partial Public Class FrmMain
         MenuM90R.Checked = False
         MenuM90L.Checked = False
         MenuM180.Checked = False
-        Select Case MameTurn(0, Page)
+        Select Case MameTurn(If(RTxtBoxR1.Visible, 0, If(RTxtBoxR2.Visible, 1, 2)), Page)
             Case 0
                 MenuM0.Checked = True
             Case 1
@@ -531,7 +531,7 @@ Partial Public Class FrmMain
         MenuM90R.Checked = False
         MenuM90L.Checked = False
         MenuM180.Checked = False
-        Select Case MameTurn(0, Page)
+        Select Case MameTurn(If(RTxtBoxR1.Visible, 0, If(RTxtBoxR2.Visible, 1, 2)), Page)
             Case 0
                 MenuM0.Checked = True
             Case 1
@@ -560,7 +560,7 @@ Partial Public Class FrmMain
         MenuM90R.Checked = False
         MenuM90L.Checked = False
         MenuM180.Checked = False
-        Select Case MameTurn(0, Page)
+        Select Case MameTurn(If(RTxtBoxR1.Visible, 0, If(RTxtBoxR2.Visible, 1, 2)), Page)
             Case 0
                 MenuM0.Checked = True
             Case 1
@@ -586,7 +586,7 @@ Partial Public Class FrmMain
         MenuM90R.Checked = False
         MenuM90L.Checked = False
         MenuM180.Checked = False
-        Select Case MameTurn(0, Page)
+        Select Case MameTurn(If(RTxtBoxR1.Visible, 0, If(RTxtBoxR2.Visible, 1, 2)), Page)
             Case 0
                 MenuM0.Checked = True
             Case 1
