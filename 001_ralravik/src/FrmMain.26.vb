@@ -33,6 +33,7 @@ Partial Public Class FrmMain
                     End If
                     If Microsoft.VisualBasic.Right(Saki, Moji - 1) = "未分類" Then
                         Syubetu(i) = "未分類"
+                        i = i + 1
                         Exit For
                     End If
 
@@ -189,10 +190,11 @@ Partial Public Class FrmMain
                 If (pro.Id = &H9003) And (pro.Type = 2) Then
                     Dim strDate As String = System.Text.Encoding.ASCII.GetString(pro.Value)
                     strDate = strDate.Trim(Chr(0))
-                    ' A year of 0000 is skipped. In that case, and when the tag is missing, the
-                    ' fallback date already in d is written.
-                    If Microsoft.VisualBasic.Left(strDate.ToString, 4) <> "0000" Then
-                        d = Date.ParseExact(strDate, "yyyy:MM:dd HH:mm:ss", Nothing)
+                    ' A year of 0000 is skipped. In that case, when the date cannot be read, and
+                    ' when the tag is missing, the fallback date already in d is written.
+                    Dim pd As Date
+                    If Microsoft.VisualBasic.Left(strDate.ToString, 4) <> "0000" AndAlso Date.TryParseExact(strDate, "yyyy:MM:dd HH:mm:ss", Nothing, System.Globalization.DateTimeStyles.None, pd) Then
+                        d = pd
                     End If
                 End If
             Next pro
@@ -316,6 +318,7 @@ Partial Public Class FrmMain
                                     createThumbnail(img, x, tate)
                                 'ImageListに追加
                                 ImgView2.Images.Add(myThumbnail)
+                                img.Dispose()
 
                             End Using
                         End If
