@@ -162,8 +162,8 @@ Partial Public Class FrmMain
             Dim I As Int16
             For I = 0 To lstKousyu.Items.Count - 1
                 ' A work type whose second column already exists is selected instead of added.
-                ' This comparison uses the text before narrowing.
-                If lstKousyu.Items(I).SubItems(1).Text = KanriTMP(1) Then
+                ' The entered text is narrowed before this comparison.
+                If lstKousyu.Items(I).SubItems(1).Text = WideAlphaNumToNarrow(KanriTMP(1)) Then
                     lstKousyu.Items(I).Selected = True
                     lstKousyu.Focus()
                     KanriTMP(0) = ""
@@ -264,16 +264,20 @@ Partial Public Class FrmMain
     Private Sub btnADDDel_Click(sender As Object, e As System.EventArgs) Handles btnADDDel.Click, btnADDDel1.Click
         If MainTab3.Text = "工事管理項目" Then
             If lstAdr.SelectedItems.Count <> 0 Then
+                lstAdr1.Items.RemoveAt(lstAdr.SelectedItems(0).Index)
                 lstAdr.SelectedItems(0).Remove()
             End If
             If lstAdr.Items.Count = 0 Then
                 btnADDDel.Enabled = False
+                btnADDDel1.Enabled = False
             End If
         Else
             If lstAdr1.SelectedItems.Count <> 0 Then
+                lstAdr.Items.RemoveAt(lstAdr1.SelectedItems(0).Index)
                 lstAdr1.SelectedItems(0).Remove()
             End If
             If lstAdr1.Items.Count = 0 Then
+                btnADDDel.Enabled = False
                 btnADDDel1.Enabled = False
             End If
         End If
@@ -393,6 +397,7 @@ Partial Public Class FrmMain
 			' meaning no selection.
 			If cmbSuiNo.SelectedIndex = Today - 1 Then
 				cmbSuiNo.SelectedIndex = Today - 2
+				cmbSuiNo1.SelectedIndex = Today - 2
 			End If
 			' Entry numbers are positions, so the last label ("004" in that example) is removed
 			' whichever entry was deleted.
@@ -571,8 +576,8 @@ Line1:
     Private Sub txtRosen_Leave(sender As Object, e As System.EventArgs) Handles txtRosen.Leave, txtRosen1.Leave
         txtRosen.Text = WideAlphaNumToNarrow(txtRosen.Text)
         txtRosen1.Text = WideAlphaNumToNarrow(txtRosen1.Text)
-		' txtRosen takes precedence; txtRosen1 is stored only when txtRosen is empty.
-		If txtRosen.Text <> "" Then
+		' The box that lost focus holds the current value.
+		If sender Is txtRosen Then
 			KanriRosen(cmbSuiNo.SelectedIndex) = txtRosen.Text
 		Else
 			KanriRosen(cmbSuiNo.SelectedIndex) = txtRosen1.Text
