@@ -347,18 +347,10 @@ Partial Public Class FrmMain
             lstSoku1.Items(index).SubItems(2).Text = KanriTMP(2) & "+" & KanriTMP(3)
 
             '配列にも追加
-            If KanriTMP(0) <> "" Then
-                KanriSo_StA(cmbSuiNo.SelectedIndex, index) = KanriTMP(0)
-            End If
-            If KanriTMP(1) <> "" Then
-                KanriSo_StB(cmbSuiNo.SelectedIndex, index) = KanriTMP(1)
-            End If
-            If KanriTMP(2) <> "" Then
-                KanriSo_EnA(cmbSuiNo.SelectedIndex, index) = KanriTMP(2)
-            End If
-            If KanriTMP(3) <> "" Then
-                KanriSo_EnB(cmbSuiNo.SelectedIndex, index) = KanriTMP(3)
-            End If
+            KanriSo_StA(cmbSuiNo.SelectedIndex, index) = KanriTMP(0)
+            KanriSo_StB(cmbSuiNo.SelectedIndex, index) = KanriTMP(1)
+            KanriSo_EnA(cmbSuiNo.SelectedIndex, index) = KanriTMP(2)
+            KanriSo_EnB(cmbSuiNo.SelectedIndex, index) = KanriTMP(3)
 
             '（0）への待避をクリア
             KanriTMP(0) = ""
@@ -530,18 +522,10 @@ Partial Public Class FrmMain
             lstKyori1.Items(index).SubItems(2).Text = KanriTMP(2) & "+" & KanriTMP(3)
 
             '配列にも追加
-            If KanriTMP(0) <> "" Then
-                KanriDi_StA(cmbSuiNo.SelectedIndex, index) = KanriTMP(0)
-            End If
-            If KanriTMP(1) <> "" Then
-                KanriDi_StB(cmbSuiNo.SelectedIndex, index) = KanriTMP(1)
-            End If
-            If KanriTMP(2) <> "" Then
-                KanriDi_EnA(cmbSuiNo.SelectedIndex, index) = KanriTMP(2)
-            End If
-            If KanriTMP(3) <> "" Then
-                KanriDi_EnB(cmbSuiNo.SelectedIndex, index) = KanriTMP(3)
-            End If
+            KanriDi_StA(cmbSuiNo.SelectedIndex, index) = KanriTMP(0)
+            KanriDi_StB(cmbSuiNo.SelectedIndex, index) = KanriTMP(1)
+            KanriDi_EnA(cmbSuiNo.SelectedIndex, index) = KanriTMP(2)
+            KanriDi_EnB(cmbSuiNo.SelectedIndex, index) = KanriTMP(3)
 
             '手動接頭タグチェンジ
             changeTagC()
