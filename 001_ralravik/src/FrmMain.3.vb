@@ -494,7 +494,10 @@ Partial Public Class FrmMain
                 frm4.ShowIcon = True
                 frm4.ShowInTaskbar = True
                 frm4.ShowDialog()
-                If Cxl = True Then Me.Close()
+                If Cxl = True Then
+                    Me.Close()
+                    Exit Sub
+                End If
             Else
                 DN = " 【工事写真モード】"
             End If
@@ -528,13 +531,20 @@ Partial Public Class FrmMain
                 ' ZipFile.ExtractToDirectory throws if a file it would write already exists. The
                 ' Temp folder is therefore deleted earlier in this method, and it must stay before
                 ' this call. The archive is expected to hold "b_file" plus Nfile at its root.
-                ZipFile.ExtractToDirectory(PathName, EnvPath & "\Temp")
-                ' PathNameB keeps the archive path, while PathName now points at the unpacked
-                ' project.
-                PathNameB = PathName
-                PathName = EnvPath & "\Temp\b_file" & Nfile
-                lblStatus.Text = ""
-                FileLoad()
+                Try
+                    ZipFile.ExtractToDirectory(PathName, EnvPath & "\Temp")
+                    ' PathNameB keeps the archive path, while PathName now points at the unpacked
+                    ' project.
+                    PathNameB = PathName
+                    PathName = EnvPath & "\Temp\b_file" & Nfile
+                    lblStatus.Text = ""
+                    FileLoad()
+                Catch ex As Exception
+                    Me.Enabled = True
+                    MsgBox("ファイル形式が異なるため読み込みできません", , "読み込みエラー")
+                    Close()
+                    Exit Sub
+                End Try
                 Me.Enabled = True
                 Exit Sub
             Else
