@@ -297,6 +297,7 @@ Partial Public Class FrmMain
         ' the focus. The toolbar button and the menu item both open the same dialog.
         Dim f As New FrmDataCheck
         f.ShowDialog()
+        f.Dispose()
 
         'メニューのがメインフォームに移動しまうため
         LstSMN.Focus()
