@@ -268,9 +268,9 @@ Partial Public Class FrmMain
 
         PrintLine(fileNo, "</基礎情報>")
         PrintLine(fileNo, "<工事件名等>")
-        PrintLine(fileNo, "    <発注年度>" & txtHaNo.Text & "</発注年度>")
-        PrintLine(fileNo, "    <工事番号>" & txtKoujiNo.Text & "</工事番号>")
-        PrintLine(fileNo, "    <工事名称>" & txtKoujiName.Text & "</工事名称>")
+        PrintLine(fileNo, "    <発注年度>" & System.Security.SecurityElement.Escape(txtHaNo.Text) & "</発注年度>")
+        PrintLine(fileNo, "    <工事番号>" & System.Security.SecurityElement.Escape(txtKoujiNo.Text) & "</工事番号>")
+        PrintLine(fileNo, "    <工事名称>" & System.Security.SecurityElement.Escape(txtKoujiName.Text) & "</工事名称>")
         ' 18.3機 takes its amount from a different text box than the later machinery guidelines
         ' below.
         If DN_G = "工事完成18.3機" Then    '機械
@@ -316,7 +316,7 @@ Partial Public Class FrmMain
         ' therefore depends on the picker's display format.
         PrintLine(fileNo, "    <工期開始日>" & Mid(dtpStDate.Text, 2) & "</工期開始日>")
         PrintLine(fileNo, "    <工期終了日>" & Mid(dtpEdDate.Text, 2) & "</工期終了日>")
-        PrintLine(fileNo, "    <工事内容>" & txtKounai.Text & "</工事内容>")
+        PrintLine(fileNo, "    <工事内容>" & System.Security.SecurityElement.Escape(txtKounai.Text) & "</工事内容>")
         If DN_G = "工事完成R5.3" Or DN_G = "工事完成R5.3電" Or DN_G = "工事完成R5.3機" Then
             ' Written as SelectedIndex plus one. Index 0 writes 1, index 1 writes 2, and no
             ' selection (-1) writes 0.
@@ -442,6 +442,7 @@ Partial Public Class FrmMain
                 PrintLine(fileNo, "        <施設名称>" & ShisetsuName(SR) & "</施設名称>")
                 ' The datum index is shifted down by one and written with two digits: 1 gives 00,
                 ' 2 gives 01, 3 gives 02.
+                strShisetsu = ""
                 Select Case ShisetsuSoku(SR)
                     Case 1
                         strShisetsu = "00"
@@ -494,7 +495,7 @@ Partial Public Class FrmMain
             If DN_G = "工事完成18.3機" Then    '機械
                 PrintLine(fileNo, "    <台帳フォルダ>" & Strings.Left(cbDF.Text, 1) & "</台帳フォルダ>")
             Else
-                PrintLine(fileNo, "    <施設名称>" & txtShisetsu.Text & "</施設名称>")
+                PrintLine(fileNo, "    <施設名称>" & System.Security.SecurityElement.Escape(txtShisetsu.Text) & "</施設名称>")
             End If
             PrintLine(fileNo, "</施設情報>")
         End If
@@ -518,12 +519,12 @@ Partial Public Class FrmMain
         Or DN_G = "工事完成R5.3" Or DN_G = "工事完成R5.3機" Or DN_G = "工事完成R5.3電" Then
             ' The guidelines in this list use 受注者 tags. The rest (20.5, 16.6電 and 18.3機) keep 請負者.
             PrintLine(fileNo, "<受注者情報>")
-            PrintLine(fileNo, "    <受注者名>" & txtUkeName.Text & "</受注者名>")
+            PrintLine(fileNo, "    <受注者名>" & System.Security.SecurityElement.Escape(txtUkeName.Text) & "</受注者名>")
             PrintLine(fileNo, "    <受注者コード>" & txtUkeC.Text & "</受注者コード>")
             PrintLine(fileNo, "</受注者情報>")
         Else
             PrintLine(fileNo, "<請負者情報>")
-            PrintLine(fileNo, "    <請負者名>" & txtUkeName.Text & "</請負者名>")
+            PrintLine(fileNo, "    <請負者名>" & System.Security.SecurityElement.Escape(txtUkeName.Text) & "</請負者名>")
             PrintLine(fileNo, "    <請負者コード>" & txtUkeC.Text & "</請負者コード>")
             PrintLine(fileNo, "</請負者情報>")
         End If
@@ -537,7 +538,7 @@ Partial Public Class FrmMain
         For i = 1 To txtYobi.Text.Length
             If Asc(Strings.Left(Mid(txtYobi.Text, i), 1)) = 10 Then
                 If strDummy <> "" Then
-                    PrintLine(fileNo, "<予備>" & strDummy & "</予備>")
+                    PrintLine(fileNo, "<予備>" & System.Security.SecurityElement.Escape(strDummy) & "</予備>")
                     strDummy = ""
                 End If
             Else
@@ -546,7 +547,7 @@ Partial Public Class FrmMain
         Next
         ' Writes the text after the last LF, or the whole text when it has no LF.
         If strDummy <> "" Then
-            PrintLine(fileNo, "<予備>" & strDummy & "</予備>")
+            PrintLine(fileNo, "<予備>" & System.Security.SecurityElement.Escape(strDummy) & "</予備>")
             strDummy = ""
         End If
         ' Always written empty, just before the root element closes.
