@@ -205,7 +205,7 @@ Partial Public Class FrmMain
             PrintLine(FN1, "    <業務実績システムバージョン番号>" & cmbVerNo1.Text & "</業務実績システムバージョン番号>")
             PrintLine(FN1, "    <業務実績システム登録番号>" & txtKouGNo.Text & "</業務実績システム登録番号>")
             PrintLine(FN1, "    <設計書コード>" & txtSCode.Text & "</設計書コード>")
-            PrintLine(FN1, "    <業務名称>" & txtGName.Text & "</業務名称>")
+            PrintLine(FN1, "    <業務名称>" & System.Security.SecurityElement.Escape(txtGName.Text) & "</業務名称>")
             ' An empty address list writes no 住所情報 element at all. The same holds for the code and
             ' keyword lists below.
             For i As Short = 0 To lstAdr1.Items.Count - 1
@@ -317,6 +317,7 @@ Partial Public Class FrmMain
                     PrintLine(FN1, "        <施設名称>" & ShisetsuName(i) & "</施設名称>")
                     ' SisetuC is reused for the geodetic code: 1, 2 and 3 become "00", "01" and
                     ' "02".
+                    SisetuC = ""
                     Select Case ShisetsuSoku(i)
                         Case 1
                             SisetuC = "00"
@@ -373,7 +374,7 @@ Partial Public Class FrmMain
             End If
             PrintLine(FN1, "</発注者情報>")
             PrintLine(FN1, "<受注者情報>")
-            PrintLine(FN1, "    <受注者名>" & txtJuN.Text & "</受注者名>")
+            PrintLine(FN1, "    <受注者名>" & System.Security.SecurityElement.Escape(txtJuN.Text) & "</受注者名>")
             PrintLine(FN1, "    <受注者コード>" & txtJuC.Text & "</受注者コード>")
             PrintLine(FN1, "</受注者情報>")
             PrintLine(FN1, "<業務情報>")
@@ -386,7 +387,7 @@ Partial Public Class FrmMain
             For i As Short = 0 To lstGKey.Items.Count - 1
                 PrintLine(FN1, "    <業務キーワード>" & lstGKey.Items(i).SubItems(0).Text & "</業務キーワード>")
             Next
-            PrintLine(FN1, "    <業務概要>" & txtGaiyo.Text & "</業務概要>")
+            PrintLine(FN1, "    <業務概要>" & System.Security.SecurityElement.Escape(txtGaiyo.Text) & "</業務概要>")
             If DN_G = "土木設計R5.3" Or DN_G = "土木設計R5.3電" Or DN_G = "土木設計R5.3機" Then
                 ' The same offset applies here: the first entry writes 1. Index 0 is also the case
                 ' that adds the ICON and BIMCIM folder names to 基礎情報.
@@ -403,7 +404,7 @@ Partial Public Class FrmMain
             For i As Short = 1 To txtYobi1.Text.Length
                 If Asc(Strings.Left(Mid(txtYobi1.Text, i), 1)) = 10 Then
                     If BufA <> "" Then
-                        PrintLine(FN1, "<予備>" & BufA & "</予備>")
+                        PrintLine(FN1, "<予備>" & System.Security.SecurityElement.Escape(BufA) & "</予備>")
                         BufA = ""
                     End If
                 Else
@@ -413,14 +414,14 @@ Partial Public Class FrmMain
             ' The last line usually has no trailing line feed, so it is flushed here after the
             ' loop.
             If BufA <> "" Then
-                PrintLine(FN1, "<予備>" & BufA & "</予備>")
+                PrintLine(FN1, "<予備>" & System.Security.SecurityElement.Escape(BufA) & "</予備>")
                 BufA = ""
             End If
             ' The software-maker tag is always written, and always empty.
             PrintLine(FN1, "<ソフトメーカ用TAG></ソフトメーカ用TAG>")
             PrintLine(FN1, "</gyomudata>")
-            ' The file is closed only on this path. The Catch block does not close FN1 before
-            ' deleting the folder.
+            ' The file is closed here on success. The Catch block closes FN1 before deleting the
+            ' folder.
             FileClose(FN1)
             For Each X As String In Directory.GetFiles(OutDir, "INDEX_*.XML")
                 SjisSave(X)
@@ -431,6 +432,7 @@ Partial Public Class FrmMain
             ' file: a failed write, a bad array index or an unmatched DN_G all count. The whole
             ' output folder is then removed recursively, together with anything else already
             ' written into it.
+            FileClose(FN1)
             System.IO.Directory.Delete(OutDir, True)
             ' The Sub returns normally after the dialog, so a caller sees no error value and has
             ' to find out some other way that OutDir no longer exists.
