@@ -75,8 +75,8 @@ Partial Public Class FrmMain
         End Select
         PrintLine(FileNo, "    <適用要領基準>" & PhotoVersion & "</適用要領基準>")
         PrintLine(FileNo, "</基礎情報>")
-        ' Any exception in the folder walk is swallowed. The closing tag is still written and the
-        ' file closed, so the index may list only part of the photos.
+        ' Any exception in the folder walk stops the output: the user is told, the file is closed
+        ' and ErrMess is removed, as for a missing DTD.
         Try
             Dim dirinfo As DirectoryInfo
             With CType(New DirectoryInfo(EnvPath & "\XML_Data\"), DirectoryInfo)
@@ -167,9 +167,12 @@ Partial Public Class FrmMain
                 Next
             End With
         Catch ex As Exception
-
+            MsgBox("写真フォルダの読み込みに失敗したため出力を続行できません。" + vbCr + vbCr + ex.Message, MsgBoxStyle.Critical, Title:="電子納品データ出力エラー")
+            FileClose(FileNo)
+            Directory.Delete(ErrMess, True)
+            Exit Sub
         End Try
-        ' Written after the Try so the root element is closed even when the walk fails.
+        ' Written after the Try once the walk has completed.
         PrintLine(FileNo, "</photodata>")
         ' The file must be closed before the delete below, or the removal of ErrMess could fail on
         ' the open PHOTO.XML.
