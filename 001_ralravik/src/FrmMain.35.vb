@@ -90,18 +90,20 @@ Partial Public Class FrmMain
             FilePath(Btn_No, Page) = fi.FullName
             PhotoDate(Btn_No, Page) = ""
             Dim bitmap As New System.Drawing.Bitmap(FilePath(Btn_No, Page))
+            Try
             For Each propertyItem As System.Drawing.Imaging.PropertyItem In bitmap.PropertyItems
-                ' EXIF tag 0x9003 is an ASCII date-taken string, null-terminated. ParseExact
-                ' throws if it isn't "yyyy:MM:dd HH:mm:ss".
+                ' EXIF tag 0x9003 is an ASCII date-taken string, null-terminated. A date that
+                ' isn't "yyyy:MM:dd HH:mm:ss" is left out.
                 If propertyItem.Id = &H9003 And propertyItem.Type = 2 Then
                     Dim sdate As String = System.Text.Encoding.ASCII.GetString(propertyItem.Value).Trim(Chr(0))
                     Dim dcrea As DateTime
-                    dcrea = DateTime.ParseExact(sdate, "yyyy:MM:dd HH:mm:ss", Nothing)
-                    PhotoDate(Btn_No, Page) = dcrea.ToString("yyyy/MM/dd")
+                    If DateTime.TryParseExact(sdate, "yyyy:MM:dd HH:mm:ss", Nothing, Globalization.DateTimeStyles.None, dcrea) Then PhotoDate(Btn_No, Page) = dcrea.ToString("yyyy/MM/dd")
                 End If
             Next
+            Finally
             ' The Bitmap keeps the image file open until disposed.
             bitmap.Dispose()
+            End Try
             Dim buf(14) As String
             Dim filenum As Short
             filenum = FreeFile()
@@ -109,6 +111,7 @@ Partial Public Class FrmMain
             ' throws.
             FileT = fi.DirectoryName & "\PhotoData\" & System.IO.Path.GetFileNameWithoutExtension(fi.Name) & ".dta"
             FileOpen(filenum, FileT, OpenMode.Input)
+            Try
             Dim buff As String
             buff = LineInput(filenum)
             buff = "ファイル名：" & LineInput(filenum)
@@ -161,7 +164,9 @@ byb:
             Else
                 buf(11) = "撮影年月日：" & Strings.Left(buff, 4) & "年 " & Strings.Mid(Strings.Left(buff, 7), 6) & "月 " & Strings.Right(buff, 2) & "日"
             End If
+            Finally
             FileClose(filenum)
+            End Try
             ' DenText picks the buf index for the title (0) and the eight text lines (1–8).
             PhotoTitle(Btn_No, Page) = buf(DenText(0))
             For i = 0 To 7
