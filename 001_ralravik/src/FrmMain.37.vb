@@ -48,10 +48,12 @@ Partial Public Class FrmMain
                 Try
                     Directory.Delete(EnvPath & "\XML_Data", True)
                 Catch ex As Exception
+                    MsgBox("連携データフォルダーを削除できませんでした。" & vbCr & ex.Message, MsgBoxStyle.Critical, "工事デジカメ写真管理2データ連携")
+                    Exit Sub
                 End Try
             End If
             ' Directory.Move fails if XML_Data still exists. This step therefore depends on the
-            ' delete above having succeeded, and errors from that delete are swallowed.
+            ' delete above having succeeded, and an error from that delete ends the import.
             Directory.Move(EnvPath & "\XML_Tmp", EnvPath & "\XML_Data")
             ' Numbering restarts at P0000001 for every import.
             MaxPhotoNo = 1
@@ -399,14 +401,14 @@ Partial Public Class FrmMain
             Try
                 ' SelectedIndex is -1 when no entry is selected. The indexing error that follows
                 ' is swallowed, and IDO stays unchanged.
-                IDO(cmbShisetsuNo.SelectedIndex) = 0
+                If sender Is rdbIdo Then IDO(cmbShisetsuNo.SelectedIndex) = 0
             Catch ex As Exception
             End Try
         Else
             grbIdoKei.Enabled = False
             grbHeiZahyo.Enabled = True
             Try
-                IDO(cmbShisetsuNo.SelectedIndex) = 1
+                If sender Is rdbIdo Then IDO(cmbShisetsuNo.SelectedIndex) = 1
             Catch ex As Exception
             End Try
         End If
@@ -414,14 +416,14 @@ Partial Public Class FrmMain
             grbIdoKei1.Enabled = True
             grbHeiZahyo1.Enabled = False
             Try
-                IDO(cmbShisetsuNo1.SelectedIndex) = 0
+                If sender Is rdbIdo1 Then IDO(cmbShisetsuNo1.SelectedIndex) = 0
             Catch ex As Exception
             End Try
         Else
             grbIdoKei1.Enabled = False
             grbHeiZahyo1.Enabled = True
             Try
-                IDO(cmbShisetsuNo1.SelectedIndex) = 1
+                If sender Is rdbIdo1 Then IDO(cmbShisetsuNo1.SelectedIndex) = 1
             Catch ex As Exception
             End Try
         End If
