@@ -472,6 +472,7 @@ Partial Public Class FrmMain
         Dim dstPic As New Bitmap(1584, 1188)
         ' A portrait source swaps the canvas to 1188 x 1584.
         If tmpImg(Btn_No).Width < tmpImg(Btn_No).Height Then
+            dstPic.Dispose()
             dstPic = New Bitmap(1188, 1584)
         End If
 
