@@ -402,11 +402,11 @@ Partial Class FrmMain
         '
         Me.txtN_Do1.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtN_Do1.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtN_Do1.Location = New System.Drawing.Point(145, 97)
+        Me.txtN_Do1.Location = New System.Drawing.Point(145, 71)
         Me.txtN_Do1.MaxLength = 4
         Me.txtN_Do1.Name = "txtN_Do1"
         Me.txtN_Do1.Size = New System.Drawing.Size(46, 20)
-        Me.txtN_Do1.TabIndex = 31
+        Me.txtN_Do1.TabIndex = 28
         Me.txtN_Do1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label84
@@ -471,11 +471,11 @@ Partial Class FrmMain
         '
         Me.txtS_Do1.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtS_Do1.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtS_Do1.Location = New System.Drawing.Point(145, 71)
+        Me.txtS_Do1.Location = New System.Drawing.Point(145, 97)
         Me.txtS_Do1.MaxLength = 4
         Me.txtS_Do1.Name = "txtS_Do1"
         Me.txtS_Do1.Size = New System.Drawing.Size(46, 20)
-        Me.txtS_Do1.TabIndex = 28
+        Me.txtS_Do1.TabIndex = 31
         Me.txtS_Do1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label88
