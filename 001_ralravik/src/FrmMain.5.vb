@@ -45,19 +45,6 @@ Partial Public Class FrmMain
         lay.ShowDialog()
         If PageLayout(Page) = NowLayout Then Exit Sub
         Dim Res As String
-        If NowLayout = 0 And PageLayout(Page) <> 0 And FilePath(2, Page) <> "" Then
-            If Page = 300 Then
-                Res = MsgBox("イメージ３に読み込み済みの写真データもしくはテキストデータがあります。" & vbCr & vbCr &
-                         "イメージ３の消去してもよろしいですか？", MsgBoxStyle.OkCancel + MsgBoxStyle.Question + MsgBoxStyle.Critical, "レイアウト変更確認")
-                If Res = vbCancel Then
-                    PageLayout(Page) = NowLayout
-                    Exit Sub
-                ElseIf Res = vbOK Then
-                    PhotoDataClear(2, Page)
-                    PctPhoto3.BackgroundImage = Nothing
-                End If
-            End If
-        End If
         Dim OldText As String
         Dim OldTitle As String
         ' Loading the RTF into RTxtWord and reading Text tests for visible text only. RTF that
@@ -66,6 +53,21 @@ Partial Public Class FrmMain
         OldText = RTxtWord.Text
         RTxtWord.Rtf = PhotoTitle(2, Page)
         OldTitle = RTxtWord.Text
+        If NowLayout = 0 And PageLayout(Page) <> 0 And (FilePath(2, Page) <> "" Or OldText <> "" Or OldTitle <> "") Then
+            If Page = 300 Then
+                Res = MsgBox("イメージ３に読み込み済みの写真データもしくはテキストデータがあります。" & vbCr & vbCr &
+                         "イメージ３の消去してもよろしいですか？", MsgBoxStyle.OkCancel + MsgBoxStyle.Question + MsgBoxStyle.Critical, "レイアウト変更確認")
+                If Res = vbCancel Then
+                    PageLayout(Page) = NowLayout
+                    Exit Sub
+                ElseIf Res = vbOK Then
+                    PhotoDataClear(2, Page)
+                    OldText = ""
+                    OldTitle = ""
+                    PctPhoto3.BackgroundImage = Nothing
+                End If
+            End If
+        End If
         ' Only leaving layout 0 for another layout drops slot index 2. Any photo, body text or
         ' title left there triggers the prompt.
         If (NowLayout = 0 And PageLayout(Page) <> 0 And FilePath(2, Page) <> "") Or (NowLayout = 0 And PageLayout(Page) <> 0 And OldText <> "") Or (NowLayout = 0 And PageLayout(Page) <> 0 And OldTitle <> "") Then
@@ -79,9 +81,13 @@ Partial Public Class FrmMain
                 Dim TextD As String = RTxtWord.Text
                 RTxtWord.Rtf = PhotoTitle(2, 300)
                 Dim TitleD As String = RTxtWord.Text
+                RTxtWord.Rtf = TextData(1, 300)
+                Dim TextD1 As String = RTxtWord.Text
+                RTxtWord.Rtf = PhotoTitle(1, 300)
+                Dim TitleD1 As String = RTxtWord.Text
 
                 Dim TextText As String = FilePath(2, 300) & TextD & TitleD
-                Dim TitleText As String = FilePath(1, 300) & TextD & TitleD
+                Dim TitleText As String = FilePath(1, 300) & TextD1 & TitleD1
                 ' Checks the last slot of page 300, which is index 2 when that page uses layout 0
                 ' and index 1 otherwise. Data there is cleared before the insert.
                 If TextText <> "" Or (PageLayout(300) <> 0 And TitleText <> "") Then
@@ -230,10 +236,10 @@ Partial Public Class FrmMain
         End With
         RTxtPhotoTitleR1.Top = 3
         TTxtBox(0).Top = 3 '不要
-        ' This reads TxtBox(0).Top before the next lines move it, so the result follows the
-        ' position from the previous layout. The same applies to the other title boxes below.
-        RTxtPhotoTitle1.Top = TxtBox(0).Top - 3 - RTxtPhotoTitle1.Height
         TxtBox(0).Top = 30
+        ' This reads TxtBox(0).Top after the line above moves it, so the result follows the
+        ' position in this layout. The same applies to the other title boxes below.
+        RTxtPhotoTitle1.Top = TxtBox(0).Top - 3 - RTxtPhotoTitle1.Height
         RTxtBoxR1.Top = 30
 
         ' With PT_Change False the photo sits at the left (90) and its text at the right (361).
@@ -269,8 +275,8 @@ Partial Public Class FrmMain
         End With
         RTxtPhotoTitleR2.Top = 203
         TTxtBox(1).Top = 203 '不要
-        RTxtPhotoTitle2.Top = TxtBox(1).Top - 3 - RTxtPhotoTitle2.Height
         TxtBox(1).Top = 230
+        RTxtPhotoTitle2.Top = TxtBox(1).Top - 3 - RTxtPhotoTitle2.Height
         RTxtBoxR2.Top = 230
         If PT_Change(1, Page) = False Then
             PctPhoto2.Left = 90
@@ -335,8 +341,8 @@ Partial Public Class FrmMain
         End With
         RTxtPhotoTitleR1.Top = 35
         TTxtBox(0).Top = 35 '不要
-        RTxtPhotoTitle1.Top = TxtBox(0).Top - 3 - RTxtPhotoTitle1.Height
         TxtBox(0).Top = 62
+        RTxtPhotoTitle1.Top = TxtBox(0).Top - 3 - RTxtPhotoTitle1.Height
         RTxtBoxR1.Top = 62
 
         Dim Left As Short
@@ -369,8 +375,8 @@ Partial Public Class FrmMain
         End With
         RTxtPhotoTitleR2.Top = 327
         TTxtBox(1).Top = 327 '不要
-        RTxtPhotoTitle2.Top = TxtBox(1).Top - 3 - RTxtPhotoTitle2.Height
         TxtBox(1).Top = 354
+        RTxtPhotoTitle2.Top = TxtBox(1).Top - 3 - RTxtPhotoTitle2.Height
         RTxtBoxR2.Top = 354
         If PT_Change(1, Page) = False Then
             PctPhoto2.Left = 120
@@ -416,8 +422,8 @@ Partial Public Class FrmMain
         End With
         RTxtPhotoTitleR1.Top = 42
         TTxtBox(0).Top = 42 '不要
-        RTxtPhotoTitle1.Top = TxtBox(0).Top - 3 - RTxtPhotoTitle1.Height
         TxtBox(0).Top = 69
+        RTxtPhotoTitle1.Top = TxtBox(0).Top - 3 - RTxtPhotoTitle1.Height
         RTxtBoxR1.Top = 69
 
         Dim Left As Short
@@ -449,8 +455,8 @@ Partial Public Class FrmMain
         End With
         RTxtPhotoTitleR2.Top = 327
         TTxtBox(1).Top = 327 '不要
-        RTxtPhotoTitle2.Top = TxtBox(1).Top - 3 - RTxtPhotoTitle2.Height
         TxtBox(1).Top = 354
+        RTxtPhotoTitle2.Top = TxtBox(1).Top - 3 - RTxtPhotoTitle2.Height
         RTxtBoxR2.Top = 354
         If PT_Change(1, Page) = False Then
             PctPhoto2.Left = 120
@@ -486,6 +492,7 @@ Partial Public Class FrmMain
             RTxtLabel3(i).Visible = False
         Next
         TxtBox(2).Visible = False
+        TTxtBox(2).Visible = False
 
         Panel1.Top = 13
         With PctPhoto1
@@ -495,8 +502,8 @@ Partial Public Class FrmMain
         End With
         RTxtPhotoTitleR1.Top = 35
         TTxtBox(0).Top = 35 '不要
-        RTxtPhotoTitle1.Top = TxtBox(0).Top - 3 - RTxtPhotoTitle1.Height
         TxtBox(0).Top = 62
+        RTxtPhotoTitle1.Top = TxtBox(0).Top - 3 - RTxtPhotoTitle1.Height
         RTxtBoxR1.Top = 62
 
         Dim Left As Short
@@ -528,8 +535,8 @@ Partial Public Class FrmMain
         End With
         RTxtPhotoTitleR2.Top = 345
         TTxtBox(1).Top = 345 '不要
-        RTxtPhotoTitle2.Top = TxtBox(1).Top - 3 - RTxtPhotoTitle2.Height
         TxtBox(1).Top = 372
+        RTxtPhotoTitle2.Top = TxtBox(1).Top - 3 - RTxtPhotoTitle2.Height
         RTxtBoxR2.Top = 372
         If PT_Change(1, Page) = False Then
             PctPhoto2.Left = 90
