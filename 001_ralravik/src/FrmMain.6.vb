@@ -52,6 +52,7 @@ Partial Public Class FrmMain
     Private Sub PhotoPreview1()
         ' The flag is raised only while the modal preview is open and is cleared after ShowDialog
         ' returns.
+        If LstFile.FocusedItem Is Nothing Then Exit Sub
         PreviewBool2 = True
         ' Needs a focused item in LstFile, because FocusedItem is Nothing otherwise.
         PreviewPath = TxtFilePath.Text & "\" & LstFile.FocusedItem.Text
@@ -86,8 +87,8 @@ Partial Public Class FrmMain
                 End If
             End If
             FilePath(Btn_No, Page) = F_Path
-            ImgRead()
             PhotoTurn(Btn_No, Page) = 0
+            ImgRead()
         End If
         changeTagC()
         PageReflesh()
@@ -249,18 +250,21 @@ Partial Public Class FrmMain
                 Dim Mai As Bitmap
 
                 DrawFile = New System.IO.FileStream(DrawPath(i, Page), System.IO.FileMode.Open, System.IO.FileAccess.Read)
-                Mai = System.Drawing.Image.FromStream(DrawFile)
-                DrawFile.Close()
+                Try
+                    Mai = System.Drawing.Image.FromStream(DrawFile)
 
-                Select Case i
-                    Case 0
-                        Me.PctPhoto1.Image = New Bitmap(Mai)
-                    Case 1
-                        Me.PctPhoto2.Image = New Bitmap(Mai)
-                    Case 2
-                        Me.PctPhoto3.Image = New Bitmap(Mai)
-                End Select
-                Mai.Dispose()
+                    Select Case i
+                        Case 0
+                            Me.PctPhoto1.Image = New Bitmap(Mai)
+                        Case 1
+                            Me.PctPhoto2.Image = New Bitmap(Mai)
+                        Case 2
+                            Me.PctPhoto3.Image = New Bitmap(Mai)
+                    End Select
+                    Mai.Dispose()
+                Finally
+                    DrawFile.Close()
+                End Try
             Else
                 Select Case i
                     Case 0
