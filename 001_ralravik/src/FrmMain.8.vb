@@ -96,9 +96,9 @@ Partial Public Class FrmMain
         B2 = 2
         PhotoDataClear(B2, Page)
 
-        ' MaxPage grows only when slot 0 of the page past the end received a photo path, text or
-        ' title. The other fields alone do not count.
-        If FilePath(0, MaxPage + 1) <> "" Or TextData(0, MaxPage + 1) <> "" Or PhotoTitle(0, MaxPage + 1) <> "" Then
+        ' MaxPage grows only when slot 0 of the page past the end received a photo path, text,
+        ' title, drawing or sketch.
+        If FilePath(0, MaxPage + 1) <> "" Or TextData(0, MaxPage + 1) <> "" Or PhotoTitle(0, MaxPage + 1) <> "" Or DrawPath(0, MaxPage + 1) <> "" Or MamePath(0, MaxPage + 1) <> "" Then
             MaxPage = MaxPage + 1
         End If
 
@@ -749,15 +749,16 @@ Partial Public Class FrmMain
             .Filter = "専用ﾌｧｲﾙ(*" & Nfile & ")|*" & Nfile
             .Title = Titolo
             ' An untitled album suggests the title text as its file name.
+            Dim OldPathName As String = PathName
             If PathName = "（無題）" Then
                 PathName = TxtTitle.Text
             End If
             .FileName = Path.GetFileNameWithoutExtension(PathName)
 
-            ' Cancel sets Cxl for callers and puts PathName back to the untitled name.
+            ' Cancel sets Cxl for callers and puts PathName back to the name it had before.
             If .ShowDialog() = DialogResult.Cancel Then
                 Cxl = True
-                PathName = "（無題）"
+                PathName = OldPathName
                 Exit Sub
             Else
                 If .FileName <> PathName Then
@@ -819,6 +820,7 @@ Partial Public Class FrmMain
 
             ' A name saved without images is reduced to its bare name before the image-inclusive
             ' dialog opens.
+            Dim OldPathName As String = PathName
             If Path.GetExtension(PathName) = Nfile Then
                 PathName = Path.GetFileNameWithoutExtension(PathName)
             End If
@@ -831,14 +833,8 @@ Partial Public Class FrmMain
             If .ShowDialog() = DialogResult.Cancel Then
 
                 Cxl = True
-                ' On cancel, PathName falls back to untitled only when no image-inclusive file
-                ' exists yet. Otherwise it keeps the name set above.
-                If PathNameB = "" Then
-
-                    PathName = "（無題）"
-                    Exit Sub
-
-                End If
+                ' On cancel, PathName is put back to the name it had before.
+                PathName = OldPathName
                 Exit Sub
 
             Else
