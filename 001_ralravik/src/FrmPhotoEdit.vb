@@ -48,8 +48,8 @@ Public Class FrmPhotoEdit
         ' which are both released here.
         Dim fs As New FileStream(PreviewPath, FileMode.Open, FileAccess.Read)
         bmp = System.Drawing.Image.FromStream(fs)
-        fs.Close()
         ImgPhoto.Image = New Bitmap(bmp)
+        fs.Close()
         fs.Dispose()
 
         bmp.Dispose()
@@ -71,6 +71,7 @@ Public Class FrmPhotoEdit
                     Exit For
                 ElseIf Microsoft.VisualBasic.Right(stSource1, intFrom - 1) = "未分類" Then
                     strTop(intTo) = "未分類"
+                    intTo += 1
                     Exit For
                 Else
                     ' Every other folder name is kept without its first three characters.
@@ -131,12 +132,10 @@ Public Class FrmPhotoEdit
             If pi.Id = &H9003 And pi.Type = 2 Then
                 Dim data As String = System.Text.Encoding.ASCII.GetString(pi.Value)
                 data = data.Trim(ControlChars.NullChar)         '最後の文字"\0"を除く
-                ' A date starting with "0000" means no date was recorded. ParseExact would throw
-                ' on it.
+                ' A date starting with "0000" means no date was recorded.
                 If Microsoft.VisualBasic.Left(data.ToString, 4) <> "0000" Then
                     'パース
-                    dte = Date.ParseExact(data, "yyyy:MM:dd HH:mm:ss", Nothing)
-                    dtpDate.Value = dte
+                    If Date.TryParseExact(data, "yyyy:MM:dd HH:mm:ss", Nothing, Globalization.DateTimeStyles.None, dte) Then dtpDate.Value = dte
                 End If
             End If
         Next
@@ -405,6 +404,7 @@ Public Class FrmPhotoEdit
                 ' The press point is kept in screen coordinates. The PictureBox moves as the panel
                 ' scrolls, which would shift client coordinates under a cursor that has not moved.
                 Pnt = ImgPhoto.PointToScreen(Pnt)
+                Pnt2 = Pnt
                 ImgPhoto.Cursor = Cursors.NoMove2D
         End Select
     End Sub
@@ -656,10 +656,8 @@ Public Class FrmPhotoEdit
             If pi.Id = &H9003 And pi.Type = 2 Then
                 Dim data As String = System.Text.Encoding.ASCII.GetString(pi.Value)
                 data = data.Trim(ControlChars.NullChar)         '最後の文字"\0"を除く
-                If Microsoft.VisualBasic.Left(data.ToString, 4) <> "0000" Then
+                If Microsoft.VisualBasic.Left(data.ToString, 4) <> "0000" AndAlso Date.TryParseExact(data, "yyyy:MM:dd HH:mm:ss", Nothing, Globalization.DateTimeStyles.None, dte) Then
                     fig = 1
-                    'パース
-                    dte = Date.ParseExact(data, "yyyy:MM:dd HH:mm:ss", Nothing)
                     dtpDate.Value = dte
                 End If
             End If
@@ -678,9 +676,8 @@ Public Class FrmPhotoEdit
         If SankoPath(SankoNum) <> "" Then
             Select Case MsgBox("参考図がすでに登録されています。上書きしてもよろしいですか？", MsgBoxStyle.OkCancel + MsgBoxStyle.Exclamation, "参考図データ消去")
                 Case MsgBoxResult.Ok
-                    ' Replacing a drawing deletes its file first and reuses its number, read from
-                    ' characters 2-8 of the stored name. "D0000005.JPG" gives 5.
-                    File.Delete(SankoPath(SankoNum))
+                    ' Replacing a drawing reuses its number, read from characters 2-8 of the
+                    ' stored name. "D0000005.JPG" gives 5. Its file is deleted once a new one is chosen.
                     SankoFileNo = Integer.Parse(Mid(Microsoft.VisualBasic.Left(Path.GetFileName(SankoPath(SankoNum)), 8), 2))
                 Case MsgBoxResult.Cancel
                     Exit Sub
@@ -691,6 +688,7 @@ Public Class FrmPhotoEdit
             "すべてのﾌｧｲﾙ(*.*)|*.*"
             .Title = "参考図１のファイルを開く"
             If .ShowDialog() <> Windows.Forms.DialogResult.Cancel Then
+                If SankoPath(SankoNum) <> "" Then File.Delete(SankoPath(SankoNum))
                 SankoPath(SankoNum) = .FileName
                 ' A new drawing takes the first number from 1 to MaxSankoNo that is not marked in
                 ' SankoNo.
@@ -721,9 +719,12 @@ Public Class FrmPhotoEdit
 
                 If ExtNam = ".JPG" Or ExtNam = ".TIF" Then
                     Dim fs As New FileStream(SankoPath(SankoNum), FileMode.Open, FileAccess.Read)
+                    Dim OldImg As System.Drawing.Image = ImgPhoto.Image
+                    If bmp IsNot Nothing Then bmp.Dispose()
                     bmp = System.Drawing.Image.FromStream(fs)
-                    fs.Close()
                     ImgPhoto.Image = New Bitmap(bmp)
+                    fs.Close()
+                    If OldImg IsNot Nothing Then OldImg.Dispose()
                     lblSanko.Visible = False
                 Else
                     ImgPhoto.Image = Nothing
@@ -763,7 +764,9 @@ Public Class FrmPhotoEdit
     Private Sub TabControl1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         Dim ImgPath2 As String = ""
         ' Clearing first means a tab without a preview does not keep showing the previous picture.
+        Dim OldImg As System.Drawing.Image = ImgPhoto.Image
         ImgPhoto.Image = Nothing
+        If OldImg IsNot Nothing Then OldImg.Dispose()
         Select Case TabControl1.SelectedIndex
             Case 0
                 lblSanko.Visible = False
@@ -801,9 +804,10 @@ Public Class FrmPhotoEdit
             ' get a preview.
             If Path.GetExtension(ImgPath2) = ".JPG" Or Path.GetExtension(ImgPath2) = ".TIF" Then
                 Dim fs As New FileStream(ImgPath2, FileMode.Open, FileAccess.Read)
+                If bmp IsNot Nothing Then bmp.Dispose()
                 bmp = System.Drawing.Image.FromStream(fs)
-                fs.Close()
                 ImgPhoto.Image = New Bitmap(bmp)
+                fs.Close()
             Else
                 lblSanko.Text = "JPEG、TIFF以外のデータはプレビューできません。"
                 lblSanko.Visible = True
@@ -854,8 +858,8 @@ Public Class FrmPhotoEdit
                             If Path.GetExtension(SankoPath(0)) = ".JPG" Or Path.GetExtension(SankoPath(0)) = ".TIF" Then
                                 Dim fs As New FileStream(SankoPath(0), FileMode.Open, FileAccess.Read)
                                 bmp = System.Drawing.Image.FromStream(fs)
-                                fs.Close()
                                 ImgPhoto.Image = New Bitmap(bmp)
+                                fs.Close()
                             Else
                                 lblSanko.Text = "JPEG、TIFF以外のデータはプレビューできません。"
                                 lblSanko.Visible = True
@@ -877,8 +881,8 @@ Public Class FrmPhotoEdit
                             If Path.GetExtension(SankoPath(0)) = ".JPG" Or Path.GetExtension(SankoPath(0)) = ".TIF" Then
                                 Dim fs As New FileStream(SankoPath(0), FileMode.Open, FileAccess.Read)
                                 bmp = System.Drawing.Image.FromStream(fs)
-                                fs.Close()
                                 ImgPhoto.Image = New Bitmap(bmp)
+                                fs.Close()
                             Else
                                 lblSanko.Text = "JPEG、TIFF以外のデータはプレビューできません。"
                                 lblSanko.Visible = True
@@ -894,6 +898,7 @@ Public Class FrmPhotoEdit
                             txtSankoTitle1.Text = ""
                             txtSankoYobi1.Text = ""
                             btnSankoDel1.Enabled = False
+                            SankoBox1.Enabled = False
                             btnSanko2.Enabled = False
                         End If
 
@@ -914,8 +919,8 @@ Public Class FrmPhotoEdit
                             If Path.GetExtension(SankoPath(1)) = ".JPG" Or Path.GetExtension(SankoPath(1)) = ".TIF" Then
                                 Dim fs As New FileStream(SankoPath(1), FileMode.Open, FileAccess.Read)
                                 bmp = System.Drawing.Image.FromStream(fs)
-                                fs.Close()
                                 ImgPhoto.Image = New Bitmap(bmp)
+                                fs.Close()
                             Else
                                 lblSanko.Text = "JPEG、TIFF以外のデータはプレビューできません。"
                                 lblSanko.Visible = True
@@ -931,6 +936,7 @@ Public Class FrmPhotoEdit
                             txtSankoTitle2.Text = ""
                             txtSankoYobi2.Text = ""
                             btnSankoDel2.Enabled = False
+                            SankoBox2.Enabled = False
                             btnSanko3.Enabled = False
                         End If
 
@@ -945,6 +951,7 @@ Public Class FrmPhotoEdit
                         txtSankoTitle3.Text = ""
                         txtSankoYobi3.Text = ""
                         btnSankoDel3.Enabled = False
+                        SankoBox3.Enabled = False
                 End Select
             Case MsgBoxResult.Cancel
         End Select
