@@ -78,6 +78,7 @@ Partial Public Class FrmPreview
                     ' The start point is kept in screen coordinates because the picture moves
                     ' under the cursor while panning.
                     Pnt = ImgPhoto.PointToScreen(Pnt)
+                    Pnt2 = Pnt
                     bflag = True
                     ImgPhoto.Cursor = Cursors.NoMove2D
 
@@ -96,6 +97,7 @@ Partial Public Class FrmPreview
                     End If
                     ' GetPixel needs a point inside bmp. Transparent pixels are skipped so they
                     ' never become the pen colour.
+                    If DPnt1.X < 0 Or DPnt1.Y < 0 Or DPnt1.X >= bmp.Width Or DPnt1.Y >= bmp.Height Then Exit Sub
                     If bmp.GetPixel(DPnt1.X, DPnt1.Y).A = 0 Then Exit Sub
                     ColorBox.BackColor = bmp.GetPixel(DPnt1.X, DPnt1.Y)
                     MyPen.Color = ColorBox.BackColor
@@ -140,8 +142,8 @@ Partial Public Class FrmPreview
                     bflag = True
                 End If
             Case Windows.Forms.MouseButtons.Right
-                If PreviewBool = False Then
-                    ' A right click during a drag cancels it by putting the snapshot back as the
+                If PreviewBool = False And Space = False Then
+                    ' A right click during a drawing drag cancels it by putting the snapshot back as the
                     ' image. Without a drag, the right button acts as the eyedropper instead.
                     If bflag = True Then
                         bflag = False
@@ -159,7 +161,7 @@ Partial Public Class FrmPreview
                             DPnt1 = New Drawing.Point(((e.X / (0.6 * ViewZ)) * 2 - PlusX) * DrawFit, ((e.Y / (0.6 * ViewZ)) * 2 - PlusY) * DrawFit)
                         End If
 
-                        If bmp.GetPixel(DPnt1.X, DPnt1.Y).A <> 0 Then
+                        If DPnt1.X >= 0 AndAlso DPnt1.Y >= 0 AndAlso DPnt1.X < bmp.Width AndAlso DPnt1.Y < bmp.Height AndAlso bmp.GetPixel(DPnt1.X, DPnt1.Y).A <> 0 Then
                             ColorBox.BackColor = bmp.GetPixel(DPnt1.X, DPnt1.Y)
                             MyPen.Color = ColorBox.BackColor
                             MyPen2.Color = ColorBox.BackColor
