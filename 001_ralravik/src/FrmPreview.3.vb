@@ -54,7 +54,7 @@ Partial Public Class FrmPreview
 
         ' Stops only when the selection lies wholly outside the picture. Partial overlaps are
         ' clipped below.
-        If X > ImgDraw.Image.Width Or Y > ImgDraw.Image.Height Or X + wid < 0 Or Y + hi < 0 Then
+        If X >= ImgDraw.Image.Width Or Y >= ImgDraw.Image.Height Or X + wid <= 0 Or Y + hi <= 0 Then
             MsgBox("選択範囲に画像が含まれていません。", MsgBoxStyle.Information, "選択範囲エラー")
             Exit Sub
         End If
@@ -83,7 +83,9 @@ Partial Public Class FrmPreview
 
         Dim grp As Graphics = Graphics.FromImage(cutBmp)
         '生成の準備
-        grp.DrawImage(New Bitmap(ImgPhoto.Image), 0, 0, New Rectangle(X, Y, wid, hi), GraphicsUnit.Pixel)
+        Using srcBmp As New Bitmap(ImgPhoto.Image)
+            grp.DrawImage(srcBmp, 0, 0, New Rectangle(X, Y, wid, hi), GraphicsUnit.Pixel)
+        End Using
         '結果をBitmapオブジェクトに描画
 
         Dim TurnVal As Short = 0
@@ -130,7 +132,7 @@ Partial Public Class FrmPreview
 
         '切り取った画像の読み込み
         Dim stream As System.IO.FileStream = New System.IO.FileStream(PreviewPath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-        bmpMain = System.Drawing.Image.FromStream(stream)
+        bmpMain = System.Drawing.Image.FromStream(New System.IO.MemoryStream(New System.IO.BinaryReader(stream).ReadBytes(CInt(stream.Length))))
         stream.Close()
 
         If MamePreview = False Then
