@@ -58,6 +58,7 @@ Partial Public Class FrmPreview
             ElseIf ButtonNo = 2 Then
                 ' Each move starts from a fresh copy of BackgroundImage, so the previous frame's
                 ' preview vanishes. Anything drawn only on Image is not kept.
+                ImgDraw.Image.Dispose()
                 Bmp = New Bitmap(ImgDraw.BackgroundImage)
                 ImgDraw.Image = Bmp
                 G = AutoGraphics(ImgDraw)
@@ -86,12 +87,12 @@ Partial Public Class FrmPreview
                 MyPen.DashStyle = Drawing2D.DashStyle.Dash
 
                 G.DrawLine(MyPen, DPnt1.X, DPnt1.Y, DPnt2.X, DPnt2.Y)
-                ' Refresh paints at once, so it must come before the bitmap and Graphics are
-                ' disposed.
+                ' Refresh paints at once, so it must come before the Graphics is disposed. The
+                ' bitmap stays alive while the picture box shows it; the next move frees it.
                 ImgDraw.Refresh()
                 G.Dispose()
-                Bmp.Dispose()
             ElseIf ButtonNo = 3 Then
+                ImgDraw.Image.Dispose()
                 Bmp = New Bitmap(ImgDraw.BackgroundImage)
                 ImgDraw.Image = Bmp
                 G = AutoGraphics(ImgDraw)
@@ -150,8 +151,8 @@ Partial Public Class FrmPreview
 
                 ImgDraw.Refresh()
                 G.Dispose()
-                Bmp.Dispose()
             ElseIf ButtonNo = 4 Then
+                ImgDraw.Image.Dispose()
                 Bmp = New Bitmap(ImgDraw.BackgroundImage)
                 ImgDraw.Image = Bmp
                 G = AutoGraphics(ImgDraw)
@@ -201,8 +202,8 @@ Partial Public Class FrmPreview
                 End If
                 ImgDraw.Refresh()
                 G.Dispose()
-                Bmp.Dispose()
             ElseIf ButtonNo = 5 Then
+                ImgDraw.Image.Dispose()
                 Bmp = New Bitmap(ImgDraw.BackgroundImage)
                 ImgDraw.Image = Bmp
                 G = AutoGraphics(ImgDraw)
@@ -231,7 +232,6 @@ Partial Public Class FrmPreview
                 ' MyPen draw no arrowhead.
                 MyPen.EndCap = LineCap.NoAnchor
                 G.Dispose()
-                Bmp.Dispose()
             ElseIf ButtonNo = 6 Then
                 '楕円のDPnt1は本当の座標ではないので#1.Screen部分で修正
                 MyPen.DashStyle = Drawing2D.DashStyle.Solid
@@ -279,9 +279,11 @@ Partial Public Class FrmPreview
                 ' moves.
                 G = AutoGraphics(ImgDraw)
                 '完全に透明色にするためにAlphaを０にすべきだが(Color.FromArgb(0, 255, 255, 255), MyPen.Width)ではうまくいかない
-                G.DrawLine(New Pen(Color.FromArgb(255, 255, 255, 250), MyPen.Width * 2), DPnt1.X, DPnt1.Y, DPnt2.X, DPnt2.Y)
-                G.FillEllipse(New SolidBrush(Color.FromArgb(255, 255, 255, 250)), New Rectangle(DPnt1.X - MyPen.Width, DPnt1.Y - MyPen.Width, MyPen.Width * 2, MyPen.Width * 2))
-                G.FillEllipse(New SolidBrush(Color.FromArgb(255, 255, 255, 250)), New Rectangle(DPnt2.X - MyPen.Width, DPnt2.Y - MyPen.Width, MyPen.Width * 2, MyPen.Width * 2))
+                Using ErasePen As New Pen(Color.FromArgb(255, 255, 255, 250), MyPen.Width * 2), EraseBrush As New SolidBrush(Color.FromArgb(255, 255, 255, 250))
+                    G.DrawLine(ErasePen, DPnt1.X, DPnt1.Y, DPnt2.X, DPnt2.Y)
+                    G.FillEllipse(EraseBrush, New Rectangle(DPnt1.X - MyPen.Width, DPnt1.Y - MyPen.Width, MyPen.Width * 2, MyPen.Width * 2))
+                    G.FillEllipse(EraseBrush, New Rectangle(DPnt2.X - MyPen.Width, DPnt2.Y - MyPen.Width, MyPen.Width * 2, MyPen.Width * 2))
+                End Using
                 ' With normal blending, a zero-alpha pen would leave the pixels unchanged, so a
                 ' marker colour is painted and then keyed out. Any pixel that already had exactly
                 ' this colour also turns transparent. This acts on Bmp, so it only erases where G
@@ -296,6 +298,7 @@ Partial Public Class FrmPreview
                 ImgDraw.Refresh()
                 G.Dispose()
             ElseIf ButtonNo = 9 Then
+                ImgDraw.Image.Dispose()
                 Bmp = New Bitmap(ImgDraw.BackgroundImage)
                 ImgDraw.Image = Bmp
                 G = AutoGraphics(ImgDraw)
@@ -345,8 +348,8 @@ Partial Public Class FrmPreview
                 End If
                 ImgDraw.Refresh()
                 G.Dispose()
-                Bmp.Dispose()
             ElseIf ButtonNo = 10 Then
+                ImgDraw.Image.Dispose()
                 Bmp = New Bitmap(ImgDraw.BackgroundImage)
                 ImgDraw.Image = Bmp
                 G = AutoGraphics(ImgDraw)
@@ -396,9 +399,9 @@ Partial Public Class FrmPreview
                 ImgDraw.Refresh()
 
                 G.Dispose()
-                Bmp.Dispose()
 
             ElseIf ButtonNo = 12 Then
+                ImgDraw.Image.Dispose()
                 Bmp = New Bitmap(ImgDraw.BackgroundImage)
                 ImgDraw.Image = Bmp
                 G = AutoGraphics(ImgDraw)
@@ -474,9 +477,9 @@ Partial Public Class FrmPreview
                 MyPen.Color = ColorBox.BackColor
 
                 G.Dispose()
-                Bmp.Dispose()
 
             ElseIf ButtonNo = 13 Then
+                ImgDraw.Image.Dispose()
                 Bmp = New Bitmap(ImgDraw.BackgroundImage)
                 ImgDraw.Image = Bmp
                 G = AutoGraphics(ImgDraw)
@@ -553,7 +556,6 @@ Partial Public Class FrmPreview
                 MyPen.Color = ColorBox.BackColor
 
                 G.Dispose()
-                Bmp.Dispose()
             End If
             ' Every preview branch forces a dash, so the pen goes back to the style set by Dash
             ' for later strokes. ButtonNo values with no branch (such as 7 or 11) reach only this
