@@ -573,9 +573,12 @@ Partial Public Class FrmPreview
         ' The size box value is doubled, so "12" gives a 24-point font. Text that cannot convert
         ' to Short throws here.
         msz = cmbSize.Text * 2
+        Dim oldImage As Image = ImgDraw.Image
+        Dim oldFont As Font = ImgDraw.Font
         With ImgDraw
             ' bmp must already exist, because its size sets the preview canvas.
             .Image = New Bitmap(bmp.Width, bmp.Height)
+            If oldImage IsNot Nothing AndAlso oldImage IsNot bmp AndAlso oldImage IsNot .BackgroundImage Then oldImage.Dispose()
             g = AutoGraphics(ImgDraw)
 
             '描画元の解像度とアンチエイリアシングの品質を設定
@@ -604,6 +607,7 @@ Partial Public Class FrmPreview
         End With
 
         g.Dispose()
+        If ImgDraw.Font IsNot oldFont AndAlso ImgDraw.Parent IsNot Nothing AndAlso oldFont IsNot ImgDraw.Parent.Font Then oldFont.Dispose()
     End Sub
     Private Sub cmbStyle_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbStyle.SelectedIndexChanged
         DrawTextRef()
