@@ -20,9 +20,8 @@ Partial Public Class FrmPreview
                 Dim TurnNo As Short
                 Dim SizeT As Single
 
-                ' The branch is chosen by PhotoCutSave alone, whatever MamePreview says; an empty
-                ' entry leads to the Mame store.
-                If PhotoCutSave(Btn_No, Page) <> "" Then
+                ' The branch is chosen by MamePreview, matching the store checked above.
+                If MamePreview = False Then
                     '以前にトリミング済みの場合
                     File.Delete(FilePath(Btn_No, Page))
                     FilePath(Btn_No, Page) = PhotoCutSave(Btn_No, Page)
@@ -37,9 +36,11 @@ Partial Public Class FrmPreview
                 End If
 
                 Try
-                    Dim fs As New System.IO.FileStream(PreviewPath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-                    bmpMain = System.Drawing.Bitmap.FromStream(fs)
-                    fs.Close()
+                    Using fs As New System.IO.FileStream(PreviewPath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                        Using img As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                            bmpMain = New Bitmap(img)
+                        End Using
+                    End Using
                 Catch ex As Exception
                     MsgBox("元画像のファイルが見つかりません。削除、移動されたかファイル名が変更された可能性があります。" & Chr(13) & "お手数ですが再度画像の取り込みから操作をやり直してください。", vbExclamation)
                     FilePath(Btn_No, Page) = ""
@@ -47,6 +48,7 @@ Partial Public Class FrmPreview
                     MamePath(Btn_No, Page) = ""
                     PreviewBool = True
                     Me.Close()
+                    Exit Sub
                 End Try
 
                 TurnNo = 0
