@@ -48,10 +48,12 @@ Partial Public Class FrmPreview
         Dim X As Short
         Dim Font As System.Drawing.FontFamily
 
-        Dim fs As New System.IO.FileStream(PreviewPath,
+        Using fs As New System.IO.FileStream(PreviewPath,
             System.IO.FileMode.Open, System.IO.FileAccess.Read)
-        bmpMain = CType(System.Drawing.Bitmap.FromStream(fs), Bitmap)
-        fs.Close()
+            Using img As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                bmpMain = New Bitmap(img)
+            End Using
+        End Using
 
         ImgPhoto.Image = bmpMain
         Text = "画像プレビュー　－　ファイル名：" & System.IO.Path.GetFileName(PreviewPath)
@@ -86,10 +88,10 @@ Partial Public Class FrmPreview
         If MamePreview = False Then
             If System.IO.Path.GetExtension(PathName) = Bfile And
                    PhotoCutSave(Btn_No, Page) <> "" Then
-                lblFilePath.Text = System.IO.Path.GetDirectoryName(PathName) & System.IO.Path.GetFileName(PathName) & " に格納されている画像のトリミングデータです。"
+                lblFilePath.Text = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(PathName), System.IO.Path.GetFileName(PathName)) & " に格納されている画像のトリミングデータです。"
             Else
                 If System.IO.Path.GetExtension(PathName) = Bfile Then
-                    lblFilePath.Text = System.IO.Path.GetDirectoryName(PathName) & System.IO.Path.GetFileName(PathName) & " に格納されている画像です。"
+                    lblFilePath.Text = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(PathName), System.IO.Path.GetFileName(PathName)) & " に格納されている画像です。"
                 Else
                     If PhotoCutSave(Btn_No, Page) <> "" Then
                         lblFilePath.Text = "この画像は「 " & PhotoCutSave(Btn_No, Page) & " 」のトリミングデータです。"
@@ -101,10 +103,10 @@ Partial Public Class FrmPreview
         Else
             If System.IO.Path.GetExtension(PathName) = Bfile And
                   MameCutSave(Btn_No, Page) <> "" Then
-                lblFilePath.Text = System.IO.Path.GetDirectoryName(PathName) & System.IO.Path.GetFileName(PathName) & " に格納されている画像のトリミングデータです。"
+                lblFilePath.Text = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(PathName), System.IO.Path.GetFileName(PathName)) & " に格納されている画像のトリミングデータです。"
             Else
                 If System.IO.Path.GetExtension(PathName) = Bfile Then
-                    lblFilePath.Text = System.IO.Path.GetDirectoryName(PathName) & System.IO.Path.GetFileName(PathName) & " に格納されている画像です。"
+                    lblFilePath.Text = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(PathName), System.IO.Path.GetFileName(PathName)) & " に格納されている画像です。"
                 Else
                     If MameCutSave(Btn_No, Page) <> "" Then
                         lblFilePath.Text = "この画像は「 " & MameCutSave(Btn_No, Page) & " 」のトリミングデータです。"
@@ -133,10 +135,12 @@ Partial Public Class FrmPreview
 
             If DrawPath(Btn_No, Page) <> "" Then
                 rdbDrawON.Checked = True
-                Dim fsDraw As New System.IO.FileStream(DrawPath(Btn_No, Page),
+                Using fsDraw As New System.IO.FileStream(DrawPath(Btn_No, Page),
               System.IO.FileMode.Open, System.IO.FileAccess.Read)
-                bmp = CType(System.Drawing.Bitmap.FromStream(fsDraw), Bitmap)
-                fsDraw.Close()
+                    Using img As System.Drawing.Image = System.Drawing.Image.FromStream(fsDraw)
+                        bmp = New Bitmap(img)
+                    End Using
+                End Using
                 ' The drawing layer is laid out in a 1584x1188 frame. DrawFit scales a saved layer
                 ' to that frame, and PlusX/PlusY centre it. For example, a saved width of 792
                 ' gives a DrawFit of 0.5, so its height is doubled before centring.
