@@ -53,15 +53,15 @@ Partial Public Class FrmSetup
 
 
     Private Sub cmbP_L_TextChanged(sender As Object, e As EventArgs) Handles cmbP_L.TextChanged
-        ' An empty box becomes 1, not 0. Any out-of-range value is clamped to 0..4. Each
-        ' assignment re-enters this handler once and then settles.
-        If cmbP_L.Text = "" Then cmbP_L.Text = 1
+        ' An empty or non-numeric box becomes 1, not 0. Any out-of-range value is clamped to
+        ' 0..4. Each assignment re-enters this handler once and then settles.
+        If IsNumeric(cmbP_L.Text) = False Then cmbP_L.Text = 1
         If cmbP_L.Text < 0 Then cmbP_L.Text = 0
         If cmbP_L.Text > 4 Then cmbP_L.Text = 4
     End Sub
 
     Private Sub cmbT_L_TextChanged(sender As Object, e As EventArgs) Handles cmbT_L.TextChanged
-        If cmbT_L.Text = "" Then cmbT_L.Text = 1
+        If IsNumeric(cmbT_L.Text) = False Then cmbT_L.Text = 1
         If cmbT_L.Text < 0 Then cmbT_L.Text = 0
         If cmbT_L.Text > 4 Then cmbT_L.Text = 4
     End Sub
