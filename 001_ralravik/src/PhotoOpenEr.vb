@@ -141,7 +141,7 @@ Public Class PhotoOpenEr
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        If MsgBox("検索には数分かかる場合があります。" & vbCr & "また、検索中にアプリケーションが（応答なし）と表示される場合があります。", vbOKCancel + vbQuestion + vbCritical, "自動検索実行確認") = vbCancel Then
+        If MsgBox("検索には数分かかる場合があります。" & vbCr & "また、検索中にアプリケーションが（応答なし）と表示される場合があります。", vbOKCancel + vbQuestion, "自動検索実行確認") = vbCancel Then
         Else
             Dim fn As String
             Dim fname As String
