@@ -6,6 +6,7 @@ Public Class PhotoOpenEr2
     Private Count As Short = 1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If PctPhoto1.Image IsNot Nothing Then PctPhoto1.Image.Dispose()
         PctPhoto1.Image = Nothing
         Me.Refresh()
         Count = Count - 1
@@ -33,6 +34,7 @@ Public Class PhotoOpenEr2
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If PctPhoto1.Image IsNot Nothing Then PctPhoto1.Image.Dispose()
         PctPhoto1.Image = Nothing
         Me.Refresh()
         Count = Count + 1
@@ -54,6 +56,11 @@ Public Class PhotoOpenEr2
         ChangeTag = "変更"
         Me.Text = Reflection.Assembly.GetExecutingAssembly.GetName.Name & " - " & PathName & "  " & "*"
         Me.Close()
+    End Sub
+
+    Private Sub PhotoOpenEr2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If PctPhoto1.Image IsNot Nothing Then PctPhoto1.Image.Dispose()
+        PctPhoto1.Image = Nothing
     End Sub
 
 End Class
