@@ -581,8 +581,10 @@ Public Class frmDenChange
                     Case 1
                         cbAN2.SelectedIndex = 1
                     Case 2
-                        cbAN2.SelectedIndex = 2
+                        cbAN2.SelectedIndex = 1
                     Case 3
+                        cbAN2.SelectedIndex = 2
+                    Case 4
                         cbAN2.SelectedIndex = 5
                 End Select
             Else
