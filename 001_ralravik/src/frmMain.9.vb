@@ -163,7 +163,7 @@ Partial Public Class FrmMain
             If DrawData = True Then
                 ' With D_SaveOPT True, the folder chosen during the 画像データ step is reused, and no
                 ' message is shown.
-                If D_SaveOPT = False Then
+                If D_SaveOPT = False And BpFilePath = "" Then
                     MsgBox("写真データに描画データもしくはトリミングデータが含まれているため、ファイル名と同名のフォルダ内に写真帳ファイルと描画データを保存します。", MsgBoxStyle.Information)
                     BpFilePath = Path.GetDirectoryName(tmpPathName) & "\" & Path.GetFileNameWithoutExtension(tmpPathName)
                 End If
@@ -261,7 +261,7 @@ Partial Public Class FrmMain
             For k = 0 To 2
                 PrintLine(FileNo, "") '写真文言
             Next
-            PrintLine(FileNo, PageLayout(j))  '各ページのレイアウト
+            PrintLine(FileNo, PageLayout(1))  '各ページのレイアウト
             PrintLine(FileNo, txtTitle2.Text)  '整理票項目
             PrintLine(FileNo, txtKouNo.Text)
             PrintLine(FileNo, txtNendo.Text)
