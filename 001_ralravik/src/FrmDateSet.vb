@@ -32,15 +32,14 @@ Public Class FrmDateSet
                 ' Exif ASCII values end in a NUL byte, which would make ParseExact fail.
                 str = str.Trim(ChrW(0))
 
-                ' A zero year means the camera recorded no date.
-                If Strings.Left(str.ToString, 4) = "0000" Then
+                ' A zero year means the camera recorded no date. Exif stores the date as
+                ' "yyyy:MM:dd HH:mm:ss", e.g. "2019:05:03 14:22:10"; any other layout counts as none.
+                Dim parsedDate As Date
+                If Strings.Left(str.ToString, 4) = "0000" OrElse Not Date.TryParseExact(str, "yyyy:MM:dd HH:mm:ss", Nothing, Globalization.DateTimeStyles.None, parsedDate) Then
                         'Exif情報に日付データがない
                     Else
                         'Exifの日付データ取得
                         flg = 1
-                        ' Exif stores the date as "yyyy:MM:dd HH:mm:ss", e.g. "2019:05:03
-                        ' 14:22:10"; any other layout throws here.
-                        Dim parsedDate As Date = Date.ParseExact(str, "yyyy:MM:dd HH:mm:ss", Nothing)
                         dtpDate.Value = parsedDate
                     End If
                 End If
