@@ -804,6 +804,7 @@ Partial Public Class FrmMain
                                 Dim img = Image.FromStream(fs, False, False)
                                 Dim thum = createThumbnail(img, s, t)
                                 ImgView.Images.Add(thum)
+                                img.Dispose()
                             End Using
 
                             ' For example, the 15th of 60 images shows 25%. GCNT is at least 1
