@@ -93,7 +93,7 @@ Partial Public Class FrmMain
 
             TxtCom.Text = Comment
             ' Relative entries resolve against the folder of BasePath. For example, base
-            ' C:\a\proj.x with entry img\1.jpg gives C:\a\img\1.jpg. UrlDecode undoes percent
+            ' C:\a\proj.x with entry img\1.jpg gives C:\a\img\1.jpg. UnescapeDataString undoes percent
             ' escapes, and the slash replace gives a Windows path.
             Dim BaseUri As New System.Uri(BasePath)
             Dim FileUri As System.Uri
@@ -109,7 +109,7 @@ Partial Public Class FrmMain
                         Else
                             FileUri = New System.Uri(BaseUri, ReadData)
                             FilePath(J, I) = FileUri.LocalPath
-                            FilePath(J, I) = System.Web.HttpUtility.UrlDecode(FilePath(J, I))
+                            FilePath(J, I) = Uri.UnescapeDataString(FilePath(J, I))
                             FilePath(J, I) = FilePath(J, I).Replace("/", "\")
                         End If
                     Else : FilePath(J, I) = ""
@@ -301,7 +301,7 @@ Partial Public Class FrmMain
                         Else
                             FileUri = New System.Uri(BaseUri, ReadData)
                             MamePath(J, I) = FileUri.LocalPath
-                            MamePath(J, I) = System.Web.HttpUtility.UrlDecode(MamePath(J, I))
+                            MamePath(J, I) = Uri.UnescapeDataString(MamePath(J, I))
                             MamePath(J, I) = MamePath(J, I).Replace("/", "\")
                         End If
                     Else : MamePath(J, I) = ""
@@ -341,7 +341,7 @@ Partial Public Class FrmMain
                         Else
                             FileUri = New System.Uri(BaseUri, ReadData)
                             DrawPath(J, I) = FileUri.LocalPath
-                            DrawPath(J, I) = System.Web.HttpUtility.UrlDecode(DrawPath(J, I))
+                            DrawPath(J, I) = Uri.UnescapeDataString(DrawPath(J, I))
                             DrawPath(J, I) = DrawPath(J, I).Replace("/", "\")
                         End If
                     Else : DrawPath(J, I) = ""
@@ -375,7 +375,7 @@ Partial Public Class FrmMain
                             Else
                                 FileUri = New System.Uri(BaseUri, ReadData)
                                 PhotoCutSave(J, I) = FileUri.LocalPath
-                                PhotoCutSave(J, I) = System.Web.HttpUtility.UrlDecode(PhotoCutSave(J, I))
+                                PhotoCutSave(J, I) = Uri.UnescapeDataString(PhotoCutSave(J, I))
                                 PhotoCutSave(J, I) = PhotoCutSave(J, I).Replace("/", "\")
                             End If
                         Else : PhotoCutSave(J, I) = ""
@@ -395,7 +395,7 @@ Partial Public Class FrmMain
                             Else
                                 FileUri = New System.Uri(BaseUri, ReadData)
                                 MameCutSave(J, I) = FileUri.LocalPath
-                                MameCutSave(J, I) = System.Web.HttpUtility.UrlDecode(MameCutSave(J, I))
+                                MameCutSave(J, I) = Uri.UnescapeDataString(MameCutSave(J, I))
                                 MameCutSave(J, I) = MameCutSave(J, I).Replace("/", "\")
                             End If
                         Else : MameCutSave(J, I) = ""
