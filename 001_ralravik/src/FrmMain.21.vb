@@ -437,6 +437,7 @@ Partial Public Class FrmMain
                             ' The image is centred on x 74, y 77 + 128·i, before offsets.
                             e.Graphics.DrawImage(New Bitmap(tmpImg(i)), 31 + Hosei + (43 - PicW / 2) + Hoko, i * 128 + 17 + (60 - PicH / 2), PicW, PicH)
                             If DrawPath(i, PrtPage) <> "" Then
+                                Img.Dispose()
                                 Img = New Bitmap(IO.Path.GetFullPath(DrawPath(i, PrtPage)))     ''イメージオブジェクトを生成
                                 Ksyuk = Img.Width / Img.Height      ' 入力した写真の縦横比
 
@@ -668,6 +669,7 @@ Partial Public Class FrmMain
                         ' The top slot uses the wide fit rule, centred on y 59.
                         e.Graphics.DrawImage(New Bitmap(tmpImg(0)), 15 + Hosei + (60 - PicW / 2) + Hoko, 16 + (43 - PicH / 2), PicW, PicH)
                         If DrawPath(0, PrtPage) <> "" Then
+                            Img.Dispose()
                             Img = New Bitmap(IO.Path.GetFullPath(DrawPath(0, PrtPage)))     ''イメージオブジェクトを生成
                             Ksyuk = Img.Width / Img.Height      ' 入力した写真の縦横比
 
@@ -991,6 +993,7 @@ Partial Public Class FrmMain
                         End If
                         e.Graphics.DrawImage(New Bitmap(tmpImg(0)), 31 + Hosei + (43 - PicW / 2) + Hoko, 17 + (60 - PicH / 2), PicW, PicH)
                         If DrawPath(0, PrtPage) <> "" Then
+                            Img.Dispose()
                             Img = New Bitmap(IO.Path.GetFullPath(DrawPath(0, PrtPage)))     ''イメージオブジェクトを生成
                             Ksyuk = Img.Width / Img.Height      ' 入力した写真の縦横比
 
@@ -1038,6 +1041,7 @@ Partial Public Class FrmMain
                         End If
                         e.Graphics.DrawImage(New Bitmap(tmpImg(1)), 15 + Hosei + (60 - PicW / 2) + Hoko, 178 + (43 - PicH / 2), PicW, PicH)
                         If DrawPath(1, PrtPage) <> "" Then
+                            Img.Dispose()
                             Img = New Bitmap(IO.Path.GetFullPath(DrawPath(1, PrtPage)))     ''イメージオブジェクトを生成
                             Ksyuk = Img.Width / Img.Height      ' 入力した写真の縦横比
 
