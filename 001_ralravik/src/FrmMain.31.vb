@@ -32,6 +32,7 @@ Partial Public Class FrmMain
             MsgBox("情報に不備があります。内容を確認してください。", MsgBoxStyle.Information, "電子納品データの確認終了")
             Dim FrmD_Data1 As New FrmDataCheck
             FrmD_Data1.ShowDialog()
+            FrmD_Data1.Dispose()
             Exit Sub
         End If
         ' From here on ErrMess is the output root folder, and an empty value stops the export.
@@ -43,6 +44,8 @@ Partial Public Class FrmMain
         ' rows 2 and 3 only when not empty. DraC is the highest column index used.
         ReDim DraData(3, 0)
         PHOTO05()
+        ' PHOTO05 removes ErrMess when it cannot finish, and has told the user why.
+        If Not System.IO.Directory.Exists(ErrMess) Then F.Close() : Exit Sub
         Dim idx As Short
         Dim kIdx As Short
         idx = 1
