@@ -24,6 +24,7 @@ Public Class FrmKanriSuikei
     End Sub
 
     Private Sub dgv_kubun_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgv_kubun.CellClick
+        If e.RowIndex = -1 Then Exit Sub
 
         Dim TMP As String = dgv_kubun.Item(0, dgv_kubun.CurrentRow.Index).Value
 
@@ -44,6 +45,7 @@ Public Class FrmKanriSuikei
     End Sub
 
     Private Sub dgv_syubetu_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgv_syubetu.CellClick
+        If e.RowIndex = -1 Then Exit Sub
         Dim kubun As String = dgv_kubun.Item(0, dgv_kubun.CurrentRow.Index).Value
         Dim TMP As String = dgv_syubetu.Item(0, dgv_syubetu.CurrentRow.Index).Value
 
