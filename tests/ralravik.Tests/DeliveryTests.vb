@@ -103,6 +103,29 @@ Public Class DeliveryTests
         Assert.Equal({"000護岸工", "001擁壁工", "PhotoData"}, Directory.GetDirectories(Kubun).Select(Function(x) Path.GetFileName(x)).OrderBy(Function(x) x, StringComparer.Ordinal))
     End Sub
 
+    ' 写真情報編集: 参考図の上書きを確かめたあとファイル選択を取り消すと、登録済みの参考図とその記録が残る
+    <Fact>
+    Public Sub CancelledDrawingReplaceKeepsDrawing()
+        DropTwoPhotos()
+        Dim d = Kubun & "\000護岸工\PhotoData\D0000001.JPG"
+        File.Copy(EnvPath & "\pics\p2.jpg", d)
+        PreviewPath = Kubun & "\000護岸工\P0000001.JPG"
+        Using e As New FrmPhotoEdit
+            e.Show()
+            e.txtSanko1.Text = "D0000001.JPG"
+            e.Close()
+        End Using
+        Answer.Pick = Sub(x) If x.GetType().Name = "DialogForm" Then x.Controls.OfType(Of Button).First(Function(b) b.Text = "Cancel").PerformClick()
+        Using e As New FrmPhotoEdit
+            e.Show()
+            e.TabControl1.SelectedIndex = 1
+            e.btnSanko1.PerformClick()
+            e.Close()
+        End Using
+        Assert.True(File.Exists(d))
+        Assert.Contains("D0000001.JPG", Dta("000護岸工", "P0000001"))
+    End Sub
+
     ' 写真情報編集で書いた記録から、印刷ページ・データチェックを通し、出力（TolE → FrmE_Data）は空でないフォルダを
     ' 一度断ってから空のフォルダへ書く
     <Fact>
@@ -139,6 +162,7 @@ Public Class DeliveryTests
             f.Controls.Find("txt" & c, True)(0).Text = "1"
         Next
         f.cmbBunya.SelectedIndex = 1 : f.cmbGyosyu.SelectedIndex = 1
+        f.txtUkeName.Text = "山田&川口建設"    ' & を含む名前も正しい XML になる
         f.lstKousyu.Items.Add(New ListViewItem({"護岸工", "型式"})) : f.lstAdr.Items.Add(New ListViewItem({"13101", "千代田"}))
         Dim busy = EnvPath & "\pics", tries = 0
         Answer.Pick = Sub(x)
@@ -170,6 +194,10 @@ Public Class DeliveryTests
             End Using
         Next
         Assert.Equal(2, photos)
+        ' 雛形が無いと、出力は知らせて止まり、作りかけのフォルダを残さない
+        Directory.Delete(ErrMess, True)
+        f.TolE.PerformClick()
+        Assert.False(Directory.Exists(ErrMess))
     End Sub
 
 End Class

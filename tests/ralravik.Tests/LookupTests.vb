@@ -97,6 +97,18 @@ Public Class LookupTests
         Assert.Equal("水系二級水系境川", f.txtRosen.Text)
     End Sub
 
+    ' 水系・路線の消去: 業務管理項目で選んだ最後の番号を消すと、残る番号が選ばれる
+    <Fact>
+    Public Sub SuikeiDeleteLastOnServiceTab()
+        DN_G = "土木設計R5.3"
+        Run("ConstReady")
+        Click(f.cmbSuiADD1) : Click(f.cmbSuiADD1)
+        Using New Answerer
+            Click(f.cmbSuiDel1)
+        End Using
+        Assert.Equal({1, 0}, {f.cmbSuiNo1.Items.Count, f.cmbSuiNo1.SelectedIndex})
+    End Sub
+
     ' 発注機関: 工事の基準は 発注 表から工事管理項目へ、設計の基準は 発注T 表から業務管理項目へ
     <Fact>
     Public Sub HacchuKikanBothFamilies()

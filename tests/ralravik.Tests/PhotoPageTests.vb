@@ -133,6 +133,8 @@ Public Class PhotoPageTests
             Btn_No = 0 : Page = p : Run("TxtReflesh")
         Next
         PhotoTurn(0, 2) = 1
+        ' 空白と + を含む写真の名前もそのまま戻る
+        File.Copy(FilePath(0, 2), Pics & "\p 2+.jpg") : FilePath(0, 2) = Pics & "\p 2+.jpg"
         Directory.CreateDirectory(EnvPath & "\DrawTemp")
         DrawPath(0, 1) = EnvPath & "\DrawTemp\drawP1-1.png"
         Using b As New Bitmap(400, 300)

@@ -20,10 +20,11 @@ Public Class SetupFormTests
         f.cmbSaveType.SelectedIndex = 1    ' 画像データの複製を出力して保存する
         f.rdbTojiM3.Checked = True
         f.txtWord1.Text = "一行目" & vbCrLf & "二行目"
+        f.cmbP_L.Text = "a"    ' 写真の枠線に数字でない文字を打つと 1 になる
         f.BtnOK.PerformClick()
         Assert.False(f.Visible)
 
-        D_CoName = "" : D_TitleF = "" : D_CountStart = 1 : D_SaveType = 0 : D_SaveOPT = False : D_TojiSM = 0 : D_Text1 = ""
+        D_CoName = "" : D_TitleF = "" : D_CountStart = 1 : D_SaveType = 0 : D_SaveOPT = False : D_TojiSM = 0 : D_Text1 = "" : D_PhotoLine = 0
         Cxl = False
         SetupIni_L()
         Assert.False(Cxl)
@@ -34,6 +35,7 @@ Public Class SetupFormTests
         Assert.True(D_SaveOPT)
         Assert.Equal(2S, D_TojiSM)
         Assert.Equal("一行目" & vbCrLf & "二行目", D_Text1)
+        Assert.Equal(1S, D_PhotoLine)
 
         Dim g As New FrmSetup
         g.Show()
