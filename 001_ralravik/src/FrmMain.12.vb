@@ -29,10 +29,10 @@ Partial Public Class FrmMain
             MaxPage = CShort(str)
 
             str = LineInput(fn)
-            TxtNoYear.Text = CStr(str)
+            TxtNoYear.Text = str
 
             str = LineInput(fn)
-            TxtKou.Text = CStr(str)
+            TxtKou.Text = str
 
             str = LineInput(fn)
             ' The number line is folded into TxtKou together with the fixed D_Kou, D_Dai and D_Gou
@@ -40,34 +40,34 @@ Partial Public Class FrmMain
             TxtKou.Text = TxtKou.Text & " " & D_Kou & "　　" & D_Dai & " " & str & " " & D_Gou
 
             str = LineInput(fn)
-            TxtTitle.Text = CStr(str)
+            TxtTitle.Text = str
 
             str = LineInput(fn)
-            TxtPlace.Text = CStr(str)
+            TxtPlace.Text = str
 
             str = LineInput(fn)
-            TxtAddress.Text = CStr(str)
+            TxtAddress.Text = str
 
             str = LineInput(fn)
-            TxtCoName.Text = CStr(str)
+            TxtCoName.Text = str
 
             str = LineInput(fn)
-            TxtYear1.Text = CStr(str)
+            TxtYear1.Text = str
 
             str = LineInput(fn)
-            TxtYear2.Text = CStr(str)
+            TxtYear2.Text = str
 
             str = LineInput(fn)
-            TxtMonth1.Text = CStr(str)
+            TxtMonth1.Text = str
 
             str = LineInput(fn)
-            TxtMonth2.Text = CStr(str)
+            TxtMonth2.Text = str
 
             str = LineInput(fn)
-            TxtDate1.Text = CStr(str)
+            TxtDate1.Text = str
 
             str = LineInput(fn)
-            TxtDate2.Text = CStr(str)
+            TxtDate2.Text = str
             Do
                 str = LineInput(fn)
                 ' This sentinel line ends every free-text block; the sentinel itself is never
@@ -82,7 +82,7 @@ Partial Public Class FrmMain
             ' Drops the vbCrLf the loop appended after the last line. At least one line must come
             ' before the sentinel, because Left rejects a negative length.
             commento = Strings.Left(commento, Len(commento) - 2)
-            TxtCom.Text = CStr(commento)
+            TxtCom.Text = commento
 
             ' The file stores a page count, but the loops below run to MaxPage inclusive. For
             ' example, 3 pages are read as indexes 0, 1 and 2.
@@ -109,7 +109,7 @@ Partial Public Class FrmMain
                         End If
                     End If
                     commento = Strings.Left(commento, Len(commento) - 2)
-                    TextData(n, i) = CStr(commento)
+                    TextData(n, i) = commento
                     commento = ""
                     n = n + 1
                 Loop Until n > 2
@@ -137,31 +137,31 @@ Partial Public Class FrmMain
                 commento = ""
 
                 str = LineInput(fn)
-                TxtTitle.Text = CStr(str)
+                TxtTitle.Text = str
 
                 str = LineInput(fn)
-                TxtPlace.Text = CStr(str)
+                TxtPlace.Text = str
 
                 str = LineInput(fn)
-                TxtAddress.Text = CStr(str)
+                TxtAddress.Text = str
 
                 str = LineInput(fn)
-                TxtYear1.Text = CStr(str)
+                TxtYear1.Text = str
 
                 str = LineInput(fn)
-                TxtYear2.Text = CStr(str)
+                TxtYear2.Text = str
 
                 str = LineInput(fn)
-                TxtMonth1.Text = CStr(str)
+                TxtMonth1.Text = str
 
                 str = LineInput(fn)
-                TxtMonth2.Text = CStr(str)
+                TxtMonth2.Text = str
 
                 str = LineInput(fn)
-                TxtDate1.Text = CStr(str)
+                TxtDate1.Text = str
 
                 str = LineInput(fn)
-                TxtDate2.Text = CStr(str)
+                TxtDate2.Text = str
                 Do
                     str = LineInput(fn)
                     If str = "コメント終了サイン" Then
@@ -172,7 +172,7 @@ Partial Public Class FrmMain
                 Loop Until str = "コメント終了サイン"
 
                 commento = Strings.Left(commento, Len(commento) - 2)
-                TxtCom.Text = CStr(commento)
+                TxtCom.Text = commento
 
                 For i As Short = 0 To MaxPage
                     For n As Short = 0 To 2
@@ -193,7 +193,7 @@ Partial Public Class FrmMain
                             End If
                         End If
                         commento = Strings.Left(commento, Len(commento) - 2)
-                        TextData(n, i) = CStr(commento)
+                        TextData(n, i) = commento
                         commento = ""
                         n = n + 1
                     Loop Until n > 2
@@ -287,10 +287,10 @@ Partial Public Class FrmMain
             MaxPage = CShort(str)
 
             str = LineInput(fn)
-            TxtNoYear.Text = CStr(str)
+            TxtNoYear.Text = str
 
             str = LineInput(fn)
-            TxtKou.Text = CStr(str)
+            TxtKou.Text = str
 
             ' Only wpf2 files carry a separate number line after TxtKou. The suffix is added only
             ' when the parts are non-empty.
@@ -306,37 +306,37 @@ Partial Public Class FrmMain
             End If
 
             str = LineInput(fn)
-            TxtTitle.Text = CStr(str)
+            TxtTitle.Text = str
 
             str = LineInput(fn)
-            TxtPlace.Text = CStr(str)
+            TxtPlace.Text = str
 
             str = LineInput(fn)
-            TxtAddress.Text = CStr(str)
+            TxtAddress.Text = str
 
             str = LineInput(fn)
-            TxtCoName.Text = CStr(str)
+            TxtCoName.Text = str
 
             str = LineInput(fn)
-            TxtYear1.Text = CStr(str)
+            TxtYear1.Text = str
 
             str = LineInput(fn)
-            TxtYear2.Text = CStr(str)
+            TxtYear2.Text = str
 
             str = LineInput(fn)
-            TxtMonth1.Text = CStr(str)
+            TxtMonth1.Text = str
 
             str = LineInput(fn)
-            TxtMonth2.Text = CStr(str)
+            TxtMonth2.Text = str
 
             str = LineInput(fn)
-            TxtDate1.Text = CStr(str)
+            TxtDate1.Text = str
 
             str = LineInput(fn)
-            TxtDate2.Text = CStr(str)
+            TxtDate2.Text = str
 
             str = LineInput(fn)
-            OldPathName = CStr(str)
+            OldPathName = str
 
             Dim PathChk As String
             If OldPathName <> PathName Then
@@ -357,7 +357,7 @@ Partial Public Class FrmMain
 
             'コメント
             commento = Strings.Left(commento, Len(commento) - 2)
-            TxtCom.Text = CStr(commento)
+            TxtCom.Text = commento
 
             ' PathChk must be an absolute path. Otherwise Uri throws and the whole load ends in
             ' the error branch.
@@ -397,7 +397,7 @@ Partial Public Class FrmMain
                         End If
                     End If
                     commento = Strings.Left(commento, Len(commento) - 2)
-                    TextData(n, i) = CStr(commento)
+                    TextData(n, i) = commento
                     commento = ""
                     n = n + 1
                 Loop Until n > 2
@@ -410,7 +410,7 @@ Partial Public Class FrmMain
                     ' Load_wpf1 builds by wrapping.
                     For w As Short = 0 To 7
                         str = LineInput(fn)
-                        TextTmp(w, n, i) = CStr(str)
+                        TextTmp(w, n, i) = str
                     Next w
                 Next n
             Next i
@@ -420,7 +420,7 @@ Partial Public Class FrmMain
             For i As Short = 1 To 50    'ページ
                 For n As Short = 0 To 2 'ナンバー
                     str = LineInput(fn)
-                    PhotoTitle(n, i) = CStr(str)
+                    PhotoTitle(n, i) = str
                 Next n
             Next i
 
@@ -438,7 +438,7 @@ Partial Public Class FrmMain
             For i As Short = 1 To 50    'ページ
                 For n As Short = 0 To 2 'ナンバー
                     str = LineInput(fn)
-                    FileSize(n, i) = CStr(str)
+                    FileSize(n, i) = str
                 Next n
             Next i
 

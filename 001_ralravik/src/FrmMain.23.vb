@@ -299,7 +299,7 @@ Partial Public Class FrmMain
                 Case "太字"
                     MyFont1 = New System.Drawing.Font(RTxtWord.SelectionFont.FontFamily, RTxtWord.SelectionFont.Size, FontStyle.Bold)
                 Case "太字斜体"
-                    MyFont1 = New System.Drawing.Font(RTxtWord.SelectionFont.FontFamily, RTxtWord.SelectionFont.Size, CType((FontStyle.Bold Or FontStyle.Italic), FontStyle))
+                    MyFont1 = New System.Drawing.Font(RTxtWord.SelectionFont.FontFamily, RTxtWord.SelectionFont.Size, FontStyle.Bold Or FontStyle.Italic)
             End Select
 
             If RTxtPhotoTitleR1.Visible = True Then
@@ -344,7 +344,7 @@ Partial Public Class FrmMain
                     Case "太字"
                         RTxtWord.SelectionFont = New Font(RTxtWord.SelectionFont.FontFamily, RTxtWord.SelectionFont.Size, FontStyle.Bold)
                     Case "太字斜体"
-                        RTxtWord.SelectionFont = New Font(RTxtWord.SelectionFont.FontFamily, RTxtWord.SelectionFont.Size, CType((FontStyle.Bold Or FontStyle.Italic), FontStyle))
+                        RTxtWord.SelectionFont = New Font(RTxtWord.SelectionFont.FontFamily, RTxtWord.SelectionFont.Size, FontStyle.Bold Or FontStyle.Italic)
                 End Select
             Next
 

@@ -641,7 +641,7 @@ Partial Public Class FrmMain
             ' The new name is the index formatted "000" plus the kept name, so index 1 and "Wall"
             ' give "001Wall". Only the two swapped folders are renamed, so the other siblings'
             ' prefixes must already match their indexes.
-            C_path_Name = tv_Folder.SelectedNode.Parent.Name & "\" & CStr(msk.ToString("000") & Tmpstr)
+            C_path_Name = tv_Folder.SelectedNode.Parent.Name & "\" & msk.ToString("000") & Tmpstr
             System.IO.Directory.Move(tv_Folder.SelectedNode.Name, C_path_Name)
             tv_Folder.SelectedNode.Name = C_path_Name
 
@@ -654,7 +654,7 @@ Partial Public Class FrmMain
                 End If
             Next
             msk = msk + 1
-            C_path_Name = tv_Folder.SelectedNode.Parent.Name & "\" & CStr(msk.ToString("000") & Tmpstr)
+            C_path_Name = tv_Folder.SelectedNode.Parent.Name & "\" & msk.ToString("000") & Tmpstr
             System.IO.Directory.Move(tv_Folder.SelectedNode.Parent.Nodes.Item(msk).Name, C_path_Name)
             tv_Folder.SelectedNode.Parent.Nodes.Item(msk).Name = C_path_Name
 
@@ -715,7 +715,7 @@ Partial Public Class FrmMain
             Dim C_path_Name As String
 
             msk = tv_Folder.SelectedNode.Index
-            C_path_Name = tv_Folder.SelectedNode.Parent.Name & "\" & CStr(msk.ToString("000") & Tmpstr)
+            C_path_Name = tv_Folder.SelectedNode.Parent.Name & "\" & msk.ToString("000") & Tmpstr
             System.IO.Directory.Move(tv_Folder.SelectedNode.Name, C_path_Name)
             tv_Folder.SelectedNode.Name = C_path_Name
 
@@ -728,7 +728,7 @@ Partial Public Class FrmMain
                 End If
             Next
             msk = msk - 1
-            C_path_Name = tv_Folder.SelectedNode.Parent.Name & "\" & CStr(msk.ToString("000") & Tmpstr)
+            C_path_Name = tv_Folder.SelectedNode.Parent.Name & "\" & msk.ToString("000") & Tmpstr
             System.IO.Directory.Move(tv_Folder.SelectedNode.Parent.Nodes.Item(msk).Name, C_path_Name)
             tv_Folder.SelectedNode.Parent.Nodes.Item(msk).Name = C_path_Name
 

@@ -10,7 +10,7 @@ Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 
     Private Sub btnFileDel_Click(sender As Object, e As System.EventArgs) Handles btnFileDel.Click, MenuPhotoDel.Click
-        If MsgBox("選択中の画像データを消去してもよろしいですか？" & vbCr & vbCr & "使用しない画像は「未分類」フォルダに移動して保管することも可能です。", CType(MsgBoxStyle.OkCancel + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1, MsgBoxStyle), "画像データ消去") = MsgBoxResult.Ok Then
+        If MsgBox("選択中の画像データを消去してもよろしいですか？" & vbCr & vbCr & "使用しない画像は「未分類」フォルダに移動して保管することも可能です。", MsgBoxStyle.OkCancel + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1, "画像データ消去") = MsgBoxResult.Ok Then
             Dim I As Int16
 
             For I = 0 To LstSMN.SelectedItems.Count - 1
@@ -290,7 +290,7 @@ Partial Public Class FrmMain
         Dim Today As Int16 = cmbSuiNo.Items.Count
         ' Caps the register at 50 entries, numbered 001 to 050.
         If Today = 50 Then
-            MsgBox("水系-路線情報の追加は最大50までです。", CType(MsgBoxStyle.OkOnly + MsgBoxStyle.Information, MsgBoxStyle), "水系-路線情報追加")
+            MsgBox("水系-路線情報の追加は最大50までです。", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "水系-路線情報追加")
             Exit Sub
         End If
         cmbSuiNo.Items.Add((Today + 1).ToString("000"))
@@ -333,7 +333,7 @@ Partial Public Class FrmMain
 	End Sub
     Private Sub cmbSuiDel_Click(sender As Object, e As System.EventArgs) Handles cmbSuiDel.Click, cmbSuiDel1.Click
 		Dim buf_No As Int16
-		If MsgBox("選択中の水系-路線情報を消去してもよろしいですか？", CType(MsgBoxStyle.OkCancel + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1, MsgBoxStyle), "水系-路線情報消去") = MsgBoxResult.Ok Then
+		If MsgBox("選択中の水系-路線情報を消去してもよろしいですか？", MsgBoxStyle.OkCancel + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1, "水系-路線情報消去") = MsgBoxResult.Ok Then
             DragFlag = True
 			changeTagC()
             Dim Today As Int16 = cmbSuiNo.Items.Count

@@ -79,7 +79,7 @@ Partial Public Class FrmMain
         ' and ErrMess is removed, as for a missing DTD.
         Try
             Dim dirinfo As DirectoryInfo
-            With CType(New DirectoryInfo(EnvPath & "\XML_Data\"), DirectoryInfo)
+            With New DirectoryInfo(EnvPath & "\XML_Data\")
                 ' Slot n holds the folder path at depth n. Only slots 0 to 9 are used.
                 Dim brfandir As String() = New String(10) {}
                 For Each dirinfo In .GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
@@ -87,49 +87,49 @@ Partial Public Class FrmMain
                     ' folders are never passed to PhotoADD, only their subfolders.
                     If dirinfo.Name <> "PhotoData" And dirinfo.Name <> "未分類" Then
                         brfandir(0) = dirinfo.FullName
-                        With CType(New DirectoryInfo(brfandir(0) & "\"), DirectoryInfo)
+                        With New DirectoryInfo(brfandir(0) & "\")
                             For Each dirinfo1 As DirectoryInfo In .GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                 If dirinfo1.Name <> "PhotoData" Then
                                     brfandir(1) = dirinfo1.FullName
                                     ' Each folder is written before its subfolders, so entries
                                     ' follow a depth-first, parent-first order.
                                     PhotoADD(FileNo, brfandir(1))
-                                    With CType(New DirectoryInfo(brfandir(1) & "\"), DirectoryInfo)
+                                    With New DirectoryInfo(brfandir(1) & "\")
                                         For Each dirinfo2 As DirectoryInfo In .GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                             If dirinfo2.Name <> "PhotoData" Then
                                                 brfandir(2) = dirinfo2.FullName
                                                 PhotoADD(FileNo, brfandir(2))
-                                                With CType(New DirectoryInfo(brfandir(2) & "\"), DirectoryInfo)
+                                                With New DirectoryInfo(brfandir(2) & "\")
                                                     For Each dirinfo3 As DirectoryInfo In .GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                         If dirinfo3.Name <> "PhotoData" Then
                                                             brfandir(3) = dirinfo3.FullName
                                                             PhotoADD(FileNo, brfandir(3))
-                                                            With CType(New DirectoryInfo(brfandir(3) & "\"), DirectoryInfo)
+                                                            With New DirectoryInfo(brfandir(3) & "\")
                                                                 For Each dirinfo4 As DirectoryInfo In .GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                                     If dirinfo4.Name <> "PhotoData" Then
                                                                         brfandir(4) = dirinfo4.FullName
                                                                         PhotoADD(FileNo, brfandir(4))
-                                                                        With CType(New DirectoryInfo(brfandir(4) & "\"), DirectoryInfo)
+                                                                        With New DirectoryInfo(brfandir(4) & "\")
                                                                             For Each dirinfo5 As DirectoryInfo In .GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                                                 If dirinfo5.Name <> "PhotoData" Then
                                                                                     brfandir(5) = dirinfo5.FullName
                                                                                     PhotoADD(FileNo, brfandir(5))
-                                                                                    With CType(New DirectoryInfo(brfandir(5) & "\"), DirectoryInfo)
+                                                                                    With New DirectoryInfo(brfandir(5) & "\")
                                                                                         For Each dirinfo6 As DirectoryInfo In .GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                                                             If dirinfo6.Name <> "PhotoData" Then
                                                                                                 brfandir(6) = dirinfo6.FullName
                                                                                                 PhotoADD(FileNo, brfandir(6))
-                                                                                                With CType(New DirectoryInfo(brfandir(6) & "\"), DirectoryInfo)
+                                                                                                With New DirectoryInfo(brfandir(6) & "\")
                                                                                                     For Each dirinfo7 As DirectoryInfo In .GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                                                                         If dirinfo7.Name <> "PhotoData" Then
                                                                                                             brfandir(7) = dirinfo7.FullName
                                                                                                             PhotoADD(FileNo, brfandir(7))
-                                                                                                            With CType(New DirectoryInfo(brfandir(7) & "\"), DirectoryInfo)
+                                                                                                            With New DirectoryInfo(brfandir(7) & "\")
                                                                                                                 For Each dirinfo8 As DirectoryInfo In .GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                                                                                     If dirinfo8.Name <> "PhotoData" Then
                                                                                                                         brfandir(8) = dirinfo8.FullName
                                                                                                                         PhotoADD(FileNo, brfandir(8))
-                                                                                                                        With CType(New DirectoryInfo(brfandir(8) & "\"), DirectoryInfo)
+                                                                                                                        With New DirectoryInfo(brfandir(8) & "\")
                                                                                                                             For Each dirinfo9 As DirectoryInfo In .GetDirectories.OrderBy(Function(d) d.Name, StringComparer.Ordinal)
                                                                                                                                 If dirinfo9.Name <> "PhotoData" Then
                                                                                                                                     brfandir(9) = dirinfo9.FullName

@@ -216,21 +216,21 @@ Partial Public Class FrmMain
             ' DN_G to the facilities, the lines that follow come in the same order as a one-page
             ' photo-mode file with three empty slots.
             PrintLine(FileNo, 1) '①PDF保存機能追加前：1 -> 保存後：2
-            PrintLine(FileNo, CStr(TxtNoYear.Text)) '②年度
-            PrintLine(FileNo, CStr(TxtKou.Text)) 'フォルダ名
-            PrintLine(FileNo, CStr(TxtTitle.Text))
-            PrintLine(FileNo, CStr(TxtPlace.Text))
+            PrintLine(FileNo, TxtNoYear.Text) '②年度
+            PrintLine(FileNo, TxtKou.Text) 'フォルダ名
+            PrintLine(FileNo, TxtTitle.Text)
+            PrintLine(FileNo, TxtPlace.Text)
             'アドレス
-            PrintLine(FileNo, CStr(TxtAddress.Text))
-            PrintLine(FileNo, CStr(TxtCoName.Text))
-            PrintLine(FileNo, CStr(TxtYear1.Text))
-            PrintLine(FileNo, CStr(TxtYear2.Text))
-            PrintLine(FileNo, CStr(TxtMonth1.Text))
-            PrintLine(FileNo, CStr(TxtMonth2.Text))
-            PrintLine(FileNo, CStr(TxtDate1.Text))
-            PrintLine(FileNo, CStr(TxtDate2.Text))
-            PrintLine(FileNo, CStr(PathName))
-            PrintLine(FileNo, CStr(TxtCom.Text))
+            PrintLine(FileNo, TxtAddress.Text)
+            PrintLine(FileNo, TxtCoName.Text)
+            PrintLine(FileNo, TxtYear1.Text)
+            PrintLine(FileNo, TxtYear2.Text)
+            PrintLine(FileNo, TxtMonth1.Text)
+            PrintLine(FileNo, TxtMonth2.Text)
+            PrintLine(FileNo, TxtDate1.Text)
+            PrintLine(FileNo, TxtDate2.Text)
+            PrintLine(FileNo, PathName)
+            PrintLine(FileNo, TxtCom.Text)
             ' Free-text fields that may span several lines are followed by this marker line, so a
             ' reader can find where the text ends.
             PrintLine(FileNo, "コメント終了サイン")
@@ -509,21 +509,21 @@ Partial Public Class FrmMain
         Else
             PrintLine(FileNo, "ファイルチェック：wpf9")
             PrintLine(FileNo, MaxPage)
-            PrintLine(FileNo, CStr(TxtNoYear.Text)) '②年度
-            PrintLine(FileNo, CStr(TxtKou.Text)) 'フォルダ名
-            PrintLine(FileNo, CStr(TxtTitle.Text))
-            PrintLine(FileNo, CStr(TxtPlace.Text))
+            PrintLine(FileNo, TxtNoYear.Text) '②年度
+            PrintLine(FileNo, TxtKou.Text) 'フォルダ名
+            PrintLine(FileNo, TxtTitle.Text)
+            PrintLine(FileNo, TxtPlace.Text)
             'アドレス
-            PrintLine(FileNo, CStr(TxtAddress.Text))
-            PrintLine(FileNo, CStr(TxtCoName.Text))
-            PrintLine(FileNo, CStr(TxtYear1.Text))
-            PrintLine(FileNo, CStr(TxtYear2.Text))
-            PrintLine(FileNo, CStr(TxtMonth1.Text))
-            PrintLine(FileNo, CStr(TxtMonth2.Text))
-            PrintLine(FileNo, CStr(TxtDate1.Text))
-            PrintLine(FileNo, CStr(TxtDate2.Text))
-            PrintLine(FileNo, CStr(PathName))
-            PrintLine(FileNo, CStr(TxtCom.Text))
+            PrintLine(FileNo, TxtAddress.Text)
+            PrintLine(FileNo, TxtCoName.Text)
+            PrintLine(FileNo, TxtYear1.Text)
+            PrintLine(FileNo, TxtYear2.Text)
+            PrintLine(FileNo, TxtMonth1.Text)
+            PrintLine(FileNo, TxtMonth2.Text)
+            PrintLine(FileNo, TxtDate1.Text)
+            PrintLine(FileNo, TxtDate2.Text)
+            PrintLine(FileNo, PathName)
+            PrintLine(FileNo, TxtCom.Text)
             PrintLine(FileNo, "コメント終了サイン")
 
             ' Image paths are stored relative to PathName, not to tmpPathName. New Uri needs an
