@@ -550,9 +550,9 @@ Partial Public Class FrmMain
             ' An error here is only reported. The method carries on and still restores the working
             ' copies below.
             If Strings.Left(ErMessage, 6) = "'java." Then
-                MsgBox("バイナリデータが正しく圧縮できないため「Visual J#2.0パッケージ」が正しくインストールされていない可能性があります。" & Chr(13) & "ヘルプファイルを参照の上、パッケージをインストールしてください。", MsgBoxStyle.Exclamation, "この機能を使用するには【Visual J#2.0パッケージ】が必要です。")
+                MsgBox("バイナリデータが正しく圧縮できないため「Visual J#2.0パッケージ」が正しくインストールされていない可能性があります。" & vbCr & "ヘルプファイルを参照の上、パッケージをインストールしてください。", MsgBoxStyle.Exclamation, "この機能を使用するには【Visual J#2.0パッケージ】が必要です。")
             Else
-                MsgBox("予期せぬエラーが発生しました。" & Chr(13) & Chr(13) & "エラー内容-------------------------------------" & Chr(13) & ErMessage, MsgBoxStyle.Exclamation, "予期せぬエラー")
+                MsgBox("予期せぬエラーが発生しました。" & vbCr & vbCr & "エラー内容-------------------------------------" & vbCr & ErMessage, MsgBoxStyle.Exclamation, "予期せぬエラー")
             End If
             For Each frms As Form In My.Application.OpenForms
                 If frms.Text = "ファイルを圧縮しています．．．" Then

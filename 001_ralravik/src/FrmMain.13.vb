@@ -617,7 +617,7 @@ Partial Public Class FrmMain
             ' is reset to "（無題）".
             FileClose(ReadFF)
             lblStatus.Text = ""
-            MsgBox("ファイルが壊れているか互換性がない為、読み込みできません。", 0, "ファイルロードエラー")
+            MsgBox("ファイルが壊れているか互換性がない為、読み込みできません。", MsgBoxStyle.OkOnly, "ファイルロードエラー")
             PathName = "（無題）"
             ' The progress window is found by its caption text, so that caption must match
             ' exactly.

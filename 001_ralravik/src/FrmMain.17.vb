@@ -2245,7 +2245,7 @@ Partial Public Class FrmMain
                     lblStatus.Text = ""
                     ProBar.Value = 0
                     ProBar.Visible = False
-                    Call MsgBox("出力をキャンセルしました。", 0 + 64, "PDF出力")
+                    Call MsgBox("出力をキャンセルしました。", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "PDF出力")
                     Exit Sub
                 End If
             Next
@@ -2261,7 +2261,7 @@ Partial Public Class FrmMain
         lblStatus.Text = ""
         ProBar.Value = 0
         ProBar.Visible = False
-        Call MsgBox("正常に出力されました。", 0 + 64, "PDF出力")
+        Call MsgBox("正常に出力されました。", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "PDF出力")
         ' Called only after a finished export, not after a cancel.
         Call ImgCash()
 

@@ -21,8 +21,6 @@ Partial Public Class FrmMain
 
         Dim Hoko As Short
 
-        Dim PSMA(2) As Short
-        Dim PSMAH(2) As Short
 
         ' Every slot needs a bitmap because the loop after the layouts disposes all three, and the
         ' two-slot layouts never assign slot 2.

@@ -189,7 +189,7 @@ Partial Public Class FrmMain
                 ' 日付を入れる
                 If (pro.Id = &H9003) And (pro.Type = 2) Then
                     Dim strDate As String = System.Text.Encoding.ASCII.GetString(pro.Value)
-                    strDate = strDate.Trim(Chr(0))
+                    strDate = strDate.Trim(ControlChars.NullChar)
                     ' A year of 0000 is skipped. In that case, when the date cannot be read, and
                     ' when the tag is missing, the fallback date already in d is written.
                     Dim pd As Date

@@ -95,7 +95,7 @@ Partial Public Class FrmMain
                 ' EXIF tag 0x9003 is an ASCII date-taken string, null-terminated. A date that
                 ' isn't "yyyy:MM:dd HH:mm:ss" is left out.
                 If propertyItem.Id = &H9003 And propertyItem.Type = 2 Then
-                    Dim sdate As String = System.Text.Encoding.ASCII.GetString(propertyItem.Value).Trim(Chr(0))
+                    Dim sdate As String = System.Text.Encoding.ASCII.GetString(propertyItem.Value).Trim(ControlChars.NullChar)
                     Dim dcrea As DateTime
                     If DateTime.TryParseExact(sdate, "yyyy:MM:dd HH:mm:ss", Nothing, Globalization.DateTimeStyles.None, dcrea) Then PhotoDate(Btn_No, Page) = dcrea.ToString("yyyy/MM/dd")
                 End If

@@ -848,8 +848,8 @@ Partial Public Class FrmMain
 
     Private Sub FrmMain_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress, TabCon.KeyPress, BtnText1.KeyPress, BtnText2.KeyPress, BtnText3.KeyPress, BtnTurn1.KeyPress, BtnTurn2.KeyPress, BtnTurn3.KeyPress, BtnDel1.KeyPress, BtnDel2.KeyPress, BtnDel3.KeyPress, BtnView1.KeyPress, BtnView2.KeyPress, BtnView3.KeyPress, BtnTop.KeyPress, BtnBack.KeyPress, BtnNext.KeyPress, BtnLast.KeyPress, BtnPageDel.KeyPress, BtnLayout.KeyPress
 
-        ' Chr(27) is ESC. It cancels an image list load that is in progress.
-        If e.KeyChar = Chr(27) Then
+        ' ESC cancels an image list load that is in progress.
+        If e.KeyChar = ChrW(Keys.Escape) Then
             Cxl = True
         End If
 
@@ -895,7 +895,7 @@ Partial Public Class FrmMain
 
         ' TxtFont is cleared before the focus moves, so the LostFocus handler that TabCon.Focus
         ' triggers commits the edit instead of returning early.
-        If e.KeyChar = Chr(27) Then
+        If e.KeyChar = ChrW(Keys.Escape) Then
             Cxl = True
             TxtFont = False
             TabCon.Focus()

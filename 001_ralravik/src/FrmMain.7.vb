@@ -322,9 +322,8 @@ Partial Public Class FrmMain
 
 
     Private Sub RTxtPhotoTitleR1_KeyDown(sender As Object, e As KeyEventArgs) Handles RTxtPhotoTitleR1.KeyDown, RTxtPhotoTitleR2.KeyDown, RTxtPhotoTitleR3.KeyDown
-        ' Key value 13 is Enter; it is swallowed so captions stay on one line, and focus leaves
-        ' the box instead.
-        If e.KeyValue = 13 Then
+        ' Enter is swallowed so captions stay on one line, and focus leaves the box instead.
+        If e.KeyValue = Keys.Enter Then
             e.Handled = True
             TabCon.Focus()
         End If

@@ -42,7 +42,7 @@ Partial Public Class FrmPreview
                         End Using
                     End Using
                 Catch ex As Exception
-                    MsgBox("元画像のファイルが見つかりません。削除、移動されたかファイル名が変更された可能性があります。" & Chr(13) & "お手数ですが再度画像の取り込みから操作をやり直してください。", vbExclamation)
+                    MsgBox("元画像のファイルが見つかりません。削除、移動されたかファイル名が変更された可能性があります。" & vbCr & "お手数ですが再度画像の取り込みから操作をやり直してください。", vbExclamation)
                     FilePath(Btn_No, Page) = ""
                     DrawPath(Btn_No, Page) = ""
                     MamePath(Btn_No, Page) = ""
