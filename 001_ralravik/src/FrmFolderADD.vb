@@ -959,15 +959,11 @@ Public Class FrmFolderADD
     ''' </summary>
     Private Function WideAlphaNumToNarrow(ByVal inString As String) As String
         Dim widePattern As New Regex("[０-９]+|[ａ-ｚ]+|[Ａ-Ｚ]+|，|．")
-        Dim outString As String
-        Dim evaluator As MatchEvaluator = New MatchEvaluator(AddressOf ToNarrow)
-        outString = widePattern.Replace(inString, evaluator)
-        Return outString
+        Return widePattern.Replace(inString, New MatchEvaluator(AddressOf ToNarrow))
     End Function
     Private Shared Function ToNarrow(ByVal m As Match) As String
         'Match内の全角アルファベットを半角に変換する 
-        Dim narrow As String = StrConv(m.ToString(), VbStrConv.Narrow, 0)
-        Return narrow
+        Return StrConv(m.ToString(), VbStrConv.Narrow, 0)
     End Function
 
     Private Sub chkAll_CheckedChanged(sender As Object, e As EventArgs) Handles chkAll.CheckedChanged

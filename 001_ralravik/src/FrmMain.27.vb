@@ -133,7 +133,6 @@ Partial Public Class FrmMain
     ''' stored.
     ''' </summary>
     Private Function WideAlphaNumToNarrow(ByVal inString As String) As String
-        Dim ret As String
         ' Only runs of full-width digits and Latin letters, plus the full-width comma and period,
         ' are converted; kana, kanji and other symbols pass through. For example, "ＡＢ１２，" becomes
         ' "AB12,".
@@ -142,13 +141,11 @@ Partial Public Class FrmMain
         Dim reg As New System.Text.RegularExpressions.Regex(patternStr)
 
         Dim p As New System.Text.RegularExpressions.MatchEvaluator(AddressOf ToNarrow)
-        ret = reg.Replace(inString, p)
-        Return ret
+        Return reg.Replace(inString, p)
     End Function
 
     Private Shared Function ToNarrow(ByVal m As System.Text.RegularExpressions.Match) As String
-        Dim ret As String = StrConv(m.ToString(), VbStrConv.Narrow, 0)
-        Return ret
+        Return StrConv(m.ToString(), VbStrConv.Narrow, 0)
     End Function
 #End Region
 

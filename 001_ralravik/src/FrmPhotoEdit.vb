@@ -964,14 +964,12 @@ Public Class FrmPhotoEdit
     ''' </summary>
     Private Function WideAlphaNumToNarrow(inString As String) As String
         Dim regexWideAlphaNum As New Regex("[０-９]+|[ａ-ｚ]+|[Ａ-Ｚ]+|，|．")
-        Dim Result As String = regexWideAlphaNum.Replace(inString, New MatchEvaluator(AddressOf ToNarrow))
-        Return Result
+        Return regexWideAlphaNum.Replace(inString, New MatchEvaluator(AddressOf ToNarrow))
     End Function
 
     Private Shared Function ToNarrow(m As Match) As String
         ' Locale ID 0 uses the default locale.
-        Dim RetString As String = StrConv(m.ToString(), vbNarrow, 0)
-        Return RetString
+        Return StrConv(m.ToString(), vbNarrow, 0)
     End Function
 
     ''' <summary>
