@@ -10,8 +10,8 @@ Public Class Form1
             Dim wpbvalue As String = "wpb_file"
             Dim wpfvalue As String = "wpf_file"
 
-            ' The first two characters of appname pick the extension pair. With the current name
-            ' the .spb/.spf branch applies, and an unmatched prefix keeps the .wpb/.wpf defaults.
+            ' The first two characters of appname pick the extension pair. The current name matches
+            ' no branch, so the .wpb/.wpf defaults stay.
             Select Case Strings.Left(appname, 2)
                 Case "かん"
                     wpbkey = ".wpb"
