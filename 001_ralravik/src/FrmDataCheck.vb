@@ -801,8 +801,8 @@ Public Class FrmDataCheck
 
                     ' FrmKanriKou hands back its entry through the shared KanriTMP buffer. A
                     ' non-empty value means something was entered.
-                    Dim FrmDataCheck As New FrmKanriKou
-                    FrmDataCheck.ShowDialog()
+                    Dim F As New FrmKanriKou
+                    F.ShowDialog()
 
                     If KanriTMP(0) <> "" Or KanriTMP(1) <> "" Then
                         ' Full-width letters, digits, commas and periods in the entry are narrowed
@@ -825,8 +825,8 @@ Public Class FrmDataCheck
                     FrmMain.TabMain.SelectedIndex = 2
                     FrmMain.tabKoukan20_5.SelectedIndex = 0
 
-                    Dim FrmDataCheck As New FrmKanriAdr
-                    FrmDataCheck.ShowDialog()
+                    Dim F As New FrmKanriAdr
+                    F.ShowDialog()
 
                     If KanriTMP(0) <> "" Or KanriTMP(1) <> "" Then
                         KanriTMP(0) = WideAlphaNumToNarrow(KanriTMP(0))
@@ -1000,8 +1000,8 @@ Public Class FrmDataCheck
                 KanriTMP(0) = FrmMain.lstKousyu.Items(GyoumuNo).SubItems(0).Text
                 KanriTMP(1) = FrmMain.lstKousyu.Items(GyoumuNo).SubItems(1).Text
 
-                Dim FrmDataCheck As New FrmKanriKou
-                FrmDataCheck.ShowDialog()
+                Dim F As New FrmKanriKou
+                F.ShowDialog()
 
                 If KanriTMP(0) <> "" Or KanriTMP(1) <> "" Then
                     KanriTMP(0) = WideAlphaNumToNarrow(KanriTMP(0))
@@ -1041,8 +1041,8 @@ Public Class FrmDataCheck
                     KanriTMP(0) = FrmMain.lstAdr1.Items(GyoumuNo).SubItems(0).Text
                     KanriTMP(1) = FrmMain.lstAdr1.Items(GyoumuNo).SubItems(1).Text
                 End If
-                Dim FrmDataCheck As New FrmKanriAdr
-                FrmDataCheck.ShowDialog()
+                Dim F As New FrmKanriAdr
+                F.ShowDialog()
 
                 If KanriTMP(0) <> "" Or KanriTMP(1) <> "" Then
                     KanriTMP(0) = WideAlphaNumToNarrow(KanriTMP(0))
@@ -1212,8 +1212,8 @@ Public Class FrmDataCheck
                     FrmMain.TabMain.SelectedIndex = 2
                     FrmMain.tabDoboku20_5.SelectedIndex = FrmMain.tabDoboku20_5.TabPages.Count - 1
 
-                    Dim FrmDataCheck As New FrmKanriGC
-                    FrmDataCheck.ShowDialog()
+                    Dim F As New FrmKanriGC
+                    F.ShowDialog()
 
                     ' The business-field code and keyword lists have a single column, so only
                     ' KanriTMP(0) is used.
@@ -1230,8 +1230,8 @@ Public Class FrmDataCheck
                     FrmMain.TabMain.SelectedIndex = 2
                     FrmMain.tabDoboku20_5.SelectedIndex = FrmMain.tabDoboku20_5.TabPages.Count - 1
 
-                    Dim FrmDataCheck As New FrmKanriGK
-                    FrmDataCheck.ShowDialog()
+                    Dim F As New FrmKanriGK
+                    F.ShowDialog()
 
                     If KanriTMP(0) <> "" Then
                         KanriTMP(0) = WideAlphaNumToNarrow(KanriTMP(0))
@@ -1260,34 +1260,34 @@ Public Class FrmDataCheck
         ElseIf SelectTxt = "写真情報を入力してください。" Then
             PreviewPath = ErrTMP(lstErrList.SelectedItems(0).Index)
 
-            Dim FrmDataCheck As New FrmPhotoEdit
-            FrmDataCheck.ShowDialog()
+            Dim F As New FrmPhotoEdit
+            F.ShowDialog()
         ElseIf SelectTxt = "写真タイトルを入力してください。" Then
             PreviewPath = ErrTMP(lstErrList.SelectedItems(0).Index)
             ' ErrMess is set to a code naming which title is missing. The plain missing-data case
             ' leaves ErrMess as it is.
             ErrMess = "P_Tit"
 
-            Dim FrmDataCheck As New FrmPhotoEdit
-            FrmDataCheck.ShowDialog()
+            Dim F As New FrmPhotoEdit
+            F.ShowDialog()
         ElseIf SelectTxt = "参考図1のタイトルを入力してください。" Then
             PreviewPath = ErrTMP(lstErrList.SelectedItems(0).Index)
             ErrMess = "D1"
 
-            Dim FrmDataCheck As New FrmPhotoEdit
-            FrmDataCheck.ShowDialog()
+            Dim F As New FrmPhotoEdit
+            F.ShowDialog()
         ElseIf SelectTxt = "参考図2のタイトルを入力してください。" Then
             PreviewPath = ErrTMP(lstErrList.SelectedItems(0).Index)
             ErrMess = "D2"
 
-            Dim FrmDataCheck As New FrmPhotoEdit
-            FrmDataCheck.ShowDialog()
+            Dim F As New FrmPhotoEdit
+            F.ShowDialog()
         ElseIf SelectTxt = "参考図3のタイトルを入力してください。" Then
             PreviewPath = ErrTMP(lstErrList.SelectedItems(0).Index)
             ErrMess = "D3"
 
-            Dim FrmDataCheck As New FrmPhotoEdit
-            FrmDataCheck.ShowDialog()
+            Dim F As New FrmPhotoEdit
+            F.ShowDialog()
         End If
 
         ' The list is not kept after a jump. The next check rebuilds it from the current data.

@@ -35,10 +35,10 @@ Partial Public Class FrmMain
         Dim Offset As Short
         Dim Span As Single
         Dim str As String
-        Dim SexP() As String
+        Dim sChar() As String
         ' Slots 0 to 10 hold one character each for the spaced-out cover fields, so each of those
         ' fields fits only if it has at most 11 characters.
-        ReDim SexP(10)
+        ReDim sChar(10)
         Dim i As Short
         Dim j As Short
         Dim FontHome As String
@@ -184,10 +184,10 @@ Partial Public Class FrmMain
                 ' A single character gets a trailing space so Len - 1 is 1 and not 0 in the step
                 ' below. It then sits at the left end, with the space at the right end.
                 If Len(str) = 1 Then str = str & " "
-                ' Splits the text into single characters in SexP, peeling one off the front each
+                ' Splits the text into single characters in sChar, peeling one off the front each
                 ' pass. The loop below reads them back in the same order through j.
                 For i = 0 To Len(str) - 1
-                    SexP(i) = Strings.Left(str, 1)
+                    sChar(i) = Strings.Left(str, 1)
                     str = Strings.Right(str, Len(str) - 1)
                 Next
                 j = 0
@@ -200,7 +200,7 @@ Partial Public Class FrmMain
                 ' field gives a step of -230, so this loop never runs and nothing is drawn.
                 For i = 184 + Offset To 420 + Offset Step 230 / (Len(str) - 1)
                     .SetTextMatrix(i, 650)
-                    .ShowText(SexP(j))
+                    .ShowText(sChar(j))
                     j = j + 1
                 Next
 
@@ -209,7 +209,7 @@ Partial Public Class FrmMain
                 str = txtSekou.Text
                 If Len(str) = 1 Then str = str & " "
                 For i = 0 To Len(str) - 1
-                    SexP(i) = Strings.Left(str, 1)
+                    sChar(i) = Strings.Left(str, 1)
                     str = Strings.Right(str, Len(str) - 1)
                 Next
                 j = 0
@@ -220,7 +220,7 @@ Partial Public Class FrmMain
                 ' characters give step 20 and x = 94, 114, 134, 154.
                 For i = 94 + Offset To 161 + Offset Step 60 / (Len(str) - 1)
                     .SetTextMatrix(i, 160)
-                    .ShowText(SexP(j))
+                    .ShowText(sChar(j))
                     j = j + 1
                 Next
 
@@ -228,7 +228,7 @@ Partial Public Class FrmMain
                 str = txtKouNo.Text
                 If Len(str) = 1 Then str = str & " "
                 For i = 0 To Len(str) - 1
-                    SexP(i) = Strings.Left(str, 1)
+                    sChar(i) = Strings.Left(str, 1)
                     str = Strings.Right(str, Len(str) - 1)
                 Next
                 j = 0
@@ -237,7 +237,7 @@ Partial Public Class FrmMain
                 If Len(str) = 1 Then str = str & " "
                 For i = 94 + Offset To 161 + Offset Step 60 / (Len(str) - 1)
                     .SetTextMatrix(i, 559)
-                    .ShowText(SexP(j))
+                    .ShowText(sChar(j))
                     j = j + 1
                 Next
 
@@ -245,7 +245,7 @@ Partial Public Class FrmMain
                 str = txtKouName.Text
                 If Len(str) = 1 Then str = str & " "
                 For i = 0 To Len(str) - 1
-                    SexP(i) = Strings.Left(str, 1)
+                    sChar(i) = Strings.Left(str, 1)
                     str = Strings.Right(str, Len(str) - 1)
                 Next
                 j = 0
@@ -254,7 +254,7 @@ Partial Public Class FrmMain
                 If Len(str) = 1 Then str = str & " "
                 For i = 94 + Offset To 161 + Offset Step 60 / (Len(str) - 1)
                     .SetTextMatrix(i, 497)
-                    .ShowText(SexP(j))
+                    .ShowText(sChar(j))
                     j = j + 1
                 Next
 
@@ -262,7 +262,7 @@ Partial Public Class FrmMain
                 str = txtKouKasyo.Text
                 If Len(str) = 1 Then str = str & " "
                 For i = 0 To Len(str) - 1
-                    SexP(i) = Strings.Left(str, 1)
+                    sChar(i) = Strings.Left(str, 1)
                     str = Strings.Right(str, Len(str) - 1)
                 Next
                 j = 0
@@ -271,7 +271,7 @@ Partial Public Class FrmMain
                 If Len(str) = 1 Then str = str & " "
                 For i = 94 + Offset To 161 + Offset Step 60 / (Len(str) - 1)
                     .SetTextMatrix(i, 435)
-                    .ShowText(SexP(j))
+                    .ShowText(sChar(j))
                     j = j + 1
                 Next
 
@@ -279,7 +279,7 @@ Partial Public Class FrmMain
                 str = txtKouAdd.Text
                 If Len(str) = 1 Then str = str & " "
                 For i = 0 To Len(str) - 1
-                    SexP(i) = Strings.Left(str, 1)
+                    sChar(i) = Strings.Left(str, 1)
                     str = Strings.Right(str, Len(str) - 1)
                 Next
                 j = 0
@@ -288,7 +288,7 @@ Partial Public Class FrmMain
                 If Len(str) = 1 Then str = str & " "
                 For i = 94 + Offset To 161 + Offset Step 60 / (Len(str) - 1)
                     .SetTextMatrix(i, 373)
-                    .ShowText(SexP(j))
+                    .ShowText(sChar(j))
                     j = j + 1
                 Next
 
@@ -296,7 +296,7 @@ Partial Public Class FrmMain
                 str = txtKouki.Text
                 If Len(str) = 1 Then str = str & " "
                 For i = 0 To Len(str) - 1
-                    SexP(i) = Strings.Left(str, 1)
+                    sChar(i) = Strings.Left(str, 1)
                     str = Strings.Right(str, Len(str) - 1)
                 Next
                 j = 0
@@ -305,7 +305,7 @@ Partial Public Class FrmMain
                 If Len(str) = 1 Then str = str & " "
                 For i = 94 + Offset To 161 + Offset Step 60 / (Len(str) - 1)
                     .SetTextMatrix(i, 311)
-                    .ShowText(SexP(j))
+                    .ShowText(sChar(j))
                     j = j + 1
                 Next
 
@@ -314,7 +314,7 @@ Partial Public Class FrmMain
                 str = txtChaku.Text
                 If Len(str) = 1 Then str = str & " "
                 For i = 0 To Len(str) - 1
-                    SexP(i) = Strings.Left(str, 1)
+                    sChar(i) = Strings.Left(str, 1)
                     str = Strings.Right(str, Len(str) - 1)
                 Next
                 j = 0
@@ -325,7 +325,7 @@ Partial Public Class FrmMain
                 ' characters give x = 200 and 245.
                 For i = 200 + Offset To 247 + Offset Step 45 / (Len(str) - 1)
                     .SetTextMatrix(i, 311)
-                    .ShowText(SexP(j))
+                    .ShowText(sChar(j))
                     j = j + 1
                 Next
 
@@ -344,7 +344,7 @@ Partial Public Class FrmMain
                 str = txtShun.Text
                 If Len(str) = 1 Then str = str & " "
                 For i = 0 To Len(str) - 1
-                    SexP(i) = Strings.Left(str, 1)
+                    sChar(i) = Strings.Left(str, 1)
                     str = Strings.Right(str, Len(str) - 1)
                 Next
                 j = 0
@@ -353,7 +353,7 @@ Partial Public Class FrmMain
                 If Len(str) = 1 Then str = str & " "
                 For i = 200 + Offset To 247 + Offset Step 45 / (Len(str) - 1)
                     .SetTextMatrix(i, 261)
-                    .ShowText(SexP(j))
+                    .ShowText(sChar(j))
                     j = j + 1
                 Next
 

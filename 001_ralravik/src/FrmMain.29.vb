@@ -310,7 +310,7 @@ Partial Public Class FrmMain
         End If
     End Sub
     '管理項目のテキストボックスマウスオーバー時の動作
-    Private Sub txtS_do1_MouseEnter(sender As Object, e As EventArgs) Handles txtN_Do.MouseEnter, txtN_Do1.MouseEnter, txtN_Min.MouseEnter, txtN_Min1.MouseEnter, txtN_Sec.MouseEnter, txtN_Sec1.MouseEnter,
+    Private Sub txtN_do1_MouseEnter(sender As Object, e As EventArgs) Handles txtN_Do.MouseEnter, txtN_Do1.MouseEnter, txtN_Min.MouseEnter, txtN_Min1.MouseEnter, txtN_Sec.MouseEnter, txtN_Sec1.MouseEnter,
             txtN_Do.Enter, txtN_Do1.Enter, txtN_Min.Enter, txtN_Min1.Enter, txtN_Sec.Enter, txtN_Sec1.Enter
         gbKoukan.Text = "北側境界座標緯度"
         If DN_G = "土木設計24.12機" Or DN_G = "土木設計18.3機" Or DN_G = "工事完成18.3機" Then
@@ -320,7 +320,7 @@ Partial Public Class FrmMain
         End If
     End Sub
     '管理項目のテキストボックスマウスオーバー時の動作
-    Private Sub txtN_do1_MouseEnter(sender As Object, e As EventArgs) Handles txtS_Do.MouseEnter, txtS_Do1.MouseEnter, txtS_Min.MouseEnter, txtS_Min1.MouseEnter, txtS_Sec.MouseEnter, txtS_Sec1.MouseEnter,
+    Private Sub txtS_do1_MouseEnter(sender As Object, e As EventArgs) Handles txtS_Do.MouseEnter, txtS_Do1.MouseEnter, txtS_Min.MouseEnter, txtS_Min1.MouseEnter, txtS_Sec.MouseEnter, txtS_Sec1.MouseEnter,
             txtS_Do.Enter, txtS_Do1.Enter, txtS_Min.Enter, txtS_Min1.Enter, txtS_Sec.Enter, txtS_Sec1.Enter
         gbKoukan.Text = "南側境界座標緯度"
         If DN_G = "土木設計24.12機" Or DN_G = "土木設計18.3機" Or DN_G = "工事完成18.3機" Then

@@ -218,7 +218,7 @@ byb:
         End Try
     End Sub
     '電子黒板の種類を変える
-    Private Sub Men_DenH_Click(sender As Object, e As EventArgs) Handles Mnu_DenH.Click
+    Private Sub Mnu_DenH_Click(sender As Object, e As EventArgs) Handles Mnu_DenH.Click
         Dim Smem As String
         Smem = DN_G
         Dim frm As New frmDenChange()

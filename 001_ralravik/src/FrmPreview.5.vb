@@ -444,9 +444,9 @@ Partial Public Class FrmPreview
             ' Yes blanks the drawing layer and clears DrawPath for this photo, so no drawing is
             ' saved for it. btnCor and btn2 are checked and then unchecked, leaving no tool or
             ' width selected.
-            Dim RdbOff As MsgBoxResult
-            RdbOff = MsgBox("描画機能をOFFにすると現在書き込まれている情報が消去されます。" & vbCr & vbCr & "OFFにしてもよろしいですか？", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
-            Select Case RdbOff
+            Dim Res As MsgBoxResult
+            Res = MsgBox("描画機能をOFFにすると現在書き込まれている情報が消去されます。" & vbCr & vbCr & "OFFにしてもよろしいですか？", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
+            Select Case Res
                 Case MsgBoxResult.Yes
 
                     'BMPに元画像に加工した画像を登録する
