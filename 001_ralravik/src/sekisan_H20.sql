@@ -1,4 +1,4 @@
--- sekisan_H20.dta: the SQLite file the TableAdapters (sekisan_H20DS_dta.26.Designer.vb) read.
+-- sekisan_H20.dta: the SQLite file the TableAdapters (sekisan_H20DS_dta.TableAdapters.Designer.vb) read.
 -- The build turns this script into bin/sekisan_H20.dta (sqlite3). Sample rows only.
 -- ふりがな columns hold full-width katakana: the kana buttons of FrmFolderADD filter them with GLOB '[ア-オ]*' etc.
 -- No row may hold "未選択" or "非表示": the forms pass them as keys that match nothing.
