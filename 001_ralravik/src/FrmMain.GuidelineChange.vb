@@ -123,9 +123,6 @@ Partial Public Class FrmMain
 
         L_K3.Text = "工事実績システム"
 
-        ' MaxLength does not cut text that is already in the box or set from code, so the text is
-        ' shortened before the limit is lowered.
-        txtKouTNo.Text = Strings.Left(txtKouTNo.Text, If(DN_G = "工事完成18.3機", 16, 11))
         txtKouTNo.MaxLength = 11
 
         L_K1.Text = "工事実績システム"
@@ -136,11 +133,6 @@ Partial Public Class FrmMain
         L_K6.Text = "請負者名"
         btnHC.Location = New System.Drawing.Point(204, 26)
         txtHNo.Size = New System.Drawing.Point(97, 20)
-        ' Cut to eight characters for the same reason, before MaxLength drops to 8. Versions that
-        ' widen it to 127 below keep the text.
-        If Not (DN_G = "工事完成22.9" Or DN_G = "工事完成24.12機" Or DN_G = "工事完成28.3機" Or DN_G = "工事完成31.3機" Or DN_G = "工事完成R4.3機" Or DN_G = "工事完成R5.3機") Then
-            txtHNo.Text = Strings.Left(txtHNo.Text, 8)
-        End If
         txtHNo.MaxLength = 8
         txtHNo.TextAlign = HorizontalAlignment.Center
 
@@ -285,6 +277,11 @@ Partial Public Class FrmMain
             L_K5.Text = "受注者コード"
             L_K6.Text = "受注者名"
         End If
+
+        ' MaxLength does not cut text that is already in the box or set from code, so both boxes
+        ' are cut to the limit that this version ends up with.
+        txtKouTNo.Text = Strings.Left(txtKouTNo.Text, txtKouTNo.MaxLength)
+        txtHNo.Text = Strings.Left(txtHNo.Text, txtHNo.MaxLength)
 
         'テンプレート28　３１　土木設計
         If DN_G = "土木設計28.3" Or DN_G = "土木設計28.3電" Or DN_G = "土木設計28.3機" Then
