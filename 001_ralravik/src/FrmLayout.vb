@@ -10,7 +10,6 @@ Public Class FrmLayout
 
         ' Any close other than OK undoes the live writes.
         If Not KeepLayout Then PageLayout(Page) = NowLayout
-        KeepLayout = False
 
     End Sub
 
