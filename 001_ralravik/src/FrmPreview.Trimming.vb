@@ -131,9 +131,11 @@ Partial Public Class FrmPreview
         End If
 
         '切り取った画像の読み込み
-        Dim stream As System.IO.FileStream = New System.IO.FileStream(PreviewPath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-        bmpMain = System.Drawing.Image.FromStream(New System.IO.MemoryStream(New System.IO.BinaryReader(stream).ReadBytes(CInt(stream.Length))))
-        stream.Close()
+        Using stream As New System.IO.FileStream(PreviewPath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+            Using img As System.Drawing.Image = System.Drawing.Image.FromStream(stream)
+                bmpMain = New Bitmap(img)
+            End Using
+        End Using
 
         If MamePreview = False Then
             TurnVal = PhotoTurn(Btn_No, Page)
