@@ -273,7 +273,7 @@ Partial Public Class FrmMain
         ' and text slot is converted to black RTF.
         Buf = Strings.Left(tempVer, 13)
         If Buf <> "ファイルチェック：wpf5" And Buf <> "ファイルチェック：wpf6" And Buf <> "ファイルチェック：wpf7" And Buf <> "ファイルチェック：wpf8" And
-           Buf <> "ファイルチェック：wpf9" And Buf <> "ファイルチェック：wpfA" And Buf <> "ファイルチェック：wpfB" Then
+           Buf <> "ファイルチェック：wpf9" And Buf <> "ファイルチェック：wpfA" And Buf <> "ファイルチェック：wpfB" And Buf <> "ファイルチェック：wpfC" Then
             For Page_B = 1 To MaxPage
                 For Btn_B = 0 To 2
                     RTxtWord.Text = TextData(Btn_B, Page_B)

@@ -103,6 +103,18 @@ Public Class DeliveryTests
         Assert.Equal({"000護岸工", "001擁壁工", "PhotoData"}, Directory.GetDirectories(Kubun).Select(Function(x) Path.GetFileName(x)).OrderBy(Function(x) x, StringComparer.Ordinal))
     End Sub
 
+    ' 電子納品モードで保存したアルバムを開き直すと、写真ページの欄は保存したとおり空のまま（文字として RTF に包み直さない）
+    <Fact>
+    Public Sub SavedAlbumReopensWithSlotsAsWritten()
+        f.TxtTitle.Text = "護岸工事"
+        PathName = EnvPath & "\album.wpf" : PathNameB = ""
+        Run("FileUpdate")
+        ChangeTag = "" : Run("NewFile")
+        BuOpen = True : PLUS = True   ' 保存は PathName を album\album.wpf に置き直している
+        Run("FileOpen_Sub")
+        Assert.Equal({"護岸工事", "", ""}, {f.TxtTitle.Text, TextData(0, 1), PhotoTitle(0, 1)})
+    End Sub
+
     ' 写真情報編集: 参考図の上書きを確かめたあとファイル選択を取り消すと、登録済みの参考図とその記録が残る
     <Fact>
     Public Sub CancelledDrawingReplaceKeepsDrawing()
