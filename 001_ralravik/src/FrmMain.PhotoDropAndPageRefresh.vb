@@ -38,7 +38,12 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub PctPhoto1_DragEnter(sender As Object, e As DragEventArgs) Handles PctPhoto1.DragEnter, PctPhoto2.DragEnter, PctPhoto3.DragEnter
-        e.Effect = DragDropEffects.Copy
+        ' Only files, or a photo dragged from the list (Dragpath), can be dropped.
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Or Dragpath <> "" Then
+            e.Effect = DragDropEffects.Copy
+        Else
+            e.Effect = DragDropEffects.None
+        End If
     End Sub
 
     Private Sub PctPhoto1_DragDrop(sender As Object, e As DragEventArgs) Handles PctPhoto1.DragDrop, PctPhoto2.DragDrop, PctPhoto3.DragDrop

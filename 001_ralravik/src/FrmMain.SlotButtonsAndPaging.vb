@@ -660,6 +660,9 @@ Partial Public Class FrmMain
             ' Btn_No must be set before MameImgred, which reads the slot from it.
             Btn_No = 0
             MameImgred()
+        End If
+        ' MameImgred clears the path of an inset it cannot read, which then shows no image.
+        If MamePath(0, Page) <> "" Then
             PctMame1.Image = MametmpImg(0)
             MameSize(0, Page) = Format(FileLen(MamePath(0, Page)), "0,0")
         Else
@@ -669,6 +672,8 @@ Partial Public Class FrmMain
         If MamePath(1, Page) <> "" Then
             Btn_No = 1
             MameImgred()
+        End If
+        If MamePath(1, Page) <> "" Then
             PctMame2.Image = MametmpImg(1)
             MameSize(1, Page) = Format(FileLen(MamePath(1, Page)), "0,0")
         Else
@@ -678,6 +683,8 @@ Partial Public Class FrmMain
         If MamePath(2, Page) <> "" Then
             Btn_No = 2
             MameImgred()
+        End If
+        If MamePath(2, Page) <> "" Then
             PctMame3.Image = MametmpImg(2)
             MameSize(2, Page) = Format(FileLen(MamePath(2, Page)), "0,0")
         Else
@@ -701,8 +708,10 @@ Partial Public Class FrmMain
     Private Sub PctMame1_DragEnter(sender As Object, e As DragEventArgs) Handles PctMame1.DragEnter
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             e.Effect = DragDropEffects.Copy
-        Else
+        ElseIf Dragpath <> "" Then
             e.Effect = DragDropEffects.Copy
+        Else
+            e.Effect = DragDropEffects.None
         End If
     End Sub
 
@@ -720,8 +729,10 @@ Partial Public Class FrmMain
     Private Sub PctMame2_DragEnter(sender As Object, e As DragEventArgs) Handles PctMame2.DragEnter
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             e.Effect = DragDropEffects.Copy
-        Else
+        ElseIf Dragpath <> "" Then
             e.Effect = DragDropEffects.Copy
+        Else
+            e.Effect = DragDropEffects.None
         End If
     End Sub
 
@@ -739,8 +750,10 @@ Partial Public Class FrmMain
     Private Sub PctMame3_DragEnter(sender As Object, e As DragEventArgs) Handles PctMame3.DragEnter
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             e.Effect = DragDropEffects.Copy
-        Else
+        ElseIf Dragpath <> "" Then
             e.Effect = DragDropEffects.Copy
+        Else
+            e.Effect = DragDropEffects.None
         End If
     End Sub
 

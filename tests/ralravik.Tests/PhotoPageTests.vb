@@ -63,6 +63,17 @@ Public Class PhotoPageTests
         Assert.Equal({Pics & "\p1.jpg", Pics & "\p2.jpg", Pics & "\p3.jpg"}, {FilePath(0, 1), FilePath(1, 1), FilePath(2, 1)})
         Assert.NotNull(f.PctPhoto3.BackgroundImage)
         Assert.Equal("", Dragpath)
+        ' 文字のドラッグは写真にも豆図にも落とせない
+        For Each c As Control In {f.PctPhoto1, f.PctMame1}
+            Dim t As New DragEventArgs(New DataObject("text"), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+            Raise(c, "OnDragEnter", t)
+            Assert.Equal(DragDropEffects.None, t.Effect)
+        Next
+        ' 豆図のファイルが読めなくなっていると、ページは前の豆図を残さずに描ける
+        Mamezu(0, 1) = 1 : MamePath(0, 1) = Pics & "\p1.jpg" : Run("PageReflesh")
+        Assert.NotNull(f.PctMame1.Image)
+        File.WriteAllText(Pics & "\p1.jpg", "x") : Run("PageReflesh")
+        Assert.Equal({"", Nothing}, {MamePath(0, 1), f.PctMame1.Image})
     End Sub
 
     ' FrmPreview は開くと写真を読み、ドラッグした範囲をトリミングし、描画 ON で閉じると描画を DrawTemp に保存する
