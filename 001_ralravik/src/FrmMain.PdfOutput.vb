@@ -2269,8 +2269,12 @@ Partial Public Class FrmMain
 
 ' Reached only through On Error GoTo L0. Resume Next carries on at the statement after the one
 ' that failed, so a photo, drawing or inset that cannot be read leaves its frame part-drawn and
-' the export goes on. The Exit Sub above keeps normal flow out of this label.
+' the export goes on. The Exit Sub above keeps normal flow out of this label. The slot's working
+' bitmap is dropped and temp.jpg becomes a blank (transparent) PNG, so the image the frame then
+' reads back draws nothing instead of the previous one.
 L0:
+        tmpImg(cnt) = Nothing
+        Call New Bitmap(1, 1).Save(Path.GetFullPath(EnvPath & "\temp.jpg"), ImageFormat.Png)
         Resume Next
 
     End Sub

@@ -304,6 +304,7 @@ Partial Public Class FrmMain
                                     PicH = 86
                                 End If
                                 e.Graphics.DrawImage(New Bitmap(Img), 15 + Hosei + (60 - PicW / 2) + Hoko, i * 91 + 6 + (43 - PicH / 2), PicW, PicH)
+                                Img.Dispose()
                             End If
                         Else
                             ' WFont holds D_TextF at this point in this layout.
@@ -1353,8 +1354,12 @@ Partial Public Class FrmMain
 
 L1:
         ' Any runtime error after an On Error GoTo L1 continues at the statement after the one
-        ' that failed. An unreadable image file therefore does not abort the page; statements that
-        ' need the missing bitmap are skipped the same way when they fail.
+        ' that failed. An unreadable image file therefore does not abort the page. The three
+        ' working bitmaps are disposed first, so the statements that would draw the missing image
+        ' fail the same way and its frame stays empty instead of showing a slot's earlier bitmap.
+        For Each Bmp As Bitmap In tmpImg
+            Bmp.Dispose()
+        Next
         Resume Next
     End Sub
 

@@ -93,16 +93,30 @@ Public Class OutputTests
                       CType(fm, FrmPrint).BtnOK.PerformClick()
                   End Sub, Sub() Invoke("PrintReady"))
         Assert.Equal({2, 0, 0}, sheets)
+        ' 読めない黒板の画像の枠には何も描かず、同じ欄の写真を描き替えない
+        File.WriteAllText(EnvPath & "\bad.jpg", "x") : MamePath(0, 1) = EnvPath & "\bad.jpg" : Mamezu(0, 1) = 1
+        PrtPage = 1 : LastPrtPage = 1
+        Using b As New Bitmap(794, 1123), g = Graphics.FromImage(b)
+            g.Clear(Color.White)
+            Dim e As New PrintPageEventArgs(g, Rectangle.Empty, Rectangle.Empty, f.PrtDocPage.DefaultPageSettings)
+            GetType(FrmMain).GetMethod("PrtDocPage_PrintPage", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.PrtDocPage, e})
+            ' 96 dpi で写真の中ほど (75, 49 mm) と黒板の枠の中ほど (168, 77 mm)
+            Assert.True(b.GetPixel(283, 185).B > 150)
+            Assert.Equal(Color.White.ToArgb, b.GetPixel(635, 291).ToArgb)
+        End Using
     End Sub
 
     <Fact>
     Public Sub PdfOutputWritesCoverAndPagesAndPreviewStillDrawsPhotos()
+        ' 1 ページ目の 1 枚目には読めない黒板の画像。その枠には写真を描き替えない
+        File.WriteAllText(EnvPath & "\bad.jpg", "x") : MamePath(0, 1) = EnvPath & "\bad.jpg" : Mamezu(0, 1) = 1
         ExportPdf(Sub(p) p.BtnOK.PerformClick())
         Dim rd As New PdfReader(Path.Combine(EnvPath, "album.pdf"))
         Assert.Equal(3, rd.NumberOfPages)
         For n = 2 To 3
             Dim page = System.Text.Encoding.ASCII.GetString(rd.GetPageContent(n))
-            Assert.Contains(" Do", page)                                      ' 写真
+            Dim xo = rd.GetPageN(n).GetAsDict(PdfName.RESOURCES).GetAsDict(PdfName.XOBJECT)
+            Assert.Equal(If(n = 2, 3, 1), xo.Keys.Cast(Of PdfName).Count(Function(k) CType(PdfReader.GetPdfObject(xo.Get(k)), PdfDictionary).GetAsNumber(PdfName.WIDTH).IntValue > 1)) ' 写真
             Assert.True(page.Split({"Tj"}, StringSplitOptions.None).Length > 20) ' 見出しと説明を1字ずつ
         Next
         ' PDF 出力の後の写真ページプレビューにも写真(青)が見える
