@@ -182,25 +182,25 @@ Partial Public Class FrmMain
         If RTxtPhotoTitleR1.Visible = True Then
             ' The scratch font is set from the target's selection before SelectedRtf is read, so
             ' the inserted RTF carries the target's family, size and style. SelectionFont is
-            ' Nothing when the target selection spans more than one font, so the selection must
-            ' use a single font.
-            RTxtTemp.Font = New System.Drawing.Font(RTxtPhotoTitleR1.SelectionFont.FontFamily, RTxtPhotoTitleR1.SelectionFont.Size, RTxtPhotoTitleR1.SelectionFont.Style)
+            ' Nothing when the target selection spans more than one font; the box's own font is
+            ' taken then.
+            RTxtTemp.Font = If(RTxtPhotoTitleR1.SelectionFont, RTxtPhotoTitleR1.Font)
             TextInU(RTxtPhotoTitleR1, RTxtTemp.SelectedRtf)
         ElseIf RTxtPhotoTitleR2.Visible = True Then
-            RTxtTemp.Font = New System.Drawing.Font(RTxtPhotoTitleR2.SelectionFont.FontFamily, RTxtPhotoTitleR2.SelectionFont.Size, RTxtPhotoTitleR2.SelectionFont.Style)
+            RTxtTemp.Font = If(RTxtPhotoTitleR2.SelectionFont, RTxtPhotoTitleR2.Font)
             TextInU(RTxtPhotoTitleR2, RTxtTemp.SelectedRtf)
         ElseIf RTxtPhotoTitleR3.Visible = True Then
-            RTxtTemp.Font = New System.Drawing.Font(RTxtPhotoTitleR3.SelectionFont.FontFamily, RTxtPhotoTitleR3.SelectionFont.Size, RTxtPhotoTitleR3.SelectionFont.Style)
+            RTxtTemp.Font = If(RTxtPhotoTitleR3.SelectionFont, RTxtPhotoTitleR3.Font)
             TextInU(RTxtPhotoTitleR3, RTxtTemp.SelectedRtf)
         End If
         If RTxtBoxR1.Visible = True Then
-            RTxtTemp.Font = New System.Drawing.Font(RTxtBoxR1.SelectionFont.FontFamily, RTxtBoxR1.SelectionFont.Size, RTxtBoxR1.SelectionFont.Style)
+            RTxtTemp.Font = If(RTxtBoxR1.SelectionFont, RTxtBoxR1.Font)
             TextInU(RTxtBoxR1, RTxtTemp.SelectedRtf)
         ElseIf RTxtBoxR2.Visible = True Then
-            RTxtTemp.Font = New System.Drawing.Font(RTxtBoxR2.SelectionFont.FontFamily, RTxtBoxR2.SelectionFont.Size, RTxtBoxR2.SelectionFont.Style)
+            RTxtTemp.Font = If(RTxtBoxR2.SelectionFont, RTxtBoxR2.Font)
             TextInU(RTxtBoxR2, RTxtTemp.SelectedRtf)
         Else
-            RTxtTemp.Font = New System.Drawing.Font(RTxtBoxR3.SelectionFont.FontFamily, RTxtBoxR3.SelectionFont.Size, RTxtBoxR3.SelectionFont.Style)
+            RTxtTemp.Font = If(RTxtBoxR3.SelectionFont, RTxtBoxR3.Font)
             TextInU(RTxtBoxR3, RTxtTemp.SelectedRtf)
         End If
         ' Cleared so the next insert starts from an empty buffer and carries no leftover text or

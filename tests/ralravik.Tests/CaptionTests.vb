@@ -125,6 +125,9 @@ Public Class CaptionTests
         f.MenuTan1.Text = "AB" : Run("MenuTan1_Click", Nothing, EventArgs.Empty)
         b.SelectedText = "q"
         Assert.Equal("vABqyz", b.Text)
+        ' 書式の違う文字にまたがる選択（SelectionFont が Nothing）も単語で置き換わる
+        b.Select(0, 5) : Run("MenuTan1_Click", Nothing, EventArgs.Empty)
+        Assert.Equal("ABz", b.Text)
     End Sub
 
 End Class
