@@ -757,7 +757,8 @@ Partial Public Class FrmMain
 
         If TxtFilePath.Text <> "" Then
 
-            ' An error stops the load silently. Items added before it stay in the list.
+            ' An error stops the load silently. Items added before it stay in the list. A file that
+            ' cannot be read as an image is no such error: it gets a blank thumbnail.
             Try
                 Dim f As FileInfo
 
@@ -799,13 +800,17 @@ Partial Public Class FrmMain
                             ' The thumbnail is drawn while the stream is still open, because an
                             ' image read from a stream needs that stream. The copy that
                             ' createThumbnail returns remains usable after the stream closes.
-                            Using fs As FileStream = File.OpenRead(TxtFilePath.Text & "\" & f.Name)
+                            Try
+                                Using fs As FileStream = File.OpenRead(TxtFilePath.Text & "\" & f.Name)
 
-                                Dim img = Image.FromStream(fs, False, False)
-                                Dim thum = createThumbnail(img, s, t)
-                                ImgView.Images.Add(thum)
-                                img.Dispose()
-                            End Using
+                                    Dim img = Image.FromStream(fs, False, False)
+                                    Dim thum = createThumbnail(img, s, t)
+                                    ImgView.Images.Add(thum)
+                                    img.Dispose()
+                                End Using
+                            Catch ex As Exception
+                                ImgView.Images.Add(New Bitmap(s, t))
+                            End Try
 
                             ' For example, the 15th of 60 images shows 25%. GCNT is at least 1
                             ' here, because this line only runs for a matching file.

@@ -309,18 +309,24 @@ Partial Public Class FrmMain
                         lstitem = New ListViewItem(f.Name, LstSMN.Items.Count)
                         LstSMN.Items.Add(lstitem)
                         If RdoImageN2.Checked = False Then
-                            'ディスクに保存されているファイルから読込
-                            Using st As System.IO.FileStream = System.IO.File.OpenRead(tv_Folder.SelectedNode.Name & "\" & f.Name)
-                                'Imageオブジェクトを作成する
-                                Dim img As System.Drawing.Image =
-                                      System.Drawing.Image.FromStream(st, False, False)
-                                Dim myThumbnail As System.Drawing.Image =
-                                    createThumbnail(img, x, tate)
-                                'ImageListに追加
-                                ImgView2.Images.Add(myThumbnail)
-                                img.Dispose()
+                            ' A file that cannot be read as an image gets a blank thumbnail, so the
+                            ' listing goes on and each later item keeps its own image.
+                            Try
+                                'ディスクに保存されているファイルから読込
+                                Using st As System.IO.FileStream = System.IO.File.OpenRead(tv_Folder.SelectedNode.Name & "\" & f.Name)
+                                    'Imageオブジェクトを作成する
+                                    Dim img As System.Drawing.Image =
+                                          System.Drawing.Image.FromStream(st, False, False)
+                                    Dim myThumbnail As System.Drawing.Image =
+                                        createThumbnail(img, x, tate)
+                                    'ImageListに追加
+                                    ImgView2.Images.Add(myThumbnail)
+                                    img.Dispose()
 
-                            End Using
+                                End Using
+                            Catch ex As Exception
+                                ImgView2.Images.Add(New Bitmap(x, tate))
+                            End Try
                         End If
 
                     End If

@@ -75,6 +75,9 @@ Public Class DeliveryTests
         DropTwoPhotos()
         Assert.Equal({"P0000001.JPG", "P0000002.JPG"}, Directory.GetFiles(Kubun & "\000護岸工").Select(Function(x) Path.GetFileName(x)).OrderBy(Function(x) x))
         Assert.Equal("護岸工", Dta("000護岸工", "P0000001")(5))
+        ' 読めない画像が先にあっても、一覧は続き、どの写真も一覧に並ぶ
+        File.WriteAllText(Kubun & "\000護岸工\A.JPG", "x") : Run("LstSMN_Reflesh")
+        Assert.Equal({3, 3}, {f.LstSMN.Items.Count, f.ImgView2.Images.Count})
         ' 一覧から 道路土工 の節へドラッグ
         GetType(FrmMain).GetField("SMNMove", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, Node("000護岸工").Name)
         Dim target = Node("001道路土工")

@@ -74,6 +74,9 @@ Public Class PhotoPageTests
         Assert.NotNull(f.PctMame1.Image)
         File.WriteAllText(Pics & "\p1.jpg", "x") : Run("PageReflesh")
         Assert.Equal({"", Nothing}, {MamePath(0, 1), f.PctMame1.Image})
+        ' 読めない p1.jpg があっても、フォルダの一覧は残りの写真まで続く
+        Run("imgListReflesh")
+        Assert.Equal({3, 3}, {f.LstFile.Items.Count, f.ImgView.Images.Count})
     End Sub
 
     ' FrmPreview は開くと写真を読み、ドラッグした範囲をトリミングし、描画 ON で閉じると描画を DrawTemp に保存する
