@@ -365,8 +365,10 @@ Partial Public Class FrmMain
             For Btn_No = 0 To 2
                 If DrawPath(Btn_No, Page) <> "" And FilePath(Btn_No, Page) <> "" Then
 
+                    ' Each image is copied before its stream is closed, because an image read from a
+                    ' stream needs that stream while it is rotated, measured and drawn.
                     Dim fs As New FileStream(FilePath(Btn_No, Page), FileMode.Open, FileAccess.Read)
-                    Dim pictmp As Bitmap = Image.FromStream(fs)
+                    Dim pictmp As Bitmap = New Bitmap(Image.FromStream(fs))
                     fs.Close()
 
                     '90度毎の回転
@@ -398,7 +400,7 @@ Partial Public Class FrmMain
                     ' The overlay's stream is closed before the PNG is saved back to the same
                     ' DrawPath.
                     Dim fs2 As New FileStream(DrawPath(Btn_No, Page), FileMode.Open, FileAccess.Read)
-                    pictmp = Image.FromStream(fs2)
+                    pictmp = New Bitmap(Image.FromStream(fs2))
                     fs2.Close()
 
                     ' Only overlays still at the full 1584x1188 canvas are cropped. Once cropped

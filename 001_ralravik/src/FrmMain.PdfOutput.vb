@@ -746,7 +746,7 @@ Partial Public Class FrmMain
                                 On Error GoTo L0
                                 If FilePath(cnt, PrtPage) <> "" Then
                                     Dim fs As New FileStream(FilePath(cnt, PrtPage), FileMode.Open, FileAccess.Read)
-                                    Dim PicImage As Bitmap = CType(Bitmap.FromStream(fs), Bitmap)
+                                    Dim PicImage As Bitmap = New Bitmap(Bitmap.FromStream(fs))
                                     fs.Close()
 
                                     '印刷用に調整
@@ -830,7 +830,7 @@ Partial Public Class FrmMain
                                         ' added after it so it lies over the photo.
                                         PicImage.Dispose()
                                         fs = New FileStream(DrawPath(cnt, PrtPage), FileMode.Open, FileAccess.Read)
-                                        PicImage = CType(Bitmap.FromStream(fs), Bitmap)
+                                        PicImage = New Bitmap(Bitmap.FromStream(fs))
                                         fs.Close()
 
                                         dWidth = PicImage.Width / PicImage.Height
@@ -949,7 +949,7 @@ Partial Public Class FrmMain
                                 On Error GoTo L0
                                 If FilePath(cnt, PrtPage) <> "" Then
                                     Dim fs As New FileStream(FilePath(cnt, PrtPage), FileMode.Open, FileAccess.Read)
-                                    Dim PicImage As Bitmap = CType(Bitmap.FromStream(fs), Bitmap)
+                                    Dim PicImage As Bitmap = New Bitmap(Bitmap.FromStream(fs))
                                     fs.Close()
 
                                     '印刷用に調整
@@ -1011,7 +1011,7 @@ Partial Public Class FrmMain
                                     If DrawPath(cnt, PrtPage) <> "" Then
                                         PicImage.Dispose()
                                         fs = New FileStream(DrawPath(cnt, PrtPage), FileMode.Open, FileAccess.Read)
-                                        PicImage = CType(Bitmap.FromStream(fs), Bitmap)
+                                        PicImage = New Bitmap(Bitmap.FromStream(fs))
                                         fs.Close()
 
                                         dWidth = PicImage.Width / PicImage.Height
@@ -1246,7 +1246,7 @@ Partial Public Class FrmMain
                             '写真イメージ印刷
                             If FilePath(0, PrtPage) <> "" Then
                                 Dim fs As New FileStream(FilePath(0, PrtPage), FileMode.Open, FileAccess.Read)
-                                Dim PicImage As Bitmap = CType(Bitmap.FromStream(fs), Bitmap)
+                                Dim PicImage As Bitmap = New Bitmap(Bitmap.FromStream(fs))
                                 fs.Close()
 
                                 '印刷用に調整
@@ -1289,7 +1289,7 @@ Partial Public Class FrmMain
                                 If DrawPath(0, PrtPage) <> "" Then
                                     PicImage.Dispose()
                                     fs = New FileStream(DrawPath(0, PrtPage), FileMode.Open, FileAccess.Read)
-                                    PicImage = CType(Bitmap.FromStream(fs), Bitmap)
+                                    PicImage = New Bitmap(Bitmap.FromStream(fs))
                                     fs.Close()
                                     dWidth = PicImage.Width / PicImage.Height
                                     If dWidth >= 1.33 Then
@@ -1326,7 +1326,7 @@ Partial Public Class FrmMain
                             '写真イメージ印刷
                             If FilePath(1, PrtPage) <> "" Then
                                 Dim fs As New FileStream(FilePath(1, PrtPage), FileMode.Open, FileAccess.Read)
-                                Dim PicImage As Bitmap = CType(Bitmap.FromStream(fs), Bitmap)
+                                Dim PicImage As Bitmap = New Bitmap(Bitmap.FromStream(fs))
                                 fs.Close()
 
                                 '印刷用に調整
@@ -1369,7 +1369,7 @@ Partial Public Class FrmMain
                                 If DrawPath(1, PrtPage) <> "" Then
                                     PicImage.Dispose()
                                     fs = New FileStream(DrawPath(1, PrtPage), FileMode.Open, FileAccess.Read)
-                                    PicImage = CType(Bitmap.FromStream(fs), Bitmap)
+                                    PicImage = New Bitmap(Bitmap.FromStream(fs))
                                     fs.Close()
                                     dWidth = PicImage.Width / PicImage.Height
                                     If dWidth >= 0.75 Then
@@ -1735,7 +1735,7 @@ Partial Public Class FrmMain
                             '写真イメージ印刷
                             If FilePath(1, PrtPage) <> "" Then
                                 Dim fs As New FileStream(FilePath(1, PrtPage), FileMode.Open, FileAccess.Read)
-                                Dim PicImage As Bitmap = CType(Bitmap.FromStream(fs), Bitmap)
+                                Dim PicImage As Bitmap = New Bitmap(Bitmap.FromStream(fs))
                                 fs.Close()
 
                                 '印刷用に調整
@@ -1778,7 +1778,7 @@ Partial Public Class FrmMain
                                 If DrawPath(1, PrtPage) <> "" Then
                                     PicImage.Dispose()
                                     fs = New FileStream(DrawPath(1, PrtPage), FileMode.Open, FileAccess.Read)
-                                    PicImage = CType(Bitmap.FromStream(fs), Bitmap)
+                                    PicImage = New Bitmap(Bitmap.FromStream(fs))
                                     fs.Close()
                                     dWidth = PicImage.Width / PicImage.Height
                                     If dWidth >= 1.33 Then
@@ -1814,7 +1814,7 @@ Partial Public Class FrmMain
                             '写真イメージ印刷
                             If FilePath(0, PrtPage) <> "" Then
                                 Dim fs As New FileStream(FilePath(0, PrtPage), FileMode.Open, FileAccess.Read)
-                                Dim PicImage As Bitmap = CType(Bitmap.FromStream(fs), Bitmap)
+                                Dim PicImage As Bitmap = New Bitmap(Bitmap.FromStream(fs))
                                 fs.Close()
 
                                 '印刷用に調整
@@ -1856,7 +1856,7 @@ Partial Public Class FrmMain
                                 If DrawPath(0, PrtPage) <> "" Then
                                     PicImage.Dispose()
                                     fs = New FileStream(DrawPath(0, PrtPage), FileMode.Open, FileAccess.Read)
-                                    PicImage = CType(Bitmap.FromStream(fs), Bitmap)
+                                    PicImage = New Bitmap(Bitmap.FromStream(fs))
                                     fs.Close()
                                     dWidth = PicImage.Width / PicImage.Height
                                     If dWidth >= 0.75 Then

@@ -26,8 +26,9 @@ Partial Public Class FrmMain
             DrawSize(Btn_No, Page) = Format(FileLen(DrawPath(Btn_No, Page)), "0,0")
 
             Dim fs As New FileStream(DrawPath(Btn_No, Page), FileMode.Open, FileAccess.Read)
-            Dim bmp As System.Drawing.Bitmap = Bitmap.FromStream(fs)
-            ' The stream is closed before Save so the same path can be opened for writing.
+            Dim bmp As System.Drawing.Bitmap = New Bitmap(Bitmap.FromStream(fs))
+            ' The stream is closed before Save so the same path can be opened for writing; the
+            ' copy above no longer needs it.
             fs.Close()
             ' The file itself is rotated 90 degrees each press, so each turn accumulates on disk.
             bmp.RotateFlip(System.Drawing.RotateFlipType.Rotate90FlipNone)
