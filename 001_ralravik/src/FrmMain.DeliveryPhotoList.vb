@@ -181,25 +181,30 @@ Partial Public Class FrmMain
             PrintLine(DataFile, "")
             'EXIFデータの取り出し（撮影日時）
 
-            Dim image As System.Drawing.Bitmap = New System.Drawing.Bitmap(IO.Path.GetFullPath(PreviewPath))
             Dim d As Date = New Date(2001, 1, 1)
-            ' Tag 0x9003 is the EXIF DateTimeOriginal field. Type 2 is ASCII in the form
-            ' yyyy:MM:dd HH:mm:ss, ended by a null.
-            For Each pro As System.Drawing.Imaging.PropertyItem In image.PropertyItems
-                ' 日付を入れる
-                If (pro.Id = &H9003) And (pro.Type = 2) Then
-                    Dim strDate As String = System.Text.Encoding.ASCII.GetString(pro.Value)
-                    strDate = strDate.Trim(ControlChars.NullChar)
-                    ' A year of 0000 is skipped. In that case, when the date cannot be read, and
-                    ' when the tag is missing, the fallback date already in d is written.
-                    Dim pd As Date
-                    If Microsoft.VisualBasic.Left(strDate.ToString, 4) <> "0000" AndAlso Date.TryParseExact(strDate, "yyyy:MM:dd HH:mm:ss", Nothing, System.Globalization.DateTimeStyles.None, pd) Then
-                        d = pd
+            ' A file that cannot be read as an image keeps the fallback date too, so the photo is still
+            ' registered and the next one gets the next number.
+            Try
+                Dim image As System.Drawing.Bitmap = New System.Drawing.Bitmap(IO.Path.GetFullPath(PreviewPath))
+                ' Tag 0x9003 is the EXIF DateTimeOriginal field. Type 2 is ASCII in the form
+                ' yyyy:MM:dd HH:mm:ss, ended by a null.
+                For Each pro As System.Drawing.Imaging.PropertyItem In image.PropertyItems
+                    ' 日付を入れる
+                    If (pro.Id = &H9003) And (pro.Type = 2) Then
+                        Dim strDate As String = System.Text.Encoding.ASCII.GetString(pro.Value)
+                        strDate = strDate.Trim(ControlChars.NullChar)
+                        ' A year of 0000 is skipped. In that case, when the date cannot be read, and
+                        ' when the tag is missing, the fallback date already in d is written.
+                        Dim pd As Date
+                        If Microsoft.VisualBasic.Left(strDate.ToString, 4) <> "0000" AndAlso Date.TryParseExact(strDate, "yyyy:MM:dd HH:mm:ss", Nothing, System.Globalization.DateTimeStyles.None, pd) Then
+                            d = pd
+                        End If
                     End If
-                End If
-            Next pro
-            ' Disposing releases the hold the Bitmap keeps on the photo file.
-            image.Dispose()
+                Next pro
+                ' Disposing releases the hold the Bitmap keeps on the photo file.
+                image.Dispose()
+            Catch ex As Exception
+            End Try
             Dim datestr As String = d.Year.ToString("0000") & "-" & d.Month.ToString("00") & "-" & d.Day.ToString("00")
             PrintLine(DataFile, datestr)
             PrintLine(DataFile, "")

@@ -75,9 +75,6 @@ Public Class DeliveryTests
         DropTwoPhotos()
         Assert.Equal({"P0000001.JPG", "P0000002.JPG"}, Directory.GetFiles(Kubun & "\000護岸工").Select(Function(x) Path.GetFileName(x)).OrderBy(Function(x) x))
         Assert.Equal("護岸工", Dta("000護岸工", "P0000001")(5))
-        ' 読めない画像が先にあっても、一覧は続き、どの写真も一覧に並ぶ
-        File.WriteAllText(Kubun & "\000護岸工\A.JPG", "x") : Run("LstSMN_Reflesh")
-        Assert.Equal({3, 3}, {f.LstSMN.Items.Count, f.ImgView2.Images.Count})
         ' 一覧から 道路土工 の節へドラッグ
         GetType(FrmMain).GetField("SMNMove", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, Node("000護岸工").Name)
         Dim target = Node("001道路土工")
@@ -87,6 +84,13 @@ Public Class DeliveryTests
         Raise(f.tv_Folder, "OnDragDrop", New DragEventArgs(New DataObject("x"), 0, pt.X, pt.Y, DragDropEffects.Move, DragDropEffects.Move))
         Assert.True(File.Exists(Kubun & "\001道路土工\P0000002.JPG"))
         Assert.Equal("道路土工", Dta("001道路土工", "P0000002")(5))
+        ' 読めない画像も登録され、後の写真は次の番号で入り、一覧はその後の写真まで並ぶ
+        File.WriteAllText(EnvPath & "\pics\bad.jpg", "x")
+        f.tv_Folder.SelectedNode = Node("000護岸工")
+        Dim d As New DataObject(DataFormats.FileDrop, {EnvPath & "\pics\bad.jpg", EnvPath & "\pics\p2.jpg"})
+        Raise(f.LstSMN, "OnDragDrop", New DragEventArgs(d, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+        Assert.Equal("護岸工", Dta("000護岸工", "P0000004")(5))
+        Assert.Equal({3, 3}, {f.LstSMN.Items.Count, f.ImgView2.Images.Count})
     End Sub
 
     ' イメージ表示の一覧からのドラッグは FileDrop でなくパス文字列（Dragpath）を運ぶ
