@@ -707,9 +707,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub PctMame1_DragEnter(sender As Object, e As DragEventArgs) Handles PctMame1.DragEnter
-        If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-            e.Effect = DragDropEffects.Copy
-        ElseIf Dragpath <> "" Then
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Or Dragpath <> "" Then
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None
@@ -728,9 +726,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub PctMame2_DragEnter(sender As Object, e As DragEventArgs) Handles PctMame2.DragEnter
-        If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-            e.Effect = DragDropEffects.Copy
-        ElseIf Dragpath <> "" Then
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Or Dragpath <> "" Then
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None
@@ -749,9 +745,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub PctMame3_DragEnter(sender As Object, e As DragEventArgs) Handles PctMame3.DragEnter
-        If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-            e.Effect = DragDropEffects.Copy
-        ElseIf Dragpath <> "" Then
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Or Dragpath <> "" Then
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None
